@@ -1,0 +1,55 @@
+Partial Class Form5
+    Inherits System.Windows.Forms.Form
+
+    Protected WithEvents ntbB2_3_2 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbB2_2_4 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbB2_5_1 As System.Windows.Forms.TextBox
+    Protected WithEvents lnklblB2_14 As EvsaTia.MyLinkLabel
+    Protected WithEvents lnklblB2_13 As EvsaTia.MyLinkLabel
+    Protected WithEvents dgvC4Challans As System.Windows.Forms.DataGridView
+    Protected WithEvents chkChallanC As System.Windows.Forms.CheckBox
+    Protected WithEvents lnklblC_3 As EvsaTia.MyLinkLabel
+    Protected WithEvents lnklblC_2 As EvsaTia.MyLinkLabel
+    Protected WithEvents lnklblC_1 As EvsaTia.MyLinkLabel
+    Protected WithEvents lblTotalC As System.Windows.Forms.Label
+    Protected WithEvents lblPeriodC As System.Windows.Forms.Label
+    Protected WithEvents lblSixthC As System.Windows.Forms.Label
+    Protected WithEvents lblSecondC As System.Windows.Forms.Label
+    Protected WithEvents lblFifthC As System.Windows.Forms.Label
+    Protected WithEvents lblFirstC As System.Windows.Forms.Label
+    Protected WithEvents lblFourthC As System.Windows.Forms.Label
+    Protected WithEvents chkAdvanceSTax As System.Windows.Forms.CheckBox
+    Protected WithEvents lblThirdC As System.Windows.Forms.Label
+    Protected WithEvents chkPartC As System.Windows.Forms.CheckBox
+    Protected WithEvents ntbF8_0 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF7_0 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF5_0 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF8_3 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF8_4 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF8_5 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF8_total As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF7_total As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF7_1 As System.Windows.Forms.TextBox
+    Protected WithEvents lnklblF8 As EvsaTia.MyLinkLabel
+    Protected WithEvents ntbF7_4 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF7_3 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF7_2 As System.Windows.Forms.TextBox
+    Protected WithEvents lnklblF7 As EvsaTia.MyLinkLabel
+    Protected WithEvents lnklblF6 As EvsaTia.MyLinkLabel
+    Protected WithEvents lnklblF5 As EvsaTia.MyLinkLabel
+    Protected WithEvents ntbF6_1 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF4_1 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF6_total As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF5_total As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF6_2 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF6_3 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF6_4 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF6_5 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF5_1 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF4_5 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF4_0 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF4_4 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF5_5 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF5_4 As System.Windows.Forms.TextBox
+    Protected WithEvents ntbF5_3 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,113 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Xml.Serialization
+Imports System.Xml.Schema
+
+
+Namespace ST3V3
+    
+    '''<remarks/>
+    <System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlRootAttribute("DESC-PAYMENT-TYPE", [Namespace]:="", IsNullable:=False),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.0.30319.1")>  _
+    Public Enum T_PAYMENT_TYPE
+        
+        ''' <summary>
+        ''' Item comes first, so it is 0 and is the value of any unset field of this type. It is
+        ''' written as empty text, and empty text reads back as Item rather than failing.
+        ''' </summary>
+        <System.Xml.Serialization.XmlEnumAttribute("")>  _
+        Item
+        
+        ''' <summary>
+        ''' XmlSerializer compares each text exactly, and reading any other text throws
+        ''' InvalidOperationException, so every character must stay as it is. Member order sets the
+        ''' numbers: D3 is 1, E3 is 6, F3 is 11, G1 is 16 and G11 is 26. The list matches
+        ''' T_PAYMENT_TYPE in EvsaTia.V4 in both order and text, so a value moves between the two
+        ''' types by its number.
+        ''' </summary>
+        <System.Xml.Serialization.XmlEnumAttribute("D3-Advance Service Tax utilized [Rule 6(1A)]")>  _
+        D3AdvanceServiceTaxutilizedRule61A
+        
+        <System.Xml.Serialization.XmlEnumAttribute("D4-Service Tax paid [Rule 6(3)]")>  _
+        D4ServiceTaxpaidRule63
+        
+        <System.Xml.Serialization.XmlEnumAttribute("D5-Service Tax paid [Rule 6(4A)]")>  _
+        D5ServiceTaxpaidRule64A
+        
+        <System.Xml.Serialization.XmlEnumAttribute("D6-Service Tax paid [Rule 6(4C)]")>  _
+        D6ServiceTaxpaidRule64C
+        
+        <System.Xml.Serialization.XmlEnumAttribute("D7-Service Tax paid [Book Adjustment]")>  _
+        D7ServiceTaxpaidBookAdjustment
+        
+        ''' <summary>
+        ''' The two spaces after Educess are part of the value. Collapsing them changes what is
+        ''' written and makes files that carry the two spaces fail to read.
+        ''' </summary>
+        <System.Xml.Serialization.XmlEnumAttribute("E3-Advance Educess  utilized [Rule 6(1A)]")>  _
+        E3AdvanceEducessutilizedRule61A
+        
+        <System.Xml.Serialization.XmlEnumAttribute("E4-Educess  paid [Rule 6(3)]")>  _
+        E4EducesspaidRule63
+        
+        <System.Xml.Serialization.XmlEnumAttribute("E5-Educess  paid [Rule 6(4A)]")>  _
+        E5EducesspaidRule64A
+        
+        <System.Xml.Serialization.XmlEnumAttribute("E6-Educess  paid [Rule 6(4C)]")>  _
+        E6EducesspaidRule64C
+        
+        <System.Xml.Serialization.XmlEnumAttribute("E7-Educess  paid [Book Adjustment]")>  _
+        E7EducesspaidBookAdjustment
+        
+        <System.Xml.Serialization.XmlEnumAttribute("F3-Advance Sec. and High. Educess  utilized [Rule 6(1A)]")>  _
+        F3AdvanceSecandHighEducessutilizedRule61A
+        
+        <System.Xml.Serialization.XmlEnumAttribute("F4-Sec. and High. Educess  paid [Rule 6(3)]")>  _
+        F4SecandHighEducesspaidRule63
+        
+        <System.Xml.Serialization.XmlEnumAttribute("F5-Sec. and High. Educess  paid [Rule 6(4A)]")>  _
+        F5SecandHighEducesspaidRule64A
+        
+        <System.Xml.Serialization.XmlEnumAttribute("F6-Sec. and High. Educess  paid [Rule 6(4C)]")>  _
+        F6SecandHighEducesspaidRule64C
+        
+        <System.Xml.Serialization.XmlEnumAttribute("F7-Sec. and High. Educess  paid [Book Adjustment]")>  _
+        F7SecandHighEducesspaidBookAdjustment
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G1-Other amounts paid - Arrears Cash")>  _
+        G1OtheramountspaidArrearsCash
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G2-Other amounts paid - Arrears Credit")>  _
+        G2OtheramountspaidArrearsCredit
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G3-Other amounts paid - Arrears (Educess) Cash")>  _
+        G3OtheramountspaidArrearsEducessCash
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G4-Other amounts paid - Arrears (Educess) Credit")>  _
+        G4OtheramountspaidArrearsEducessCredit
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G5-Other amounts paid - Arrears (Sec and Higher Educess) Cash")>  _
+        G5OtheramountspaidArrearsSecandHigherEducessCash
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G6-Other amounts paid - Arrears (Sec and Higher Educess) Credit")>  _
+        G6OtheramountspaidArrearsSecandHigherEducessCredit
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G7-Other amounts paid - [Rule (73A)]")>  _
+        G7OtheramountspaidRule73A
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G8-Other amounts paid - Interest")>  _
+        G8OtheramountspaidInterest
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G9-Other amounts paid - Penalty")>  _
+        G9OtheramountspaidPenalty
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G10-Other amounts paid - (Late Fee)")>  _
+        G10OtheramountspaidLateFee
+        
+        <System.Xml.Serialization.XmlEnumAttribute("G11-Any other amounts paid")>  _
+        G11Anyotheramountspaid
+    End Enum
+End Namespace

@@ -1,0 +1,526 @@
+Partial Public Class clsPartG
+    Implements System.ComponentModel.INotifyPropertyChanged
+#Region "Fields"
+
+#End Region
+
+#Region "Methods"
+
+#Region "Version 5"
+    ''' <summary>
+    ''' Builds the rows for the other amounts paid: six period rows plus a total for monthly filers,
+    ''' and two period rows plus a total otherwise. It never throws. On error it shows a message and
+    ''' returns whatever rows were added before the failure.
+    ''' </summary>
+    Public Function V5_getTotalOtherPaids() As V5.T_GENERAL_DATA_THREE()
+        Dim objList As New List(Of V5.T_GENERAL_DATA_THREE)
+
+        Try
+
+            ' One variable is reused, but each row needs its own New instance. Setting fields on
+            ' one shared instance would leave the list holding the same object several times.
+            Dim obj As V5.T_GENERAL_DATA_THREE = Nothing
+
+            If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
+                ' Rows are added in period order, AprOct through SepMar, and the total is always
+                ' last. The array order follows this sequence.
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
+                    ' The Specified flags follow the XmlSerializer convention: when a flag is
+                    ' False, the matching member is left out of the output. A period row therefore
+                    ' writes only Duration.
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    ' F0 writes the amount rounded to a whole number with no decimals and no group
+                    ' separators. For example, 1234.6 becomes "1235" and 1234.4 becomes "1234". If
+                    ' the field can't be converted to Double, the CType throws and the method ends
+                    ' in the Catch.
+                    .Value = CType(G12_First, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.MayNov
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G12_Second, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JunDec
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G12_Third, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G12_Fourth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AugFeb
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G12_Fifth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.SepMar
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G12_Sixth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    ' The total row sets no Duration. DurationSpecified False keeps the unset enum
+                    ' value out of the output, so only Description marks this row as the total.
+                    .DurationSpecified = False
+                    .Description = V5.T_GENERAL_DATA_THREEDescription.Total
+                    .DescriptionSpecified = True
+                    ' The total is taken from G12_Total as it stands and is not summed from the
+                    ' rows above. Nothing here keeps the two in agreement.
+                    .Value = CType(G12_Total, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+            Else
+
+                ' The non-monthly layout has two rows. G12_First goes to AprOct and G12_Second
+                ' goes to JulJan, not MayNov, so the meaning of the Second field depends on the
+                ' period type.
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G12_First, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G12_Second, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .DurationSpecified = False
+                    .Description = V5.T_GENERAL_DATA_THREEDescription.Total
+                    .DescriptionSpecified = True
+                    .Value = CType(G12_Total, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+            End If
+
+            Return objList.ToArray
+        Catch ex As Exception
+            ' Under a debugger the message includes the stack trace. Either way the exception is
+            ' swallowed and the caller gets the partial list. For example, if G12_Third fails in
+            ' the monthly layout, the array holds only the AprOct and MayNov rows.
+            If Diagnostics.Debugger.IsAttached Then
+                ' The chosen button is not read, so OK and Cancel both lead to the same return.
+                MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", System.Environment.NewLine, "V5.getTotalOtherPaids ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Stop)
+            Else
+                MessageBox.Show("V5.getTotalOtherPaids " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End Try
+        ' Reached only after the Catch. It returns the rows added before the failure, possibly
+        ' none.
+        Return objList.ToArray
+    End Function
+    ''' <summary>
+    ''' Same layout, row order and error handling as V5_getTotalOtherPaids, fed from the G13 fields.
+    ''' A partial array comes back if any conversion fails.
+    ''' </summary>
+    Public Function V5_getSBCCashArrears() As V5.T_GENERAL_DATA_THREE()
+        Dim objList As New List(Of V5.T_GENERAL_DATA_THREE)
+
+        Try
+            Dim obj As V5.T_GENERAL_DATA_THREE = Nothing
+
+            If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G13_First, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.MayNov
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G13_Second, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JunDec
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G13_Third, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G13_Fourth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AugFeb
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G13_Fifth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.SepMar
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G13_Sixth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .DurationSpecified = False
+                    .Description = V5.T_GENERAL_DATA_THREEDescription.Total
+                    .DescriptionSpecified = True
+                    ' As with the other groups, the total is G13_Total as given, not the sum of
+                    ' the rows above.
+                    .Value = CType(G13_Total, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+            Else
+
+
+                ' In the two-row layout, G13_Second maps to JulJan.
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G13_First, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G13_Second, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .DurationSpecified = False
+                    .Description = V5.T_GENERAL_DATA_THREEDescription.Total
+                    .DescriptionSpecified = True
+                    .Value = CType(G13_Total, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+            End If
+
+            Return objList.ToArray
+
+        Catch ex As Exception
+            If Diagnostics.Debugger.IsAttached Then
+                MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", System.Environment.NewLine, "V5.getSBCCashArrears ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Stop)
+            Else
+                MessageBox.Show("V5.getSBCCashArrears " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End Try
+        ' Reached only after the Catch, with the rows built so far.
+        Return objList.ToArray
+    End Function
+    ''' <summary>
+    ''' Same layout, row order and error handling as V5_getTotalOtherPaids, fed from the G14 fields.
+    ''' A partial array comes back if any conversion fails.
+    ''' </summary>
+    Public Function V5_getSBCInterestPaid() As V5.T_GENERAL_DATA_THREE()
+        Dim objList As New List(Of V5.T_GENERAL_DATA_THREE)
+
+        Try
+            Dim obj As V5.T_GENERAL_DATA_THREE = Nothing
+
+            If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G14_First, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.MayNov
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G14_Second, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JunDec
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G14_Third, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G14_Fourth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AugFeb
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G14_Fifth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.SepMar
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G14_Sixth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .DurationSpecified = False
+                    .Description = V5.T_GENERAL_DATA_THREEDescription.Total
+                    .DescriptionSpecified = True
+                    ' The total is G14_Total as given, not the sum of the rows above.
+                    .Value = CType(G14_Total, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+            Else
+
+
+                ' In the two-row layout, G14_Second maps to JulJan.
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G14_First, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G14_Second, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .DurationSpecified = False
+                    .Description = V5.T_GENERAL_DATA_THREEDescription.Total
+                    .DescriptionSpecified = True
+                    .Value = CType(G14_Total, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+            End If
+
+            Return objList.ToArray
+
+        Catch ex As Exception
+            If Diagnostics.Debugger.IsAttached Then
+                MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", System.Environment.NewLine, "V5.getSBCInterestPaid ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Stop)
+            Else
+                MessageBox.Show("V5.getSBCInterestPaid " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End Try
+        ' Reached only after the Catch, with the rows built so far.
+        Return objList.ToArray
+    End Function
+    ''' <summary>
+    ''' Same layout, row order and error handling as V5_getTotalOtherPaids, fed from the G15 fields.
+    ''' A partial array comes back if any conversion fails.
+    ''' </summary>
+    Public Function V5_getSBCPenaltyPaid() As V5.T_GENERAL_DATA_THREE()
+        Dim objList As New List(Of V5.T_GENERAL_DATA_THREE)
+
+        Try
+            Dim obj As V5.T_GENERAL_DATA_THREE = Nothing
+
+            If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G15_First, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.MayNov
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G15_Second, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JunDec
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G15_Third, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G15_Fourth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AugFeb
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G15_Fifth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.SepMar
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G15_Sixth, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .DurationSpecified = False
+                    .Description = V5.T_GENERAL_DATA_THREEDescription.Total
+                    .DescriptionSpecified = True
+                    ' The total is G15_Total as given, not the sum of the rows above.
+                    .Value = CType(G15_Total, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+            Else
+
+
+                ' In the two-row layout, G15_Second maps to JulJan.
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G15_First, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
+                    .DurationSpecified = True
+                    .DescriptionSpecified = False
+                    .Value = CType(G15_Second, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+
+
+                obj = New V5.T_GENERAL_DATA_THREE
+                With obj
+                    .DurationSpecified = False
+                    .Description = V5.T_GENERAL_DATA_THREEDescription.Total
+                    .DescriptionSpecified = True
+                    .Value = CType(G15_Total, Double).ToString("F0")
+                End With
+                objList.Add(obj)
+            End If
+
+            Return objList.ToArray
+
+        Catch ex As Exception
+            If Diagnostics.Debugger.IsAttached Then
+                MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", System.Environment.NewLine, "V5.getSBCPenaltyPaid ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Stop)
+            Else
+                MessageBox.Show("V5.getSBCPenaltyPaid " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End Try
+
+        ' Reached only after the Catch, with the rows built so far.
+        Return objList.ToArray
+    End Function
+#End Region
+
+#End Region
+End Class

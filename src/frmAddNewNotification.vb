@@ -1,0 +1,213 @@
+Option Strict On    'BL
+Imports System.ComponentModel
+
+Public Class frmAddNewNotification
+
+    Private _SourceRow As dortazaNotifications
+
+    Public Property SourceRow() As dortazaNotifications
+        Get
+            Return _SourceRow
+        End Get
+        Set(ByVal Value As dortazaNotifications)
+            _SourceRow = Value
+            ' Each call to AddBinding adds columns and bindings again, so set this once per form
+            ' instance.
+            If _SourceRow IsNot Nothing Then AddBinding()
+        End Set
+    End Property
+
+    Public BindSrc As BindingSource
+
+    Public Function AddBinding() As Boolean
+        Try
+            BindSrc = New BindingSource
+            BindSrc.DataSource = SourceRow
+
+            With dgvNot
+                .EditMode = DataGridViewEditMode.EditOnEnter
+                .AutoGenerateColumns = False
+                .Columns.Add(New DataGridViewTextBoxColumn)
+                .Columns(0).HeaderText = "Notification"
+                .Columns(0).DataPropertyName = "Notification"
+                .Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+
+                ' The grid is bound through BindSrc, so a table replaced on SourceRow raises
+                ' PropertyChanged and the grid picks it up.
+                Dim newBinding As Binding = New Binding("DataSource", BindSrc, "NotTable")
+                .DataBindings.Add(newBinding)
+            End With
+
+            With dgvSerlalNos
+                .EditMode = DataGridViewEditMode.EditOnEnter
+                .AutoGenerateColumns = False
+                .Columns.AddRange(New DataGridViewColumn() {New DataGridViewTextBoxColumn(), New DataGridViewTextBoxColumn()})
+                .Columns(0).HeaderText = "Serial No"
+                .Columns(0).DataPropertyName = "SerialNo"
+                .Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                .Columns(1).HeaderText = "Percent"
+                ' The percent column's field depends on the exact, case-sensitive table name.
+                If SourceRow.SlNoTable.TableName.Equals("Tbl_Exc_Notification_SlNo") Then
+                    .Columns(1).DataPropertyName = "ExcemptPercent"
+                ElseIf SourceRow.SlNoTable.TableName.Equals("Tbl_Abt_Notification_SlNo") Then
+                    .Columns(1).DataPropertyName = "AbatePercent"
+                Else
+                    MessageBox.Show("TableName is incorrect, Please correct AddBinding code")
+                End If
+                .Columns(1).MinimumWidth = 30
+
+                Dim newBinding As Binding = New Binding("DataSource", BindSrc, "SlNoTable")
+                .DataBindings.Add(newBinding)
+            End With
+
+            Return True
+
+        Catch ex As Exception
+            MessageBox.Show("AddBinding " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
+        End Try
+
+    End Function
+
+    Private Sub dgvSerlalNos_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvSerlalNos.CellFormatting
+        Try
+            Dim dgv As DataGridView = TryCast(sender, DataGridView)
+            If dgv Is Nothing Then
+                Exit Sub
+            End If
+
+            ' Both handlers find the percent column by its header text, so the header set in
+            ' AddBinding must stay "Percent".
+            If dgv.Columns(e.ColumnIndex).HeaderText = "Percent" Then
+                If Not IsDBNull(e.Value) AndAlso Not e.Value Is Nothing Then
+                    ' A value that rounds to a whole number at four decimals is shown without
+                    ' decimals. For example, 12.00004 shows as "12" but 12.5 shows as "12.5000".
+                    If Fix(Val(e.Value)) = Math.Round(Val(e.Value), 4) Then
+                        e.Value = String.Format("{0:#,#;-#,#;0}", e.Value)
+                    Else
+                        e.Value = Val(e.Value).ToString("N4")
+                    End If
+                Else
+                    e.Value = "0"
+                End If
+
+                e.FormattingApplied = True
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("Grid Incorrect number format (D to C) " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub dgvSerlalNos_CellParsing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellParsingEventArgs) Handles dgvSerlalNos.CellParsing
+        Try
+            Dim dgv As DataGridView = TryCast(sender, DataGridView)
+            If dgv Is Nothing Then
+                Exit Sub
+            End If
+            Dim sValue As String = CStr(e.Value)
+
+            If dgv.Columns(e.ColumnIndex).HeaderText = "Percent" Then
+                If IsDBNull(e.Value) OrElse String.IsNullOrEmpty(sValue) Then
+                    sValue = "0"
+                ElseIf Not IsNumeric(sValue.Trim) Then
+                    ' Reached only when the text is not numeric. Every non-digit is removed, so
+                    ' "a1.5" becomes 15 and "abc" becomes 0.
+                    sValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(sValue, String.Format("[^0-9]"), "")))
+                End If
+                ' Rounded to four decimals, the same precision the cell displays.
+                e.Value = Math.Round(Decimal.Parse(sValue), 4)
+                e.ParsingApplied = True
+            End If
+
+        Catch ex As Exception
+            e.Value = 0
+            MessageBox.Show("Grid Incorrect number format (C to D)" & ex.Message)
+        End Try
+    End Sub
+
+    Public Function ValidateEntries() As Boolean
+        Dim sbMsg As New Text.StringBuilder("")
+        Try
+            Dim cnt As Integer = 0
+
+            For Each cRow As DataRow In SourceRow.NotTable.Rows
+                cnt += 1
+                ' A DBNull value gives an empty string, so it is reported as empty. Row numbers
+                ' start at 1.
+                If cRow("Notification").ToString.Trim.Equals(String.Empty) Then
+                    sbMsg.AppendLine(String.Format("Notification Table Row:{0} - Notification No can not be empty.", cnt))
+                End If
+            Next
+
+            cnt = 0
+            For Each cRow As DataRow In SourceRow.SlNoTable.Rows
+                cnt += 1
+                If cRow("SerialNo").ToString.Trim.Equals(String.Empty) Then
+                    sbMsg.AppendLine(String.Format("Serial No Table Row:{0} - Serial No can not be empty.", cnt))
+                End If
+            Next
+
+            If sbMsg.ToString.Length > 0 Then
+                MessageBox.Show(sbMsg.ToString, "Errors", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+
+            ' True only when no row produced a message.
+            Return sbMsg.ToString.Length = 0
+
+        Catch ex As Exception
+            MessageBox.Show("ValidateEntries " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
+        End Try
+
+    End Function
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        If ValidateEntries() Then
+            DialogResult = Windows.Forms.DialogResult.OK
+            ' Hide keeps the form and its bound tables alive, so the caller can read DialogResult
+            ' and SourceRow.
+            Me.Hide()
+            Dim table As DataTable = SourceRow.SlNoTable
+        End If
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        DialogResult = Windows.Forms.DialogResult.Cancel
+        Me.Hide()
+    End Sub
+
+End Class
+
+''' <summary>
+''' Holds the notification and serial number tables. Raising PropertyChanged in each setter lets
+''' bound grids follow a replaced table.
+''' </summary>
+Public Class dortazaNotifications
+    Implements INotifyPropertyChanged
+
+    Private m_NotTable, m_SlNoTable As DataTable
+
+    Public Property NotTable() As DataTable
+        Get
+            Return m_NotTable
+        End Get
+        Set(ByVal value As DataTable)
+            m_NotTable = value
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("NotTable"))
+        End Set
+    End Property
+
+    Public Property SlNoTable() As DataTable
+        Get
+            Return m_SlNoTable
+        End Get
+        Set(ByVal value As DataTable)
+            m_SlNoTable = value
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("SlNoTable"))
+        End Set
+    End Property
+
+    Public Event PropertyChanged(ByVal sender As Object, ByVal e As System.ComponentModel.PropertyChangedEventArgs) Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmDataEntry
+    Inherits System.Windows.Forms.Form
+
+End Class

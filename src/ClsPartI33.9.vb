@@ -8,8 +8,8 @@ Partial Public Class clsPartI33
     ''' the error is shown and this object is still returned, holding only the parts assigned before
     ''' the failure.
     ''' </summary>
-    Friend Function V6_getSHECessTakenAndUtilised() As CENVATCRSHEEDUCESS
-        Dim objCenvat As New CENVATCRSHEEDUCESS
+    Friend Function V6_getSHECessTakenAndUtilised() As V6.CENVATCRSHEEDUCESS
+        Dim objCenvat As New V6.CENVATCRSHEEDUCESS
         Try
             With objCenvat
                 .SHECOPENINGBALANCES = V6_getOpeningBalance()
@@ -38,14 +38,14 @@ Partial Public Class clsPartI33
     ''' MayNov, JunDec, JulJan, AugFeb and SepMar. In any other mode only First and Second are used,
     ''' as AprOct and JulJan, and Third to Sixth are not read.
     ''' </summary>
-    Friend Function V6_getOpeningBalance() As T_GENERAL_DATA_TWO()
-        Dim objOpenBal As New List(Of T_GENERAL_DATA_TWO)
+    Friend Function V6_getOpeningBalance() As V6.T_GENERAL_DATA_TWO()
+        Dim objOpenBal As New List(Of V6.T_GENERAL_DATA_TWO)
         Try
-            Dim scrapSHEC2 As T_GENERAL_DATA_TWO = Nothing
+            Dim scrapSHEC2 As V6.T_GENERAL_DATA_TWO = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AprOct
                     ' These Specified flags follow the XML serializer pattern. Duration is written
                     ' only because DurationSpecified is True, and DescriptionSpecified False
                     ' leaves Description out of the row.
@@ -56,57 +56,57 @@ Partial Public Class clsPartI33
                     .Value = I3_1_First.ToString("F0")
                 End With : objOpenBal.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_1_Second.ToString("F0")
                 End With : objOpenBal.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_1_Third.ToString("F0")
                 End With : objOpenBal.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_1_Fourth.ToString("F0")
                 End With : objOpenBal.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_1_Fifth.ToString("F0")
                 End With : objOpenBal.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_1_Sixth.ToString("F0")
                 End With : objOpenBal.Add(scrapSHEC2)
             Else 'HY
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_1_First.ToString("F0")
                 End With : objOpenBal.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_1_Second.ToString("F0")
@@ -132,8 +132,8 @@ Partial Public Class clsPartI33
     ''' Credit-taken block, filled in this order. An exception that reaches this Catch leaves the
     ''' later properties unset, and the object is returned anyway.
     ''' </summary>
-    Friend Function V6_getCenvatCreditTaken() As SHECCREDITTAKENON
-        Dim ojbCredit As New SHECCREDITTAKENON
+    Friend Function V6_getCenvatCreditTaken() As V6.SHECCREDITTAKENON
+        Dim ojbCredit As New V6.SHECCREDITTAKENON
         Try
             With ojbCredit
                 .SHECINPUTS = V6_getInputs()
@@ -164,72 +164,72 @@ Partial Public Class clsPartI33
     ''' Credit taken on inputs, read from the I3_2_1 fields. The period mapping is the same as for
     ''' the opening balances: six rows for Monthly, otherwise First and Second as AprOct and JulJan.
     ''' </summary>
-    Friend Function V6_getInputs() As T_GENERAL_DATA_TWO()
-        Dim objInputs As New List(Of T_GENERAL_DATA_TWO)
+    Friend Function V6_getInputs() As V6.T_GENERAL_DATA_TWO()
+        Dim objInputs As New List(Of V6.T_GENERAL_DATA_TWO)
         Try
-            Dim scrapSHEC2 As T_GENERAL_DATA_TWO = Nothing
+            Dim scrapSHEC2 As V6.T_GENERAL_DATA_TWO = Nothing
             ' This check must stay in step with the same test in the other period tables, so that
             ' every table has the same number of rows.
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_1_First.ToString("F0")
                 End With : objInputs.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_1_Second.ToString("F0")
                 End With : objInputs.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_1_Third.ToString("F0")
                 End With : objInputs.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_1_Fourth.ToString("F0")
                 End With : objInputs.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_1_Fifth.ToString("F0")
                 End With : objInputs.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_1_Sixth.ToString("F0")
                 End With : objInputs.Add(scrapSHEC2)
             Else 'HY
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_1_First.ToString("F0")
                 End With : objInputs.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_1_Second.ToString("F0")
@@ -255,70 +255,70 @@ Partial Public Class clsPartI33
     ''' Credit taken on capital goods, read from the I3_2_2 fields with the same period mapping as
     ''' the inputs.
     ''' </summary>
-    Friend Function V6_getCapitalGoods() As T_GENERAL_DATA_TWO()
-        Dim objCapitalGoods As New List(Of T_GENERAL_DATA_TWO)
+    Friend Function V6_getCapitalGoods() As V6.T_GENERAL_DATA_TWO()
+        Dim objCapitalGoods As New List(Of V6.T_GENERAL_DATA_TWO)
         Try
-            Dim scrapSHEC2 As T_GENERAL_DATA_TWO = Nothing
+            Dim scrapSHEC2 As V6.T_GENERAL_DATA_TWO = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_2_First.ToString("F0")
                 End With : objCapitalGoods.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_2_Second.ToString("F0")
                 End With : objCapitalGoods.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_2_Third.ToString("F0")
                 End With : objCapitalGoods.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_2_Fourth.ToString("F0")
                 End With : objCapitalGoods.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_2_Fifth.ToString("F0")
                 End With : objCapitalGoods.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_2_Sixth.ToString("F0")
                 End With : objCapitalGoods.Add(scrapSHEC2)
             Else 'HY
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_2_First.ToString("F0")
                 End With : objCapitalGoods.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_2_Second.ToString("F0")
@@ -342,70 +342,70 @@ Partial Public Class clsPartI33
     ''' Credit on input services received directly, read from the I3_2_3 fields with the same period
     ''' mapping as the inputs.
     ''' </summary>
-    Friend Function V6_getDirectInputServices() As T_GENERAL_DATA_TWO()
-        Dim objDirectInputServRec As New List(Of T_GENERAL_DATA_TWO)
+    Friend Function V6_getDirectInputServices() As V6.T_GENERAL_DATA_TWO()
+        Dim objDirectInputServRec As New List(Of V6.T_GENERAL_DATA_TWO)
         Try
-            Dim scrapSHEC2 As T_GENERAL_DATA_TWO = Nothing
+            Dim scrapSHEC2 As V6.T_GENERAL_DATA_TWO = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_3_First.ToString("F0")
                 End With : objDirectInputServRec.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_3_Second.ToString("F0")
                 End With : objDirectInputServRec.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_3_Third.ToString("F0")
                 End With : objDirectInputServRec.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_3_Fourth.ToString("F0")
                 End With : objDirectInputServRec.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_3_Fifth.ToString("F0")
                 End With : objDirectInputServRec.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_3_Sixth.ToString("F0")
                 End With : objDirectInputServRec.Add(scrapSHEC2)
             Else 'HY
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_3_First.ToString("F0")
                 End With : objDirectInputServRec.Add(scrapSHEC2)
 
-                scrapSHEC2 = New T_GENERAL_DATA_TWO
+                scrapSHEC2 = New V6.T_GENERAL_DATA_TWO
                 With scrapSHEC2
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V6.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = I3_2_3_Second.ToString("F0")

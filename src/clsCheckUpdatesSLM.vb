@@ -41,7 +41,7 @@ Public Class clsCheckUpdatesSLM
             prmbgChkUpdate.V2 = VerMinor
             prmbgChkUpdate.V3 = VerBuild
 
-            prmbgChkUpdate.connectionString = "Data Source=203.0.113.10;Integrated Security=False;User ID=<USER_ID>;password=<PASSWORD>;Connect Timeout=15;Encrypt=False;Packet Size=4096; Asynchronous Processing=true"
+            prmbgChkUpdate.connectionString = "Data Source=" & My.Settings.UpdateServer & ";Integrated Security=False;User ID=<USER_ID>;password=<PASSWORD>;Connect Timeout=15;Encrypt=False;Packet Size=4096; Asynchronous Processing=true"
             RunbgChkUpdate(prmbgChkUpdate)
         Catch ex As Exception
             If Debugger.IsAttached Then MessageBox.Show(GodaddyError, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
@@ -58,7 +58,7 @@ Public Class clsCheckUpdatesSLM
             prmbgChkUpdate.V2 = VerMinor
             prmbgChkUpdate.V3 = VerBuild
 
-            prmbgChkUpdate.connectionString = "Data Source=203.0.113.10;Integrated Security=False;User ID=<USER_ID>;password=<PASSWORD>;Connect Timeout=15;Encrypt=False;Packet Size=4096; Asynchronous Processing=true"
+            prmbgChkUpdate.connectionString = "Data Source=" & My.Settings.UpdateServer & ";Integrated Security=False;User ID=<USER_ID>;password=<PASSWORD>;Connect Timeout=15;Encrypt=False;Packet Size=4096; Asynchronous Processing=true"
             RunbgChkUpdate(prmbgChkUpdate)
         Catch ex As Exception
             If Debugger.IsAttached Then MessageBox.Show(GodaddyError, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)

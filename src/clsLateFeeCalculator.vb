@@ -46,24 +46,33 @@ Partial Public Class clsLateFeeCalculator
     ''' Return Period
     ''' </summary>
     ''' <remarks></remarks>
-    Public ReadOnly Property ReturnPeriod() As enmST_Return_Period
+    Public Property ReturnPeriod() As enmST_Return_Period
         Get
             Return m_RetPeriod
         End Get
-
+        Set(ByVal value As enmST_Return_Period)
+            ' The due date follows the period and the financial year; FinancialYear sets the
+            ' period again so that a new year moves the due date too.
+            m_RetPeriod = value
+            Select Case value
+                Case enmST_Return_Period.April_September
+                    m_DueDate = New Date(m_FinYear, 10, 25, 23, 59, 59)
+                Case enmST_Return_Period.October_March
+                    m_DueDate = New Date(m_FinYear + 1, 4, 25, 23, 59, 59)
+                Case enmST_Return_Period.July_September2012_13
+                    m_DueDate = New Date(m_FinYear + 1, 2, 25, 23, 59, 59)
+            End Select
+            RaisePropertyChanged("ReturnPeriod")
+            RaisePropertyChanged("DueDate")
+        End Set
     End Property
 
     Private m_DueDate As Date
     ''' <summary>
-    ''' Returns duedate calculated from financial year
-    ''' If the return pertains to the first or second half of a financial year, the law provides that the
-    '''return shall have to be submitted on or before the fifteenth day of the month next following the
-    '''end of the half-year to which it relates [Rule 6(1)(e)]. The due date for submission of returns
-    '''for the first half (April-September) and second half (October-March) of a financial year will,
-    '''therefore, be 15th November and 15th May of the next financial year, respectively. For instance,
-    '''the due date for submission of the . separate electronic returns for the first half (April-
-    'September) and second half (October-March) of the financial year 2009-10 would be 15th
-    'November, 2009 and 15th May, 2010, respectively
+    ''' Returns duedate calculated from financial year and return period (set by ReturnPeriod):
+    ''' the 25th of the month following the half-year [Rule 7(2)], i.e. 25 October for April-September
+    ''' and 25 April of the next year for October-March (25 February 2013 for the July-September 2012
+    ''' return), at 23:59:59 of that day.
     ''' </summary>
     ''' <value></value>
     ''' <returns></returns>
@@ -245,11 +254,14 @@ Partial Public Class clsLateFeeCalculator
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public ReadOnly Property ReturnDate() As Date
+    Public Property ReturnDate() As Date
         Get
             Return m_ReturnDate
         End Get
-
+        Set(ByVal value As Date)
+            m_ReturnDate = value
+            RaisePropertyChanged("ReturnDate")
+        End Set
     End Property
 
     Private m_LateFee As Decimal
@@ -300,8 +312,8 @@ Partial Public Class clsLateFeeCalculator
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub New()
-        ' With these values and a due date of 15 Nov, a return after the due date up to 29 Nov
-        ' costs 500. One from 30 Nov to 14 Dec costs 1000. Later returns cost 1000 plus 100 per
+        ' With these values and a due date of 25 Oct, a return after the due date up to 8 Nov
+        ' costs 500. One from 9 Nov to 23 Nov costs 1000. Later returns cost 1000 plus 100 per
         ' day. Now includes the current time of day, which the stage comparisons use.
         Me.New(enmST_Return_Period.April_September, 2012, 15, 500, 15, 1000, 100, 1000, 20000, Now)
 
@@ -340,14 +352,14 @@ Partial Public Class clsLateFeeCalculator
                 ' G10_Second and G10_Sixth. If ReturnUnitPeriod is left at Select, nothing is
                 ' written.
                 Select Case Me.ReturnPeriod
-                    Case enmST_Return_Period.November_April, enmST_Return_Period.October_March
+                    Case enmST_Return_Period.October_March
                         If Me.ReturnUnitPeriod = enReturnUnitPeriod.HalfYearly Then
                             PartG.G10_Second = Me.LateFee
                         ElseIf Me.ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
                             PartG.G10_Sixth = Me.LateFee
                         End If
 
-                    Case enmST_Return_Period.April_September
+                    Case enmST_Return_Period.April_September, enmST_Return_Period.July_September2012_13
                         If Me.ReturnUnitPeriod = enReturnUnitPeriod.HalfYearly Then
                             PartG.G10_Second = Me.LateFee
                         ElseIf Me.ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
@@ -425,7 +437,7 @@ Partial Public Class clsLateFeeCalculator
                 Dim mDateDiff As TimeSpan
                 Dim mLateDays As Integer
 
-                ' Days counts whole days only. With a limit of 14 Dec 23:59:59, a return on 17 Dec
+                ' Days counts whole days only. With a limit of 23 Nov 23:59:59, a return on 26 Nov
                 ' at 10:00 differs by 2 days 10:00:01. Two days are charged, so the defaults give
                 ' 2 × 100 + 1000 = 1200.
                 mDateDiff = Me.m_ReturnDate.Subtract(mSecondStageLimitLessDate)
@@ -443,7 +455,7 @@ Partial Public Class clsLateFeeCalculator
 
                     mDateDiff = Me.m_ReturnDate.Subtract(mSecondStageLimitLessDate)
                     ' Seconds is the seconds part of the difference, not the total length. A
-                    ' return on 15 Dec at 10:00:00 differs by 10:00:01, whose Seconds is 1, so one
+                    ' return on 24 Nov at 10:00:00 differs by 10:00:01, whose Seconds is 1, so one
                     ' day is charged.
                     If mDateDiff.Seconds > 0 Then
                         '' Extra 1 Day Fine will be Charged 

@@ -9,14 +9,14 @@ Partial Public Class clsPartB1
     ''' in calendar order and the total is always last. There are seven rows for a Monthly period
     ''' and three otherwise.
     ''' </summary>
-    Friend Function V6_getExcemptService() As T_GENERAL_DATA_PAYABLE()
+    Friend Function V6_getExcemptService() As V6.T_GENERAL_DATA_PAYABLE()
         ' The list is declared outside the Try so that the Catch can still return whatever was
         ' added before the failure.
-        Dim lstObj As New List(Of T_GENERAL_DATA_PAYABLE)
+        Dim lstObj As New List(Of V6.T_GENERAL_DATA_PAYABLE)
         Try
             ' This variable is reused for every row. Each New makes a separate object, so
             ' reassigning it does not change rows already in the list.
-            Dim oSTC As T_GENERAL_DATA_PAYABLE = Nothing
+            Dim oSTC As V6.T_GENERAL_DATA_PAYABLE = Nothing
             ' Any value other than Monthly falls through to the yearly branch. That branch gives
             ' three rows instead of seven.
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
@@ -25,44 +25,44 @@ Partial Public Class clsPartB1
                 ' period row carries a Duration and no Description. "F0" writes a whole number
                 ' with no decimal or group separator. Only the negative sign can depend on the
                 ' current culture.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AprOct,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AprOct,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_9_First.ToString("F0")}
                 ' The order of the Add calls is the order of the rows in the returned array.
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.MayNov,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.MayNov,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_9_Second.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JunDec,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JunDec,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_9_Third.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JulJan,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JulJan,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_9_Fourth.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AugFeb,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AugFeb,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_9_Fifth.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.SepMar,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.SepMar,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_9_Sixth.ToString("F0")}
@@ -73,8 +73,8 @@ Partial Public Class clsPartB1
                 ' sub-periods of 10.4 each and a total of 20.8, the rows read 10 and 10 while the
                 ' total reads 21. DurationSpecified is False, so the serializer leaves Duration
                 ' out, and Description = Total is what marks this as the total row.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
-                                                .Description = T_GENERAL_DATA_PAYABLEDescription.Total,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
+                                                .Description = V6.T_GENERAL_DATA_PAYABLEDescription.Total,
                                                 .DescriptionSpecified = True,
                                             .Value = B1_9_Total.ToString("F0")}
                 ' Seven rows in all for a monthly return.
@@ -83,8 +83,8 @@ Partial Public Class clsPartB1
 
             Else
                 'Case Yearly
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AprOct,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AprOct,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_9_First.ToString("F0")}
@@ -93,15 +93,15 @@ Partial Public Class clsPartB1
                 ' In the yearly branch the second amount is tagged JulJan, not MayNov. The two
                 ' rows stand for the two halves and reuse the first and fourth monthly duration
                 ' codes.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JulJan,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JulJan,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_9_Second.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
-                                                .Description = T_GENERAL_DATA_PAYABLEDescription.Total,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
+                                                .Description = V6.T_GENERAL_DATA_PAYABLEDescription.Total,
                                                 .DescriptionSpecified = True,
                                             .Value = B1_9_Total.ToString("F0")}
                 ' Three rows in all for a yearly return.
@@ -141,48 +141,48 @@ Partial Public Class clsPartB1
     ''' V6_getExcemptService. That means seven rows for Monthly and three otherwise, each rounded
     ''' with "F0", and the total last.
     ''' </summary>
-    Friend Function V6_getPureAgentAmount() As T_GENERAL_DATA_PAYABLE()
-        Dim lstObj As New List(Of T_GENERAL_DATA_PAYABLE)
+    Friend Function V6_getPureAgentAmount() As V6.T_GENERAL_DATA_PAYABLE()
+        Dim lstObj As New List(Of V6.T_GENERAL_DATA_PAYABLE)
         Try
-            Dim oSTC As T_GENERAL_DATA_PAYABLE = Nothing
+            Dim oSTC As V6.T_GENERAL_DATA_PAYABLE = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AprOct,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AprOct,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_10_First.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.MayNov,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.MayNov,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_10_Second.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JunDec,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JunDec,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_10_Third.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JulJan,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JulJan,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_10_Fourth.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AugFeb,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AugFeb,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_10_Fifth.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.SepMar,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.SepMar,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_10_Sixth.ToString("F0")}
@@ -190,8 +190,8 @@ Partial Public Class clsPartB1
 
                 ' As with exempt services, the total is rounded from B1_10_Total on its own. It
                 ' can differ from the sum of the six rounded rows.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
-                                                .Description = T_GENERAL_DATA_PAYABLEDescription.Total,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
+                                                .Description = V6.T_GENERAL_DATA_PAYABLEDescription.Total,
                                                 .DescriptionSpecified = True,
                                             .Value = B1_10_Total.ToString("F0")}
                 lstObj.Add(oSTC)
@@ -199,23 +199,23 @@ Partial Public Class clsPartB1
 
             Else
                 'Case Yearly
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AprOct,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AprOct,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_10_First.ToString("F0")}
                 lstObj.Add(oSTC)
 
                 ' The yearly second half is tagged JulJan and takes the B1_10_Second amount.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JulJan,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JulJan,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_10_Second.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
-                                                .Description = T_GENERAL_DATA_PAYABLEDescription.Total,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
+                                                .Description = V6.T_GENERAL_DATA_PAYABLEDescription.Total,
                                                 .DescriptionSpecified = True,
                                             .Value = B1_10_Total.ToString("F0")}
                 lstObj.Add(oSTC)
@@ -244,56 +244,56 @@ Partial Public Class clsPartB1
     ''' Builds the abatement rows from the B1_11 amounts, with the same layout, rounding and failure
     ''' handling as V6_getExcemptService.
     ''' </summary>
-    Friend Function V6_getAbatementAmount() As T_GENERAL_DATA_PAYABLE()
-        Dim lstObj As New List(Of T_GENERAL_DATA_PAYABLE)
+    Friend Function V6_getAbatementAmount() As V6.T_GENERAL_DATA_PAYABLE()
+        Dim lstObj As New List(Of V6.T_GENERAL_DATA_PAYABLE)
         Try
-            Dim oSTC As T_GENERAL_DATA_PAYABLE = Nothing
+            Dim oSTC As V6.T_GENERAL_DATA_PAYABLE = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AprOct,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AprOct,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_11_First.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.MayNov,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.MayNov,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_11_Second.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JunDec,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JunDec,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_11_Third.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JulJan,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JulJan,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_11_Fourth.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AugFeb,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AugFeb,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_11_Fifth.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.SepMar,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.SepMar,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_11_Sixth.ToString("F0")}
                 lstObj.Add(oSTC)
 
                 ' Total rounded from B1_11_Total alone, not from the rows above.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
-                                                .Description = T_GENERAL_DATA_PAYABLEDescription.Total,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
+                                                .Description = V6.T_GENERAL_DATA_PAYABLEDescription.Total,
                                                 .DescriptionSpecified = True,
                                             .Value = B1_11_Total.ToString("F0")}
                 lstObj.Add(oSTC)
@@ -301,23 +301,23 @@ Partial Public Class clsPartB1
 
             Else
                 'Case Yearly
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AprOct,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AprOct,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_11_First.ToString("F0")}
                 lstObj.Add(oSTC)
 
                 ' The yearly second half is tagged JulJan and takes the B1_11_Second amount.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JulJan,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JulJan,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_11_Second.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
-                                                .Description = T_GENERAL_DATA_PAYABLEDescription.Total,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
+                                                .Description = V6.T_GENERAL_DATA_PAYABLEDescription.Total,
                                                 .DescriptionSpecified = True,
                                             .Value = B1_11_Total.ToString("F0")}
                 lstObj.Add(oSTC)
@@ -346,56 +346,56 @@ Partial Public Class clsPartB1
     ''' Builds the specifically claimed rows from the B1_12 amounts, with the same layout, rounding
     ''' and failure handling as V6_getExcemptService.
     ''' </summary>
-    Friend Function V6_getSpecificClaimedAmount() As T_GENERAL_DATA_PAYABLE()
-        Dim lstObj As New List(Of T_GENERAL_DATA_PAYABLE)
+    Friend Function V6_getSpecificClaimedAmount() As V6.T_GENERAL_DATA_PAYABLE()
+        Dim lstObj As New List(Of V6.T_GENERAL_DATA_PAYABLE)
         Try
-            Dim oSTC As T_GENERAL_DATA_PAYABLE = Nothing
+            Dim oSTC As V6.T_GENERAL_DATA_PAYABLE = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AprOct,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AprOct,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_12_First.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.MayNov,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.MayNov,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_12_Second.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JunDec,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JunDec,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_12_Third.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JulJan,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JulJan,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_12_Fourth.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AugFeb,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AugFeb,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_12_Fifth.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.SepMar,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.SepMar,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_12_Sixth.ToString("F0")}
                 lstObj.Add(oSTC)
 
                 ' Total rounded from B1_12_Total alone, not from the rows above.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
-                                                .Description = T_GENERAL_DATA_PAYABLEDescription.Total,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
+                                                .Description = V6.T_GENERAL_DATA_PAYABLEDescription.Total,
                                                 .DescriptionSpecified = True,
                                             .Value = B1_12_Total.ToString("F0")}
                 lstObj.Add(oSTC)
@@ -403,23 +403,23 @@ Partial Public Class clsPartB1
 
             Else
                 'Case Yearly
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.AprOct,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.AprOct,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_12_First.ToString("F0")}
                 lstObj.Add(oSTC)
 
                 ' The yearly second half is tagged JulJan and takes the B1_12_Second amount.
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.Duration =
-                                                T_GENERAL_DATA_PAYABLEDuration.JulJan,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.Duration =
+                                                V6.T_GENERAL_DATA_PAYABLEDuration.JulJan,
                                                 .DurationSpecified = True,
                                                 .DescriptionSpecified = False,
                                                 .Value = B1_12_Second.ToString("F0")}
                 lstObj.Add(oSTC)
 
-                oSTC = New T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
-                                                .Description = T_GENERAL_DATA_PAYABLEDescription.Total,
+                oSTC = New V6.T_GENERAL_DATA_PAYABLE With {.DurationSpecified = False,
+                                                .Description = V6.T_GENERAL_DATA_PAYABLEDescription.Total,
                                                 .DescriptionSpecified = True,
                                             .Value = B1_12_Total.ToString("F0")}
                 lstObj.Add(oSTC)
@@ -449,15 +449,15 @@ Partial Public Class clsPartB1
     ''' Always produces a single specification row tagged AprOct, whatever m_ReturnUnitPeriod holds.
     ''' Unlike the amount getters, it adds no total row.
     ''' </summary>
-    Friend Function V6_getSpecification() As T_GENERAL_DATA_SPEC()
-        Dim lstObj As New List(Of T_GENERAL_DATA_SPEC)
+    Friend Function V6_getSpecification() As V6.T_GENERAL_DATA_SPEC()
+        Dim lstObj As New List(Of V6.T_GENERAL_DATA_SPEC)
         Try
-            Dim oSTC As T_GENERAL_DATA_SPEC = Nothing
+            Dim oSTC As V6.T_GENERAL_DATA_SPEC = Nothing
             ' Trim drops leading and trailing white space before the text is filed. If
             ' B12_Specification is Nothing, calling Trim throws, and the Catch then returns an
             ' empty array.
-            oSTC = New T_GENERAL_DATA_SPEC With {.Duration =
-                                             T_GENERAL_DATA_SPECDuration.AprOct,
+            oSTC = New V6.T_GENERAL_DATA_SPEC With {.Duration =
+                                             V6.T_GENERAL_DATA_SPECDuration.AprOct,
                                              .DurationSpecified = True,
                                              .DescriptionSpecified = False,
                                              .Value = B12_Specification.Trim}

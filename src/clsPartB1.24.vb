@@ -168,7 +168,7 @@ Partial Public Class clsPartB1
         End Set
     End Property
     ''' <summary>
-    ''' The name and its notification string use "Forth", matching enmRetCol.Forth. Renaming one
+    ''' The name and its notification string use "Forth", matching enmRetCol.Fourth. Renaming one
     ''' without the other breaks the binding for this column.
     ''' </summary>
     Public Property B1_23_Forth As Double
@@ -561,7 +561,7 @@ Partial Public Class clsPartB1
     ''' changes. For example, a non-monthly unit with October_March gives "Oct-Dec", "Jan-Mar", four
     ''' blanks, then "Total".
     ''' </summary>
-    Friend ReadOnly Property ColumnHeader(Col As enmRetCol) As String
+    Default Friend ReadOnly Property ColumnHeader(Col As enmRetCol) As String
         Get
             ' Only Monthly gives six month labels. Every other ReturnUnitPeriod value takes the
             ' two-column quarterly branch below.
@@ -571,7 +571,7 @@ Partial Public Class clsPartB1
                         Case enmRetCol.First : Return "April"
                         Case enmRetCol.Second : Return "May"
                         Case enmRetCol.Third : Return "June"
-                        Case enmRetCol.Forth : Return "July"
+                        Case enmRetCol.Fourth : Return "July"
                         Case enmRetCol.Fifth : Return "August"
                         Case enmRetCol.Sixth : Return "September"
                         Case enmRetCol.Total : Return "Total"
@@ -581,7 +581,7 @@ Partial Public Class clsPartB1
                         Case enmRetCol.First : Return "October"
                         Case enmRetCol.Second : Return "November"
                         Case enmRetCol.Third : Return "December"
-                        Case enmRetCol.Forth : Return "January"
+                        Case enmRetCol.Fourth : Return "January"
                         Case enmRetCol.Fifth : Return "February"
                         Case enmRetCol.Sixth : Return "March"
                         Case enmRetCol.Total : Return "Total"
@@ -591,7 +591,7 @@ Partial Public Class clsPartB1
                         Case enmRetCol.First : Return "Apr/Oct"
                         Case enmRetCol.Second : Return "May/Nov"
                         Case enmRetCol.Third : Return "Jun/Dec"
-                        Case enmRetCol.Forth : Return "Jul/Jan"
+                        Case enmRetCol.Fourth : Return "Jul/Jan"
                         Case enmRetCol.Fifth : Return "Aug/Feb"
                         Case enmRetCol.Sixth : Return "Sep/Mar"
                         Case enmRetCol.Total : Return "Total"
@@ -607,7 +607,7 @@ Partial Public Class clsPartB1
                         ' An empty string, not "?", marks a column that does not apply. Callers
                         ' can tell an unused column from an unknown one this way.
                         Case enmRetCol.Third : Return ""
-                        Case enmRetCol.Forth : Return ""
+                        Case enmRetCol.Fourth : Return ""
                         Case enmRetCol.Fifth : Return ""
                         Case enmRetCol.Sixth : Return ""
                         Case enmRetCol.Total : Return "Total"
@@ -617,7 +617,7 @@ Partial Public Class clsPartB1
                         Case enmRetCol.First : Return "Oct-Dec"
                         Case enmRetCol.Second : Return "Jan-Mar"
                         Case enmRetCol.Third : Return ""
-                        Case enmRetCol.Forth : Return ""
+                        Case enmRetCol.Fourth : Return ""
                         Case enmRetCol.Fifth : Return ""
                         Case enmRetCol.Sixth : Return ""
                         Case enmRetCol.Total : Return "Total"
@@ -627,7 +627,7 @@ Partial Public Class clsPartB1
                         Case enmRetCol.First : Return "Apr-Jun/Oct-Dec"
                         Case enmRetCol.Second : Return "Jul-Sep/Jan-Mar"
                         Case enmRetCol.Third : Return ""
-                        Case enmRetCol.Forth : Return ""
+                        Case enmRetCol.Fourth : Return ""
                         Case enmRetCol.Fifth : Return ""
                         Case enmRetCol.Sixth : Return ""
                         Case enmRetCol.Total : Return "Total"

@@ -440,6 +440,4 @@ Partial Public Class clsPartB1
         End Try
     End Sub
 
-    Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
-
 End Class

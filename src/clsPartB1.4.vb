@@ -16,24 +16,24 @@ Partial Public Class clsPartB1
     ''' user sees a message, and the caller gets only the rows added before the failure, so the
     ''' array can be short or empty.
     ''' </summary>
-    Function V5_getAbatementAmount() As T_GENERAL_DATA_PAYABLE()
+    Function V5_getAbatementAmount() As V5.T_GENERAL_DATA_PAYABLE()
 
-        Dim rr_Data As New List(Of T_GENERAL_DATA_PAYABLE)
+        Dim rr_Data As New List(Of V5.T_GENERAL_DATA_PAYABLE)
 
         Try
             'Abatement Amount
-            Dim obj As T_GENERAL_DATA_PAYABLE = Nothing
+            Dim obj As V5.T_GENERAL_DATA_PAYABLE = Nothing
 
             ' Any value other than Monthly, including an unset field, takes the two-period branch.
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
                     ' DurationSpecified True with DescriptionSpecified False makes XmlSerializer
                     ' write the Duration and leave out the Description, so a period row carries
                     ' only its period.
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.AprOct : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.AprOct : .DurationSpecified = True
                     .DescriptionSpecified = False
                     ' "F0" writes no decimals and no group separators, so 12345.6 goes out as
                     ' "12346".
@@ -41,52 +41,52 @@ Partial Public Class clsPartB1
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.MayNov : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.MayNov : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_11_Second.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.JunDec : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.JunDec : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_11_Third.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.JulJan : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.JulJan : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_11_Fourth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.AugFeb : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.AugFeb : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_11_Fifth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.SepMar : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.SepMar : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_11_Sixth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
                     .DurationSpecified = False
                     ' The Total row is the reverse: the Description is written and the Duration is
                     ' left out.
-                    .Description = T_GENERAL_DATA_PAYABLEDescription.Total : .DescriptionSpecified = True
+                    .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total : .DescriptionSpecified = True
                     ' The Total is read from B1_11_Total as it is stored, not summed from the
                     ' period rows above, so changing a period value does not change this figure
                     ' here.
@@ -98,29 +98,29 @@ Partial Public Class clsPartB1
 
             Else
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.AprOct : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.AprOct : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_11_First.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
                     ' In the two-period branch B1_11_Second is sent under JulJan, while the
                     ' monthly branch sends it under MayNov, so which period a field lands in
                     ' depends on m_ReturnUnitPeriod.
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.JulJan : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.JulJan : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_11_Second.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_PAYABLEDescription.Total : .DescriptionSpecified = True
+                    .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total : .DescriptionSpecified = True
                     .Value = Me.B1_11_Total.ToString("F0")
                 End With
                 rr_Data.Add(obj)
@@ -148,97 +148,97 @@ Partial Public Class clsPartB1
     ''' <summary>
     ''' Same row layout and error handling as V5_getAbatementAmount, filled from the B1_12 fields.
     ''' </summary>
-    Function V5_getSpecificClaimedAmount() As T_GENERAL_DATA_PAYABLE()
+    Function V5_getSpecificClaimedAmount() As V5.T_GENERAL_DATA_PAYABLE()
 
-        Dim rr_Data As New List(Of T_GENERAL_DATA_PAYABLE)
+        Dim rr_Data As New List(Of V5.T_GENERAL_DATA_PAYABLE)
 
         Try
             'Specific Claimed Amount
-            Dim obj As T_GENERAL_DATA_PAYABLE = Nothing
+            Dim obj As V5.T_GENERAL_DATA_PAYABLE = Nothing
 
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.AprOct : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.AprOct : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_12_First.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.MayNov : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.MayNov : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_12_Second.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.JunDec : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.JunDec : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_12_Third.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.JulJan : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.JulJan : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_12_Fourth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.AugFeb : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.AugFeb : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_12_Fifth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.SepMar : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.SepMar : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_12_Sixth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_PAYABLEDescription.Total : .DescriptionSpecified = True
+                    .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total : .DescriptionSpecified = True
                     .Value = Me.B1_12_Total.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
             Else
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.AprOct : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.AprOct : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_12_First.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
                     ' As with the abatement rows, the second value goes under JulJan in the
                     ' two-period branch and under MayNov in the monthly branch.
-                    .Duration = T_GENERAL_DATA_PAYABLEDuration.JulJan : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.JulJan : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_12_Second.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_PAYABLE
+                obj = New V5.T_GENERAL_DATA_PAYABLE
                 With obj
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_PAYABLEDescription.Total : .DescriptionSpecified = True
+                    .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total : .DescriptionSpecified = True
                     .Value = Me.B1_12_Total.ToString("F0")
                 End With
                 rr_Data.Add(obj)
@@ -263,17 +263,17 @@ Partial Public Class clsPartB1
     ''' Builds exactly one specification row under AprOct whatever the return period, and it has no
     ''' Total row.
     ''' </summary>
-    Function V5_getSpecification() As T_GENERAL_DATA_SPEC()
+    Function V5_getSpecification() As V5.T_GENERAL_DATA_SPEC()
 
-        Dim rr_Data As New List(Of T_GENERAL_DATA_SPEC)
+        Dim rr_Data As New List(Of V5.T_GENERAL_DATA_SPEC)
 
         Try
 
-            Dim obj As T_GENERAL_DATA_SPEC = Nothing
+            Dim obj As V5.T_GENERAL_DATA_SPEC = Nothing
 
-            obj = New T_GENERAL_DATA_SPEC
+            obj = New V5.T_GENERAL_DATA_SPEC
             With obj
-                .Duration = T_GENERAL_DATA_SPECDuration.AprOct : .DurationSpecified = True
+                .Duration = V5.T_GENERAL_DATA_SPECDuration.AprOct : .DurationSpecified = True
                 .DescriptionSpecified = False
                 ' Leading and trailing spaces are removed before the text is sent. If
                 ' B12_Specification is Nothing, Trim throws, and the catch shows the message and
@@ -299,96 +299,96 @@ Partial Public Class clsPartB1
     ''' Same row layout and error handling as V5_getAbatementAmount, filled from the B1_13 fields
     ''' into T_GENERAL_DATA_TWO rows.
     ''' </summary>
-    Function V5_getTotalDeductionAmount() As T_GENERAL_DATA_TWO()
+    Function V5_getTotalDeductionAmount() As V5.T_GENERAL_DATA_TWO()
 
-        Dim rr_Data As New List(Of T_GENERAL_DATA_TWO)
+        Dim rr_Data As New List(Of V5.T_GENERAL_DATA_TWO)
 
         Try
             'Total Deduction Amount
-            Dim obj As T_GENERAL_DATA_TWO = Nothing
+            Dim obj As V5.T_GENERAL_DATA_TWO = Nothing
 
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_13_First.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_13_Second.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_13_Third.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_13_Fourth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_13_Fifth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_13_Sixth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_TWODescription.Total : .DescriptionSpecified = True
+                    .Description = V5.T_GENERAL_DATA_TWODescription.Total : .DescriptionSpecified = True
                     .Value = Me.B1_13_Total.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
             Else
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_13_First.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
                     ' The two-period branch again sends the second value under JulJan, not MayNov.
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_13_Second.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_TWO
+                obj = New V5.T_GENERAL_DATA_TWO
                 With obj
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_TWODescription.Total : .DescriptionSpecified = True
+                    .Description = V5.T_GENERAL_DATA_TWODescription.Total : .DescriptionSpecified = True
                     .Value = Me.B1_13_Total.ToString("F0")
                 End With
                 rr_Data.Add(obj)
@@ -412,68 +412,68 @@ Partial Public Class clsPartB1
     ''' Same row layout and error handling as V5_getAbatementAmount, filled from the B1_14 fields
     ''' into T_GENERAL_DATA_FIVE rows.
     ''' </summary>
-    Function V5_getNetTaxableAmount() As T_GENERAL_DATA_FIVE()
+    Function V5_getNetTaxableAmount() As V5.T_GENERAL_DATA_FIVE()
 
-        Dim rr_Data As New List(Of T_GENERAL_DATA_FIVE)
+        Dim rr_Data As New List(Of V5.T_GENERAL_DATA_FIVE)
 
         Try
             'Total Net Taxable Amount
-            Dim obj As T_GENERAL_DATA_FIVE = Nothing
+            Dim obj As V5.T_GENERAL_DATA_FIVE = Nothing
 
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
-                    .Duration = T_GENERAL_DATA_FIVEDuration.AprOct : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_FIVEDuration.AprOct : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_14_First.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
-                    .Duration = T_GENERAL_DATA_FIVEDuration.MayNov : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_FIVEDuration.MayNov : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_14_Second.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
-                    .Duration = T_GENERAL_DATA_FIVEDuration.JunDec : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_FIVEDuration.JunDec : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_14_Third.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
-                    .Duration = T_GENERAL_DATA_FIVEDuration.JulJan : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_FIVEDuration.JulJan : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_14_Fourth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
-                    .Duration = T_GENERAL_DATA_FIVEDuration.AugFeb : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_FIVEDuration.AugFeb : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_14_Fifth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
-                    .Duration = T_GENERAL_DATA_FIVEDuration.SepMar : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_FIVEDuration.SepMar : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_14_Sixth.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_FIVEDescription.Total : .DescriptionSpecified = True
+                    .Description = V5.T_GENERAL_DATA_FIVEDescription.Total : .DescriptionSpecified = True
                     ' Like the other totals, this value is taken as stored in B1_14_Total and is
                     ' not checked against the period rows.
                     .Value = Me.B1_14_Total.ToString("F0")
@@ -482,27 +482,27 @@ Partial Public Class clsPartB1
 
             Else
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
-                    .Duration = T_GENERAL_DATA_FIVEDuration.AprOct : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_FIVEDuration.AprOct : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_14_First.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
                     ' The two-period branch again sends the second value under JulJan, not MayNov.
-                    .Duration = T_GENERAL_DATA_FIVEDuration.JulJan : .DurationSpecified = True
+                    .Duration = V5.T_GENERAL_DATA_FIVEDuration.JulJan : .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.B1_14_Second.ToString("F0")
                 End With
                 rr_Data.Add(obj)
 
-                obj = New T_GENERAL_DATA_FIVE
+                obj = New V5.T_GENERAL_DATA_FIVE
                 With obj
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_FIVEDescription.Total : .DescriptionSpecified = True
+                    .Description = V5.T_GENERAL_DATA_FIVEDescription.Total : .DescriptionSpecified = True
                     .Value = Me.B1_14_Total.ToString("F0")
                 End With
                 rr_Data.Add(obj)

@@ -536,7 +536,7 @@ Partial Public Class clsPartB2
                             Return "May"
                         Case enmRetCol.Third
                             Return "June"
-                        Case enmRetCol.Forth
+                        Case enmRetCol.Fourth
                             Return "July"
                         Case enmRetCol.Fifth
                             Return "August"
@@ -555,7 +555,7 @@ Partial Public Class clsPartB2
                             Return "November"
                         Case enmRetCol.Third
                             Return "December"
-                        Case enmRetCol.Forth
+                        Case enmRetCol.Fourth
                             Return "January"
                         Case enmRetCol.Fifth
                             Return "February"
@@ -574,7 +574,7 @@ Partial Public Class clsPartB2
                             Return "May/Nov"
                         Case enmRetCol.Third
                             Return "Jun/Dec"
-                        Case enmRetCol.Forth
+                        Case enmRetCol.Fourth
                             Return "Jul/Jan"
                         Case enmRetCol.Fifth
                             Return "Aug/Feb"
@@ -596,7 +596,7 @@ Partial Public Class clsPartB2
                             Return "Jul-Sep"
                         Case enmRetCol.Third
                             Return ""
-                        Case enmRetCol.Forth
+                        Case enmRetCol.Fourth
                             Return ""
                         Case enmRetCol.Fifth
                             Return ""
@@ -614,7 +614,7 @@ Partial Public Class clsPartB2
                             Return "Jan-Mar"
                         Case enmRetCol.Third
                             Return ""
-                        Case enmRetCol.Forth
+                        Case enmRetCol.Fourth
                             Return ""
                         Case enmRetCol.Fifth
                             Return ""
@@ -634,7 +634,7 @@ Partial Public Class clsPartB2
                             Return "Jul-Sep/Jan-Mar"
                         Case enmRetCol.Third
                             Return ""
-                        Case enmRetCol.Forth
+                        Case enmRetCol.Fourth
                             Return ""
                         Case enmRetCol.Fifth
                             Return ""

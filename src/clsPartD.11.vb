@@ -1,50 +1,47 @@
 Partial Public Class clsPartD
     Implements System.ComponentModel.INotifyPropertyChanged
 
-    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
-
-    Public Delegate Sub CashPaymentRowChangedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Delegate Sub KKCessCenvatCreditChangedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     Public Delegate Sub STCenvatCreditChangedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
 
     ''' <summary>
-    ''' Enum members Apr to Sep are fixed column slots, not months. Their labels depend on both the
-    ''' half-year and the unit period. For example, a monthly October_March return labels slot Apr
-    ''' "October" and slot Jul "January".
+    ''' Enum members First to Sixth are fixed column slots, not months. Their labels depend on both the
+    ''' half-year and the unit period. For example, a monthly October_March return labels slot First
+    ''' "October" and slot Fourth "January".
     ''' </summary>
     Friend Default ReadOnly Property ColumnHeader(ByVal Col As enmRetCol) As String
         Get
             If ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
                 If ReturnPeriod = enmST_Return_Period.April_September Then
                     Select Case Col
-                        Case enmRetCol.Apr
+                        Case enmRetCol.First
                             Return "April"
-                        Case enmRetCol.May
+                        Case enmRetCol.Second
                             Return "May"
-                        Case enmRetCol.Jun
+                        Case enmRetCol.Third
                             Return "June"
-                        Case enmRetCol.Jul
+                        Case enmRetCol.Fourth
                             Return "July"
-                        Case enmRetCol.Aug
+                        Case enmRetCol.Fifth
                             Return "August"
-                        Case enmRetCol.Sep
+                        Case enmRetCol.Sixth
                             Return "September"
                         Case enmRetCol.Total
                             Return "Total"
                     End Select
                 ElseIf ReturnPeriod = enmST_Return_Period.October_March Then
                     Select Case Col
-                        Case enmRetCol.Apr
+                        Case enmRetCol.First
                             Return "October"
-                        Case enmRetCol.May
+                        Case enmRetCol.Second
                             Return "November"
-                        Case enmRetCol.Jun
+                        Case enmRetCol.Third
                             Return "December"
-                        Case enmRetCol.Jul
+                        Case enmRetCol.Fourth
                             Return "January"
-                        Case enmRetCol.Aug
+                        Case enmRetCol.Fifth
                             Return "February"
-                        Case enmRetCol.Sep
+                        Case enmRetCol.Sixth
                             Return "March"
                         Case enmRetCol.Total
                             Return "Total"
@@ -52,17 +49,17 @@ Partial Public Class clsPartD
                 Else
                     ' No half-year chosen yet, so each slot shows both halves it could stand for.
                     Select Case Col
-                        Case enmRetCol.Apr
+                        Case enmRetCol.First
                             Return "Apr/Oct"
-                        Case enmRetCol.May
+                        Case enmRetCol.Second
                             Return "May/Nov"
-                        Case enmRetCol.Jun
+                        Case enmRetCol.Third
                             Return "Jun/Dec"
-                        Case enmRetCol.Jul
+                        Case enmRetCol.Fourth
                             Return "Jul/Jan"
-                        Case enmRetCol.Aug
+                        Case enmRetCol.Fifth
                             Return "Aug/Feb"
-                        Case enmRetCol.Sep
+                        Case enmRetCol.Sixth
                             Return "Sep/Mar"
                         Case enmRetCol.Total
                             Return "Total"
@@ -73,51 +70,51 @@ Partial Public Class clsPartD
                 ' Only the first two slots hold quarters; the other four get empty headers.
                 If ReturnPeriod = enmST_Return_Period.April_September Then
                     Select Case Col
-                        Case enmRetCol.Apr
+                        Case enmRetCol.First
                             Return "Apr-Jun"
-                        Case enmRetCol.May
+                        Case enmRetCol.Second
                             Return "Jul-Sep"
-                        Case enmRetCol.Jun
+                        Case enmRetCol.Third
                             Return ""
-                        Case enmRetCol.Jul
+                        Case enmRetCol.Fourth
                             Return ""
-                        Case enmRetCol.Aug
+                        Case enmRetCol.Fifth
                             Return ""
-                        Case enmRetCol.Sep
+                        Case enmRetCol.Sixth
                             Return ""
                         Case enmRetCol.Total
                             Return "Total"
                     End Select
                 ElseIf ReturnPeriod = enmST_Return_Period.October_March Then
                     Select Case Col
-                        Case enmRetCol.Apr
+                        Case enmRetCol.First
                             Return "Oct-Dec"
-                        Case enmRetCol.May
+                        Case enmRetCol.Second
                             Return "Jan-Mar"
-                        Case enmRetCol.Jun
+                        Case enmRetCol.Third
                             Return ""
-                        Case enmRetCol.Jul
+                        Case enmRetCol.Fourth
                             Return ""
-                        Case enmRetCol.Aug
+                        Case enmRetCol.Fifth
                             Return ""
-                        Case enmRetCol.Sep
+                        Case enmRetCol.Sixth
                             Return ""
                         Case enmRetCol.Total
                             Return "Total"
                     End Select
                 Else
                     Select Case Col
-                        Case enmRetCol.Apr
+                        Case enmRetCol.First
                             Return "Apr-Jun/Oct-Dec"
-                        Case enmRetCol.May
+                        Case enmRetCol.Second
                             Return "Jul-Sep/Jan-Mar"
-                        Case enmRetCol.Jun
+                        Case enmRetCol.Third
                             Return ""
-                        Case enmRetCol.Jul
+                        Case enmRetCol.Fourth
                             Return ""
-                        Case enmRetCol.Aug
+                        Case enmRetCol.Fifth
                             Return ""
-                        Case enmRetCol.Sep
+                        Case enmRetCol.Sixth
                             Return ""
                         Case enmRetCol.Total
                             Return "Total"

@@ -20,7 +20,7 @@ Partial Public Class clsPartD
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
                 tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AprOct
                     ' With XmlSerializer, a member paired with a ...Specified flag is written only
                     ' when the flag is True. Each row therefore carries a Duration or a
                     ' Description, never both.
@@ -34,56 +34,56 @@ Partial Public Class clsPartD
 
                 ' Every row needs a fresh instance. Reusing the previous object would make the
                 ' list hold the same row several times, all showing the values set last.
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.MayNov
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D4_Second.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JunDec
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D4_Third.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D4_Fourth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AugFeb
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D4_Fifth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.SepMar
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D4_Sixth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
                     .DurationSpecified = False
                     ' The Total row has no Duration.
-                    .Description = T_GENERAL_DATA_ONEDescription.Total
+                    .Description = V5.T_GENERAL_DATA_ONEDescription.Total
                     .DescriptionSpecified = True
                     ' D4_Total is written as it stands and is not summed from the six rows above,
                     ' so it can differ from their sum.
@@ -95,28 +95,28 @@ Partial Public Class clsPartD
                 ' Half-year layout: D4_First goes to AprOct and D4_Second goes to JulJan. MayNov,
                 ' JunDec, AugFeb and SepMar are not emitted, and D4_Third to D4_Sixth are not
                 ' read.
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D4_First.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D4_Second.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_ONEDescription.Total
+                    .Description = V5.T_GENERAL_DATA_ONEDescription.Total
                     .DescriptionSpecified = True
                     .Value = D4_Total.ToString("F0")
                 End With
@@ -154,62 +154,62 @@ Partial Public Class clsPartD
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
                 tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D5_First.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.MayNov
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D5_Second.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JunDec
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D5_Third.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D5_Fourth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AugFeb
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D5_Fifth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.SepMar
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D5_Sixth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_ONEDescription.Total
+                    .Description = V5.T_GENERAL_DATA_ONEDescription.Total
                     .DescriptionSpecified = True
                     ' D5_Total is taken as it stands and is not checked against the period rows.
                     .Value = D5_Total.ToString("F0")
@@ -219,28 +219,28 @@ Partial Public Class clsPartD
             Else
                 ' In the half-year layout D5_Second maps to JulJan, not MayNov, and D5_Third to
                 ' D5_Sixth are not read.
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D5_First.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D5_Second.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_ONEDescription.Total
+                    .Description = V5.T_GENERAL_DATA_ONEDescription.Total
                     .DescriptionSpecified = True
                     .Value = D5_Total.ToString("F0")
                 End With
@@ -273,62 +273,62 @@ Partial Public Class clsPartD
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
                 tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D6_First.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.MayNov
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D6_Second.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JunDec
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D6_Third.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D6_Fourth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AugFeb
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D6_Fifth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.SepMar
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D6_Sixth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_ONEDescription.Total
+                    .Description = V5.T_GENERAL_DATA_ONEDescription.Total
                     .DescriptionSpecified = True
                     .Value = D6_Total.ToString("F0")
                 End With
@@ -337,28 +337,28 @@ Partial Public Class clsPartD
             Else
                 ' In the half-year layout D6_First goes to AprOct and D6_Second to JulJan, and the
                 ' Total row follows them.
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D6_First.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D6_Second.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_ONEDescription.Total
+                    .Description = V5.T_GENERAL_DATA_ONEDescription.Total
                     .DescriptionSpecified = True
                     .Value = D6_Total.ToString("F0")
                 End With
@@ -391,62 +391,62 @@ Partial Public Class clsPartD
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
                 tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D7_First.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.MayNov
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D7_Second.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JunDec
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D7_Third.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D7_Fourth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AugFeb
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D7_Fifth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.SepMar
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D7_Sixth.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_ONEDescription.Total
+                    .Description = V5.T_GENERAL_DATA_ONEDescription.Total
                     .DescriptionSpecified = True
                     .Value = D7_Total.ToString("F0")
                 End With
@@ -455,28 +455,28 @@ Partial Public Class clsPartD
             Else
                 ' In the half-year layout D7_First goes to AprOct and D7_Second to JulJan, and
                 ' D7_Third to D7_Sixth are not read.
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D7_First.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
-                    .Duration = T_GENERAL_DATA_ONEDuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_ONEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = D7_Second.ToString("F0")
                 End With
                 lst.Add(tmp)
 
-                tmp = New T_GENERAL_DATA_ONE
+                tmp = New V5.T_GENERAL_DATA_ONE
                 With tmp
                     .DurationSpecified = False
-                    .Description = T_GENERAL_DATA_ONEDescription.Total
+                    .Description = V5.T_GENERAL_DATA_ONEDescription.Total
                     .DescriptionSpecified = True
                     .Value = D7_Total.ToString("F0")
                 End With

@@ -2,6 +2,13 @@ Imports System.ComponentModel
 Partial Public Class clsPartF
     Implements INotifyPropertyChanged
 
+    Private m_F1_First, m_F2_First, m_F3_First, m_F4_First, m_F5_First, m_F6_First, m_F7_First, m_F8_First As Double
+    Private m_F1_Second, m_F2_Second, m_F3_Second, m_F4_Second, m_F5_Second, m_F6_Second, m_F7_Second, m_F8_Second As Double
+    Private m_F1_Third, m_F2_Third, m_F3_Third, m_F4_Third, m_F5_Third, m_F6_Third, m_F7_Third, m_F8_Third As Double
+    Private m_F1_Fourth As Double
+    Private m_AutoFillF1Row As Boolean
+    Private m_SHECessPayableTotalRow As clsReturnRow
+
     Private m_F2_Fourth As Double
     Public Property F2_Fourth As Double
         Get

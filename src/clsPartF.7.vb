@@ -8,9 +8,6 @@ Partial Class clsPartF
     ''' the monthly-only checks.
     ''' </summary>
     Private m_ReturnUnitPeriod As enReturnUnitPeriod = enReturnUnitPeriod.Select
-    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler _
-    Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
-    Public Delegate Sub CashPaymentRowChangedEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
     Public Delegate Sub SHECessCenvatCreditChangedEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
 
     Friend Function Validate() As Boolean

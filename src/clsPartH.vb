@@ -631,6 +631,84 @@ Imports System.ComponentModel
         End Try
     End Function
 
+#Region " Auto Fill "
+    ''' <summary>
+    ''' The H1/H2 period that a column of the return's tables stands for: months for monthly returns,
+    ''' quarters (First and Second column) otherwise. PleaseSelect when the column has no period.
+    ''' </summary>
+    Friend Function getPeriodOfColumn(ByVal Col As enmRetCol) As enmHChallanPeriods
+        Dim Periods() As enmHChallanPeriods
+        If Return_Period = enmST_Return_Period.October_March Then
+            If ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
+                Periods = {enmHChallanPeriods.October, enmHChallanPeriods.November, enmHChallanPeriods.December, enmHChallanPeriods.January, enmHChallanPeriods.February, enmHChallanPeriods.March}
+            Else
+                Periods = {enmHChallanPeriods.Oct_Dec, enmHChallanPeriods.Jan_Mar}
+            End If
+        ElseIf Return_Period = enmST_Return_Period.April_September OrElse Return_Period = enmST_Return_Period.July_September2012_13 Then
+            ' The July-September 2012-13 return keeps the April-September columns: July to
+            ' September in Fourth to Sixth, or Jul-Sep in Second.
+            If ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
+                Periods = {enmHChallanPeriods.April, enmHChallanPeriods.May, enmHChallanPeriods.June, enmHChallanPeriods.July, enmHChallanPeriods.August, enmHChallanPeriods.September}
+            Else
+                Periods = {enmHChallanPeriods.Apr_Jun, enmHChallanPeriods.Jul_Sep}
+            End If
+        Else
+            Return enmHChallanPeriods.PleaseSelect
+        End If
+        If Col >= enmRetCol.First AndAlso Col < Periods.Length Then Return Periods(Col)
+        Return enmHChallanPeriods.PleaseSelect
+    End Function
+
+    ''' <summary>
+    ''' Replaces the H1 challans with one row per period of TotalCashPaymentsRow that has a cash
+    ''' payment of at least one rupee. Challan numbers are left for the user to enter.
+    ''' </summary>
+    Friend Sub AutoFillHChallans()
+        Try
+            Dim cols() As Double = {TotalCashPaymentsRow.FirstColumn, TotalCashPaymentsRow.SecondColumn, TotalCashPaymentsRow.ThirdColumn, TotalCashPaymentsRow.FourthColumn, TotalCashPaymentsRow.FifthColumn, TotalCashPaymentsRow.SixthColumn}
+            Me.HChallanList.Clear()
+            For idx As Integer = 0 To cols.Length - 1
+                Dim prd As enmHChallanPeriods = getPeriodOfColumn(CType(idx, enmRetCol))
+                If prd <> enmHChallanPeriods.PleaseSelect AndAlso Math.Round(cols(idx)) >= 1 Then
+                    Dim objH1 As New clsHChallans
+                    objH1.Period = prd
+                    objH1.ChallanAmount = Math.Round(cols(idx))
+                    Me.HChallanList.Add(objH1)
+                End If
+            Next
+            ' Clear raises Reset, which the list handler does not sum, so the total is taken here.
+            HChallanReCalculate()
+            Me.ReCalculate()
+        Catch ex As Exception
+            MessageBox.Show("AutoFillHChallans " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the H2 source documents with one row per payment entry and period whose amount in
+    ''' the given row (one row per entry, e.g. D3 with the D3 columns) is at least one rupee.
+    ''' </summary>
+    Friend Sub AutoFillHDocuments(ByVal EntryRows As IEnumerable(Of KeyValuePair(Of enmHDocumentsPayEntry, clsReturnRow)))
+        Try
+            Me.HDocumentList.Clear()
+            For Each EntryRow As KeyValuePair(Of enmHDocumentsPayEntry, clsReturnRow) In EntryRows
+                If EntryRow.Value Is Nothing Then Continue For
+                Dim cols() As Double = {EntryRow.Value.FirstColumn, EntryRow.Value.SecondColumn, EntryRow.Value.ThirdColumn, EntryRow.Value.FourthColumn, EntryRow.Value.FifthColumn, EntryRow.Value.SixthColumn}
+                For idx As Integer = 0 To cols.Length - 1
+                    Dim prd As enmHChallanPeriods = getPeriodOfColumn(CType(idx, enmRetCol))
+                    If prd <> enmHChallanPeriods.PleaseSelect AndAlso Math.Round(cols(idx)) >= 1 Then
+                        Me.HDocumentList.Add(New clsHDocuments(EntryRow.Key, prd, cols(idx)))
+                    End If
+                Next
+            Next
+            HDocumentReCalculate()
+            Me.ReCalculate()
+        Catch ex As Exception
+            MessageBox.Show("AutoFillHDocuments " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+#End Region
+
 #Region " Schema Export "
     ''' <summary>
     ''' Produces one element per H1 row, in list order. A row on PleaseSelect keeps the FORMONTH

@@ -110,7 +110,7 @@ Partial Public Class clsPartI31
                 ' therefore fires on every real change of this entry, even while a calculation is
                 ' running. When this setter does recalculate, listeners to
                 ' EduCessCenvatUtilizedRowChanged already see the updated totals. Only the I3_3_2
-                ' entries of the fourth, fifth and sixth columns raise it.
+                ' entries raise it.
                 RaiseEvent EduCessCenvatUtilizedRowChanged(Me, New EventArgs())
             End If
         End Set
@@ -130,7 +130,7 @@ Partial Public Class clsPartI31
                 End If
                 ' This has the same placement as the EduCessCenvatUtilizedRowChanged notice. It is
                 ' raised after any recalculation and regardless of IsBusyInCalculating. Only the
-                ' I3_3_3 entries of the three columns raise SHECessCenvatUtilizedRowChanged, so a
+                ' I3_3_3 entries raise SHECessCenvatUtilizedRowChanged, so a
                 ' new entry that feeds those rows needs its own RaiseEvent.
                 RaiseEvent SHECessCenvatUtilizedRowChanged(Me, New EventArgs())
             End If
@@ -852,6 +852,596 @@ Partial Public Class clsPartI31
                     ReCalculate()
                 End If
             End If
+        End Set
+    End Property
+
+    Public Property I3_2_7_First() As Double
+        Get
+            Return m_I3_2_7_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_2_7_First <> value Then
+                m_I3_2_7_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_7_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_1_First() As Double
+        Get
+            Return m_I3_3_1_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_1_First <> value Then
+                m_I3_3_1_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_1_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_2_First() As Double
+        Get
+            Return m_I3_3_2_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_2_First <> value Then
+                m_I3_3_2_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_2_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+                RaiseEvent EduCessCenvatUtilizedRowChanged(Me, New EventArgs())
+            End If
+        End Set
+    End Property
+    Public Property I3_3_3_First() As Double
+        Get
+            Return m_I3_3_3_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_3_First <> value Then
+                m_I3_3_3_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_3_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+                RaiseEvent SHECessCenvatUtilizedRowChanged(Me, New EventArgs())
+            End If
+        End Set
+    End Property
+    Public Property I3_3_4_First() As Double
+        Get
+            Return m_I3_3_4_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_4_First <> value Then
+                m_I3_3_4_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_4_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_5_First() As Double
+        Get
+            Return m_I3_3_5_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_5_First <> value Then
+                m_I3_3_5_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_5_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_6_First() As Double
+        Get
+            Return m_I3_3_6_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_6_First <> value Then
+                m_I3_3_6_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_6_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_7_First() As Double
+        Get
+            Return m_I3_3_7_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_7_First <> value Then
+                m_I3_3_7_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_7_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_8_First() As Double
+        Get
+            Return m_I3_3_8_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_8_First <> value Then
+                m_I3_3_8_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_8_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_9_First() As Double
+        Get
+            Return m_I3_3_9_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_9_First <> value Then
+                m_I3_3_9_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_9_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_4_First() As Double
+        Get
+            Return m_I3_4_First
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_4_First <> value Then
+                m_I3_4_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_4_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_2_7_Second() As Double
+        Get
+            Return m_I3_2_7_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_2_7_Second <> value Then
+                m_I3_2_7_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_7_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_1_Second() As Double
+        Get
+            Return m_I3_3_1_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_1_Second <> value Then
+                m_I3_3_1_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_1_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_2_Second() As Double
+        Get
+            Return m_I3_3_2_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_2_Second <> value Then
+                m_I3_3_2_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_2_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+                RaiseEvent EduCessCenvatUtilizedRowChanged(Me, New EventArgs())
+            End If
+        End Set
+    End Property
+    Public Property I3_3_3_Second() As Double
+        Get
+            Return m_I3_3_3_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_3_Second <> value Then
+                m_I3_3_3_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_3_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+                RaiseEvent SHECessCenvatUtilizedRowChanged(Me, New EventArgs())
+            End If
+        End Set
+    End Property
+    Public Property I3_3_4_Second() As Double
+        Get
+            Return m_I3_3_4_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_4_Second <> value Then
+                m_I3_3_4_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_4_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_5_Second() As Double
+        Get
+            Return m_I3_3_5_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_5_Second <> value Then
+                m_I3_3_5_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_5_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_6_Second() As Double
+        Get
+            Return m_I3_3_6_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_6_Second <> value Then
+                m_I3_3_6_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_6_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_7_Second() As Double
+        Get
+            Return m_I3_3_7_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_7_Second <> value Then
+                m_I3_3_7_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_7_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_8_Second() As Double
+        Get
+            Return m_I3_3_8_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_8_Second <> value Then
+                m_I3_3_8_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_8_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_9_Second() As Double
+        Get
+            Return m_I3_3_9_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_9_Second <> value Then
+                m_I3_3_9_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_9_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_4_Second() As Double
+        Get
+            Return m_I3_4_Second
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_4_Second <> value Then
+                m_I3_4_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_4_Second"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_2_7_Third() As Double
+        Get
+            Return m_I3_2_7_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_2_7_Third <> value Then
+                m_I3_2_7_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_7_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_1_Third() As Double
+        Get
+            Return m_I3_3_1_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_1_Third <> value Then
+                m_I3_3_1_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_1_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_2_Third() As Double
+        Get
+            Return m_I3_3_2_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_2_Third <> value Then
+                m_I3_3_2_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_2_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+                RaiseEvent EduCessCenvatUtilizedRowChanged(Me, New EventArgs())
+            End If
+        End Set
+    End Property
+    Public Property I3_3_3_Third() As Double
+        Get
+            Return m_I3_3_3_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_3_Third <> value Then
+                m_I3_3_3_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_3_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+                RaiseEvent SHECessCenvatUtilizedRowChanged(Me, New EventArgs())
+            End If
+        End Set
+    End Property
+    Public Property I3_3_4_Third() As Double
+        Get
+            Return m_I3_3_4_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_4_Third <> value Then
+                m_I3_3_4_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_4_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_5_Third() As Double
+        Get
+            Return m_I3_3_5_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_5_Third <> value Then
+                m_I3_3_5_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_5_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_6_Third() As Double
+        Get
+            Return m_I3_3_6_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_6_Third <> value Then
+                m_I3_3_6_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_6_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_7_Third() As Double
+        Get
+            Return m_I3_3_7_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_7_Third <> value Then
+                m_I3_3_7_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_7_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_8_Third() As Double
+        Get
+            Return m_I3_3_8_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_8_Third <> value Then
+                m_I3_3_8_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_8_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_3_9_Third() As Double
+        Get
+            Return m_I3_3_9_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_3_9_Third <> value Then
+                m_I3_3_9_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_9_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property I3_4_Third() As Double
+        Get
+            Return m_I3_4_Third
+        End Get
+
+        Set(ByVal value As Double)
+            If m_I3_4_Third <> value Then
+                m_I3_4_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_4_Third"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+    Public Property OtherCreditUtilizedDetails() As String
+        Get
+            Return m_OtherCreditUtilizedDetails
+        End Get
+
+        Set(ByVal value As String)
+            If m_OtherCreditUtilizedDetails <> value Then
+                m_OtherCreditUtilizedDetails = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("OtherCreditUtilizedDetails"))
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Service tax paid by CENVAT credit in the paid section (D2 + G2), checked in Validate against I 3.1.3.1 + I 3.1.3.8.
+    ''' </summary>
+    Public Property PaidSectionCenvatCreditServiceTaxTotal() As clsReturnRow
+        Get
+            Return m_PaidSectionCenvatCreditServiceTaxTotal
+        End Get
+
+        Set(ByVal value As clsReturnRow)
+            m_PaidSectionCenvatCreditServiceTaxTotal = value
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("PaidSectionCenvatCreditServiceTaxTotal"))
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Education cess paid by CENVAT credit in the paid section, set by the return screen.
+    ''' </summary>
+    Public Property PaidSectionCenvatCreditEduCessTotal() As clsReturnRow
+        Get
+            Return m_PaidSectionCenvatCreditEduCessTotal
+        End Get
+
+        Set(ByVal value As clsReturnRow)
+            m_PaidSectionCenvatCreditEduCessTotal = value
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("PaidSectionCenvatCreditEduCessTotal"))
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' SHE cess paid by CENVAT credit in the paid section, set by the return screen.
+    ''' </summary>
+    Public Property PaidSectionCenvatCreditSHECessTotal() As clsReturnRow
+        Get
+            Return m_PaidSectionCenvatCreditSHECessTotal
+        End Get
+
+        Set(ByVal value As clsReturnRow)
+            m_PaidSectionCenvatCreditSHECessTotal = value
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("PaidSectionCenvatCreditSHECessTotal"))
         End Set
     End Property
 

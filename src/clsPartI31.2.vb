@@ -21,13 +21,13 @@ Partial Public Class clsPartI31
     ''' Always builds exactly one AprOct entry holding the trimmed details text, whatever
     ''' m_ReturnUnitPeriod is. Leading and trailing spaces are dropped from the stored text.
     ''' </summary>
-    Private Function V5_getTakenSpecifys() As T_GENERAL_DATA_SPEC()
-        Dim o_List_V5_Data As New List(Of T_GENERAL_DATA_SPEC)
+    Private Function V5_getTakenSpecifys() As V5.T_GENERAL_DATA_SPEC()
+        Dim o_List_V5_Data As New List(Of V5.T_GENERAL_DATA_SPEC)
         Try
-            Dim O_V5_Data As T_GENERAL_DATA_SPEC = Nothing
-            O_V5_Data = New T_GENERAL_DATA_SPEC
+            Dim O_V5_Data As V5.T_GENERAL_DATA_SPEC = Nothing
+            O_V5_Data = New V5.T_GENERAL_DATA_SPEC
             With O_V5_Data
-                .Duration = T_GENERAL_DATA_SPECDuration.AprOct
+                .Duration = V5.T_GENERAL_DATA_SPECDuration.AprOct
                 .DurationSpecified = True
                 ' Under XmlSerializer, a false Specified flag leaves that member out of the
                 ' output, so this record carries no description. DurationSpecified must stay True
@@ -82,35 +82,23 @@ Partial Public Class clsPartI31
 
     Public Property I3_2_3_Fourth As Double
     Public Property I3_2_4_Fourth As Double
-    Public Property I3_2_5_Fourth As Double
-    Public Property I3_2_6_Fourth As Double
-
-    Public Property I3_2_3_Fifth As Double
-    Public Property I3_2_4_Fifth As Double
-    Public Property I3_2_5_Fifth As Double
-    Public Property I3_2_6_Fifth As Double
-
-    Public Property I3_2_3_Sixth As Double
-    Public Property I3_2_4_Sixth As Double
-    Public Property I3_2_5_Sixth As Double
-    Public Property I3_2_6_Sixth As Double
 
     ''' <summary>
     ''' Section 3.2.3 figures, one entry per period, added in a fixed order: six for Monthly, two
     ''' otherwise. The property suffix picks the period slot and the Duration value names it.
     ''' </summary>
-    Private Function V5_getDirectInputServices() As T_GENERAL_DATA_TWO()
+    Private Function V5_getDirectInputServices() As V5.T_GENERAL_DATA_TWO()
 
-        Dim o_List_V5_Data As New List(Of T_GENERAL_DATA_TWO)
+        Dim o_List_V5_Data As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim O_V5_Data As T_GENERAL_DATA_TWO = Nothing
+            Dim O_V5_Data As V5.T_GENERAL_DATA_TWO = Nothing
             ' Each branch must stay in step with the Duration values it uses. Moving a property to
             ' another slot changes which period the figure is filed under.
             If Me.m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     ' The description is left out for every period record, as in the other three
                     ' period methods.
@@ -123,9 +111,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -133,9 +121,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -143,9 +131,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -153,9 +141,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -163,9 +151,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -176,9 +164,9 @@ Partial Public Class clsPartI31
             Else
                 ' Non-monthly layout: AprOct takes First and JulJan takes Second. MayNov, JunDec,
                 ' AugFeb and SepMar are never produced here.
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -186,9 +174,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -214,16 +202,16 @@ Partial Public Class clsPartI31
         End Try
     End Function
     '3.2.4
-    Private Function V5_getInputServiceDistributor() As T_GENERAL_DATA_TWO()
+    Private Function V5_getInputServiceDistributor() As V5.T_GENERAL_DATA_TWO()
 
-        Dim o_List_V5_Data As New List(Of T_GENERAL_DATA_TWO)
+        Dim o_List_V5_Data As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim O_V5_Data As T_GENERAL_DATA_TWO = Nothing
+            Dim O_V5_Data As V5.T_GENERAL_DATA_TWO = Nothing
             If Me.m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -231,9 +219,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -241,9 +229,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -251,9 +239,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -261,9 +249,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -271,9 +259,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -282,9 +270,9 @@ Partial Public Class clsPartI31
                 o_List_V5_Data.Add(O_V5_Data)
 
             Else
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -292,9 +280,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -316,16 +304,16 @@ Partial Public Class clsPartI31
         End Try
     End Function
     '3.2.5
-    Private Function V5_getPaymentLtuInterUnitTransfer() As T_GENERAL_DATA_TWO()
+    Private Function V5_getPaymentLtuInterUnitTransfer() As V5.T_GENERAL_DATA_TWO()
 
-        Dim o_List_V5_Data As New List(Of T_GENERAL_DATA_TWO)
+        Dim o_List_V5_Data As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim O_V5_Data As T_GENERAL_DATA_TWO = Nothing
+            Dim O_V5_Data As V5.T_GENERAL_DATA_TWO = Nothing
             If Me.m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -333,9 +321,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -343,9 +331,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -353,9 +341,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -363,9 +351,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -373,9 +361,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -384,9 +372,9 @@ Partial Public Class clsPartI31
                 o_List_V5_Data.Add(O_V5_Data)
 
             Else
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -394,9 +382,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -418,16 +406,16 @@ Partial Public Class clsPartI31
         End Try
     End Function
     '3.2.6
-    Private Function V5_getOtherCreditTaken() As T_GENERAL_DATA_TWO()
+    Private Function V5_getOtherCreditTaken() As V5.T_GENERAL_DATA_TWO()
 
-        Dim o_List_V5_Data As New List(Of T_GENERAL_DATA_TWO)
+        Dim o_List_V5_Data As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim O_V5_Data As T_GENERAL_DATA_TWO = Nothing
+            Dim O_V5_Data As V5.T_GENERAL_DATA_TWO = Nothing
             If Me.m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -435,9 +423,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.MayNov
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -445,9 +433,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JunDec
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -455,9 +443,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -465,9 +453,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AugFeb
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -475,9 +463,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.SepMar
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -486,9 +474,9 @@ Partial Public Class clsPartI31
                 o_List_V5_Data.Add(O_V5_Data)
 
             Else
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.AprOct
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 
@@ -496,9 +484,9 @@ Partial Public Class clsPartI31
                 End With
                 o_List_V5_Data.Add(O_V5_Data)
 
-                O_V5_Data = New T_GENERAL_DATA_TWO
+                O_V5_Data = New V5.T_GENERAL_DATA_TWO
                 With O_V5_Data
-                    .Duration = T_GENERAL_DATA_TWODuration.JulJan
+                    .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
 

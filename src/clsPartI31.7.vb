@@ -35,7 +35,7 @@ Partial Public Class clsPartI31
             ' this line is normally reached with all fields assigned.
             Return mCreditUtilized
         Catch ex As Exception
-            MessageBox.Show("getCenvatCreditUtilized " & ex.Message, "eMsg", vbOKOnly, MessageBoxIcon.Information)
+            MessageBox.Show("getCenvatCreditUtilized " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return mCreditUtilized
         End Try
     End Function
@@ -132,7 +132,7 @@ Partial Public Class clsPartI31
         Catch ex As Exception
             ' The method name in the message is the only clue to which section failed. The return
             ' below still hands back whatever was built before the error.
-            MessageBox.Show("getSTaxPayments " & ex.Message, "eMsg", vbOKOnly, MessageBoxIcon.Information)
+            MessageBox.Show("getSTaxPayments " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return mr.ToArray
         End Try
     End Function
@@ -216,7 +216,7 @@ Partial Public Class clsPartI31
             End If
             Return mr.ToArray
         Catch ex As Exception
-            MessageBox.Show("getEduCessPayments " & ex.Message, "eMsg", vbOKOnly, MessageBoxIcon.Information)
+            MessageBox.Show("getEduCessPayments " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return mr.ToArray
         End Try
     End Function
@@ -299,7 +299,7 @@ Partial Public Class clsPartI31
             End If
             Return mr.ToArray
         Catch ex As Exception
-            MessageBox.Show("getSHECPayments " & ex.Message, "eMsg", vbOKOnly, MessageBoxIcon.Information)
+            MessageBox.Show("getSHECPayments " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return mr.ToArray
         End Try
     End Function
@@ -382,7 +382,7 @@ Partial Public Class clsPartI31
             End If
             Return mr.ToArray
         Catch ex As Exception
-            MessageBox.Show("getExcisePayments " & ex.Message, "eMsg", vbOKOnly, MessageBoxIcon.Information)
+            MessageBox.Show("getExcisePayments " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return mr.ToArray
         End Try
     End Function
@@ -465,7 +465,7 @@ Partial Public Class clsPartI31
             End If
             Return mr.ToArray
         Catch ex As Exception
-            MessageBox.Show("getClearanceOfInputGoodsCapGoods " & ex.Message, "eMsg", vbOKOnly, MessageBoxIcon.Information)
+            MessageBox.Show("getClearanceOfInputGoodsCapGoods " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return mr.ToArray
         End Try
     End Function
@@ -548,7 +548,7 @@ Partial Public Class clsPartI31
             End If
             Return mr.ToArray
         Catch ex As Exception
-            MessageBox.Show("getUtilizedLtuInterUnitTransfer " & ex.Message, "eMsg", vbOKOnly, MessageBoxIcon.Information)
+            MessageBox.Show("getUtilizedLtuInterUnitTransfer " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return mr.ToArray
         End Try
     End Function

@@ -181,32 +181,8 @@ Partial Public Class clsPartI31
     Private m_I3_3_8_Fourth As Double
     Private m_I3_3_9_Fourth As Double
     Private m_I3_4_Fourth As Double
-    Public Property I3_1_Fifth() As Double
-        Set(ByVal value As Double)
-            m_I3_1_Fifth = value
-        End Set
-        Get
-            Return m_I3_1_Fifth
-        End Get
-    End Property
     Private m_I3_1_Fifth As Double
-    Public Property I3_2_1_Fifth() As Double
-        Set(ByVal value As Double)
-            m_I3_2_1_Fifth = value
-        End Set
-        Get
-            Return m_I3_2_1_Fifth
-        End Get
-    End Property
     Private m_I3_2_1_Fifth As Double
-    Public Property I3_2_2_Fifth() As Double
-        Set(ByVal value As Double)
-            m_I3_2_2_Fifth = value
-        End Set
-        Get
-            Return m_I3_2_2_Fifth
-        End Get
-    End Property
     Private m_I3_2_2_Fifth As Double
     Private m_I3_2_3_Fifth As Double
     Private m_I3_2_4_Fifth As Double
@@ -223,32 +199,8 @@ Partial Public Class clsPartI31
     Private m_I3_3_8_Fifth As Double
     Private m_I3_3_9_Fifth As Double
     Private m_I3_4_Fifth As Double
-    Public Property I3_1_Sixth() As Double
-        Set(ByVal value As Double)
-            m_I3_1_Sixth = value
-        End Set
-        Get
-            Return m_I3_1_Sixth
-        End Get
-    End Property
     Private m_I3_1_Sixth As Double
-    Public Property I3_2_1_Sixth() As Double
-        Set(ByVal value As Double)
-            m_I3_2_1_Sixth = value
-        End Set
-        Get
-            Return m_I3_2_1_Sixth
-        End Get
-    End Property
     Private m_I3_2_1_Sixth As Double
-    Public Property I3_2_2_Sixth() As Double
-        Set(ByVal value As Double)
-            m_I3_2_2_Sixth = value
-        End Set
-        Get
-            Return m_I3_2_2_Sixth
-        End Get
-    End Property
     Private m_I3_2_2_Sixth As Double
     Private m_I3_2_3_Sixth As Double
     Private m_I3_2_4_Sixth As Double

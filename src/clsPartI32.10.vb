@@ -3,6 +3,343 @@ Imports System.Xml.Serialization
 Imports System.Data.SqlServerCe
 Partial Public Class clsPartI32
     Implements System.ComponentModel.INotifyPropertyChanged
+    Public Property I3_1_First() As Double
+        Get
+            Return m_I3_1_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_1_First <> value Then
+                m_I3_1_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_1_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_2_1_First() As Double
+        Get
+            Return m_I3_2_1_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_1_First <> value Then
+                m_I3_2_1_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_1_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_2_2_First() As Double
+        Get
+            Return m_I3_2_2_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_2_First <> value Then
+                m_I3_2_2_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_2_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_2_7_First() As Double
+        Get
+            Return m_I3_2_7_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_7_First <> value Then
+                m_I3_2_7_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_7_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_1_First() As Double
+        Get
+            Return m_I3_3_1_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_1_First <> value Then
+                m_I3_3_1_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_1_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_2_First() As Double
+        Get
+            Return m_I3_3_2_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_2_First <> value Then
+                m_I3_3_2_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_2_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_3_First() As Double
+        Get
+            Return m_I3_3_3_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_3_First <> value Then
+                m_I3_3_3_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_3_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_4_First() As Double
+        Get
+            Return m_I3_3_4_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_4_First <> value Then
+                m_I3_3_4_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_4_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_5_First() As Double
+        Get
+            Return m_I3_3_5_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_5_First <> value Then
+                m_I3_3_5_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_5_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_4_First() As Double
+        Get
+            Return m_I3_4_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_4_First <> value Then
+                m_I3_4_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_4_First"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_1_Second() As Double
+        Get
+            Return m_I3_1_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_1_Second <> value Then
+                m_I3_1_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_1_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_2_1_Second() As Double
+        Get
+            Return m_I3_2_1_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_1_Second <> value Then
+                m_I3_2_1_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_1_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_2_2_Second() As Double
+        Get
+            Return m_I3_2_2_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_2_Second <> value Then
+                m_I3_2_2_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_2_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_2_7_Second() As Double
+        Get
+            Return m_I3_2_7_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_7_Second <> value Then
+                m_I3_2_7_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_7_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_1_Second() As Double
+        Get
+            Return m_I3_3_1_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_1_Second <> value Then
+                m_I3_3_1_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_1_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_2_Second() As Double
+        Get
+            Return m_I3_3_2_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_2_Second <> value Then
+                m_I3_3_2_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_2_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_3_Second() As Double
+        Get
+            Return m_I3_3_3_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_3_Second <> value Then
+                m_I3_3_3_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_3_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_4_Second() As Double
+        Get
+            Return m_I3_3_4_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_4_Second <> value Then
+                m_I3_3_4_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_4_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_3_5_Second() As Double
+        Get
+            Return m_I3_3_5_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_5_Second <> value Then
+                m_I3_3_5_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_5_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_4_Second() As Double
+        Get
+            Return m_I3_4_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_4_Second <> value Then
+                m_I3_4_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_4_Second"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_1_Third() As Double
+        Get
+            Return m_I3_1_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_1_Third <> value Then
+                m_I3_1_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_1_Third"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_2_1_Third() As Double
+        Get
+            Return m_I3_2_1_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_1_Third <> value Then
+                m_I3_2_1_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_1_Third"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property I3_2_2_Third() As Double
+        Get
+            Return m_I3_2_2_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_2_Third <> value Then
+                m_I3_2_2_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_2_Third"))
+                If Me.IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+    Public Property OtherCreditUtilizedDetails() As String
+        Get
+            Return m_OtherCreditUtilizedDetails
+        End Get
+        Set(ByVal value As String)
+            If m_OtherCreditUtilizedDetails <> value Then
+                m_OtherCreditUtilizedDetails = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("OtherCreditUtilizedDetails"))
+            End If
+        End Set
+    End Property
+    ''' <summary>
+    ''' Education cess paid by CENVAT credit in the paid section (row E2), checked in Validate
+    ''' against the credit utilised for education cess.
+    ''' </summary>
+    Public Property PaidSectionCenvatCreditEduCessTotal() As clsReturnRow
+        Get
+            Return m_PaidSectionCenvatCreditEduCessTotal
+        End Get
+        Set(ByVal value As clsReturnRow)
+            m_PaidSectionCenvatCreditEduCessTotal = value
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("PaidSectionCenvatCreditEduCessTotal"))
+        End Set
+    End Property
+    ''' <summary>
+    ''' CENVAT credit of Part I 3.1 utilised towards education cess (row F5), carried over from
+    ''' clsPartI31 by clsReturn.
+    ''' </summary>
+    Public Property UtilizedSectionCenvatCreditEduCessRow() As clsReturnRow
+        Get
+            Return m_UtilizedSectionCenvatCreditEduCessRow
+        End Get
+        Set(ByVal value As clsReturnRow)
+            m_UtilizedSectionCenvatCreditEduCessRow = value
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("UtilizedSectionCenvatCreditEduCessRow"))
+        End Set
+    End Property
     ''' <summary>
     ''' Each amount property is one cell of the section. A different value is stored, the return
     ''' is marked changed, PropertyChanged is raised with this property's name, and then the

@@ -19,7 +19,6 @@ Partial Public Class clsPartI32
     Private m_ReturnPeriod As enmST_Return_Period = enmST_Return_Period.Select
     Private m_ReturnUnitPeriod As enReturnUnitPeriod = enReturnUnitPeriod.Select
 
-    Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
 
 #End Region
 #Region "Public Property"

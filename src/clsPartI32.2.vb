@@ -26,18 +26,6 @@ Partial Public Class clsPartI32
     Public Property I3_2_4_Third As Double
     Public Property I3_2_5_Third As Double
     Public Property I3_2_6_Third As Double
-    Public Property I3_2_3_Fourth As Double
-    Public Property I3_2_4_Fourth As Double
-    Public Property I3_2_5_Fourth As Double
-    Public Property I3_2_6_Fourth As Double
-    Public Property I3_2_3_Fifth As Double
-    Public Property I3_2_4_Fifth As Double
-    Public Property I3_2_5_Fifth As Double
-    Public Property I3_2_6_Fifth As Double
-    Public Property I3_2_3_Sixth As Double
-    Public Property I3_2_4_Sixth As Double
-    Public Property I3_2_5_Sixth As Double
-    Public Property I3_2_6_Sixth As Double
 
     ''' <summary>
     ''' Builds the I3_2_3 rows in period order, six or two depending on m_ReturnUnitPeriod. It never

@@ -632,6 +632,169 @@ Partial Public Class clsPartI32
 
     End Function
 
+    ''' <summary>
+    ''' Direct input-service credit rows from the I3_2_3 fields.
+    ''' </summary>
+    Public Function getDirectInputServices_Ver3() As ST3V3.T_GENERAL_DATA_TWO()
+        Return getRows_Ver3("getDirectInputServices_Ver3", I3_2_3_Second, I3_2_3_Fourth, I3_2_3_Fifth, I3_2_3_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Credit received from an input service distributor, from the I3_2_4 fields.
+    ''' </summary>
+    Public Function getInputServiceDistributor_Ver3() As ST3V3.T_GENERAL_DATA_TWO()
+        Return getRows_Ver3("getInputServiceDistributor_Ver3", I3_2_4_Second, I3_2_4_Fourth, I3_2_4_Fifth, I3_2_4_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Inter-unit transfer credit of a large taxpayer unit, from the I3_2_5 fields.
+    ''' </summary>
+    Public Function getPaymentLtuInterUnitTransfer_Ver3() As ST3V3.T_GENERAL_DATA_TWO()
+        Return getRows_Ver3("getPaymentLtuInterUnitTransfer_Ver3", I3_2_5_Second, I3_2_5_Fourth, I3_2_5_Fifth, I3_2_5_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Other credit taken, from the I3_2_6 fields.
+    ''' </summary>
+    Public Function getOtherCreditTaken_Ver3() As ST3V3.T_GENERAL_DATA_TWO()
+        Return getRows_Ver3("getOtherCreditTaken_Ver3", I3_2_6_Second, I3_2_6_Fourth, I3_2_6_Fifth, I3_2_6_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Total credit taken, from the I3_2_7 fields.
+    ''' </summary>
+    Public Function getTotalCreditTaken_Ver3() As ST3V3.T_GENERAL_DATA_FOUR()
+        Return getTotalRows_Ver3("getTotalCreditTaken_Ver3", I3_2_7_Second, I3_2_7_Fourth, I3_2_7_Fifth, I3_2_7_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Credit utilised for education cess on goods and services, from the I3_3_1 fields.
+    ''' </summary>
+    Public Function getEduCessGoodsServicePayments_Ver3() As ST3V3.T_GENERAL_DATA_TWO()
+        Return getRows_Ver3("getEduCessGoodsServicePayments_Ver3", I3_3_1_Second, I3_3_1_Fourth, I3_3_1_Fifth, I3_3_1_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Credit utilised on inputs or capital goods removed as such, from the I3_3_2 fields.
+    ''' </summary>
+    Public Function getInputCapitalGoodsPayments_Ver3() As ST3V3.T_GENERAL_DATA_TWO()
+        Return getRows_Ver3("getInputCapitalGoodsPayments_Ver3", I3_3_2_Second, I3_3_2_Fourth, I3_3_2_Fifth, I3_3_2_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Credit utilised for inter-unit transfer of a large taxpayer unit, from the I3_3_3 fields.
+    ''' </summary>
+    Public Function getInterUnitTransferLtu_Ver3() As ST3V3.T_GENERAL_DATA_TWO()
+        Return getRows_Ver3("getInterUnitTransferLtu_Ver3", I3_3_3_Second, I3_3_3_Fourth, I3_3_3_Fifth, I3_3_3_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Other credit utilised, from the I3_3_4 fields.
+    ''' </summary>
+    Public Function getOtherCreditUtilized_Ver3() As ST3V3.T_GENERAL_DATA_TWO()
+        Return getRows_Ver3("getOtherCreditUtilized_Ver3", I3_3_4_Second, I3_3_4_Fourth, I3_3_4_Fifth, I3_3_4_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Total credit utilised, from the I3_3_5 fields.
+    ''' </summary>
+    Public Function getTotalCreditUtilized_Ver3() As ST3V3.T_GENERAL_DATA_FOUR()
+        Return getTotalRows_Ver3("getTotalCreditUtilized_Ver3", I3_3_5_Second, I3_3_5_Fourth, I3_3_5_Fifth, I3_3_5_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' Closing balances, from the I3_4 fields.
+    ''' </summary>
+    Public Function getClosingBalance_Ver3() As ST3V3.T_GENERAL_DATA_FOUR()
+        Return getTotalRows_Ver3("getClosingBalance_Ver3", I3_4_Second, I3_4_Fourth, I3_4_Fifth, I3_4_Sixth)
+    End Function
+
+    ''' <summary>
+    ''' The specify line for other credit taken, a single JulJan row as in getSpecification_Ver3.
+    ''' </summary>
+    Public Function getTakenSpecifys_Ver3() As ST3V3.T_GENERAL_DATA_SPEC()
+        Return getSpecifys_Ver3("getTakenSpecifys_Ver3", OtherCreditTakenDetails)
+    End Function
+
+    Public Function getUtilizedSpecifys_Ver3() As ST3V3.T_GENERAL_DATA_SPEC()
+        Return getSpecifys_Ver3("getUtilizedSpecifys_Ver3", OtherCreditUtilizedDetails)
+    End Function
+
+    ''' <summary>
+    ''' Fills the credit-utilised breakdown in the same order as V5_getCenvatCreditUtilized.
+    ''' </summary>
+    Public Function getCenvatCreditUtilized_Ver3() As ST3V3.EDUCREDITUTILIZED
+
+        Dim lR As New ST3V3.EDUCREDITUTILIZED
+
+        Try
+            With lR
+                .PYMNTEDUCESSGOODSSERVICES = getEduCessGoodsServicePayments_Ver3()
+                .EDUIPCAPITALGOODSREMCLEARANCES = getInputCapitalGoodsPayments_Ver3()
+                .EDUINTERUNITTRANSFERLTUS = getInterUnitTransferLtu_Ver3()
+                .PLEASESPECIFYS = getUtilizedSpecifys_Ver3()
+                .EDUCENVATUTILISEDOTHERS = getOtherCreditUtilized_Ver3()
+                .EDUTOTALUTCRS = getTotalCreditUtilized_Ver3()
+            End With
+            Return lR
+
+        Catch ex As Exception
+            MessageBox.Show("getCenvatCreditUtilized_Ver3 " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return lR
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' The Ver3 period layout of getOpeningBalance_Ver3: JulJan, AugFeb and SepMar from Fourth to
+    ''' Sixth when monthly, otherwise one JulJan row from Second.
+    ''' </summary>
+    Private Function getRows_Ver3(ByVal caller As String, ByVal Second As Double, ByVal Fourth As Double, ByVal Fifth As Double, ByVal Sixth As Double) As ST3V3.T_GENERAL_DATA_TWO()
+        Dim lR As New List(Of ST3V3.T_GENERAL_DATA_TWO)
+        Try
+            If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
+                lR.Add(New ST3V3.T_GENERAL_DATA_TWO With {.Duration = ST3V3.T_GENERAL_DATA_TWODuration.JulJan, .DurationSpecified = True, .Value = Fourth.ToString("F0"), .DescriptionSpecified = False})
+                lR.Add(New ST3V3.T_GENERAL_DATA_TWO With {.Duration = ST3V3.T_GENERAL_DATA_TWODuration.AugFeb, .DurationSpecified = True, .Value = Fifth.ToString("F0"), .DescriptionSpecified = False})
+                lR.Add(New ST3V3.T_GENERAL_DATA_TWO With {.Duration = ST3V3.T_GENERAL_DATA_TWODuration.SepMar, .DurationSpecified = True, .Value = Sixth.ToString("F0"), .DescriptionSpecified = False})
+            Else
+                lR.Add(New ST3V3.T_GENERAL_DATA_TWO With {.Duration = ST3V3.T_GENERAL_DATA_TWODuration.JulJan, .DurationSpecified = True, .Value = Second.ToString("F0"), .DescriptionSpecified = False})
+            End If
+            Return lR.ToArray
+        Catch ex As Exception
+            MessageBox.Show(caller & " " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return lR.ToArray
+        End Try
+    End Function
+
+    Private Function getTotalRows_Ver3(ByVal caller As String, ByVal Second As Double, ByVal Fourth As Double, ByVal Fifth As Double, ByVal Sixth As Double) As ST3V3.T_GENERAL_DATA_FOUR()
+        Dim lR As New List(Of ST3V3.T_GENERAL_DATA_FOUR)
+        Try
+            If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
+                lR.Add(New ST3V3.T_GENERAL_DATA_FOUR With {.Duration = ST3V3.T_GENERAL_DATA_FOURDuration.JulJan, .DurationSpecified = True, .Value = Fourth.ToString("F0")})
+                lR.Add(New ST3V3.T_GENERAL_DATA_FOUR With {.Duration = ST3V3.T_GENERAL_DATA_FOURDuration.AugFeb, .DurationSpecified = True, .Value = Fifth.ToString("F0")})
+                lR.Add(New ST3V3.T_GENERAL_DATA_FOUR With {.Duration = ST3V3.T_GENERAL_DATA_FOURDuration.SepMar, .DurationSpecified = True, .Value = Sixth.ToString("F0")})
+            Else
+                lR.Add(New ST3V3.T_GENERAL_DATA_FOUR With {.Duration = ST3V3.T_GENERAL_DATA_FOURDuration.JulJan, .DurationSpecified = True, .Value = Second.ToString("F0")})
+            End If
+            Return lR.ToArray
+        Catch ex As Exception
+            MessageBox.Show(caller & " " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return lR.ToArray
+        End Try
+    End Function
+
+    Private Function getSpecifys_Ver3(ByVal caller As String, ByVal Details As String) As ST3V3.T_GENERAL_DATA_SPEC()
+        Dim lR As New List(Of ST3V3.T_GENERAL_DATA_SPEC)
+        Try
+            ' Trim throws when the details are Nothing, which leaves an empty array after the message.
+            lR.Add(New ST3V3.T_GENERAL_DATA_SPEC With {.Duration = ST3V3.T_GENERAL_DATA_SPECDuration.JulJan, .DurationSpecified = True, .DescriptionSpecified = False, .Value = Details.Trim})
+            Return lR.ToArray
+        Catch ex As Exception
+            MessageBox.Show(caller & " " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return lR.ToArray
+        End Try
+    End Function
+
 #End Region
 
 End Class

@@ -3,6 +3,674 @@ Imports System.ComponentModel
 Partial Public Class clsPartI33
     Implements INotifyPropertyChanged
 
+    Public Property I3_1_First() As Double
+        Get
+            Return m_I3_1_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_1_First <> value Then
+                m_I3_1_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_1_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_1_First() As Double
+        Get
+            Return m_I3_2_1_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_1_First <> value Then
+                m_I3_2_1_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_1_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_2_First() As Double
+        Get
+            Return m_I3_2_2_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_2_First <> value Then
+                m_I3_2_2_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_2_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_3_First() As Double
+        Get
+            Return m_I3_2_3_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_3_First <> value Then
+                m_I3_2_3_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_3_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_4_First() As Double
+        Get
+            Return m_I3_2_4_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_4_First <> value Then
+                m_I3_2_4_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_4_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_5_First() As Double
+        Get
+            Return m_I3_2_5_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_5_First <> value Then
+                m_I3_2_5_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_5_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_6_First() As Double
+        Get
+            Return m_I3_2_6_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_6_First <> value Then
+                m_I3_2_6_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_6_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_7_First() As Double
+        Get
+            Return m_I3_2_7_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_7_First <> value Then
+                m_I3_2_7_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_7_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_1_First() As Double
+        Get
+            Return m_I3_3_1_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_1_First <> value Then
+                m_I3_3_1_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_1_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_2_First() As Double
+        Get
+            Return m_I3_3_2_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_2_First <> value Then
+                m_I3_3_2_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_2_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_3_First() As Double
+        Get
+            Return m_I3_3_3_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_3_First <> value Then
+                m_I3_3_3_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_3_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_4_First() As Double
+        Get
+            Return m_I3_3_4_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_4_First <> value Then
+                m_I3_3_4_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_4_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_5_First() As Double
+        Get
+            Return m_I3_3_5_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_5_First <> value Then
+                m_I3_3_5_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_5_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_4_First() As Double
+        Get
+            Return m_I3_4_First
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_4_First <> value Then
+                m_I3_4_First = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_4_First"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_1_Second() As Double
+        Get
+            Return m_I3_1_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_1_Second <> value Then
+                m_I3_1_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_1_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_1_Second() As Double
+        Get
+            Return m_I3_2_1_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_1_Second <> value Then
+                m_I3_2_1_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_1_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_2_Second() As Double
+        Get
+            Return m_I3_2_2_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_2_Second <> value Then
+                m_I3_2_2_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_2_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_3_Second() As Double
+        Get
+            Return m_I3_2_3_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_3_Second <> value Then
+                m_I3_2_3_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_3_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_4_Second() As Double
+        Get
+            Return m_I3_2_4_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_4_Second <> value Then
+                m_I3_2_4_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_4_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_5_Second() As Double
+        Get
+            Return m_I3_2_5_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_5_Second <> value Then
+                m_I3_2_5_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_5_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_6_Second() As Double
+        Get
+            Return m_I3_2_6_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_6_Second <> value Then
+                m_I3_2_6_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_6_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_7_Second() As Double
+        Get
+            Return m_I3_2_7_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_7_Second <> value Then
+                m_I3_2_7_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_7_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_1_Second() As Double
+        Get
+            Return m_I3_3_1_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_1_Second <> value Then
+                m_I3_3_1_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_1_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_2_Second() As Double
+        Get
+            Return m_I3_3_2_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_2_Second <> value Then
+                m_I3_3_2_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_2_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_3_Second() As Double
+        Get
+            Return m_I3_3_3_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_3_Second <> value Then
+                m_I3_3_3_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_3_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_4_Second() As Double
+        Get
+            Return m_I3_3_4_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_4_Second <> value Then
+                m_I3_3_4_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_4_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_5_Second() As Double
+        Get
+            Return m_I3_3_5_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_5_Second <> value Then
+                m_I3_3_5_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_5_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_4_Second() As Double
+        Get
+            Return m_I3_4_Second
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_4_Second <> value Then
+                m_I3_4_Second = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_4_Second"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_1_Third() As Double
+        Get
+            Return m_I3_1_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_1_Third <> value Then
+                m_I3_1_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_1_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_1_Third() As Double
+        Get
+            Return m_I3_2_1_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_1_Third <> value Then
+                m_I3_2_1_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_1_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_2_Third() As Double
+        Get
+            Return m_I3_2_2_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_2_Third <> value Then
+                m_I3_2_2_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_2_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_3_Third() As Double
+        Get
+            Return m_I3_2_3_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_3_Third <> value Then
+                m_I3_2_3_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_3_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_4_Third() As Double
+        Get
+            Return m_I3_2_4_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_4_Third <> value Then
+                m_I3_2_4_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_4_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_5_Third() As Double
+        Get
+            Return m_I3_2_5_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_5_Third <> value Then
+                m_I3_2_5_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_5_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_6_Third() As Double
+        Get
+            Return m_I3_2_6_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_6_Third <> value Then
+                m_I3_2_6_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_6_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_7_Third() As Double
+        Get
+            Return m_I3_2_7_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_7_Third <> value Then
+                m_I3_2_7_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_7_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_1_Third() As Double
+        Get
+            Return m_I3_3_1_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_1_Third <> value Then
+                m_I3_3_1_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_1_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_2_Third() As Double
+        Get
+            Return m_I3_3_2_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_2_Third <> value Then
+                m_I3_3_2_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_2_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_3_Third() As Double
+        Get
+            Return m_I3_3_3_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_3_Third <> value Then
+                m_I3_3_3_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_3_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_4_Third() As Double
+        Get
+            Return m_I3_3_4_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_4_Third <> value Then
+                m_I3_3_4_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_4_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_3_5_Third() As Double
+        Get
+            Return m_I3_3_5_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_3_5_Third <> value Then
+                m_I3_3_5_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_3_5_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_4_Third() As Double
+        Get
+            Return m_I3_4_Third
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_4_Third <> value Then
+                m_I3_4_Third = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_4_Third"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_1_Fourth() As Double
+        Get
+            Return m_I3_1_Fourth
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_1_Fourth <> value Then
+                m_I3_1_Fourth = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_1_Fourth"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property I3_2_1_Fourth() As Double
+        Get
+            Return m_I3_2_1_Fourth
+        End Get
+        Set(ByVal value As Double)
+            If m_I3_2_1_Fourth <> value Then
+                m_I3_2_1_Fourth = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("I3_2_1_Fourth"))
+                If IsBusyInCalculating = False Then ReCalculate()
+            End If
+        End Set
+    End Property
+
+    Public Property OtherCreditTakenDetails() As String
+        Get
+            Return m_OtherCreditTakenDetails
+        End Get
+        Set(ByVal value As String)
+            If m_OtherCreditTakenDetails <> value Then
+                m_OtherCreditTakenDetails = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("OtherCreditTakenDetails"))
+            End If
+        End Set
+    End Property
+
+    Public Property OtherCreditUtilizedDetails() As String
+        Get
+            Return m_OtherCreditUtilizedDetails
+        End Get
+        Set(ByVal value As String)
+            If m_OtherCreditUtilizedDetails <> value Then
+                m_OtherCreditUtilizedDetails = value
+                m_Changed = True
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("OtherCreditUtilizedDetails"))
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' SHE cess paid by CENVAT credit in the paid section, checked in Validate against the credit utilised for SHE cess.
+    ''' </summary>
+    Public Property PaidSectionCenvatCreditSHECessTotal() As clsReturnRow
+        Get
+            Return m_PaidSectionCenvatCreditSHECessTotal
+        End Get
+        Set(ByVal value As clsReturnRow)
+            m_PaidSectionCenvatCreditSHECessTotal = value
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("PaidSectionCenvatCreditSHECessTotal"))
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' CENVAT credit of Part I 3.1 utilised towards SHE cess (I 3.1.3.3), carried over from clsPartI31 by clsReturn.
+    ''' </summary>
+    Public Property UtilizedCenvatCreditSHECessRow() As clsReturnRow
+        Get
+            Return m_UtilizedCenvatCreditSHECessRow
+        End Get
+        Set(ByVal value As clsReturnRow)
+            m_UtilizedCenvatCreditSHECessRow = value
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("UtilizedCenvatCreditSHECessRow"))
+        End Set
+    End Property
+
     ''' <summary>
     ''' Every amount property in this class follows the same steps in the same order: compare,
     ''' store, mark the return as edited, notify, then recalculate if no recalculation is running.

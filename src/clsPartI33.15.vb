@@ -211,4 +211,76 @@ Partial Public Class clsPartI33
     End Property
 
 
+    ''' <summary>
+    ''' Recalculates, then checks the SHE cess credit the way clsPartI32.Validate checks the
+    ''' education cess credit: other-credit details against their amounts, SHE cess paid by CENVAT
+    ''' credit against the credit utilised for it, and no negative closing balance. Half-yearly
+    ''' returns check the First and Second columns only. Returns True when no error was found.
+    ''' </summary>
+    Friend Function Validate() As Boolean
+        Try
+            Dim result As New List(Of clsValidateInfo)
+            Dim msg As String = ""
+            Call ReCalculate()
+
+            If Me.ReturnPeriod = enmST_Return_Period.Select Then
+                msg = "Critical Error: Return Period Specification not found. Open 'Return Properties' and select Return Period."
+                result.Add(New clsValidateInfo(Me, "Part I 3.3 ", msg, ValidationResultType.Error))
+            End If
+
+            Dim halfYearly As Boolean = (Me.ReturnUnitPeriod = enReturnUnitPeriod.HalfYearly)
+            Dim count As Integer = If(halfYearly, 2, 6)
+            Dim labels() As String = If(halfYearly, New String() {"Quarter Apr-Jun/Oct-Dec", "Quarter Jul-Sep/Jan-Mar"}, _
+                                        New String() {"Month Apr/Oct", "Month May/Nov", "Month Jun/Dec", "Month Jul/Jan", "Month Aug/Feb", "Month Sep/Mar"})
+            Dim otherTaken() As Double = {I3_2_6_First, I3_2_6_Second, I3_2_6_Third, I3_2_6_Fourth, I3_2_6_Fifth, I3_2_6_Sixth}
+            Dim otherUtilized() As Double = {I3_3_4_First, I3_3_4_Second, I3_3_4_Third, I3_3_4_Fourth, I3_3_4_Fifth, I3_3_4_Sixth}
+            Dim utilized() As Double = {I3_3_1_First, I3_3_1_Second, I3_3_1_Third, I3_3_1_Fourth, I3_3_1_Fifth, I3_3_1_Sixth}
+            Dim closing() As Double = {I3_4_First, I3_4_Second, I3_4_Third, I3_4_Fourth, I3_4_Fifth, I3_4_Sixth}
+            Dim paid As clsReturnRow = If(Me.PaidSectionCenvatCreditSHECessTotal, New clsReturnRow)
+            Dim fromI31 As clsReturnRow = If(Me.UtilizedCenvatCreditSHECessRow, New clsReturnRow)
+            Dim paidCols() As Double = {paid.FirstColumn, paid.SecondColumn, paid.ThirdColumn, paid.FourthColumn, paid.FifthColumn, paid.SixthColumn}
+            Dim fromI31Cols() As Double = {fromI31.FirstColumn, fromI31.SecondColumn, fromI31.ThirdColumn, fromI31.FourthColumn, fromI31.FifthColumn, fromI31.SixthColumn}
+
+            ' I 3.3.2.6 and I 3.3.3.4: details and amounts of other credit go together.
+            Dim hasTakenAmount As Boolean = otherTaken.Take(count).Any(Function(d) d >= 1)
+            Dim hasTakenDetails As Boolean = Not String.IsNullOrEmpty(Me.OtherCreditTakenDetails) AndAlso Me.OtherCreditTakenDetails.Trim.Length > 0
+            If hasTakenAmount AndAlso Not hasTakenDetails Then
+                result.Add(New clsValidateInfo(Me, "Part I 3.3.2.6", "Please specify Other Credit Taken details.", ValidationResultType.Error))
+            ElseIf hasTakenDetails AndAlso Not hasTakenAmount Then
+                result.Add(New clsValidateInfo(Me, "Part I 3.3.2.6", "Please specify Other Credit Taken amount.", ValidationResultType.Error))
+            End If
+            Dim hasUtilizedAmount As Boolean = otherUtilized.Take(count).Any(Function(d) d >= 1)
+            Dim hasUtilizedDetails As Boolean = Not String.IsNullOrEmpty(Me.OtherCreditUtilizedDetails) AndAlso Me.OtherCreditUtilizedDetails.Trim.Length > 0
+            If hasUtilizedAmount AndAlso Not hasUtilizedDetails Then
+                result.Add(New clsValidateInfo(Me, "Part I 3.3.3.4", "Please specify Other payments details.", ValidationResultType.Error))
+            ElseIf hasUtilizedDetails AndAlso Not hasUtilizedAmount Then
+                result.Add(New clsValidateInfo(Me, "Part I 3.3.3.4", "Please specify Other payments amount.", ValidationResultType.Error))
+            End If
+
+            For i As Integer = 0 To count - 1
+                Dim valueT As Double = fromI31Cols(i) + utilized(i) + otherUtilized(i)
+                If paidCols(i) > valueT Then
+                    msg = String.Format("Total SHE Cess amount shown as paid by CENVAT credit in the Paid Section (Rs.{0}) should be equal to or less than the Total CENVAT credit shown as utilized " & _
+                            "for payment of SHE Cess (Rs.{1}) in (I 3.1.3.3 + I 3.3.3.1 + I 3.3.3.4) for {2}. Rs.{3} Difference", _
+                            paidCols(i).ToString("N0"), valueT.ToString("N0"), labels(i), (paidCols(i) - valueT).ToString("N0"))
+                    result.Add(New clsValidateInfo(Me, "Part I 3.3.3.1/I 3.3.3.4/I 3.1.3.3", msg, ValidationResultType.Error))
+                End If
+            Next
+
+            If closing.Take(count).Any(Function(d) d < 0) Then
+                result.Add(New clsValidateInfo(Me, "Part I 3.3.4", "Closing balance of Secondary and Higher Education Cess can not be Negative.", ValidationResultType.Error))
+            End If
+
+            If Me.ErrorMessages Is Nothing Then Me.ErrorMessages = New System.ComponentModel.BindingList(Of clsValidateInfo)
+            Me.ErrorMessages.Clear()
+            For Each rs1 As clsValidateInfo In result
+                Me.ErrorMessages.Add(rs1)
+            Next
+            Return (result.Count <= 0)
+        Catch ex As Exception
+            MessageBox.Show("Validate I 3.3  " & ex.Message)
+            Return False
+        End Try
+    End Function
+
 End Class

@@ -995,6 +995,554 @@ Partial Public Class clsPartJ
         End Set
     End Property
 
+    Public Property J35_Sixth() As Double
+        Get
+            Return Me.m_J35_Sixth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J35_Sixth = Value) Then
+                Me.m_J35_Sixth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J35_Sixth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J41_First() As Double
+        Get
+            Return Me.m_J41_First
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J41_First = Value) Then
+                Me.m_J41_First = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J41_First"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J41_Second() As Double
+        Get
+            Return Me.m_J41_Second
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J41_Second = Value) Then
+                Me.m_J41_Second = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J41_Second"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J41_Third() As Double
+        Get
+            Return Me.m_J41_Third
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J41_Third = Value) Then
+                Me.m_J41_Third = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J41_Third"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J41_Fourth() As Double
+        Get
+            Return Me.m_J41_Fourth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J41_Fourth = Value) Then
+                Me.m_J41_Fourth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J41_Fourth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J41_Fifth() As Double
+        Get
+            Return Me.m_J41_Fifth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J41_Fifth = Value) Then
+                Me.m_J41_Fifth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J41_Fifth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J41_Sixth() As Double
+        Get
+            Return Me.m_J41_Sixth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J41_Sixth = Value) Then
+                Me.m_J41_Sixth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J41_Sixth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J42_First() As Double
+        Get
+            Return Me.m_J42_First
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J42_First = Value) Then
+                Me.m_J42_First = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J42_First"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J42_Second() As Double
+        Get
+            Return Me.m_J42_Second
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J42_Second = Value) Then
+                Me.m_J42_Second = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J42_Second"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J42_Third() As Double
+        Get
+            Return Me.m_J42_Third
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J42_Third = Value) Then
+                Me.m_J42_Third = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J42_Third"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J42_Fourth() As Double
+        Get
+            Return Me.m_J42_Fourth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J42_Fourth = Value) Then
+                Me.m_J42_Fourth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J42_Fourth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J42_Fifth() As Double
+        Get
+            Return Me.m_J42_Fifth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J42_Fifth = Value) Then
+                Me.m_J42_Fifth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J42_Fifth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J42_Sixth() As Double
+        Get
+            Return Me.m_J42_Sixth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J42_Sixth = Value) Then
+                Me.m_J42_Sixth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J42_Sixth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J43_First() As Double
+        Get
+            Return Me.m_J43_First
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J43_First = Value) Then
+                Me.m_J43_First = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J43_First"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J43_Second() As Double
+        Get
+            Return Me.m_J43_Second
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J43_Second = Value) Then
+                Me.m_J43_Second = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J43_Second"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J43_Third() As Double
+        Get
+            Return Me.m_J43_Third
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J43_Third = Value) Then
+                Me.m_J43_Third = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J43_Third"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J43_Fourth() As Double
+        Get
+            Return Me.m_J43_Fourth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J43_Fourth = Value) Then
+                Me.m_J43_Fourth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J43_Fourth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J43_Fifth() As Double
+        Get
+            Return Me.m_J43_Fifth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J43_Fifth = Value) Then
+                Me.m_J43_Fifth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J43_Fifth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J43_Sixth() As Double
+        Get
+            Return Me.m_J43_Sixth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J43_Sixth = Value) Then
+                Me.m_J43_Sixth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J43_Sixth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J44_First() As Double
+        Get
+            Return Me.m_J44_First
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J44_First = Value) Then
+                Me.m_J44_First = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J44_First"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J44_Second() As Double
+        Get
+            Return Me.m_J44_Second
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J44_Second = Value) Then
+                Me.m_J44_Second = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J44_Second"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J44_Third() As Double
+        Get
+            Return Me.m_J44_Third
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J44_Third = Value) Then
+                Me.m_J44_Third = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J44_Third"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J44_Fourth() As Double
+        Get
+            Return Me.m_J44_Fourth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J44_Fourth = Value) Then
+                Me.m_J44_Fourth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J44_Fourth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J44_Fifth() As Double
+        Get
+            Return Me.m_J44_Fifth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J44_Fifth = Value) Then
+                Me.m_J44_Fifth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J44_Fifth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property J44_Sixth() As Double
+        Get
+            Return Me.m_J44_Sixth
+        End Get
+        Set(ByVal Value As Double)
+            If Not (Me.m_J44_Sixth = Value) Then
+                Me.m_J44_Sixth = Value
+                m_Changed = True
+
+                RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs("J44_Sixth"))
+                If Not IsBusyInCalculating Then
+                    ReCalculate()
+                End If
+            End If
+        End Set
+    End Property
+
+    Public Property ErrorMessages() As System.ComponentModel.BindingList(Of clsValidateInfo)
+        Get
+            Return m_ErrorMessages
+        End Get
+        Set(ByVal value As System.ComponentModel.BindingList(Of clsValidateInfo))
+            m_ErrorMessages = value
+        End Set
+    End Property
+
+    Public Property WarningMessages() As System.ComponentModel.BindingList(Of clsValidateInfo)
+        Get
+            Return m_WarningMessages
+        End Get
+        Set(ByVal value As System.ComponentModel.BindingList(Of clsValidateInfo))
+            m_WarningMessages = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Closing balances as the screen captions give them: J1.5 = (J1.1 + J1.2) - (J1.3 + J1.4),
+    ''' J2.5 and J3.5 likewise, J4.4 = (J4.1 + J4.2) - J4.3. Each month's opening balance (the
+    ''' read-only boxes Second to Sixth) is the previous month's closing balance.
+    ''' </summary>
+    Public Sub ReCalculate()
+        If IsBusyInCalculating Then
+            Exit Sub
+        End If
+        IsBusyInCalculating = True
+        Try
+            J15_First = (J11_First + J12_First) - (J13_First + J14_First)
+            J25_First = (J21_First + J22_First) - (J23_First + J24_First)
+            J35_First = (J31_First + J32_First) - (J33_First + J34_First)
+            J44_First = (J41_First + J42_First) - J43_First
+
+            J11_Second = J15_First
+            J21_Second = J25_First
+            J31_Second = J35_First
+            J41_Second = J44_First
+            J15_Second = (J11_Second + J12_Second) - (J13_Second + J14_Second)
+            J25_Second = (J21_Second + J22_Second) - (J23_Second + J24_Second)
+            J35_Second = (J31_Second + J32_Second) - (J33_Second + J34_Second)
+            J44_Second = (J41_Second + J42_Second) - J43_Second
+
+            J11_Third = J15_Second
+            J21_Third = J25_Second
+            J31_Third = J35_Second
+            J41_Third = J44_Second
+            J15_Third = (J11_Third + J12_Third) - (J13_Third + J14_Third)
+            J25_Third = (J21_Third + J22_Third) - (J23_Third + J24_Third)
+            J35_Third = (J31_Third + J32_Third) - (J33_Third + J34_Third)
+            J44_Third = (J41_Third + J42_Third) - J43_Third
+
+            J11_Fourth = J15_Third
+            J21_Fourth = J25_Third
+            J31_Fourth = J35_Third
+            J41_Fourth = J44_Third
+            J15_Fourth = (J11_Fourth + J12_Fourth) - (J13_Fourth + J14_Fourth)
+            J25_Fourth = (J21_Fourth + J22_Fourth) - (J23_Fourth + J24_Fourth)
+            J35_Fourth = (J31_Fourth + J32_Fourth) - (J33_Fourth + J34_Fourth)
+            J44_Fourth = (J41_Fourth + J42_Fourth) - J43_Fourth
+
+            J11_Fifth = J15_Fourth
+            J21_Fifth = J25_Fourth
+            J31_Fifth = J35_Fourth
+            J41_Fifth = J44_Fourth
+            J15_Fifth = (J11_Fifth + J12_Fifth) - (J13_Fifth + J14_Fifth)
+            J25_Fifth = (J21_Fifth + J22_Fifth) - (J23_Fifth + J24_Fifth)
+            J35_Fifth = (J31_Fifth + J32_Fifth) - (J33_Fifth + J34_Fifth)
+            J44_Fifth = (J41_Fifth + J42_Fifth) - J43_Fifth
+
+            J11_Sixth = J15_Fifth
+            J21_Sixth = J25_Fifth
+            J31_Sixth = J35_Fifth
+            J41_Sixth = J44_Fifth
+            J15_Sixth = (J11_Sixth + J12_Sixth) - (J13_Sixth + J14_Sixth)
+            J25_Sixth = (J21_Sixth + J22_Sixth) - (J23_Sixth + J24_Sixth)
+            J35_Sixth = (J31_Sixth + J32_Sixth) - (J33_Sixth + J34_Sixth)
+            J44_Sixth = (J41_Sixth + J42_Sixth) - J43_Sixth
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            IsBusyInCalculating = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds ErrorMessages and returns True when no closing balance of Part J is negative.
+    ''' </summary>
+    Friend Function Validate() As Boolean
+        Try
+            Dim lst As New System.Collections.Generic.List(Of clsValidateInfo)
+            Dim strMessage As String = ""
+
+            ReCalculate()
+
+            Dim closings() As Double
+            Dim names() As String = {"Part J 1.5", "Part J 2.5", "Part J 3.5", "Part J 4.4"}
+            Dim rows()() As Double = { _
+                New Double() {J15_First, J15_Second, J15_Third, J15_Fourth, J15_Fifth, J15_Sixth}, _
+                New Double() {J25_First, J25_Second, J25_Third, J25_Fourth, J25_Fifth, J25_Sixth}, _
+                New Double() {J35_First, J35_Second, J35_Third, J35_Fourth, J35_Fifth, J35_Sixth}, _
+                New Double() {J44_First, J44_Second, J44_Third, J44_Fourth, J44_Fifth, J44_Sixth}}
+            For i As Integer = 0 To rows.Length - 1
+                closings = rows(i)
+                If closings.Any(Function(d) d < 0) Then
+                    strMessage = "Closing balance of CENVAT credit can not be Negative."
+                    lst.Add(New clsValidateInfo(Me, names(i), strMessage, ValidationResultType.Error))
+                End If
+            Next
+
+            If m_ErrorMessages Is Nothing Then m_ErrorMessages = New System.ComponentModel.BindingList(Of clsValidateInfo)
+            m_ErrorMessages.Clear()
+            For Each rs1 As clsValidateInfo In lst
+                m_ErrorMessages.Add(rs1)
+            Next
+            Return lst.Count = 0
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Return False
+        End Try
+    End Function
+
     ''' <summary>
     ''' The event raised by every setter, with Me as sender and the property name as argument. This
     ''' is the member INotifyPropertyChanged requires, and it is what lets Windows Forms bindings

@@ -13,7 +13,7 @@ Imports DMI = System.Drawing.Imaging
 Imports System.Drawing
 
 Partial Public Class clsPartJ
-    Implements ComponentModel.INotifyPropertyChanged
+    Implements System.ComponentModel.INotifyPropertyChanged
 
 #Region "Define"
 #Region "Properties"

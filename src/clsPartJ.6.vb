@@ -3,36 +3,6 @@ Partial Public Class clsPartJ
 #Region "EDUCESS"
 #Region "REUSABLE"
 #Region "Credits"
-    Public Property J24_First As Double 'srlno 2(a),section A,Schedule E
-    Public Property J25_First As Double 'srlno 3(a),section A,Schedule E
-    Public Property J31_First As Double 'srlno 4(a),section A,Schedule E
-    Public Property J32_First As Double 'srlno 5(a),section A,Schedule E
-    Public Property J33_First As Double 'srlno 6(a),section A,Schedule E
-    Public Property J34_First As Double 'srlno 7(a),section A,Schedule E
-    Public Property J24_Second As Double 'srlno 2(b),section A,Schedule E
-    Public Property J25_Second As Double 'srlno 3(b),section A,Schedule E
-    Public Property J31_Second As Double 'srlno 4(b),section A,Schedule E
-    Public Property J32_Second As Double 'srlno 5(b),section A,Schedule E
-    Public Property J33_Second As Double 'srlno 6(b),section A,Schedule E
-    Public Property J34_Second As Double 'srlno 7(b),section A,Schedule E
-    Public Property J24_Third As Double 'srlno 2(c),section A,Schedule E
-    Public Property J25_Third As Double 'srlno 3(c),section A,Schedule E
-    Public Property J31_Third As Double 'srlno 4(c),section A,Schedule E
-    Public Property J32_Third As Double 'srlno 5(c),section A,Schedule E
-    Public Property J33_Third As Double 'srlno 6(c),section A,Schedule E
-    Public Property J34_Third As Double 'srlno 7(c),section A,Schedule E
-    Public Property J24_Fourth As Double 'srlno 2(d),section A,Schedule E
-    Public Property J25_Fourth As Double 'srlno 3(d),section A,Schedule E
-    Public Property J31_Fourth As Double 'srlno 4(d),section A,Schedule E
-    Public Property J32_Fourth As Double 'srlno 5(d),section A,Schedule E
-    Public Property J33_Fourth As Double 'srlno 6(d),section A,Schedule E
-    Public Property J34_Fourth As Double 'srlno 7(d),section A,Schedule E
-    Public Property J24_Fifth As Double 'srlno 2(e),section A,Schedule E
-    Public Property J25_Fifth As Double 'srlno 3(e),section A,Schedule E
-    Public Property J31_Fifth As Double 'srlno 4(e),section A,Schedule E
-    Public Property J32_Fifth As Double 'srlno 5(e),section A,Schedule E
-    Public Property J33_Fifth As Double 'srlno 6(e),section A,Schedule E
-    Public Property J34_Fifth As Double 'srlno 7(e),section A,Schedule E
     Public Property J24_Sixth As Double 'srlno 2(f),section A,Schedule E
     Public Property J25_Sixth As Double 'srlno 3(f),section A,Schedule E
     Public Property J31_Sixth As Double 'srlno 4(f),section A,Schedule E

@@ -4,46 +4,9 @@ Partial Public Class clsPartJ
     Implements INotifyPropertyChanged
 
     ''' <summary>
-    ''' There are four groups of six slots each. J15 feeds the closing balances, J21 the
-    ''' education-cess opening balances, J22 the input-service credits and J23 the distributed
-    ''' credits. For monthly returns, First to Sixth map in order to AprOct, MayNov, JunDec, JulJan,
-    ''' AugFeb and SepMar.
+    ''' J23_Sixth exists only here as an auto property; the other J15 to J23 slots are full
+    ''' properties in the last pieces.
     ''' </summary>
-    Public Property J15_First As Double
-    Public Property J21_First As Double
-    Public Property J22_First As Double
-    Public Property J23_First As Double
-
-    ''' <summary>
-    ''' For half-yearly returns, Second is written as JulJan, not MayNov.
-    ''' </summary>
-    Public Property J15_Second As Double
-    Public Property J21_Second As Double
-    Public Property J22_Second As Double
-    Public Property J23_Second As Double
-
-    ''' <summary>
-    ''' Third to Sixth are read only for monthly returns. Half-yearly returns ignore whatever they
-    ''' hold.
-    ''' </summary>
-    Public Property J15_Third As Double
-    Public Property J21_Third As Double
-    Public Property J22_Third As Double
-    Public Property J23_Third As Double
-
-    Public Property J15_Fourth As Double
-    Public Property J21_Fourth As Double
-    Public Property J22_Fourth As Double
-    Public Property J23_Fourth As Double
-
-    Public Property J15_Fifth As Double
-    Public Property J21_Fifth As Double
-    Public Property J22_Fifth As Double
-    Public Property J23_Fifth As Double
-
-    Public Property J15_Sixth As Double
-    Public Property J21_Sixth As Double
-    Public Property J22_Sixth As Double
     Public Property J23_Sixth As Double
 
 

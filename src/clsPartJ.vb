@@ -152,12 +152,6 @@ Partial Public Class clsPartJ
 #End Region
 
     ''' <summary>
-    ''' Declared Private, so outside code can subscribe only through the INotifyPropertyChanged
-    ''' interface.
-    ''' </summary>
-    Private Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
-
-    ''' <summary>
     ''' Builds the credit-distribution block of the return from rows J11 to J14 plus the closing
     ''' balances. Each row getter returns six entries for a monthly return and two otherwise.
     ''' </summary>

@@ -12,18 +12,18 @@ Partial Public Class clsReturn
 
     Private WithEvents ieEChallanObj As SHDocVw.InternetExplorer
 
-    Private Sub PartI31_EduCessCenvatUtilizedRowChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PartI31_EduCessCenvatUtilizedRowChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_PartI31.EduCessCenvatUtilizedRowChanged
         Me.TransferUtilizedEduCessCenvatRowToI32()
 
     End Sub
 
 
-    Private Sub PartI31_SHECessCenvatUtilizedRowChanged(sender As Object, e As EventArgs)
+    Private Sub PartI31_SHECessCenvatUtilizedRowChanged(sender As Object, e As EventArgs) Handles m_PartI31.SHECessCenvatUtilizedRowChanged
         Me.TransferUtilizedSHECessCenvatRowToI33()
 
     End Sub
 
-    Private Sub PartK_AssessmentDateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PartK_AssessmentDateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_PartK.AssessmentDateChanged
         Try
             Me.LateFeeFinder.ReturnDate = Me.PartK.AssessmentDate
         Catch ex As Exception

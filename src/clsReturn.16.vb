@@ -232,9 +232,9 @@ Partial Public Class clsReturn
 
     Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
 
-    Public Event ConfirmChange_I3_1_Yes As ConfirmChange_I3_1_YesEventHandler
+    Public Event ConfirmChange_I3_1_Yes As clsPartI12.ConfirmChange_I3_1_YesEventHandler
 
-    Private Sub m_PartI12_ConfirmChange_I3_1_Yes(ByVal sender As Object, ByRef Confirmed As Boolean)
+    Private Sub m_PartI12_ConfirmChange_I3_1_Yes(ByVal sender As Object, ByRef Confirmed As Boolean) Handles m_PartI12.ConfirmChange_I3_1_Yes
         Select Case SchemaVersion
             Case enmSchemaVersions.SIX _
                     , enmSchemaVersions.SEVEN _

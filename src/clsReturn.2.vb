@@ -19,8 +19,8 @@ Partial Public Class clsReturn
 
 
     ''' <summary>
-    ''' Never throws. Returns True only after the file is saved, Explorer is opened and the success
-    ''' box is shown. Any exception on the way shows an error box and returns False.
+    ''' Never throws. Returns True only after the file is saved, Explorer is opened (where there is
+    ''' one) and the success box is shown. Any exception on the way shows an error box and returns False.
     ''' </summary>
     Friend Function V4_Fill_AllClassesAndGenerateXml() As Boolean
         Dim a_filepath As String = String.Empty
@@ -237,9 +237,9 @@ Partial Public Class clsReturn
             a_errmsg = a_filepath + Environment.NewLine + a_errmsg
 
 
-            ' The file already exists at this point. If Explorer cannot be started, the catch
-            ' still reports an error and returns False even though the xml was saved.
-            System.Diagnostics.Process.Start("Explorer.exe", "/select," & a_filepath)
+            ' The file already exists at this point. Where Explorer cannot be found (Mono), the
+            ' saved file is still reported.
+            Try : System.Diagnostics.Process.Start("Explorer.exe", "/select," & a_filepath) : Catch exExplorer As System.ComponentModel.Win32Exception : End Try
 
             MessageBox.Show(String.Format(" Xml file creation succeeded !{1}See: {0}{1}",
                                           a_filepath, Environment.NewLine),
@@ -323,9 +323,9 @@ Partial Public Class clsReturn
                 ' Non-numeric text makes CInt throw; the header catch then reports it and leaves
                 ' ASSESSEECONSTITUTION at its default.
                 Select Case PartA.Constitution
-                    Case Cons_ProprietorshipIndividual_Old
+                    Case Cons_ProprietorshipIndividual_Old, Cons_ProprietorshipIndividual_New
                         .ASSESSEECONSTITUTION = V4.T_ASSESSEECONSTITUTION.ProprietorshipIndividual
-                    Case Cons_LimitedLiabilityPartnership_Old
+                    Case Cons_LimitedLiabilityPartnership_Old, Cons_LimitedLiabilityPartnership_New
                         .ASSESSEECONSTITUTION = V4.T_ASSESSEECONSTITUTION.LimitedLiabilityPartnership
                     Case "Registered Public Limited Company"
                         .ASSESSEECONSTITUTION = V4.T_ASSESSEECONSTITUTION.RegisteredPublicLimitedCompany

@@ -277,7 +277,7 @@ Partial Public Class clsReturn
 
             ' "/select," opens the output folder with the new file highlighted. This runs only
             ' after serialization succeeded.
-            Process.Start("Explorer.exe", "/select," & strXmlFileName)
+            Try : Process.Start("Explorer.exe", "/select," & strXmlFileName) : Catch exExplorer As System.ComponentModel.Win32Exception : End Try
             MessageBox.Show(String.Format(" Xml file creation succeeded !{0}See: {1}{0}", Environment.NewLine, strXmlFileName), "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             If System.Diagnostics.Debugger.IsAttached Then
@@ -343,10 +343,10 @@ Partial Public Class clsReturn
 
                 Select Case Me.PartA.Constitution
 
-                    Case clsReturn.Cons_ProprietorshipIndividual_Old
+                    Case clsReturn.Cons_ProprietorshipIndividual_Old, clsReturn.Cons_ProprietorshipIndividual_New
                         .ASSESSEECONSTITUTION = V6.T_ASSESSEECONSTITUTION.ProprietorshipIndividualOnePersonCompany
 
-                    Case clsReturn.Cons_LimitedLiabilityPartnership_Old
+                    Case clsReturn.Cons_LimitedLiabilityPartnership_Old, clsReturn.Cons_LimitedLiabilityPartnership_New
                         .ASSESSEECONSTITUTION = V6.T_ASSESSEECONSTITUTION.PartnershipLimitedLiabilityPartnership
 
                     Case "Registered Public Limited Company"

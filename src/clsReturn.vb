@@ -19,9 +19,8 @@ Partial Public Class clsReturn
 #End Region
 
     ''' <summary>
-    ''' The _Old texts are the ones matched when mapping the V5 constitution. The _New texts
-    ''' carry the One Person Company and Partnership wording and fall through to Case Else in
-    ''' that mapping.
+    ''' The _Old texts and the _New texts, which carry the One Person Company and Partnership
+    ''' wording, map to the same constitution in the e-filing headers.
     ''' </summary>
     Public Const Cons_ProprietorshipIndividual_Old As String = "Proprietorship/Individual" ' Check and Handle One Person Company State Change
     Public Const Cons_ProprietorshipIndividual_New As String = "Proprietorship/Individual/One Person Company"
@@ -519,8 +518,8 @@ Partial Public Class clsReturn
             Else
                 errDeserial = xmlPath & System.Environment.NewLine & errDeserial
                 ' Explorer opens with the new file selected before the success box appears, so
-                ' both show at once.
-                System.Diagnostics.Process.Start("Explorer.exe", "/select," & xmlPath)
+                ' both show at once. Where there is no Explorer (Mono) the file is still reported.
+                Try : System.Diagnostics.Process.Start("Explorer.exe", "/select," & xmlPath) : Catch exExplorer As System.ComponentModel.Win32Exception : End Try
                 MessageBox.Show(" Xml file creation succeeded !" & System.Environment.NewLine & "See: " & xmlPath & System.Environment.NewLine, "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
 
@@ -600,9 +599,9 @@ Partial Public Class clsReturn
             ' ==================================================================================================
             xHeaderdata.PREMISESCODE = ""
             Select Case PartA.Constitution
-                Case Cons_ProprietorshipIndividual_Old
+                Case Cons_ProprietorshipIndividual_Old, Cons_ProprietorshipIndividual_New
                     xHeaderdata.ASSESSEECONSTITUTION = V5.T_ASSESSEECONSTITUTION.ProprietorshipIndividual
-                Case Cons_LimitedLiabilityPartnership_Old
+                Case Cons_LimitedLiabilityPartnership_Old, Cons_LimitedLiabilityPartnership_New
                     xHeaderdata.ASSESSEECONSTITUTION = V5.T_ASSESSEECONSTITUTION.LimitedLiabilityPartnership
                 Case "Registered Public Limited Company"
                     xHeaderdata.ASSESSEECONSTITUTION = V5.T_ASSESSEECONSTITUTION.RegisteredPublicLimitedCompany
@@ -626,8 +625,7 @@ Partial Public Class clsReturn
                 Case "Every Artificial Juridical Person, not falling within any of the preceding sub-clauses"
                     xHeaderdata.ASSESSEECONSTITUTION = V5.T_ASSESSEECONSTITUTION.EveryArtificialJuridicalPersonnotfallingwithinanyoftheprecedingsubclauses
                 Case Else
-                    ' Reached for any constitution text not listed above, including the _New
-                    ' strings, because only the _Old constants are matched here. The raw
+                    ' Reached for any constitution text not listed above. The raw
                     ' string is assigned to the schema field through Option Strict Off late
                     ' conversion. If it cannot be converted, the catch below handles it.
                     xHeaderdata.ASSESSEECONSTITUTION = PartA.Constitution

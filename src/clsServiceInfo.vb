@@ -154,6 +154,10 @@ Imports System.ComponentModel
         AccCodeModified = _AccCodeModified : ServiceModified = _ServiceModified
     End Sub
 
+    ''' <summary>Empty row, as XmlSerializer needs it when a saved return is read back.</summary>
+    Sub New()
+    End Sub
+
     ' Declare the PropertyChanged event.
     Public Event PropertyChanged As PropertyChangedEventHandler _
             Implements INotifyPropertyChanged.PropertyChanged

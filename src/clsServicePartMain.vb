@@ -20,21 +20,18 @@ Partial Public Class clsServicePart
     Private IsBusyInCalculatingAbtColsB2 As Boolean
     Private IsBusyInCalculatingExcColsB2 As Boolean
 
-    Public WithEvents ProviderCalculator As clsPartB1
-    Public WithEvents ReceiverCalculator As clsPartB2
-
     Private Sub AbatementList_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles _AbatementGridBindingList.ListChanged
         Try
             Select Case e.ListChangedType
                 ' Schema changes alter no amounts, so nothing is recalculated.
-                Case ComponentModel.ListChangedType.PropertyDescriptorAdded, ComponentModel.ListChangedType.PropertyDescriptorDeleted, ComponentModel.ListChangedType.PropertyDescriptorChanged
-                Case ComponentModel.ListChangedType.ItemDeleted
+                Case System.ComponentModel.ListChangedType.PropertyDescriptorAdded, System.ComponentModel.ListChangedType.PropertyDescriptorDeleted, System.ComponentModel.ListChangedType.PropertyDescriptorChanged
+                Case System.ComponentModel.ListChangedType.ItemDeleted
                     If IsBusyInCalculatingAbtColsB1 = False Then RecalculateAbateColsB1()
                     If IsBusyInCalculatingAbtColsB2 = False Then RecalculateAbateColsB2()
-                Case ComponentModel.ListChangedType.ItemAdded
+                Case System.ComponentModel.ListChangedType.ItemAdded
                     If IsBusyInCalculatingAbtColsB1 = False Then RecalculateAbateColsB1()
                     If IsBusyInCalculatingAbtColsB2 = False Then RecalculateAbateColsB2()
-                Case ComponentModel.ListChangedType.ItemChanged
+                Case System.ComponentModel.ListChangedType.ItemChanged
                     ' Only listed properties trigger work; changes to other row properties leave
                     ' the totals as they are.
                     Select Case e.PropertyDescriptor.Name
@@ -66,8 +63,8 @@ Partial Public Class clsServicePart
     Private Sub ExcemptionList_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles _ExcemptionGridBindingList.ListChanged
         Try
             Select Case e.ListChangedType
-                Case ComponentModel.ListChangedType.PropertyDescriptorAdded, ComponentModel.ListChangedType.PropertyDescriptorDeleted, ComponentModel.ListChangedType.PropertyDescriptorChanged
-                Case ComponentModel.ListChangedType.ItemAdded
+                Case System.ComponentModel.ListChangedType.PropertyDescriptorAdded, System.ComponentModel.ListChangedType.PropertyDescriptorDeleted, System.ComponentModel.ListChangedType.PropertyDescriptorChanged
+                Case System.ComponentModel.ListChangedType.ItemAdded
                     Try
                         ' For ItemAdded, NewIndex is the position of the new row.
                         Dim m As clsNotificationSerialNoRow = _ExcemptionGridBindingList.Item(e.NewIndex)
@@ -79,10 +76,10 @@ Partial Public Class clsServicePart
 
                     If IsBusyInCalculatingExcColsB1 = False Then RecalculateExcemptionColsB1()
                     If IsBusyInCalculatingExcColsB2 = False Then RecalculateExcemptionColsB2()
-                Case ComponentModel.ListChangedType.ItemDeleted
+                Case System.ComponentModel.ListChangedType.ItemDeleted
                     If IsBusyInCalculatingExcColsB1 = False Then RecalculateExcemptionColsB1()
                     If IsBusyInCalculatingExcColsB2 = False Then RecalculateExcemptionColsB2()
-                Case ComponentModel.ListChangedType.ItemChanged
+                Case System.ComponentModel.ListChangedType.ItemChanged
                     Select Case e.PropertyDescriptor.Name
                         ' Exemption rows keep a separate receiver percent, and either percent
                         ' change redoes both sides.

@@ -14,12 +14,7 @@ Partial Public Class frmST3Return
     Friend WithEvents eChallanToolStripButton As ToolStripButton
     Friend WithEvents btnEChallan As Button
 
-    Public Property ST3Return As clsReturn
-    Public Property ServiceBindSrc As BindingSource
-
-    Private Property frmAbtRevCalculator As frmAbtCalculator
-
-    Public Event ShowACESForm As ShowACESFormEventHandler
+    Friend Event ShowACESForm As ShowACESFormEventHandler
 
     Private LoadedTabs As List(Of String)
     Private IsResizingTabs As Boolean

@@ -138,9 +138,6 @@ Partial Public Class frmST3Return
     Friend Delegate Sub ShowACESFormEventHandler(ByVal sender As Object, ByVal e As AcesLogEventArgs)
     Public Delegate Sub ShowEChallanFormEventHandler(ByVal sender As Object, ByVal STCNO As String)
 
-    Private Delegate Sub GridB1AdvSetSizeCallback(ByVal value As Integer)
-    Private Delegate Sub ResizeDgvAsyncCallback(ByRef value As DataGridView)
-
     ''' <summary>
     ''' Members take the values 0 to 11 in declaration order, so first is 5 and total is 11.
     ''' Inserting a member shifts every value after it.

@@ -31,7 +31,11 @@ Public Class CalendarCell
     End Sub
 
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
-        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        ' Mono's text box cell swaps its own text box in as the editing control here (its grid has
+        ' already placed the date picker), so the base runs only on .NET, where it places the picker.
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        End If
         Dim ctl As CalendarEditingControl = TryCast(DataGridView.EditingControl, CalendarEditingControl)
         If ctl Is Nothing Then Exit Sub
         ' An empty or non-date cell starts the picker on the default value.
@@ -76,7 +80,9 @@ Public Class CalendarEditingControl
 
     Public Property EditingControlFormattedValue() As Object Implements IDataGridViewEditingControl.EditingControlFormattedValue
         Get
-            Return Me.Value.ToString("dd/MM/yyyy")
+            ' The grid parses this back with the current culture, so it is written in that
+            ' culture's short date form.
+            Return Me.Value.ToShortDateString()
         End Get
         Set(ByVal value As Object)
             If TypeOf value Is String Then

@@ -446,7 +446,7 @@ Public Class clsDataUpdator
 
                 If IsEffectiveDate Then
                     .Parameters.Add(New Data.SqlServerCe.SqlCeParameter("@EffectiveDate", SqlDbType.NVarChar))
-                    sqlSlNo &= "  AND  (Tbl_Abt_Notification_SlNo.AbatePercent = @AbatePercent) "
+                    sqlSlNo &= "  AND  (Tbl_Abt_Notification_SlNo.EffectiveDate = @EffectiveDate) "
                 End If
 
                 .CommandText = sqlSlNo
@@ -973,7 +973,7 @@ Public Class clsDataUpdator
 
                 If IsEffectiveDate Then
                     .Parameters.Add(New Data.SqlServerCe.SqlCeParameter("@EffectiveDate", SqlDbType.NVarChar))
-                    sqlSlNo &= "  AND  (Tbl_Exc_Notification_SlNo.ExcemptPercent = @ExcemptPercent) "
+                    sqlSlNo &= "  AND  (Tbl_Exc_Notification_SlNo.EffectiveDate = @EffectiveDate) "
                 End If
 
                 .CommandText = sqlSlNo

@@ -54,14 +54,17 @@ Partial Public Class clsLateFeeCalculator
             ' The due date follows the period and the financial year; FinancialYear sets the
             ' period again so that a new year moves the due date too.
             m_RetPeriod = value
-            Select Case value
-                Case enmST_Return_Period.April_September
-                    m_DueDate = New Date(m_FinYear, 10, 25, 23, 59, 59)
-                Case enmST_Return_Period.October_March
-                    m_DueDate = New Date(m_FinYear + 1, 4, 25, 23, 59, 59)
-                Case enmST_Return_Period.July_September2012_13
-                    m_DueDate = New Date(m_FinYear + 1, 2, 25, 23, 59, 59)
-            End Select
+            ' m_FinYear is 0 only while no valid year has been given (see FinancialYear).
+            If m_FinYear > 0 Then
+                Select Case value
+                    Case enmST_Return_Period.April_September
+                        m_DueDate = New Date(m_FinYear, 10, 25, 23, 59, 59)
+                    Case enmST_Return_Period.October_March
+                        m_DueDate = New Date(m_FinYear + 1, 4, 25, 23, 59, 59)
+                    Case enmST_Return_Period.July_September2012_13
+                        m_DueDate = New Date(m_FinYear + 1, 2, 25, 23, 59, 59)
+                End Select
+            End If
             RaisePropertyChanged("ReturnPeriod")
             RaisePropertyChanged("DueDate")
         End Set

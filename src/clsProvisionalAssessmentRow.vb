@@ -32,7 +32,7 @@ Imports System.ComponentModel
         Get
             Return m_OrderDate
         End Get
-        Private Set(ByVal value As Date)
+        Set(ByVal value As Date)
             m_OrderDate = value
         End Set
     End Property
@@ -116,9 +116,14 @@ Imports System.ComponentModel
         WarningMessages = New BindingList(Of clsValidateInfo)
         OrderNo = pNotification
         OrderDate = pSerialNo
-        ' Messages reflect the constructor values at once; the date cannot change later since its
-        ' setter is private.
+        ' Messages reflect the constructor values at once.
         Validate()
+    End Sub
+
+    ''' <summary>For loading a saved return (XmlSerializer needs a parameterless New and public setters).</summary>
+    Public Sub New()
+        ErrorMessages = New BindingList(Of clsValidateInfo)
+        WarningMessages = New BindingList(Of clsValidateInfo)
     End Sub
 
     Public Event PropertyChanged(ByVal sender As Object, ByVal e As System.ComponentModel.PropertyChangedEventArgs) Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged

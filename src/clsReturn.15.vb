@@ -104,8 +104,8 @@ Partial Public Class clsReturn
     ''' </summary>
     ''' <value></value>
     ''' <returns></returns>
-    ''' <remarks></remarks>
-    Property AssesseeDatabaseRow() As clsAssesseeInfo
+    ''' <remarks>Not saved with the return: the row is looked up when the return is opened.</remarks>
+    <XmlIgnore()> Property AssesseeDatabaseRow() As clsAssesseeInfo
         Get
             Return _AssesseeDatabaseRow
         End Get

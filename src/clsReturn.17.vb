@@ -878,6 +878,7 @@ Partial Public Class clsReturn
         If PartI33 IsNot Nothing Then PartI33.ReturnUnitPeriod = m_ReturnUnitPeriod
         If PartK IsNot Nothing Then PartK.ReturnUnitPeriod = m_ReturnUnitPeriod
         If m_LateFeeFinder IsNot Nothing Then m_LateFeeFinder.ReturnUnitPeriod = m_ReturnUnitPeriod
+        If m_InterestFinder IsNot Nothing Then m_InterestFinder.ReturnUnitPeriod = m_ReturnUnitPeriod
         If m_PenaltyFinder IsNot Nothing Then m_PenaltyFinder.ReturnUnitPeriod = m_ReturnUnitPeriod
     End Sub
 
@@ -887,8 +888,11 @@ Partial Public Class clsReturn
             Item.FinancialYear = Year
         Next
         If PartK IsNot Nothing Then PartK.FinancialYear = Year
-        If PartA IsNot Nothing AndAlso m_LateFeeFinder IsNot Nothing Then m_LateFeeFinder.FinancialYear = PartA.getStartingFinancialYear
-        If m_PenaltyFinder IsNot Nothing Then m_PenaltyFinder.FinancialYear = Year
+        If PartA Is Nothing Then Exit Sub
+        ' The finders take the year's first four digits.
+        If m_LateFeeFinder IsNot Nothing Then m_LateFeeFinder.FinancialYear = PartA.getStartingFinancialYear
+        If m_InterestFinder IsNot Nothing Then m_InterestFinder.FinancialYear = PartA.getStartingFinancialYear
+        If m_PenaltyFinder IsNot Nothing Then m_PenaltyFinder.FinancialYear = PartA.getStartingFinancialYear
     End Sub
 #End Region
 

@@ -246,6 +246,7 @@ Public Class clsReturnSettings
 
             .AutoFillD1Row = AutoFillD1Row
             .AutoFillDA1Row = AutoFillDA1Row
+            .AutoFillDB1Row = AutoFillDB1Row
             .AutoFillE1Row = AutoFillE1Row
             .AutoFillF1Row = AutoFillF1Row
 
@@ -270,6 +271,7 @@ Public Class clsReturnSettings
 
         AutoFillD1Row = Settings.AutoFillD1Row
         AutoFillDA1Row = Settings.AutoFillDA1Row
+        AutoFillDB1Row = Settings.AutoFillDB1Row
 
         AutoFillE1Row = Settings.AutoFillE1Row
         AutoFillF1Row = Settings.AutoFillF1Row

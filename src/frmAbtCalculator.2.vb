@@ -82,15 +82,15 @@ Partial Public Class frmAbtCalculator
 
 #Region "SubsAndFns"
     ''' <summary>
-    ''' Any ShowTab value other than Box2 opens Box 1. The service is selected in every branch.
+    ''' Any ShowTab value other than Receiver opens Box 1. The service is selected in every branch.
     ''' </summary>
     Friend Sub setInitialTabToShow(ByVal Tb As ShowTab, ByVal SelectedService As Object)
         Try
             Select Case Tb
-                Case ShowTab.Box1
+                Case ShowTab.Provider
                     Me.TabControl1.SelectedIndex = 0
                     Me.MouseWheelLessComboService.SelectedItem = SelectedService
-                Case ShowTab.Box2
+                Case ShowTab.Receiver
                     Me.TabControl1.SelectedIndex = 1
                     Me.MouseWheelLessComboService.SelectedItem = SelectedService
                 Case Else

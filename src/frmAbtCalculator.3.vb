@@ -8,9 +8,6 @@ Partial Public Class frmAbtCalculator
     ''' lowered while it is set.
     ''' </summary>
     Private vh As Boolean
-    Private Const WM_NCLBUTTONDOWN As Long = &HA1
-    Private Const WM_NCLBUTTONUP As Long = &HA0
-    Private Const WM_MOVING As Long = &H216
 
     Protected Overrides Sub DefWndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_NCLBUTTONDOWN Then vh = True
@@ -37,16 +34,5 @@ Partial Public Class frmAbtCalculator
     End Sub
 
     Private WithEvents m_ServiceBindSrc As System.Windows.Forms.BindingSource
-    ''' <summary>
-    ''' Setting this replaces the form's own source instance.
-    ''' </summary>
-    Public Property ServiceBindSrc() As System.Windows.Forms.BindingSource
-        Get
-            Return m_ServiceBindSrc
-        End Get
-        Set(value As System.Windows.Forms.BindingSource)
-            m_ServiceBindSrc = value
-        End Set
-    End Property
 
 End Class

@@ -2,6 +2,9 @@ Imports System.Data.SqlServerCe
 Partial Public Class frmAbtCalculator
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Setting this replaces the form's own source instance.
+    ''' </summary>
     Public Property ServiceBindSrc() As BindingSource
         Get
             Return Me.m_ServiceBindSrc

@@ -21,11 +21,11 @@ Partial Public Class frmDataEntry
         Dim maxWork As Integer = 0
 
         'Get parameters
-        Dim param As clsBgWSaveAbtParam = e.Argument
+        Dim param As clsDataUpdator.clsBgWSaveAbtParam = e.Argument
 
         ' A single state object is reused for every report, so a handler sees whatever values it
         ' holds when the handler runs.
-        Dim userState As New clsBgWSaveAbtUserState
+        Dim userState As New clsDataUpdator.clsBgWSaveAbtUserState
         userState.WorkInfo = "Starting..."
         userState.WorkPercent = 0
 
@@ -463,7 +463,7 @@ Partial Public Class frmDataEntry
             BgWSaveAbtProgreePercent = e.ProgressPercentage
             ' TryCast returns Nothing for a foreign state object, and the WorkInfo access then
             ' throws into the catch below.
-            Dim userState As clsBgWSaveAbtUserState = TryCast(e.UserState, clsBgWSaveAbtUserState)
+            Dim userState As clsDataUpdator.clsBgWSaveAbtUserState = TryCast(e.UserState, clsDataUpdator.clsBgWSaveAbtUserState)
             BgWSaveAbtProgressInfo = userState.WorkInfo
         Catch ex As Exception
             If Debugger.IsAttached Then MessageBox.Show("Src: " & "BgWSaveAbt_ProgressChanged " & vbNewLine & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)

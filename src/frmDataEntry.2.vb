@@ -73,8 +73,8 @@ Partial Public Class frmDataEntry
                             Dim service_ID As Long = CLng(Me.cmbExcService.SelectedValue)
                             ' IDs come from getNextID rather than from the database, so they are
                             ' fixed before any row is written.
-                            Dim notification_ID As Long = getNextID("Tbl_Exc_Notification")
-                            Dim NotificationAdapter As SqlCeDataAdapter = getAdapter("Select * from Tbl_Exc_Notification")
+                            Dim notification_ID As Long = ExemtionDatabase.getNextID("Tbl_Exc_Notification")
+                            Dim NotificationAdapter As SqlCeDataAdapter = ExemtionDatabase.getAdapter("Select * from Tbl_Exc_Notification")
                             Dim DS_Notification As New DataSet("Tbl_Exc_Notification")
                             ' FillSchema brings the source primary key into the table, which the
                             ' command builder needs to generate commands for Update.
@@ -103,11 +103,11 @@ Partial Public Class frmDataEntry
 
                             ' Serial rows get consecutive IDs from this start. For example, a
                             ' start of 40 with three dialog rows gives IDs 40, 41 and 42.
-                            Dim SlNo_ID As Long = getNextID("Tbl_Exc_Notification_SlNo")
+                            Dim SlNo_ID As Long = ExemtionDatabase.getNextID("Tbl_Exc_Notification_SlNo")
                             ' The notification is already saved at this point. If this part fails,
                             ' it stays in the database without serial rows, because the two
                             ' updates are not in one transaction.
-                            Dim SlNoAdapter As SqlCeDataAdapter = getAdapter("Select * from Tbl_Exc_Notification_SlNo")
+                            Dim SlNoAdapter As SqlCeDataAdapter = ExemtionDatabase.getAdapter("Select * from Tbl_Exc_Notification_SlNo")
                             Dim DS_SlNo As New DataSet("Tbl_Exc_Notification_SlNo")
                             SlNoAdapter.FillSchema(DS_SlNo, SchemaType.Source, "Tbl_Exc_Notification_SlNo")
                             SlNoAdapter.Fill(DS_SlNo, "Tbl_Exc_Notification_SlNo")

@@ -1,4 +1,5 @@
 Imports System.Data.SqlServerCe
+Imports EvsaTia.clsGlobals
 
 Partial Public Class frmDataEntry
     Inherits System.Windows.Forms.Form
@@ -114,7 +115,7 @@ Partial Public Class frmDataEntry
                                     dr("ID") = NewSlnoID
                                     dr("Exc_NotificationID") = NewNotICode
                                     dr("SerialNo") = ProductSlNoRow("SerialNo")
-                                    dr("ExcPercent") = ProductSlNoRow("ExcPercent")
+                                    dr("ExcemptPercent") = ProductSlNoRow("ExcemptPercent")
                                     dr("Status") = True
                                     dr("Created") = Now
                                     dr("Modified") = Now
@@ -126,7 +127,7 @@ Partial Public Class frmDataEntry
                                     For Each edr As DataRow In SerialDs.Tables("Tbl_Exc_Notification_SlNo").Select(String.Format("ID={0}  ", ProductSlNoRow("ID"), ServiceID))
                                         edr.BeginEdit()
                                         edr("SerialNo") = ProductSlNoRow("SerialNo")
-                                        edr("ExcPercent") = ProductSlNoRow("ExcPercent")
+                                        edr("ExcemptPercent") = ProductSlNoRow("ExcemptPercent")
                                         edr("Status") = True
                                         edr("Modified") = Now
                                         edr.EndEdit()

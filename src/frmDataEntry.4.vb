@@ -1,9 +1,8 @@
 Imports System.Data.SqlServerCe
+Imports EvsaTia.clsGlobals
 Partial Public Class frmDataEntry
     Inherits System.Windows.Forms.Form
 
-    Dim EXCEMPTION_CONNECTION_STRING, _
-    ABATEMENT_CONNECTION_STRING As String
 #Region " Add New Abatement Service Notification "
     ''' <summary>
     ''' Opens the selected notification and its serial numbers in the edit dialog and saves changes
@@ -187,7 +186,7 @@ Partial Public Class frmDataEntry
                     Return
                 Else
                     If ExcemptionXmlDatabase Is Nothing Then
-                        ExcemptionXmlDatabase = New DortazaConnection(ABATEMENT_CONNECTION_STRING)
+                        ExcemptionXmlDatabase = New DortazaConnection(String.Format(ABATEMENT_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName))
                     End If
                     ' The query columns are aliased to the names of the first three XML columns so
                     ' both tables line up by position. An XML table with fewer than three columns
@@ -299,7 +298,7 @@ Partial Public Class frmDataEntry
     ''' </summary>
     Public Function CreateExcemptionNotificationDatabase() As Boolean
         Try
-            ExemtioNotificationnDatabase = New DortazaConnection(EXCEMPTION_CONNECTION_STRING)
+            ExemtioNotificationnDatabase = New DortazaConnection(String.Format(EXCEMPTION_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName))
             Return True
         Catch ex As Exception
             MessageBox.Show("CreateExcemptionNotificationDatabase " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -321,4 +320,13 @@ Partial Public Class frmDataEntry
             End Try
         End If
     End Sub
+    ''' <summary>
+    ''' The argument of the Show New Items worker: the XML rows, the database rows and the table
+    ''' that collects the XML rows not found in the database.
+    ''' </summary>
+    Private Class xmlBwParameter
+        Public XmlDset As DataSet
+        Public DbaseDset As DataSet
+        Public DiffTbl As DataTable
+    End Class
 End Class

@@ -1,5 +1,6 @@
 Imports System.data
 Imports System.data.sqlserverce
+Imports EvsaTia.clsGlobals
 Partial Public Class frmDataEntry
     Inherits System.Windows.Forms.Form
 
@@ -212,7 +213,7 @@ Partial Public Class frmDataEntry
         Dim ds As New DataSet
         Dim Connection As New SqlCeConnection
         If Not Connection.State = ConnectionState.Closed Then Connection.Close()
-        Connection.ConnectionString = EXCEMPTION_CONNECTION_STRING
+        Connection.ConnectionString = String.Format(EXCEMPTION_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName)
         Connection.Open()
         ' One connection and two parameterised commands are reused for every row. Only the
         ' parameter values change per row.
@@ -308,8 +309,8 @@ searchItem:
 
     Private Sub btnAbateAcesStyle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbateAcesStyle.Click
         Try
-            ' The connection string is a format string; {0} receives the application folder.
-            Dim abatementDb As New DortazaConnection(String.Format(ABATEMENT_CONNECTION_STRING, Application.StartupPath))
+            ' The connection string is a format string; {0} receives the database file's full path.
+            Dim abatementDb As New DortazaConnection(String.Format(ABATEMENT_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName))
 
             ' The aliases V1, V2 and V3, the table name "R" and the DataSetName "Root" set the XML
             ' layout. The result is a Root element holding R elements, each with V1, V2 and V3.
@@ -337,7 +338,7 @@ searchItem:
 
     Private Sub btnExcempAcesStyle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcempAcesStyle.Click
         Try
-            Dim abatementDb As New DortazaConnection(String.Format(ABATEMENT_CONNECTION_STRING, Application.StartupPath))
+            Dim abatementDb As New DortazaConnection(String.Format(ABATEMENT_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName))
 
             Dim sds As DataSet = abatementDb.Fill("SELECT Tbl_Service.Service As V1, Tbl_Exc_Notification.Notification As V2, Tbl_Exc_Notification_SlNo.SerialNo As V3 FROM Tbl_Service INNER JOIN Tbl_Exc_Notification ON Tbl_Service.ID = Tbl_Exc_Notification.Service_ID INNER JOIN Tbl_Exc_Notification_SlNo ON Tbl_Exc_Notification.ID = Tbl_Exc_Notification_SlNo.Exc_NotificationID ORDER BY Tbl_Service.Service, Tbl_Exc_Notification.Notification", "R")
             sds.DataSetName = "Root"
@@ -378,13 +379,13 @@ searchItem:
 
     Private Function saveNEwExcemptions(ByVal Ds As DataSet, ByVal tblName As String) As Boolean
         Try
-            Dim vParam As New clsBgWSaveExcParam
+            Dim vParam As New clsDataUpdator.clsBgWSaveExcParam
             ' "hh" is the 12-hour clock with no AM or PM, so 9 AM and 9 PM both give 09 in the log
             ' name.
             vParam.LogFileName = String.Format("D:\Excemptions {0}.txt", Now.ToString("dd MMM yyyy @ hh mm ss"))
 
             vParam.ExcTable = Ds.Tables(tblName)
-            vParam.DestCnStr = String.Format(ABATEMENT_CONNECTION_STRING, Application.StartupPath)
+            vParam.DestCnStr = String.Format(ABATEMENT_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName)
             ' The save runs on a background worker. True only means the request was handed over,
             ' including when the busy message was shown.
             RunBgWSaveExc(vParam)
@@ -402,7 +403,7 @@ searchItem:
     ''' The worker is created on first use. A request made while it is running is refused with a
     ''' message and not queued, and the OK or Cancel choice is not read.
     ''' </summary>
-    Private Sub RunBgWSaveExc(ByVal vParam As clsBgWSaveExcParam)
+    Private Sub RunBgWSaveExc(ByVal vParam As clsDataUpdator.clsBgWSaveExcParam)
         If BgWSaveExc Is Nothing Then
             InitializeBgWSaveExc()
         End If

@@ -10,7 +10,7 @@ Partial Public Class frmDataEntry
         ' Detach the handlers from any previous worker first, so calling this again does not leave
         ' the replaced worker wired to this form.
         If Not (BgWSaveExc Is Nothing) Then
-            RemoveHandler BgWSaveExc.DoWork, AddressOf BgWSaveExc_DoWork
+            RemoveHandler BgWSaveExc.DoWork, AddressOf ExcDataUpdator.BgWSaveExc_DoWork
             RemoveHandler BgWSaveExc.ProgressChanged, AddressOf BgWSaveExc_ProgressChanged
             RemoveHandler BgWSaveExc.RunWorkerCompleted, AddressOf BgWSaveExc_RunWorkerCompleted
         End If
@@ -21,9 +21,35 @@ Partial Public Class frmDataEntry
         BgWSaveExc.WorkerReportsProgress = True
         BgWSaveExcProgressControl = Label1FromXMLInfo
 
-        AddHandler BgWSaveExc.DoWork, AddressOf BgWSaveExc_DoWork
+        AddHandler BgWSaveExc.DoWork, AddressOf ExcDataUpdator.BgWSaveExc_DoWork
         AddHandler BgWSaveExc.ProgressChanged, AddressOf BgWSaveExc_ProgressChanged
         AddHandler BgWSaveExc.RunWorkerCompleted, AddressOf BgWSaveExc_RunWorkerCompleted
+    End Sub
+
+    Private Sub BgWSaveExc_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+        Try
+            BgWSaveExcProgreePercent = e.ProgressPercentage
+            Dim userState As clsDataUpdator.clsBgWSaveExcUserState = TryCast(e.UserState, clsDataUpdator.clsBgWSaveExcUserState)
+            BgWSaveExcProgressInfo = userState.WorkInfo
+        Catch ex As Exception
+            If Debugger.IsAttached Then MessageBox.Show("Src: " & "BgWSaveExc_ProgressChanged " & vbNewLine & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub BgWSaveExc_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        Try
+            If e.Cancelled Then
+                BgWSaveExcProgressInfo = "Canceled!"
+            ElseIf e.Error IsNot Nothing Then
+                BgWSaveExcProgressInfo = "Error: " & e.Error.Message
+            Else
+                BgWSaveExcProgressInfo = "Done!"
+                BgWSaveExcProgreePercent = 0
+            End If
+            BgWSaveExcResult = e.Result
+        Catch ex As Exception
+            If Debugger.IsAttached Then MessageBox.Show("Src: " & "BgWSaveExc_RunWorkerCompleted " & vbNewLine & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
     End Sub
 
     Private Property BgWSaveExcProgressInfo As String

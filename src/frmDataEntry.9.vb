@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Data.SqlServerCe
 Imports System.ComponentModel
+Imports EvsaTia.clsGlobals
 
 Partial Public Class frmDataEntry
     Inherits System.Windows.Forms.Form
@@ -11,11 +12,11 @@ Partial Public Class frmDataEntry
     ''' </summary>
     Private Function saveNEwAbatements(ByVal Ds As DataSet, ByVal tblName As String) As Boolean
         Try
-            Dim vBgWSaveAbtParam As New clsBgWSaveAbtParam
+            Dim vBgWSaveAbtParam As New clsDataUpdator.clsBgWSaveAbtParam
             vBgWSaveAbtParam.LogFileName = String.Format("D:\Abatements {0}.txt", Now.ToString("dd MMM yyyy @ hh mm ss"))
             vBgWSaveAbtParam.AbtTable = Ds.Tables(tblName)
-            ' The {0} in the connection string becomes the application's startup folder.
-            vBgWSaveAbtParam.DestCnStr = String.Format(EXCEMPTION_CONNECTION_STRING, Application.StartupPath)
+            ' The {0} in the connection string becomes the database file's full path.
+            vBgWSaveAbtParam.DestCnStr = String.Format(EXCEMPTION_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName)
             RunBgWSaveAbt(vBgWSaveAbtParam)
             Return True
         Catch excep As Exception
@@ -27,7 +28,7 @@ Partial Public Class frmDataEntry
     End Function
 
 #Region "BgWSaveAbt"
-    Private Sub RunBgWSaveAbt(ByVal vParam As clsBgWSaveAbtParam)
+    Private Sub RunBgWSaveAbt(ByVal vParam As clsDataUpdator.clsBgWSaveAbtParam)
         ' The worker is created on the first save and reused after that.
         If BgWSaveAbt Is Nothing Then _
             InitializeBgWSaveAbt()
@@ -36,7 +37,7 @@ Partial Public Class frmDataEntry
         ' already been told True. Which button is pressed makes no difference.
         If BgWSaveAbt.IsBusy Then _
             MessageBox.Show("Working,.. don't operate now.", "Busy", MessageBoxButtons.OKCancel, MessageBoxIcon.Information) : Return
-        Dim objclsBgWSaveAbtParam As clsBgWSaveAbtParam = vParam
+        Dim objclsBgWSaveAbtParam As clsDataUpdator.clsBgWSaveAbtParam = vParam
         BgWSaveAbt.RunWorkerAsync(objclsBgWSaveAbtParam)
     End Sub
 

@@ -50,6 +50,10 @@ Partial Public Class frmDataEntry
 
     Private frmAbtComparer As New frmNewRows
     Private BgWSaveExc As BackgroundWorker
+    ''' <summary>
+    ''' The exemption save runs clsDataUpdator's worker code (its BgWSaveExc_DoWork).
+    ''' </summary>
+    Private ExcDataUpdator As New clsDataUpdator
     Private _BgWSaveExcProgressInfo As String
     Private BgWSaveExcProgressBarCtrl As ProgressBar
     Private BgWSaveExcProgressControl As Control
@@ -75,6 +79,10 @@ Partial Public Class frmDataEntry
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+    End Sub
+
+    Private Sub btnShowKeyGenerator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowKeyGenerator.Click
+        KeyGEn.Show()
     End Sub
 
 End Class

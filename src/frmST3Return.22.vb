@@ -42,7 +42,7 @@ Partial Public Class frmST3Return
             End If
             ' Only Error entries block generation. Warnings are collected for the dialog but never
             ' stop the XML.
-            Dim errorCount = lstValidateInfos.Select(Function(k) k).Where(Function(w) w.ValidationResultType = ValidationResultType.Error).Count()
+            Dim errorCount = lstValidateInfos.Select(Function(k) k).Where(Function(w) w.ResultType = ValidationResultType.Error).Count()
             If errorCount = 0 Then
 
                 ' Must run before SchemaVersion is read below, because the schema is derived from
@@ -134,7 +134,7 @@ Partial Public Class frmST3Return
             End Try
         End If
     End Sub
-    Private Sub TabControl1_Resize(sender As Object, e As EventArgs)
+    Private Sub TabControl1_Resize(sender As Object, e As EventArgs) Handles TabControl1.Resize
         ResizeTabs()
     End Sub
 
@@ -143,7 +143,7 @@ Partial Public Class frmST3Return
     ''' Shows the wait window only the first time each page, by name, is selected. The page is
     ''' recorded before Show, so a failed Show is not retried on later visits.
     ''' </summary>
-    Private Sub TabControl1_Selecting(sender As Object, e As TabControlCancelEventArgs)
+    Private Sub TabControl1_Selecting(sender As Object, e As TabControlCancelEventArgs) Handles TabControl1.Selecting
         If Not LoadedTabs.Contains(e.TabPage.Name) Then
             LoadedTabs.Add(e.TabPage.Name)
             Try
@@ -158,7 +158,7 @@ Partial Public Class frmST3Return
 
         End If
     End Sub
-    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         Try
             Dim tabControl As TabControl = TryCast(sender, TabControl)
             If tabControl IsNot Nothing Then
@@ -384,69 +384,69 @@ Partial Public Class frmST3Return
     End Function
 
 
-    Private Sub btnBack_Click(sender As Object, e As EventArgs)
+    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
         MOVE_BACK()
     End Sub
-    Private Sub btnNext_Click(sender As Object, e As EventArgs)
+    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
         MOVE_NEXT()
     End Sub
 
-    Private Sub btnValidate_Click(sender As Object, e As EventArgs)
+    Private Sub btnValidate_Click(sender As Object, e As EventArgs) Handles btnValidate.Click
 
         VALIDATE_CURRENT()
 
     End Sub
-    Private Sub btnReturnValidate_Click(sender As Object, e As EventArgs)
+    Private Sub btnReturnValidate_Click(sender As Object, e As EventArgs) Handles btnReturnValidate.Click
         GENERATE_XML(False)
     End Sub
 
-    Private Sub AutoHToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub AutoHToolStripButton_Click(sender As Object, e As EventArgs) Handles AutoHToolStripButton.Click
         H_CHALLAN_AUTOFILL()
     End Sub
-    Private Sub AutoFillHChallanToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AutoFillHChallanToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PopulatePartHToolStripMenuItem.Click
         H_CHALLAN_AUTOFILL()
     End Sub
-    Private Sub PropertiesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PropertiesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PropertiesToolStripMenuItem.Click
         SHOW_PROPERTIES()
     End Sub
-    Private Sub PropToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub PropToolStripButton_Click(sender As Object, e As EventArgs) Handles PropToolStripButton.Click
         SHOW_PROPERTIES()
     End Sub
-    Private Sub BackToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub BackToolStripButton_Click(sender As Object, e As EventArgs) Handles BackToolStripButton.Click
         MOVE_BACK()
     End Sub
 
-    Private Sub BackToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub BackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BackToolStripMenuItem.Click
 
         MOVE_BACK()
     End Sub
-    Private Sub NextToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub NextToolStripButton_Click(sender As Object, e As EventArgs) Handles NextToolStripButton.Click
         MOVE_NEXT()
     End Sub
 
-    Private Sub ForwardToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ForwardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForwardToolStripMenuItem.Click
 
         MOVE_NEXT()
     End Sub
 
-    Private Sub ValidateToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub ValidateToolStripButton_Click(sender As Object, e As EventArgs) Handles ValidateToolStripButton.Click
 
         VALIDATE_CURRENT()
     End Sub
 
-    Private Sub ValidateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ValidateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ValidateToolStripMenuItem.Click
 
         VALIDATE_CURRENT()
     End Sub
-    Private Sub btnChallan_Click(sender As Object, e As EventArgs)
+    Private Sub btnChallan_Click(sender As Object, e As EventArgs) Handles btnChallan.Click
         SHOW_GAR_CHALLAN()
     End Sub
-    Private Sub GARToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub GARToolStripButton_Click(sender As Object, e As EventArgs) Handles GARToolStripButton.Click
 
         SHOW_GAR_CHALLAN()
     End Sub
 
-    Private Sub GenerateChallanToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GenerateChallanToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GenerateChallanToolStripMenuItem.Click
         SHOW_GAR_CHALLAN()
     End Sub
 
@@ -455,7 +455,7 @@ Partial Public Class frmST3Return
     ''' Both e-challan triggers are disabled while one runs, so neither the button nor the toolbar
     ''' can start a second one. Finally re-enables both even if the call throws.
     ''' </summary>
-    Private Sub btnEChallan_Click(sender As Object, e As EventArgs)
+    Private Sub btnEChallan_Click(sender As Object, e As EventArgs) Handles btnEChallan.Click
         Try
             btnEChallan.Enabled = False
             eChallanToolStripButton.Enabled = False
@@ -471,7 +471,7 @@ Partial Public Class frmST3Return
     ''' <summary>
     ''' Mirrors btnEChallan_Click. Both triggers are locked and unlocked together.
     ''' </summary>
-    Private Sub eChallanToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub eChallanToolStripButton_Click(sender As Object, e As EventArgs) Handles eChallanToolStripButton.Click
         Try
             eChallanToolStripButton.Enabled = False
             btnEChallan.Enabled = False
@@ -482,29 +482,29 @@ Partial Public Class frmST3Return
             btnEChallan.Enabled = True
         End Try
     End Sub
-    Private Sub XmlToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub XmlToolStripButton_Click(sender As Object, e As EventArgs) Handles XmlToolStripButton.Click, btnGenrateXml.Click
         GENERATE_XML(False)
 
 
     End Sub
-    Private Sub GenerateXmlToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GenerateXmlToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GenerateXmlToolStripMenuItem.Click
         GENERATE_XML(False)
     End Sub
-    Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CloseToolStripMenuItem.Click
 
         ExitForm(True)
 
     End Sub
 
-    Private Sub SaveToolStripButton_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripButton_Click(sender As Object, e As EventArgs) Handles SaveToolStripButton.Click
         Me.SAVE_RETURN(True, "")
     End Sub
 
-    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         Me.SAVE_RETURN(True, "")
     End Sub
 
-    Private Sub SaveAsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveAsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click
         Me.SAVE_RETURN_AS(True, "")
     End Sub
 

@@ -11,10 +11,10 @@ Partial Public Class frmST3Return
 
 #Region "Part B1 All events"
     ''' <summary>
-    ''' Without a Handles clause, this runs only where AddHandler attaches it. A middle click shows
-    ''' the provider and receiver settings of the current service part; other buttons do nothing.
+    ''' A middle click shows the provider and receiver settings of the current service part; other
+    ''' buttons do nothing.
     ''' </summary>
-    Private Sub chkPartB1_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub chkPartB1_MouseUp(sender As Object, e As MouseEventArgs) Handles chkPartB1.MouseUp
         Try
             If e.Button = MouseButtons.Middle Then
                 Dim sB As New System.Text.StringBuilder
@@ -223,17 +223,17 @@ Partial Public Class frmST3Return
         ToolTipMisc.SetToolTip(chkPartD, "")
     End Sub
 
-    Private Sub SecretPanel_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub SecretPanel_MouseEnter(sender As Object, e As System.EventArgs) Handles SecretPanel.MouseEnter
         SecretPanel.BackColor = Color.FromKnownColor(KnownColor.Orange)
     End Sub
 
-    Private Sub SecretPanel_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub SecretPanel_MouseLeave(sender As Object, e As System.EventArgs) Handles SecretPanel.MouseLeave
         ' Restores TableLayoutPanelButtons' current colour rather than a saved original, so
         ' changing that panel's colour also changes what leaving restores.
         SecretPanel.BackColor = TableLayoutPanelButtons.BackColor
     End Sub
 
-    Private Sub GenerateXmlWithoutValidationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub GenerateXmlWithoutValidationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GenerateXmlWithoutValidationToolStripMenuItem.Click
         GENERATE_XML(True)
     End Sub
 
@@ -242,7 +242,7 @@ Partial Public Class frmST3Return
     ''' when the grid under the menu has no current cell. Controls not listed keep both items
     ''' enabled.
     ''' </summary>
-    Private Sub GridContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub GridContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles GridContextMenuStrip1.Opening
         Try
             AddNewToolStripMenuItem.Enabled = True
             RemoveToolStripMenuItem.Enabled = True
@@ -319,7 +319,7 @@ Partial Public Class frmST3Return
         End Try
     End Sub
 
-    Private Sub AddNewToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AddNewToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AddNewToolStripMenuItem.Click
         Try
             ' Only an item placed directly on a ContextMenuStrip passes this check. An item inside
             ' a submenu has a drop-down as its parent, so clicking it does nothing.
@@ -356,7 +356,7 @@ Partial Public Class frmST3Return
         End Try
     End Sub
 
-    Private Sub RemoveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RemoveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RemoveToolStripMenuItem.Click
         Try
             If (TypeOf (sender) Is ToolStripMenuItem) AndAlso (TryCast(sender, ToolStripMenuItem).GetCurrentParent IsNot Nothing AndAlso TypeOf (TryCast(sender, ToolStripMenuItem).GetCurrentParent) Is ContextMenuStrip) Then
                 Dim ctrlName As String = CType(TryCast(sender, ToolStripMenuItem).GetCurrentParent, ContextMenuStrip).SourceControl.Name
@@ -430,7 +430,7 @@ Partial Public Class frmST3Return
     ''' <summary>
     ''' Resets only the current row's first two cells, even though the prompt speaks of all rows.
     ''' </summary>
-    Private Sub ClearAllRowsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ClearAllRowsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ClearAllRowsToolStripMenuItem.Click
         Try
             If (TypeOf (sender) Is ToolStripMenuItem) AndAlso (TryCast(sender, ToolStripMenuItem).GetCurrentParent IsNot Nothing AndAlso TypeOf (TryCast(sender, ToolStripMenuItem).GetCurrentParent) Is ContextMenuStrip) Then
                 Dim ctrlName As String = CType(TryCast(sender, ToolStripMenuItem).GetCurrentParent, ContextMenuStrip).SourceControl.Name
@@ -459,7 +459,7 @@ Partial Public Class frmST3Return
     ''' Follows the same pattern as GridContextMenuStrip1_Opening for the two H grids: both items
     ''' are enabled first, then Remove is disabled when the grid has no current cell.
     ''' </summary>
-    Private Sub HGridContextMenuStrip_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub HGridContextMenuStrip_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles HGridContextMenuStrip.Opening
         Try
             AddRowToolStripMenuItem.Enabled = True
             RemoveRowToolStripMenuItem.Enabled = True
@@ -490,7 +490,7 @@ Partial Public Class frmST3Return
     ''' On the H grids, Add only shows the typing hint, and only while a service part is current;
     ''' other grids get no response.
     ''' </summary>
-    Private Sub AddRowToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AddRowToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AddRowToolStripMenuItem.Click
         Try
             If (TypeOf (sender) Is ToolStripMenuItem) AndAlso (TryCast(sender, ToolStripMenuItem).GetCurrentParent IsNot Nothing AndAlso TypeOf (TryCast(sender, ToolStripMenuItem).GetCurrentParent) Is ContextMenuStrip) Then
                 Dim ctrlName As String = CType(TryCast(sender, ToolStripMenuItem).GetCurrentParent, ContextMenuStrip).SourceControl.Name

@@ -10,7 +10,7 @@ Partial Public Class frmST3Return
 
 #Region " 2.3 H1 & H2 Grid"
 
-    Private Sub RemoveRowToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RemoveRowToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveRowToolStripMenuItem.Click
         Try
             ' Acts only when the item sits in a ContextMenuStrip, whose SourceControl names the
             ' grid that was right-clicked. The same handler serves both H grids.
@@ -45,7 +45,7 @@ Partial Public Class frmST3Return
         End Try
     End Sub
 
-    Private Sub PopulateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PopulateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PopulateToolStripMenuItem.Click
         Try
             If TypeOf sender Is ToolStripMenuItem AndAlso CType(sender, ToolStripMenuItem).GetCurrentParent IsNot Nothing AndAlso TypeOf CType(sender, ToolStripMenuItem).GetCurrentParent Is ContextMenuStrip Then
                 Select Case CType(CType(sender, ToolStripMenuItem).GetCurrentParent, ContextMenuStrip).SourceControl.Name
@@ -73,31 +73,31 @@ Partial Public Class frmST3Return
 
 #Region " Sheet Menu On Clicks "
 
-    Private Sub shtPrevToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub shtPrevToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtPrevToolStripMenuItem.Click
         MOVE_BACK()
     End Sub
 
-    Private Sub shtValiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub shtValiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtValiToolStripMenuItem.Click
         VALIDATE_CURRENT()
     End Sub
 
-    Private Sub shtNextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub shtNextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtNextToolStripMenuItem.Click
         MOVE_NEXT()
     End Sub
 
-    Private Sub shtPropToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub shtPropToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtPropToolStripMenuItem.Click
         SHOW_PROPERTIES()
     End Sub
 
-    Private Sub shtToolStripMenuItemXml_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub shtToolStripMenuItemXml_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtToolStripMenuItemXml.Click
         GENERATE_XML(False)
     End Sub
 
-    Private Sub shtSavToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub shtSavToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtSavToolStripMenuItem.Click
         SAVE_RETURN(True, "")
     End Sub
 
-    Private Sub shtToolStripMenuItemClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub shtToolStripMenuItemClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shtToolStripMenuItemClose.Click
         ExitForm(True)
     End Sub
 
@@ -105,7 +105,7 @@ Partial Public Class frmST3Return
 
 #Region " All Methods on Dccms "
 
-    Private Sub CheckBoxCalcReveiver_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxCalcReveiver_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCalcReveiver.CheckedChanged
         Try
             ' Unchecking hides the shared calculator, even if the other checkbox opened it.
             If CheckBoxCalcReveiver.Checked Then
@@ -125,7 +125,7 @@ Partial Public Class frmST3Return
         End Try
     End Sub
 
-    Private Sub CheckBoxCalcProvider_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxCalcProvider_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCalcProvider.CheckedChanged
         Try
             If CheckBoxCalcProvider.Checked Then
                 If Not DoNotShowCalculator AndAlso ST3Return IsNot Nothing Then
@@ -180,7 +180,7 @@ Partial Public Class frmST3Return
         End Try
     End Sub
 
-    Private Sub lblPeriod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblPeriod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPeriod.Click
         Try
             ' This explanation popup is shown only while a debugger is attached. In normal use,
             ' clicking the label does nothing.
@@ -342,7 +342,7 @@ Partial Public Class frmST3Return
 
 #End Region
 
-    Private Sub btnGenrateXml_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub btnGenrateXml_MouseUp(sender As Object, e As MouseEventArgs) Handles btnGenrateXml.MouseUp
         ' Only a right click shows the calculation popup, and only once a return is loaded.
         If e.Button <> Windows.Forms.MouseButtons.Right Then Return
         If ST3Return Is Nothing Then Return

@@ -132,14 +132,14 @@ Partial Public Class frmST3Return
         End If
     End Sub
 
-    Private Sub tsbAddB1SpcRow_Click(sender As Object, e As EventArgs)
+    Private Sub tsbAddB1SpcRow_Click(sender As Object, e As EventArgs) Handles tsbB1SpcAdd1.Click, tsbB1SpcAdd2.Click
         ADD_ROW_B1SpcGrid()
     End Sub
 
     ''' <summary>
     ''' The toolbar delete always uses the selection path, never the current-row-only path.
     ''' </summary>
-    Private Sub tsbDeleteB1SpcRow_Click(sender As Object, e As EventArgs)
+    Private Sub tsbDeleteB1SpcRow_Click(sender As Object, e As EventArgs) Handles tsbB1SpcDel1.Click, tsbB1SpcDel2.Click
         REMOVE_ROW_B1SpcGrid()
     End Sub
 
@@ -423,7 +423,7 @@ Partial Public Class frmST3Return
         End If
     End Sub
 
-    Private Sub tsbAddB2SpcRow_Click(sender As Object, e As EventArgs) Handles tsbB2SpcAdd2.Click
+    Private Sub tsbAddB2SpcRow_Click(sender As Object, e As EventArgs) Handles tsbB2SpcAdd1.Click, tsbB2SpcAdd2.Click
         ADD_ROW_B2SpcGrid()
     End Sub
 

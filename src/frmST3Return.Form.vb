@@ -432,8 +432,8 @@ Partial Public Class frmST3Return
             Return "<html><body style=""font-family:Tahoma;font-size:9pt"">" & _
                    "<h4>Renting of immovable property service</h4>" & _
                    "<p>Enter in row 1 the gross amount charged for renting of immovable property in each period.</p>" & _
-                   "<p>Property tax actually paid to the local authority on the property may be left out of the value " & _
-                   "taxed (Notification No. 29/2012-ST); enter it as an amount claimed as exemption.</p>" & _
+                   "<p>Property tax actually paid to the local authority on the property is not part of the value " & _
+                   "taxed (Notification No. 29/2012-ST).</p>" & _
                    "</body></html>"
         End Get
     End Property

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Windows.Forms
 
 Public Class PartGTests
 
@@ -81,5 +82,21 @@ Public Class PartGTests
         Assert.Equal(0.0, g.G9_First)      ' April lies outside the return's half-year
         Assert.Equal(1700.0, g.G10_Second)
         Assert.Equal(2862.0, g.G12_Total)
+    End Sub
+    <Fact>
+    Public Sub CalendarColumnEditsTheRowDateThroughItsPicker()
+        Dim f As New clsPenaltyFinder With {.ReturnUnitPeriod = enReturnUnitPeriod.HalfYearly}
+        Using frm As New Form
+            Dim grid As New DataGridView With {.AutoGenerateColumns = False}
+            frm.Controls.Add(grid)
+            grid.Columns.Add(New CalendarColumn With {.DataPropertyName = "PaidDate"})
+            grid.DataSource = f.PenaltyRows
+            frm.Show()
+            grid.CurrentCell = grid.Rows(0).Cells(0)
+            Assert.True(grid.BeginEdit(True))
+            CType(grid.EditingControl, CalendarEditingControl).Value = New Date(2013, 1, 2)
+            Assert.True(grid.EndEdit())
+        End Using
+        Assert.Equal(New Date(2013, 1, 2), f.PenaltyRows(0).PaidDate.Date)
     End Sub
 End Class

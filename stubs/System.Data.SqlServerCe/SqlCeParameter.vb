@@ -35,6 +35,16 @@ Namespace System.Data.SqlServerCe
             Me.SourceColumn = sourceColumn
         End Sub
 
+        ''' <summary>The form typed-DataSet table adapters use.</summary>
+        Public Sub New(parameterName As String, dbType As SqlDbType, size As Integer, direction As ParameterDirection, isNullable As Boolean,
+                       precision As Byte, scale As Byte, sourceColumn As String, sourceVersion As DataRowVersion, value As Object)
+            Me.New(parameterName, dbType, size, sourceColumn)
+            Me.Direction = direction
+            Me.IsNullable = isNullable
+            Me.SourceVersion = sourceVersion
+            Me.Value = value
+        End Sub
+
         Public Property SqlDbType As SqlDbType
             Get
                 Return m_SqlDbType

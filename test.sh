@@ -6,7 +6,7 @@ for p in stubs/*/*.vbproj; do [ -f "$p" ] && dotnet build "$p" -nologo -v q; don
 dotnet build src/EvsaTia.vbproj -nologo -v q
 dotnet build tests/EvsaTia.Tests.vbproj -nologo -v q
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-run="mono $runner tests/bin/Debug/net48/EvsaTia.Tests.dll -noappdomain -xml tests/bin/results.xml"
+run="timeout 1800 mono $runner tests/bin/Debug/net48/EvsaTia.Tests.dll -noappdomain -xml tests/bin/results.xml"
 export MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then xvfb-run -a $run; else $run; fi; rc=$?
 python3 - <<'PY'

@@ -30,6 +30,9 @@ Public Class ClosableTabControl
     ''' </summary>
     Public Sub CloseTab(ByVal Tab As TabPage)
         If Tab Is Nothing OrElse Not TabPages.Contains(Tab) Then Exit Sub
+        ' The focus leaves the tab first: under Mono, removing the page that holds the focus moves
+        ' it on while the selected index still counts the removed page.
+        If Tab Is SelectedTab OrElse Tab.ContainsFocus Then Me.Focus()
         TabPages.Remove(Tab)
         If IsHandleCreated Then
             BeginInvoke(New MethodInvoker(AddressOf Tab.Dispose))

@@ -56,4 +56,40 @@ Partial Public Class clsIEBrowserAutomation
         End Try
     End Function
 
+    ''' <summary>
+    ''' Runs on the delegate's worker thread. Opens Internet Explorer, goes to p.Url, waits for the
+    ''' page and writes each input value into the element whose id is its key. Result -1: the browser
+    ''' could not be started; 0: the page did not load or a field was not on it; 1: filled.
+    ''' </summary>
+    Private Function NavigateAndFillElementsByName(ByVal p As NavogateParams) As NavogateParams
+        Dim ie As SHDocVw.InternetExplorer
+        Try
+            ie = New SHDocVw.InternetExplorerClass
+            ie.Visible = True
+        Catch ex As Exception
+            p.Result = -1
+            Return p
+        End Try
+        Try
+            Dim Loaded As New Threading.ManualResetEvent(False)
+            Dim Failed As Boolean = False
+            AddHandler ie.NavigateError, Sub() Failed = True
+            AddHandler ie.DocumentComplete, Sub() Loaded.Set()
+            ie.Navigate2(p.Url)
+            If Loaded.WaitOne(60000) = False OrElse Failed Then
+                p.Result = 0
+                Return p
+            End If
+            Dim htmlDoc2 As mshtml.IHTMLDocument2 = CType(ie.Document, mshtml.IHTMLDocument2)
+            Dim myHTMLDoc As mshtml.HTMLDocument = CType(htmlDoc2, mshtml.HTMLDocument)
+            For Each Item As KeyValuePair(Of String, String) In p.InputValues
+                myHTMLDoc.getElementById(Item.Key).innerText = Item.Value
+            Next
+            p.Result = 1
+        Catch ex As Exception
+            p.Result = 0
+        End Try
+        Return p
+    End Function
+
 End Class

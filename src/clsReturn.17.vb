@@ -949,32 +949,15 @@ Partial Public Class clsReturn
     End Sub
 
     ''' <summary>
-    ''' All cash payments, column by column (D1+DA1+DB1+E1+F1+G1+G3+G5+G8+G9+G10+G13+G14+G15+
-    ''' G17+G19+G20), for Part H to check the challans of H1 against.
+    ''' All cash payments, column by column (D1+DA1+DB1+E1+F1 and the cash rows of G), into Part
+    ''' H's TotalCashPaymentsRow, for Part H to check the challans of H1 against. The finder also
+    ''' does it by itself whenever a cash row of D, E or F changes.
     ''' </summary>
     Public Sub CalculateTotalCashPaymentsManually()
         Try
             If PartH Is Nothing Then Exit Sub
-            Dim CashRows As New List(Of KeyValuePair(Of Object, String))
-            For Each Name As String In New String() {"D1", "DA1", "DB1"}
-                CashRows.Add(New KeyValuePair(Of Object, String)(PartD, Name))
-            Next
-            CashRows.Add(New KeyValuePair(Of Object, String)(PartE, "E1"))
-            CashRows.Add(New KeyValuePair(Of Object, String)(PartF, "F1"))
-            For Each Name As String In New String() {"G1", "G3", "G5", "G8", "G9", "G10", "G13", "G14", "G15", "G17", "G19", "G20"}
-                CashRows.Add(New KeyValuePair(Of Object, String)(PartG, Name))
-            Next
-            Dim Columns() As String = {"_First", "_Second", "_Third", "_Fourth", "_Fifth", "_Sixth"}
-            Dim Cash(5) As Double
-            For Each CashRow In CashRows
-                If CashRow.Key Is Nothing Then Continue For
-                For c As Integer = 0 To 5
-                    Cash(c) += CDbl(CallByName(CashRow.Key, CashRow.Value & Columns(c), CallType.Get))
-                Next
-            Next
-            Dim Total As New clsReturnRow
-            Total.Reset(Cash(0), Cash(1), Cash(2), Cash(3), Cash(4), Cash(5))
-            PartH.TotalCashPaymentsRow = Total
+            If _TotalCashPaymentFinder Is Nothing Then _TotalCashPaymentFinder = New clsTotalCashPaymentFinder(PartD, PartE, PartF, PartG, PartH)
+            _TotalCashPaymentFinder.FindTotalCashPayments()
         Catch ex As Exception
             If Debugger.IsAttached Then
                 MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", Environment.NewLine, "CalculateTotalCashPaymentsManually ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
@@ -1021,9 +1004,6 @@ Partial Public Class clsReturn
         PartH.AutoFillHDocuments(EntryRows)
     End Sub
 
-    Private Sub PartD_CashPaymentRowChanged(ByVal sender As Object, ByVal e As EventArgs) Handles m_PartD.CashPaymentRowChanged, m_PartE.CashPaymentRowChanged, m_PartF.CashPaymentRowChanged
-        CalculateTotalCashPaymentsManually()
-    End Sub
 #End Region
 
 #Region " CENVAT rows carried between parts "
@@ -1067,8 +1047,17 @@ Partial Public Class clsReturn
         PartI33.PaidSectionCenvatCreditSHECessTotal = Row
     End Sub
 
+    ''' <summary>The finders ask for the Part G they fill their amounts into.</summary>
     Private Sub m_LateFeeFinder_PartGObjectNeeded(ByVal sender As Object, ByVal e As EventArgs) Handles m_LateFeeFinder.PartGObjectNeeded
         m_LateFeeFinder.setclsPartG(Me.PartG)
+    End Sub
+
+    Private Sub m_InterestFinder_PartGObjectNeeded(ByVal sender As Object, ByVal e As EventArgs) Handles m_InterestFinder.PartGObjectNeeded
+        m_InterestFinder.setclsPartG(Me.PartG)
+    End Sub
+
+    Private Sub m_PenaltyFinder_PartGObjectNeeded(ByVal sender As Object, ByVal e As EventArgs) Handles m_PenaltyFinder.PartGObjectNeeded
+        m_PenaltyFinder.setclsPartG(Me.PartG)
     End Sub
 #End Region
 
@@ -1097,6 +1086,7 @@ Partial Public Class clsReturn
             If m_PenaltyFinder Is Nothing Then m_PenaltyFinder = New clsPenaltyFinder
             If _ColumnHeadings Is Nothing Then _ColumnHeadings = New clsColumnHeadings
             If m_ChallanGAR7 Is Nothing Then m_ChallanGAR7 = New List(Of clsChallanGAR7)
+            _TotalCashPaymentFinder = New clsTotalCashPaymentFinder(PartD, PartE, PartF, PartG, PartH)
 
             UpdateReturnUnitPeriod()
             ApplyReturnPeriod()

@@ -26,9 +26,10 @@ Public Class frmGAR7Challan
         ' Checked is already False by default, so this raises no CheckedChanged. That is why the
         ' panel is hidden directly above.
         chkChallanParams.Checked = False
-        ' Assigning the opposite of the bound flag makes sure CheckedChanged fires, so the words
-        ' box lock and its image are set to match.
+        ' Assigning the opposite of the bound flag and then the flag makes sure CheckedChanged fires,
+        ' so the words box lock and its image are set to match the flag.
         chkEditWords.Checked = Not GAR7Object.EditAmountWords
+        chkEditWords.Checked = GAR7Object.EditAmountWords
     End Sub
 
     Private Sub chkChallanParams_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkChallanParams.CheckedChanged

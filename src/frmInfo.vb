@@ -101,7 +101,18 @@ Public Class frmInfo
     Private Const SWP_NOMOVE As Integer = &H2
     Private Const SWP_NOACTIVATE As Integer = &H10
 
+    ''' <summary>
+    ''' The HTML last given to ShowHtml, kept also where the browser has no engine to show it.
+    ''' </summary>
+    Public ReadOnly Property Html() As String
+        Get
+            Return mHtml
+        End Get
+    End Property
+    Private mHtml As String = ""
+
     Public Sub ShowHtml(ByVal Html As String, ByVal Loc As Point)
+        mHtml = Html
         Try
             ' Any failure in this sequence, for example Document still being Nothing, is
             ' swallowed. It is only reported while a debugger is attached, so otherwise the

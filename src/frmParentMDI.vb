@@ -471,9 +471,9 @@ Public Class frmParentMDI
                     If .WindowState <> FormWindowState.Normal Then
                         .WindowState = FormWindowState.Normal
                     End If
-                    ' Setting MdiParent makes the form a non-top-level child. Only then can it be
-                    ' placed inside a TabPage's Controls.
-                    .MdiParent = Me
+                    ' A non-top-level form can be placed inside a TabPage's Controls (a form with
+                    ' an MdiParent cannot, under Mono).
+                    .TopLevel = False
                     .Dock = DockStyle.Fill
                     Dim tbpage = New  _
                             TabPage("Content" & Space(5))
@@ -750,7 +750,7 @@ Public Class frmParentMDI
                     If .WindowState <> FormWindowState.Normal Then
                         .WindowState = FormWindowState.Normal
                     End If
-                    .MdiParent = Me
+                    .TopLevel = False
                     .Dock = DockStyle.Fill
 
                     .Init()
@@ -897,7 +897,7 @@ Public Class frmParentMDI
                         If .WindowState <> FormWindowState.Normal Then
                             .WindowState = FormWindowState.Normal
                         End If
-                        .MdiParent = Me
+                        .TopLevel = False
                         .Dock = DockStyle.Fill
                         Dim tbp As New TabPage("LOGON " & e.AssesseeName & Space(5))
 
@@ -1047,7 +1047,7 @@ Public Class frmParentMDI
                         If .WindowState <> FormWindowState.Normal Then
                             .WindowState = FormWindowState.Normal
                         End If
-                        .MdiParent = Me
+                        .TopLevel = False
                         .Dock = DockStyle.Fill
                         Dim tbp As New TabPage("eChallan " & STC & Space(5))
 
@@ -1099,7 +1099,7 @@ Public Class frmParentMDI
                         If .WindowState <> FormWindowState.Normal Then
                             .WindowState = FormWindowState.Normal
                         End If
-                        .MdiParent = Me
+                        .TopLevel = False
                         .Dock = DockStyle.Fill
                         Dim tbp As New TabPage("G.A.R-7 " & gar.Name & Space(5))
 
@@ -1181,11 +1181,15 @@ Public Class frmParentMDI
                             Dim str As String = ""
                             frm.SAVE_RETURN(False, str)
                             If (String.IsNullOrEmpty(str) = False) Then
-                                msg = msg & msg & System.Environment.NewLine
+                                msg = msg & str & System.Environment.NewLine
                             End If
                         End If
                     End If
                 Next
+                If msg <> "" Then
+                    clsProcessThread.Close()
+                    MessageBox.Show(msg, "Save All", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                End If
 
             Catch ex As Exception
                 Throw ex
@@ -1274,7 +1278,7 @@ Public Class frmParentMDI
         End Try
     End Sub
 
-    Private Sub ContentsToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+    Private Sub ContentsToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles ContentsToolStripMenuItem.Click, HelpToolStripButton.Click
         Try
 
             Dim frm As New frmHelp
@@ -1318,7 +1322,7 @@ Public Class frmParentMDI
     End Function
 
     Private Sub F4ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles _
-                                F4ToolStripMenuItem.Click, CtrlLEftToolStripMenuItem.Click, CtrlLEftToolStripMenuItem.Click, F5ToolStripMenuItem.Click, CtrRightToolStripMenuItem.Click, _
+                                F4ToolStripMenuItem.Click, CtrlLEftToolStripMenuItem.Click, F5ToolStripMenuItem.Click, CtrRightToolStripMenuItem.Click, _
                                 F8ToolStripMenuItem.Click, CtrlGToolStripMenuItem.Click, CtrlHToolStripMenuItem.Click, CtrlSToolStripMenuItem.Click, _
                                 CtrlWToolStripMenuItem.Click
 

@@ -120,8 +120,9 @@ Partial Public Class frmST3Return
             Try
                 ' Every tab except A1 is taken off before binding, so the user can only reach
                 ' sections whose controls have been bound. The tabs are put back only after all
-                ' bindings succeed.
-                For Each tpg As TabPage In TabControl1.TabPages
+                ' bindings succeed. The pages are walked over a copy, because removing from the
+                ' collection being enumerated skips pages under Mono.
+                For Each tpg As TabPage In TabControl1.TabPages.Cast(Of TabPage).ToList()
                     If Not tpg.Equals(TabPageA1) Then
                         TabControl1.TabPages.Remove(tpg)
                     End If

@@ -170,8 +170,9 @@ Partial Public Class frmST3Return
 
     Friend Sub HANDLE_RETURN_FORM_ACTIVATIONCHANGE(ByVal ActiveHandle As IntPtr)
         Try
-            ' Any active handle other than this form's own hides the calculator.
-            If ActiveHandle <> Me.Handle Then
+            ' The main window sends the handle of the selected tab page. Any page other than the
+            ' one holding this form hides the calculator.
+            If Me.Parent Is Nothing OrElse ActiveHandle <> Me.Parent.Handle Then
                 frmAbtRevCalculator.Hide()
             End If
         Catch ex As Exception

@@ -390,7 +390,7 @@ Partial Public Class frmST3Return
             Dim dgvThis As DataGridView = TryCast(sender, DataGridView)
             If dgvThis IsNot Nothing Then
                 Select Case e.ColumnIndex
-                    Case 0 To 3
+                    Case 0 To 4
                         ' A value that is whole to four places is shown with group separators and
                         ' no decimals. For example, 1234 shows as "1,234", and zero shows as an
                         ' empty cell because the third format section is empty.
@@ -419,9 +419,9 @@ Partial Public Class frmST3Return
                                 e.Value = Val(e.Value).ToString("N4")
                             End Try
                         End If
-                    Case 10
-                        ' The third section "0" makes zero show as "0" in this column instead of
-                        ' an empty cell.
+                    Case 11
+                        ' The third section "0" makes zero show as "0" in the total column instead
+                        ' of an empty cell.
                         e.Value = String.Format("{0:#,#;-#,#;0}", e.Value)
                     Case Else
                         e.Value = String.Format("{0:#,#;-#,#;}", e.Value)
@@ -458,10 +458,10 @@ Partial Public Class frmST3Return
                     End If
                 End If
                 ' Column indices follow the order the columns are added in the grid setup, and 0
-                ' to 3 are the first four added. Adding or reordering a column there changes which
+                ' to 4 are the five rates added first. Adding or reordering a column there changes which
                 ' cells keep four decimals here and in the formatting handler.
                 Select Case e.ColumnIndex
-                    Case 0 To 3
+                    Case 0 To 4
                         ' Rates keep up to four decimals, matching the most the formatting handler
                         ' shows.
                         e.Value = Math.Round(Decimal.Parse(tmpStr), 4)

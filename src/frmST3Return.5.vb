@@ -362,11 +362,11 @@ Partial Public Class frmST3Return
             dgv = TryCast(sender, DataGridView)
             If dgv IsNot Nothing Then
 
-                ' Columns 0 to 3 show up to four decimals. Column 10 shows zero as "0". Every
-                ' other column, including 4, shows whole numbers with group separators and shows
-                ' zero as blank, because the third format section is empty.
+                ' The rate columns 0 to 4 show up to four decimals. The total, column 11, shows
+                ' zero as "0". Every period column shows whole numbers with group separators and
+                ' shows zero as blank, because the third format section is empty.
                 Select Case e.ColumnIndex
-                    Case 0, 1, 2, 3
+                    Case 0, 1, 2, 3, 4
                         ' A value with no fraction at four decimals is shown as a whole number.
                         ' For example, 12.00001 shows as "12", and 0 shows as blank.
                         If Fix(Val(e.Value)) = Math.Round(Val(e.Value), 4) Then
@@ -395,7 +395,7 @@ Partial Public Class frmST3Return
                             End Try
                         End If
 
-                    Case 10
+                    Case 11
                         e.Value = String.Format("{0:#,#;-#,#;0}", e.Value)
 
                     Case Else
@@ -438,7 +438,7 @@ Partial Public Class frmST3Return
                 End If
 
                 Select Case e.ColumnIndex
-                    Case 0, 1, 2, 3
+                    Case 0, 1, 2, 3, 4
                         ' Rates are kept as Decimal rounded to four places. Math.Round rounds
                         ' halves to even, so 0.12345 becomes 0.1234.
                         e.Value = Math.Round(Decimal.Parse(strValue), 4)

@@ -49,6 +49,8 @@ Partial Public Class frmST3Return
         TabPagesOrder = New TabPage() {TabPageA1, TabPageA2, TabPageB1, TabPageB2, TabPageC, TabPageDEF, TabPageG, TabPageH, TabPageI, TabPageJ, TabPageK}
 
         GridDefaultStyle = New DataGridViewCellStyle
+        ' The grids get these styles whole, so the font is set here with the colours.
+        GridDefaultStyle.Font = Me.Font
         GridDefaultStyle.BackColor = Color.White
         GridDefaultStyle.ForeColor = SystemColors.ControlText
         GridDefaultStyle.SelectionBackColor = SystemColors.Highlight

@@ -203,14 +203,12 @@ Partial Public Class frmST3Return
                                                 "G18_Fifth", _
                                                 "G18_Sixth", _
                                                 "G18_Total"
-                                ' All four totals (G2, G4, G6 and G8) must be at least 1 before
-                                ' the box is ticked. The trigger list above names G18 rather than
-                                ' G8, so editing G8_Total alone recalculates payments but does not
-                                ' run this test.
+                                ' All four credit totals (G2, G4, G6 and G18) must be at least 1
+                                ' before the box is ticked.
                                 If Me.ST3Return.PartG.G2_Total >= 1 AndAlso _
                                     Me.ST3Return.PartG.G4_Total >= 1 AndAlso _
                                      Me.ST3Return.PartG.G6_Total >= 1 AndAlso _
-                                     Me.ST3Return.PartG.G8_Total >= 1 AndAlso _
+                                     Me.ST3Return.PartG.G18_Total >= 1 AndAlso _
                                     Not Me.chkCenvatCredit.Checked Then
                                     Me.chkCenvatCredit.Checked = True
                                 End If

@@ -392,7 +392,7 @@ Public Class frmSettings
             End Try
 
             ' The connection string is rebuilt from the current database file on every update.
-            DataUpdator.ConnectionStr = clsST3Data._createConnectionString(clsGlobals.SdfFileName)
+            DataUpdator.ConnectionStr = clsST3Data._createConnectionString(IO.Path.Combine(clsGlobals.DatabaseFolder, clsGlobals.SdfFileName))
             DataUpdator.UpdateData(txtUpdataFile.Text.Trim)
         Catch ex As Exception
             MessageBox.Show("Error on updation " & ex.Message, "Updation failed !")

@@ -9,6 +9,8 @@ Public Class frmStartUp
     ''' that row stays first, every later start exits.
     ''' </summary>
     Private Const EXPIRY_TAG = "__EXPIRED__"
+    ' Set where the licence step ends the program, so that no update check is started then.
+    Private m_ProgramEnds As Boolean = False
 
     Private Sub frmStartUp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With Me
@@ -25,7 +27,7 @@ Public Class frmStartUp
         ShowLicense()
         ' Runs after the licence step. A result with Code of 1 or more later raises the update
         ' balloon in CheckingCompleted.
-        UpdateChecker.CheckIfConnected(clsGlobals.VersionMajor, clsGlobals.VersionMinor, clsGlobals.VersionPrivate)
+        If Not m_ProgramEnds Then UpdateChecker.CheckIfConnected(clsGlobals.VersionMajor, clsGlobals.VersionMinor, clsGlobals.VersionPrivate)
     End Sub
 
     Private Sub ShowLicense()
@@ -276,6 +278,8 @@ Public Class frmStartUp
             ' Blocks the UI thread slightly longer than the 7900 ms balloon, so the tip is shown
             ' before the caller exits the message loop.
             Thread.Sleep(8000)
+            ' Hidden once shown, so that it is not removed at exit after the display has gone (Mono).
+            NotifyIconExpiry.Visible = False
         Catch ex As Exception
             If Debugger.IsAttached Then
                 MessageBox.Show("showExpiryNotification: " & Environment.NewLine & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -311,6 +315,7 @@ Public Class frmStartUp
 
                     End Try
                 End If
+                m_ProgramEnds = True
                 Application.ExitThread()
                 Return False
             End If
@@ -322,6 +327,7 @@ Public Class frmStartUp
                 If dt.Rows(0).Item("Description").ToString.Trim.Equals(EXPIRY_TAG) Then  'The first saved one
                     Me.Hide()
                     showExpiryNotification()
+                    m_ProgramEnds = True
                     Application.ExitThread()
                     Return False
                 End If
@@ -341,6 +347,7 @@ Public Class frmStartUp
                 If Not ProductKeyAccepted AndAlso dt.Rows.Count >= 4 Then
                     ProductKeyAccepted = False
                     MessageBox.Show("The maximum connection limit has been reached.", "Dortaza", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    m_ProgramEnds = True
                     Application.ExitThread()
                     Return False
                 ElseIf ProductKeyAccepted Then

@@ -91,6 +91,9 @@ Partial Public Class clsReturn
         m_SchemaVersion = enmSchemaVersions.UNKNOWN
         m_PartI_OldVisible = True
         _OnePersonCompanyCheck = enmOnePersonCompanyCheck.UNCHECKED
+        m_LateFeeFinder = New clsLateFeeCalculator
+        m_InterestFinder = New clsInterestFinder
+        m_PenaltyFinder = New clsPenaltyFinder
         Try
             _Version = My.Application.Info.Version.ToString
         Catch ex As Exception
@@ -143,6 +146,26 @@ Partial Public Class clsReturn
             _OnePersonCompanyCheck = enmOnePersonCompanyCheck.UNCHECKED
 
             _ReturnProperty = New clsReturnProperty
+            ' A new return takes its AutoCalc and auto-fill choices from the program's return settings.
+            Try
+                With clsGlobals.MySettings.ReturnSettings
+                    _ReturnProperty.ReverseCharge = .AutoCalcReverseCharge
+                    _ReturnProperty.Abatement = .AutoCalcAbatement
+                    _ReturnProperty.ServiceTaxPayable = .AutoCalcSTPayable
+                    _ReturnProperty.EduCessPayable = .AutoCalcEduCessPayable
+                    _ReturnProperty.SHECPayable = .AutoCalcSHECPayable
+                    _ReturnProperty.SBCessPayable = .AutoCalcSBCessPayable
+                    _ReturnProperty.KrishiKalyanPayable = .AutoCalcKrishiKalyanPayable
+                    _ReturnProperty.D1Row = .AutoFillD1Row
+                    _ReturnProperty.DA1Row = .AutoFillDA1Row
+                    _ReturnProperty.DB1Row = .AutoFillDB1Row
+                    _ReturnProperty.E1Row = .AutoFillE1Row
+                    _ReturnProperty.F1Row = .AutoFillF1Row
+                End With
+                _ReturnProperty.ResetChanges()
+            Catch ex As Exception
+                ' Without the settings the return properties keep their own defaults.
+            End Try
             AcceptReturnProperties(_ReturnProperty)
 
             _CreatedVersion = _Version

@@ -57,7 +57,10 @@ Partial Public Class frmST3Return
                         Select Case e.PropertyDescriptor.Name
                             Case NameOf(clsPartA.FinancialYear)
                                 With ST3Return
-                                    .FinancialYear = ST3Return.PartA.FinancialYear
+                                    ' The return's year reads and writes Part A's, whose setter raises
+                                    ' this event again on every assignment; assigning an equal year
+                                    ' would recurse without end.
+                                    If .FinancialYear <> ST3Return.PartA.FinancialYear Then .FinancialYear = ST3Return.PartA.FinancialYear
                                     Dim anItem As clsServicePart
                                     For Each anItem In .ServicePart
                                         anItem.FinancialYear = ST3Return.PartA.FinancialYear

@@ -87,7 +87,8 @@ Namespace Microsoft.Reporting.WinForms
         Public Property ZoomMode As ZoomMode = ZoomMode.PageWidth
         Public Property DocumentMapWidth As Integer = 25
 
-        ''' <summary>Lists the fields of every data source again from the objects as they are now.</summary>
+        ''' <summary>Lists the fields of every data source again from the objects as they are now; a report that
+        ''' can't be read shows its error in the viewer, as the real one does, instead of throwing.</summary>
         Public Sub RefreshReport()
             m_List.BeginUpdate()
             Try
@@ -103,6 +104,8 @@ Namespace Microsoft.Reporting.WinForms
                         Next
                     Next
                 Next
+            Catch ex As Exception
+                m_List.Items.Add(New ListViewItem(New String() {"Error", ex.Message}))
             Finally
                 m_List.EndUpdate()
             End Try

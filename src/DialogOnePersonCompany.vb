@@ -105,6 +105,15 @@ Public Class DialogOnePersonCompany
 
     End Sub
 
+    ''' <summary>
+    ''' Under Mono the Text binding of a drop-down list is not written back by itself: the answer
+    ''' is written to OnePersionInfo as it is chosen.
+    ''' </summary>
+    Private Sub cmb_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbOnePerson.SelectedIndexChanged, cmbAggregate.SelectedIndexChanged
+        Dim bind1 As Binding = CType(sender, ComboBox).DataBindings("Text")
+        If bind1 IsNot Nothing Then bind1.WriteValue()
+    End Sub
+
     Private Sub lblAssesseeLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAssesseeLabel.Click
 
     End Sub

@@ -3,6 +3,10 @@
 -- SQLite file. Plain schema of every table the code reads or writes, and the rows its jobs need. The
 -- services, account codes, notifications and percents are a sample set, not an official list.
 
+-- The password check value that the stand-in keeps for the password of clsST3Data's connection string,
+-- as SqlCeEngine.CreateDatabase writes it: the file opens with that password only.
+PRAGMA user_version = 1599107831;
+
 -- Licence store (frmStartUp.clsProductKey): ships empty, no key rows.
 CREATE TABLE Table_Service (ID bigint PRIMARY KEY, pKey nvarchar (4000), pKeyAccepted bit, PDate datetime,
   Description nvarchar (4000), MachineCode nvarchar (255), MachineInfo nvarchar (255), Tag nvarchar (255), Comments nvarchar (255));

@@ -55,6 +55,7 @@ Partial Class frmST3Return
         Me.TableLayoutPanelButtons.Controls.Add(Me.SecretPanel, 5, 2)
         Me.TableLayoutPanelButtons.Controls.Add(Me.btnValidate, 2, 2)
         Me.TableLayoutPanelButtons.Controls.Add(Me.btnGenrateXml, 3, 2)
+        Me.TableLayoutPanelButtons.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanelButtons.Location = New System.Drawing.Point(0, 37)
         Me.TableLayoutPanelButtons.Name = "TableLayoutPanelButtons"
         Me.TableLayoutPanelButtons.RowCount = 4

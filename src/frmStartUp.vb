@@ -24,6 +24,8 @@ Public Class frmStartUp
 
     Private Sub frmStartUp_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         Me.Refresh()
+        ' Under Mono, Refresh paints only the form itself; its labels are painted from the queue.
+        Application.DoEvents()
         ShowLicense()
         ' Runs after the licence step. A result with Code of 1 or more later raises the update
         ' balloon in CheckingCompleted.
@@ -275,9 +277,14 @@ Public Class frmStartUp
                 .BalloonTipIcon = ToolTipIcon.Info
                 .ShowBalloonTip(7900)
             End With
-            ' Blocks the UI thread slightly longer than the 7900 ms balloon, so the tip is shown
-            ' before the caller exits the message loop.
-            Thread.Sleep(8000)
+            ' Waits slightly longer than the 7900 ms balloon, so the tip is shown before the caller
+            ' exits the message loop. Messages are handled meanwhile: under Mono the balloon is a
+            ' window of this program, painted only by its own message loop.
+            Dim waitEnd = Now.AddMilliseconds(8000)
+            Do While Now < waitEnd
+                Application.DoEvents()
+                Thread.Sleep(50)
+            Loop
             ' Hidden once shown, so that it is not removed at exit after the display has gone (Mono).
             NotifyIconExpiry.Visible = False
         Catch ex As Exception

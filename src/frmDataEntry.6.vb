@@ -60,7 +60,8 @@ Partial Public Class frmDataEntry
 
                 ' If no stored row has this Service and Notification pair, the imported row is
                 ' marked New.
-                If DriverNotificationDs.Tables(0).Select(SqlString).Length = 0 Then
+                Dim PairRows As DataRow() = DriverNotificationDs.Tables(0).Select(SqlString)
+                If PairRows.Length = 0 Then
 
                     NewRow = NewChangesTable.NewRow
 
@@ -88,8 +89,8 @@ Partial Public Class frmDataEntry
                             .Item("Notification") = row("Notification")
                             .Item("SerialNo") = row("SerialNo")
                             .Item("Info") = "Upd"
-                            .Item("Service_ID") = DriverNotificationDs.Tables(0)(0).Item("Service_ID")
-                            .Item("Exc_NotificationID") = DriverNotificationDs.Tables(0)(0).Item("Exc_NotificationID")
+                            .Item("Service_ID") = PairRows(0).Item("Service_ID")
+                            .Item("Exc_NotificationID") = PairRows(0).Item("Exc_NotificationID")
                         End With
 
                         NewChangesTable.Rows.Add(NewRow)

@@ -440,6 +440,11 @@ Partial Public Class frmST3Return
                 CalculationInfoPopup1.ServicePartBindSource = Me.ServiceBindSrc
                 CalculationInfoPopup1.PartGBindSource = Me.PartGBindSrc
 
+                'Late fee, interest and penalty drop-downs work on the return's calculators
+                LateFeeControl1.BindIt(Me.ST3Return.LateFeeFinder)
+                InterestCalculatorControl1.BindIt(Me.ST3Return.InterestFinder)
+                PenaltyCalculatorControl1.BindIt(Me.ST3Return.PenaltyFinder)
+
             Catch ex As Exception
                 If Debugger.IsAttached Then
 

@@ -582,7 +582,7 @@ Partial Class frmST3Return
         Me.TableLayoutPanelServiceGrid.Margin = New System.Windows.Forms.Padding(0)
         Me.TableLayoutPanelServiceGrid.Name = "TableLayoutPanelServiceGrid"
         Me.TableLayoutPanelServiceGrid.RowCount = 3
-        Me.TableLayoutPanelA1.SetRowSpan(Me.TableLayoutPanelServiceGrid, 3)
+        Me.TableLayoutPanelA1.SetRowSpan(Me.TableLayoutPanelServiceGrid, 1)
         Me.TableLayoutPanelServiceGrid.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanelServiceGrid.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanelServiceGrid.RowStyles.Add(New System.Windows.Forms.RowStyle())

@@ -134,7 +134,7 @@ Partial Class frmST3Return
         Me.ClearAllRowsToolStripMenuItem.ToolTipText = "Reset all rows"
         'cmbProvisionallyAssessed
         Me.cmbProvisionallyAssessed.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbProvisionallyAssessed, 2)
+        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbProvisionallyAssessed, 1)
         Me.cmbProvisionallyAssessed.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbProvisionallyAssessed.FormattingEnabled = True
         Me.cmbProvisionallyAssessed.Location = New System.Drawing.Point(928, 339)
@@ -175,7 +175,7 @@ Partial Class frmST3Return
         Me.dgvAbatementNotifications.TabIndex = 21
         'cmbAbatement
         Me.cmbAbatement.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbAbatement, 2)
+        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbAbatement, 1)
         Me.cmbAbatement.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbAbatement.FormattingEnabled = True
         Me.cmbAbatement.Location = New System.Drawing.Point(928, 239)
@@ -229,7 +229,7 @@ Partial Class frmST3Return
         Me.lnklblExcemption.UseCompatibleTextRendering = True
         'cmbPercRecipientReverseCharge
         Me.cmbPercRecipientReverseCharge.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbPercRecipientReverseCharge, 2)
+        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbPercRecipientReverseCharge, 1)
         Me.cmbPercRecipientReverseCharge.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPercRecipientReverseCharge.FormattingEnabled = True
         Me.cmbPercRecipientReverseCharge.Location = New System.Drawing.Point(928, 87)
@@ -238,7 +238,7 @@ Partial Class frmST3Return
         Me.cmbPercRecipientReverseCharge.TabIndex = 13
         'cmbReceiverPartialReverse
         Me.cmbReceiverPartialReverse.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbReceiverPartialReverse, 2)
+        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbReceiverPartialReverse, 1)
         Me.cmbReceiverPartialReverse.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbReceiverPartialReverse.FormattingEnabled = True
         Me.cmbReceiverPartialReverse.Location = New System.Drawing.Point(928, 58)
@@ -255,7 +255,7 @@ Partial Class frmST3Return
         Me.cmbProviderPartialReverse.TabIndex = 5
         'cmbReceiverUnder68
         Me.cmbReceiverUnder68.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbReceiverUnder68, 2)
+        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbReceiverUnder68, 1)
         Me.cmbReceiverUnder68.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbReceiverUnder68.FormattingEnabled = True
         Me.cmbReceiverUnder68.Location = New System.Drawing.Point(928, 30)
@@ -378,7 +378,7 @@ Partial Class frmST3Return
         Me.chkHeaderExcemption.UseVisualStyleBackColor = False
         'cmbExcemption
         Me.cmbExcemption.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbExcemption, 2)
+        Me.TableLayoutPanelA2.SetColumnSpan(Me.cmbExcemption, 1)
         Me.cmbExcemption.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbExcemption.FormattingEnabled = True
         Me.cmbExcemption.Location = New System.Drawing.Point(928, 139)

@@ -173,7 +173,7 @@ Public Class clsDataUpdator
     Dim BgWSaveExc As BackgroundWorker
     Friend AbtWorkResult As String
     Friend ExcWorkResult As String
-    Private Class clsBgWSaveAbtUserState
+    Friend Class clsBgWSaveAbtUserState
         Public WorkInfo As String
         Public WorkPercent As Integer
     End Class
@@ -717,12 +717,12 @@ Public Class clsDataUpdator
 #End Region
 
 #Region "Save Exc"
-    Private Class clsBgWSaveExcUserState
+    Friend Class clsBgWSaveExcUserState
         Public WorkInfo As String
         Public WorkPercent As Integer
     End Class
 
-    Private Class clsBgWSaveExcParam
+    Friend Class clsBgWSaveExcParam
         Friend DestCnStr As String
         Friend LogFileName As String
         Private m_ExcTable As New DataTable
@@ -812,7 +812,7 @@ Public Class clsDataUpdator
         End Set
     End Property
 
-    Private Sub BgWSaveExc_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Friend Sub BgWSaveExc_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Dim worker As BackgroundWorker
         worker = CType(sender, BackgroundWorker)
 

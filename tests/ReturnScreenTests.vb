@@ -1,0 +1,156 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+Public Class ReturnScreenTests
+
+    ' A 2015-2016 October-March return with one service the assessee provides, open in its screen.
+    Private Shared Function OpenScreen(ByRef r As clsReturn) As frmST3Return
+        r = New clsReturn
+        r.InitNew()
+        With r.PartA
+            .ReturnType = clsPartA.OriginalReturn
+            .STCNumber = "AAAPL1234CST001"
+            .AssesseeName = "SAMPLE ASSESSEE"
+            .FinancialYear = "2015-2016"
+            .ReturnPeriod = clsPartA.ReturnPeriodOctMar
+            .LargeTaxPayer = clsPartA.No
+            .Constitution = "Registered Public Limited Company"
+        End With
+        Dim svc As New clsServicePart With {.ServiceName = "Renting", .SubClause = "(zzzz)", .ServiceID = "1"}
+        r.ServicePart.Add(svc)
+        svc.A10_1 = clsServicePart.Yes
+        Dim frm As New frmST3Return
+        GetType(frmST3Return).GetMethod("Init", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, Nothing)
+        frm.Show()
+        frm.ST3Return = r
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal Name As String) As T
+        Return CType(frm.Controls.Find(Name, True).Single(), T)
+    End Function
+
+    ' Runs an action; each modal window it opens is handed to OnModal (by default closed) and its type named.
+    Private Shared Function Closing(ByVal Action As Action, Optional ByVal OnModal As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+                                   seen.Add(f.GetType.Name)
+                                   If OnModal Is Nothing Then f.Close() Else OnModal(f)
+                               Next
+                           End Sub
+        t.Start()
+        Action()
+        t.Stop()
+        Return seen
+    End Function
+
+    ' Clicks a button or menu item of the screen: its WithEvents members, reached by name.
+    Private Shared Function Click(ByVal frm As frmST3Return, ByVal Item As String, Optional ByVal OnModal As Action(Of Form) = Nothing) As List(Of String)
+        Dim member = GetType(frmST3Return).GetProperty(Item, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm)
+        Return Closing(Sub()
+                           If TypeOf member Is Button Then CType(member, Button).PerformClick() Else CType(member, ToolStripItem).PerformClick()
+                       End Sub, OnModal)
+    End Function
+
+    <Fact>
+    Public Sub AReturnOpensInItsScreen()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Assert.Same(r, frm.ST3Return)
+            Assert.Equal("AAAPL1234CST001", Find(Of TextBox)(frm, "txtSTCNo").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FiguresTypedIntoB1ReachTheServiceAndItsTotal()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            Assert.Contains(tabs.TabPages.Cast(Of TabPage), Function(p) p.Name = "TabPageB1")
+            tabs.SelectedTab = tabs.TabPages("TabPageB1")
+            Dim box = Find(Of TextBox)(frm, "ntbB1_1_0")
+            Assert.Empty(Closing(Sub()
+                                     box.Focus()
+                                     box.Text = "1,000"
+                                     Find(Of TextBox)(frm, "ntbB1_1_1").Focus()
+                                     frm.ValidateChildren()
+                                 End Sub))
+            Dim b1 = r.ServicePart(0).ProviderCalculator
+            Assert.Equal(1000.0, b1.B1_1_First)
+            Assert.Equal(1000.0, b1.B1_1_Total)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BackAndNextWalkTheParts()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            Assert.Equal("TabPageA1", tabs.SelectedTab.Name)
+            Click(frm, "btnNext")
+            Assert.Equal("TabPageA2", tabs.SelectedTab.Name)
+            Click(frm, "NextToolStripButton")
+            Assert.Equal("TabPageB1", tabs.SelectedTab.Name)
+            Click(frm, "btnBack")
+            Click(frm, "BackToolStripMenuItem")
+            Assert.Equal("TabPageA1", tabs.SelectedTab.Name)
+            Click(frm, "btnBack")
+            Assert.Equal("TabPageA1", tabs.SelectedTab.Name)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValidateShowsTheErrorsOfTheCurrentPart()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            r.PartA.ReturnType = clsPartA.PleaseSelect
+            Assert.Contains("ErrorDialog", Click(frm, "btnValidate"))
+        End Using
+    End Sub
+
+    ' Save writes under the return's name; Save As under the name typed into its file dialog.
+    <Fact>
+    Public Sub SaveAndSaveAsWriteTheReturnFile()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, "rs" & Guid.NewGuid.ToString("N"))).FullName
+            r.ReturnFileName = IO.Path.Combine(folder, "a.st3")
+            Assert.Empty(Click(frm, "SaveToolStripButton"))
+            Dim newName = IO.Path.Combine(folder, "b.st3")
+            Click(frm, "SaveAsToolStripMenuItem", Sub(dlg)
+                                                      dlg.ActiveControl.Text = newName
+                                                      dlg.AcceptButton.PerformClick()
+                                                  End Sub)
+            Assert.Equal(newName, r.ReturnFileName)
+            For Each f In {"a", "b"}
+                Dim back = clsReturn.Deserialize(IO.Path.Combine(folder, f & ".st3"), "")
+                Assert.Equal("AAAPL1234CST001", back.STCNumber)
+                Assert.Equal("Renting", back.ServicePart(0).ServiceName)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GenerateXmlWithoutValidationWritesTheUploadFile()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, "rs" & Guid.NewGuid.ToString("N"))).FullName
+            clsGlobals.MySettings.XmlSettings.XmlOutputLocation = folder
+            r.ReturnFileName = IO.Path.Combine(folder, "r.st3")
+            Click(frm, "GenerateXmlWithoutValidationToolStripMenuItem")
+            Assert.Contains("AAAPL1234CST001", IO.File.ReadAllText(IO.Directory.GetFiles(folder, "*.xml").Single))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub F4OpensTheProperties()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Assert.Equal({"frmProperties"}, Click(frm, "PropertiesToolStripMenuItem"))
+        End Using
+    End Sub
+
+End Class

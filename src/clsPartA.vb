@@ -110,7 +110,9 @@ Public Class clsPartA
       If Not (String.IsNullOrEmpty(value)) Then
         value = value.Trim
       End If
-      ' This setter raises both events on every assignment, even when the value is unchanged.
+      ' Both events are raised only for a new value: bound controls that write an equal year
+      ' back would otherwise raise them again without end.
+      If m_FinancialYear = value Then Exit Property
       m_FinancialYear = value
       RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("FinancialYear"))
       RaiseEvent FinancialYearChanged(Me, New EventArgs)

@@ -73,6 +73,10 @@ Partial Public Class MainWindowTests
 
                 Dim r = tabs.GetCloseButtonRect(0)
                 Run(tabs, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0))
+                Dim stopAt = Now.AddSeconds(5)
+                While tabs.TabCount > 0 AndAlso Now < stopAt
+                    Application.DoEvents()
+                End While
                 Assert.Equal(0, tabs.TabCount)
                 Assert.False(mdi.ExistInFilesOpenedList(made.ReturnFileName))
                 ' As the command line's first argument is opened.

@@ -184,7 +184,7 @@ Partial Public Class frmAbtCalculator
     ''' <summary>
     ''' Binding Format handler that turns the bound number into grouped text without decimals.
     ''' </summary>
-    Private Sub DoubleToCurrencyString(ByVal sender As Object, ByVal cevent As ConvertEventArgs)
+    Friend Shared Sub DoubleToCurrencyString(ByVal sender As Object, ByVal cevent As ConvertEventArgs)
 
         Try
             ' Only conversions to text are formatted. Others pass through untouched.

@@ -332,19 +332,7 @@ Partial Public Class frmST3Return
     ''' Binding Format handler that turns the bound number into grouped text without decimals.
     ''' </summary>
     Private Sub DoubleToCurrencyString(ByVal sender As Object, ByVal cevent As ConvertEventArgs)
-        Try
-            If cevent.DesiredType IsNot GetType(String) Then
-                Exit Sub
-            End If
-            ' Read-only boxes show 0 for zero, and editable boxes show a blank instead.
-            If (CType(CType(sender, Binding).Control, TextBoxBase)).ReadOnly = True Then
-                cevent.Value = String.Format("{0:#,#;-#,#;0}", cevent.Value)
-            Else
-                cevent.Value = String.Format("{0:#,#;-#,#;}", cevent.Value)
-            End If
-        Catch ex As Exception
-            MessageBox.Show("Incorrect number format (D to C) " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
+        frmAbtCalculator.DoubleToCurrencyString(sender, cevent)
     End Sub
 
     ''' <summary>

@@ -77,7 +77,7 @@ Partial Public Class MainWindowTests
                 While tabs.TabCount > 0 AndAlso Now < stopAt
                     Application.DoEvents()
                 End While
-                Assert.Equal(0, tabs.TabCount)
+                Assert.True(tabs.TabCount = 0, "message boxes: " & String.Join(" | ", boxes.Captions))
                 Assert.False(mdi.ExistInFilesOpenedList(made.ReturnFileName))
                 ' As the command line's first argument is opened.
                 Run(mdi, "OpenProjectFileWithoutProjectDialogForm", made.ReturnFileName, "", False)

@@ -16,8 +16,8 @@ Partial Public Class clsPartI33
 
     Private m_UtilizedCenvatCreditSHECessRow As clsReturnRow
 
-    Private m_OtherCreditTakenDetails As String
-    Private m_OtherCreditUtilizedDetails As String
+    Private m_OtherCreditTakenDetails As String = ""
+    Private m_OtherCreditUtilizedDetails As String = ""
 
 
 #Region "For I-3-1 Service tax "

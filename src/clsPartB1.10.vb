@@ -234,8 +234,7 @@ Partial Public Class clsPartB1
 
     ''' <summary>
     ''' Always returns exactly one row under AprOct, whatever m_ReturnUnitPeriod is, and sets no
-    ''' total row. If B12_Specification is Nothing, Trim throws, the message box appears and an
-    ''' empty array is returned.
+    ''' total row.
     ''' </summary>
     Public Function v4_getSpecification() As V4.T_GENERAL_DATA_SPEC()
         Dim eleList As New List(Of V4.T_GENERAL_DATA_SPEC)

@@ -453,9 +453,7 @@ Partial Public Class clsPartB1
         Dim lstObj As New List(Of V6.T_GENERAL_DATA_SPEC)
         Try
             Dim oSTC As V6.T_GENERAL_DATA_SPEC = Nothing
-            ' Trim drops leading and trailing white space before the text is filed. If
-            ' B12_Specification is Nothing, calling Trim throws, and the Catch then returns an
-            ' empty array.
+            ' Trim drops leading and trailing white space before the text is filed.
             oSTC = New V6.T_GENERAL_DATA_SPEC With {.Duration =
                                              V6.T_GENERAL_DATA_SPECDuration.AprOct,
                                              .DurationSpecified = True,

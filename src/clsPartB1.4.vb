@@ -275,9 +275,7 @@ Partial Public Class clsPartB1
             With obj
                 .Duration = V5.T_GENERAL_DATA_SPECDuration.AprOct : .DurationSpecified = True
                 .DescriptionSpecified = False
-                ' Leading and trailing spaces are removed before the text is sent. If
-                ' B12_Specification is Nothing, Trim throws, and the catch shows the message and
-                ' returns an empty array.
+                ' Leading and trailing spaces are removed before the text is sent.
                 .Value = Me.B12_Specification.Trim
             End With
             rr_Data.Add(obj)

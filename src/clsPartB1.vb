@@ -44,7 +44,7 @@ Partial Public Class clsPartB1
     Private IsPendingSpecificCalculation As Boolean
     Private m_SpecificRateValueHolder As clsSpecificRateValueHolder
 
-    Private m_B12_Specification As String
+    Private m_B12_Specification As String = ""
 
 
     ''' <summary>

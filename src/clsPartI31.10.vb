@@ -121,9 +121,7 @@ Partial Public Class clsPartI31
     End Function
 
     ''' <summary>
-    ''' Always returns exactly one free-text entry tagged AprOct, whatever the return period. If
-    ''' OtherCreditTakenDetails is Nothing, Trim throws, and an empty array comes back after the
-    ''' message.
+    ''' Always returns exactly one free-text entry tagged AprOct, whatever the return period.
     ''' </summary>
     Friend Function V6_getTakenSpecifys() As V6.T_GENERAL_DATA_SPEC()
         Dim lstTakenSpecifys As New List(Of V6.T_GENERAL_DATA_SPEC)

@@ -440,9 +440,7 @@ Partial Public Class clsPartI31
                 .Duration = ST3V3.T_GENERAL_DATA_SPECDuration.JulJan
                 .DurationSpecified = True
                 .DescriptionSpecified = False
-                ' Trim strips leading and trailing whitespace from the free-text details. If
-                ' OtherCreditTakenDetails is Nothing, Trim throws, and the catch below returns an
-                ' empty array.
+                ' Trim strips leading and trailing whitespace from the free-text details.
                 .Value = OtherCreditTakenDetails.Trim
             End With
 

@@ -12,10 +12,9 @@ Partial Public Class clsPartI31
 #Region "Part 1 : 2.7 Details of input tax credit availed on other supplies :1 "
 
     ''' <summary>
-    ''' If this is Nothing, Trim throws inside V5_getTakenSpecifys. The user then sees an error
-    ''' message and the method returns an empty array.
+    ''' Exported trimmed by the V4/V5/V6 getTakenSpecifys; a new part starts with "".
     ''' </summary>
-    Public Property OtherCreditTakenDetails As String
+    Public Property OtherCreditTakenDetails As String = ""
 
     ''' <summary>
     ''' Always builds exactly one AprOct entry holding the trimmed details text, whatever

@@ -529,9 +529,7 @@ Partial Public Class clsPartI31
                 .Duration = EvsaTia.V4.T_GENERAL_DATA_SPECDuration.AprOct
                 .DurationSpecified = True
                 .DescriptionSpecified = False
-                ' Leading and trailing spaces are removed before filing. If
-                ' OtherCreditTakenDetails is Nothing, Trim throws, and after the message the catch
-                ' returns an empty array.
+                ' Leading and trailing spaces are removed before filing.
                 .Value = OtherCreditTakenDetails.Trim
             End With
             ret.Add(item)

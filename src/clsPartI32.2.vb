@@ -4,10 +4,10 @@ Partial Public Class clsPartI32
     Implements INotifyPropertyChanged
 
     ''' <summary>
-    ''' This text is exported trimmed as the single row of V5_getTakenSpecifys. Left as Nothing, it
-    ''' makes that method show a message and return an empty array.
+    ''' This text is exported trimmed as the single row of V5_getTakenSpecifys; a new part starts
+    ''' with "".
     ''' </summary>
-    Public Property OtherCreditTakenDetails As String
+    Public Property OtherCreditTakenDetails As String = ""
     ''' <summary>
     ''' The middle number picks the export that reads the field: 3 direct input services, 4 input
     ''' service distributor, 5 LTU inter-unit transfer, 6 other credit. The suffix is a period slot.
@@ -574,9 +574,7 @@ Partial Public Class clsPartI32
                 ' Duration, and False leaves Description out.
                 .DurationSpecified = True
                 .DescriptionSpecified = False
-                ' Trim on Nothing throws before the row is added, so the catch returns an empty
-                ' array. Whitespace-only text trims to "" and still produces a row with an empty
-                ' Value.
+                ' Whitespace-only text trims to "" and still produces a row with an empty Value.
                 .Value = Me.OtherCreditTakenDetails.Trim()
             End With
             ' At most one row is ever added, so the result has length 1 on success and 0 on

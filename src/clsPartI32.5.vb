@@ -586,8 +586,7 @@ Partial Public Class clsPartI32
                 .DescriptionSpecified = False
 
                 ' Trim removes leading and trailing blanks, so an all-blank text gives an empty
-                ' Value. If OtherCreditTakenDetails is Nothing, Trim throws, the catch shows a
-                ' message and an empty array is returned.
+                ' Value.
                 .Value = OtherCreditTakenDetails.Trim
             End With
             ActivtyCodes.Add(asubSchedule)

@@ -329,9 +329,7 @@ Partial Public Class clsPartI32
 
             T = New V6.T_GENERAL_DATA_SPEC
             With T
-                ' If OtherCreditTakenDetails is Nothing, Trim throws, the message below is shown
-                ' and an empty array is returned. Otherwise leading and trailing spaces are
-                ' dropped from the note.
+                ' Leading and trailing spaces are dropped from the note.
                 .Duration = V6.T_GENERAL_DATA_SPECDuration.AprOct : .DurationSpecified = True : .DescriptionSpecified = False : .Value = Me.OtherCreditTakenDetails.Trim
             End With
             arr.Add(T)

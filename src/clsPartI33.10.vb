@@ -248,9 +248,8 @@ Partial Public Class clsPartI33
         Dim values As New List(Of V6.T_GENERAL_DATA_SPEC)
         Try
             Dim value As V6.T_GENERAL_DATA_SPEC = Nothing
-            ' If OtherCreditTakenDetails is Nothing, Trim throws. The catch below then reports it
-            ' and an empty array is returned. Trim strips leading and trailing whitespace only; an
-            ' empty or all-space text still produces a record with an empty Value.
+            ' Trim strips leading and trailing whitespace only; an empty or all-space text still
+            ' produces a record with an empty Value.
             value = New V6.T_GENERAL_DATA_SPEC() With {
                                .Duration = V6.T_GENERAL_DATA_SPECDuration.AprOct,
                                .DurationSpecified = True,

@@ -312,8 +312,6 @@ Partial Public Class clsPartI33
         Dim lst As New List(Of V6.T_GENERAL_DATA_SPEC)
         Try
             Dim tempRow As V6.T_GENERAL_DATA_SPEC = Nothing
-            ' If OtherCreditUtilizedDetails is Nothing, Trim throws and the catch returns an empty
-            ' array, so no row is sent.
             tempRow = New V6.T_GENERAL_DATA_SPEC With
             {
             .Duration = V6.T_GENERAL_DATA_SPECDuration.AprOct,

@@ -445,9 +445,7 @@ Partial Public Class clsPartI33
                 .Duration = V5.T_GENERAL_DATA_SPECDuration.AprOct
                 .DurationSpecified = True
                 .DescriptionSpecified = False
-                ' Leading and trailing spaces are removed before the text is stored. If
-                ' OtherCreditTakenDetails is Nothing, Trim throws, and the catch below returns an
-                ' empty array after showing a message.
+                ' Leading and trailing spaces are removed before the text is stored.
                 .Value = OtherCreditTakenDetails.Trim
             End With
             lstResult.Add(mObj)

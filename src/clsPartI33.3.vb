@@ -443,8 +443,7 @@ Partial Public Class clsPartI33 : Implements System.ComponentModel.INotifyProper
                 .Duration = V5.T_GENERAL_DATA_SPECDuration.AprOct
                 .DurationSpecified = True
                 .DescriptionSpecified = False
-                ' Surrounding whitespace is removed before filing. If the details are Nothing,
-                ' Trim throws and the catch returns an empty array after showing the message.
+                ' Surrounding whitespace is removed before filing.
                 .Value = OtherCreditUtilizedDetails.Trim
             End With
             T_GENERAL_DATA_SPECsList.Add(GenDataSpec)

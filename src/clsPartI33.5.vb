@@ -444,9 +444,7 @@ Partial Public Class clsPartI33
                 .Duration = V4.T_GENERAL_DATA_SPECDuration.AprOct
                 .DurationSpecified = True
                 .DescriptionSpecified = False
-                ' Trim removes leading and trailing whitespace only, keeping inner line breaks. If
-                ' OtherCreditTakenDetails is Nothing, the call throws; the catch shows the message
-                ' and an empty array is returned.
+                ' Trim removes leading and trailing whitespace only, keeping inner line breaks.
                 .Value = Me.OtherCreditTakenDetails.Trim
             End With
             _Ret.Add(f)

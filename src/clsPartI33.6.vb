@@ -330,8 +330,7 @@ Partial Public Class clsPartI33
                 .DurationSpecified = True
                 .DescriptionSpecified = False
                 ' Trim drops surrounding spaces, so text made only of spaces is sent as an empty
-                ' value. If the text is Nothing, Trim throws, and the catch returns an empty array
-                ' instead of one entry.
+                ' value.
                 .Value = OtherCreditUtilizedDetails.Trim()
             End With
             RetValue.Add(ObjFieldDetails)

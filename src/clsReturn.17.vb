@@ -875,6 +875,7 @@ Partial Public Class clsReturn
         Next
         If PartD IsNot Nothing Then PartD.ReturnPeriod = m_ReturnPeriod
         If PartF IsNot Nothing Then PartF.ReturnPeriod = m_ReturnPeriod
+        If PartG IsNot Nothing Then PartG.ReturnPeriod = m_ReturnPeriod
         If PartH IsNot Nothing Then PartH.Return_Period = m_ReturnPeriod
         If PartI31 IsNot Nothing Then PartI31.ReturnPeriod = m_ReturnPeriod
         If PartI32 IsNot Nothing Then PartI32.ReturnPeriod = m_ReturnPeriod
@@ -894,6 +895,7 @@ Partial Public Class clsReturn
         Next
         If PartD IsNot Nothing Then PartD.ReturnUnitPeriod = m_ReturnUnitPeriod
         If PartF IsNot Nothing Then PartF.ReturnUnitPeriod = m_ReturnUnitPeriod
+        If PartG IsNot Nothing Then PartG.ReturnUnitPeriod = m_ReturnUnitPeriod
         If PartH IsNot Nothing Then PartH.ReturnUnitPeriod = m_ReturnUnitPeriod
         If PartI12 IsNot Nothing Then PartI12.ReturnUnitPeriod = m_ReturnUnitPeriod
         If PartI31 IsNot Nothing Then PartI31.ReturnUnitPeriod = m_ReturnUnitPeriod

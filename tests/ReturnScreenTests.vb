@@ -3,16 +3,16 @@ Imports System.Windows.Forms
 
 Public Class ReturnScreenTests
 
-    ' A 2015-2016 October-March return with one service the assessee provides, open in its screen.
-    Private Shared Function OpenScreen(ByRef r As clsReturn) As frmST3Return
+    ' A return (by default 2015-2016 October-March) with one service the assessee provides, open in its screen.
+    Private Shared Function OpenScreen(ByRef r As clsReturn, Optional ByVal Year As String = "2015-2016", Optional ByVal Period As String = clsPartA.ReturnPeriodOctMar) As frmST3Return
         r = New clsReturn
         r.InitNew()
         With r.PartA
             .ReturnType = clsPartA.OriginalReturn
             .STCNumber = "AAAPL1234CST001"
             .AssesseeName = "SAMPLE ASSESSEE"
-            .FinancialYear = "2015-2016"
-            .ReturnPeriod = clsPartA.ReturnPeriodOctMar
+            .FinancialYear = Year
+            .ReturnPeriod = Period
             .LargeTaxPayer = clsPartA.No
             .Constitution = "Registered Public Limited Company"
         End With
@@ -142,6 +142,40 @@ Public Class ReturnScreenTests
             r.ReturnFileName = IO.Path.Combine(folder, "r.st3")
             Click(frm, "GenerateXmlWithoutValidationToolStripMenuItem")
             Assert.Contains("AAAPL1234CST001", IO.File.ReadAllText(IO.Directory.GetFiles(folder, "*.xml").Single))
+        End Using
+    End Sub
+
+    ' F8 validates a new return and writes its year's format (V6 tool 5.10, V4 tool 5.5) with the
+    ' typed values; the only box is the success note.
+    <Theory>
+    <InlineData("2016-2017", clsPartA.ReturnPeriodAprSep, "5.10", "20/10/2016")>
+    <InlineData("2014-2015", clsPartA.ReturnPeriodOctMar, "5.5", "20/04/2015")>
+    Public Sub F8ValidatesAndWritesTheUploadFileOfTheYearsFormat(ByVal Year As String, ByVal Period As String, ByVal ToolVer As String, ByVal FiledOn As String)
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r, Year, Period)
+            Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, "rs" & Guid.NewGuid.ToString("N"))).FullName
+            clsGlobals.MySettings.XmlSettings.XmlOutputLocation = folder
+            r.ReturnFileName = IO.Path.Combine(folder, "r.st3")
+            r.AssesseeDatabaseRow = New clsAssesseeInfo("21", "SAMPLE ASSESSEE", "AAAPL1234CST001", "", "", "", "", "", "", "", "", "", "")
+            ' Set on the service: the A10 drop-downs don't reach it from the screen yet under Mono.
+            With r.ServicePart(0) : .A10_2 = clsServicePart.No : .A10_3 = clsServicePart.No : .A10_4 = clsServicePart.No : End With
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPageK")
+            Find(Of TextBox)(frm, "txtName").Text = "A. SIGNER"
+            Find(Of TextBox)(frm, "txtPlace").Text = "MUMBAI"
+            Find(Of DateTimePicker)(frm, "dtpDate").Value = Date.ParseExact(FiledOn, "dd/MM/yyyy", Nothing)
+            frm.ValidateChildren()
+            Dim boxes As New List(Of String)
+            Click(frm, "GenerateXmlToolStripMenuItem", Sub(f)
+                                                           boxes.Add(f.Text)
+                                                           f.Close()
+                                                       End Sub)
+            Assert.Equal({"Success"}, boxes)
+            Dim ret = System.Xml.Linq.XDocument.Load(IO.Directory.GetFiles(folder, "*.xml").Single).Root.Element("RETURN")
+            Assert.Equal(ToolVer, ret.Attribute("ToolVer").Value)
+            Dim header = ret.Element("HEADER-DATA"), k = ret.Descendants("SELF-ASSESSMENT-MEMORANDUM").Single
+            Assert.Equal({"AAAPL1234CST001", Year, Period}, {"STC-NUMBER", "FINANCIAL-YEAR", "RETURN-PERIOD"}.Select(Function(n) header.Element(n).Value))
+            Assert.Equal({"A. SIGNER", "MUMBAI", FiledOn}, {"NAME", "PLACE", "DATE"}.Select(Function(n) k.Element(n).Value))
         End Using
     End Sub
 

@@ -80,6 +80,9 @@ Public Class InterestCalculatorControl
                 .AllowUserToResizeColumns = False
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                ' Mono's MinimumHeight also lifts a template height still unset up to it (rows 3 px
+                ' tall), so the default height is set first.
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
 
                 With .Columns.Item(0)

@@ -69,6 +69,9 @@ Public Class PenaltyCalculatorControl
                 .AllowUserToResizeColumns = False
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                ' Mono's MinimumHeight also lifts a template height still unset up to it (rows 3 px
+                ' tall), so the default height is set first.
+                .RowTemplate.Height = .RowTemplate.Height
                 ' The low minimum height lets AdjustGridToReturnPeriod collapse out-of-period rows
                 ' by setting their height instead of their visibility.
                 .RowTemplate.MinimumHeight = 2

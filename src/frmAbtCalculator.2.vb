@@ -106,6 +106,11 @@ Partial Public Class frmAbtCalculator
         End Try
     End Sub
 
+    ''' <summary>Commits the box being edited, which Mono's ContainerControl.Validate does not.</summary>
+    Public Shadows Function Validate() As Boolean
+        Return frmST3Return.CommitEdit(Me)
+    End Function
+
 #End Region
 
 #Region "Events"

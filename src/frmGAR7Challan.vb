@@ -146,6 +146,7 @@ Public Class frmGAR7Challan
 
             b = New Binding("Text", GAR7Object, "ServiceName")
             lblService.DataBindings.Add(b)
+            frmST3Return.FollowBindings(Me)
 
             AddBinding = True
         Catch ex As Exception

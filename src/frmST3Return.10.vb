@@ -445,6 +445,12 @@ Partial Public Class frmST3Return
                 InterestCalculatorControl1.BindIt(Me.ST3Return.InterestFinder)
                 PenaltyCalculatorControl1.BindIt(Me.ST3Return.PenaltyFinder)
 
+                ' Every page's controls (hidden pages too) and the calculators' follow the return
+                ' where Mono's binding does not.
+                For Each c As Control In New Control() {Me, LateFeeControl1, InterestCalculatorControl1, PenaltyCalculatorControl1}.Concat(TabPagesOrder.Where(Function(p) p.Parent Is Nothing))
+                    FollowBindings(c)
+                Next
+
             Catch ex As Exception
                 If Debugger.IsAttached Then
 

@@ -327,6 +327,63 @@ Partial Public Class frmST3Return
     End Sub
 #End Region
 
+#Region " Where Mono's binding falls short "
+    ''' <summary>
+    ''' Commits the box being edited to the return, as Form.Validate does: Mono's
+    ''' ContainerControl.Validate is not implemented and commits nothing.
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Return CommitEdit(Me)
+    End Function
+
+    ''' <summary>
+    ''' Writes the bindings that write on validation of the focused control and of the controls
+    ''' holding it, up to Form.
+    ''' </summary>
+    Friend Shared Function CommitEdit(ByVal Form As ContainerControl) As Boolean
+        Dim c As Control = Form.ActiveControl
+        Do While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+            c = CType(c, ContainerControl).ActiveControl
+        Loop
+        Do Until c Is Nothing OrElse c Is Form
+            For Each b As Binding In c.DataBindings
+                If b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then b.WriteValue()
+            Next
+            c = c.Parent
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' For the bindings of Root and the controls in it, what Windows Forms does and Mono does not:
+    ''' a control is read again when its object reports a change (any change through its
+    ''' BindingSource, a change of its own property when bound directly), and a pick in a
+    ''' drop-down list bound on Text that writes on each change reaches the object at once (Mono
+    ''' raises no TextChanged for it).
+    ''' </summary>
+    Friend Shared Sub FollowBindings(ByVal Root As Control)
+        For Each b As Binding In Root.DataBindings
+            Dim bnd = b
+            If TypeOf b.DataSource Is BindingSource Then
+                AddHandler CType(b.DataSource, BindingSource).ListChanged, Sub(s, e) If e.ListChangedType = ComponentModel.ListChangedType.ItemChanged Then ReadAgain(bnd)
+            ElseIf TypeOf b.DataSource Is ComponentModel.INotifyPropertyChanged Then
+                AddHandler CType(b.DataSource, ComponentModel.INotifyPropertyChanged).PropertyChanged, Sub(s, e) If e.PropertyName = bnd.BindingMemberInfo.BindingField Then ReadAgain(bnd)
+            End If
+            If TypeOf Root Is ComboBox AndAlso CType(Root, ComboBox).DropDownStyle = ComboBoxStyle.DropDownList AndAlso b.PropertyName = "Text" AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged Then
+                AddHandler CType(Root, ComboBox).SelectedIndexChanged, Sub() If Root.Focused Then bnd.WriteValue()
+            End If
+        Next
+        For Each c As Control In Root.Controls
+            FollowBindings(c)
+        Next
+    End Sub
+
+    ''' <summary>The control the user is in keeps what the user gave it.</summary>
+    Private Shared Sub ReadAgain(ByVal b As Binding)
+        If b.Control Is Nothing OrElse Not b.Control.Focused Then b.ReadValue()
+    End Sub
+#End Region
+
 #Region " Binding Parse / Format "
     ''' <summary>
     ''' Binding Format handler that turns the bound number into grouped text without decimals.

@@ -26,6 +26,7 @@ Partial Public Class ChallanTests
             Dim Shown = DirectCast(DirectCast(M(frm, "clsChallanGAR7BindingSource"), BindingSource).Current, clsChallanGAR7)
             Assert.Equal(11100.0, Shown.AmountTotal)
             Assert.Equal(clsAmountToWords.GetNumberWords(11100D), Shown.AmountWords)
+            Assert.Equal(Shown.AmountWords, DirectCast(M(frm, "txtAmtWords"), TextBox).Text)
             Assert.True(DirectCast(M(frm, "txtAmtWords"), TextBox).ReadOnly)
         End Using
     End Sub

@@ -153,4 +153,63 @@ Public Class ReturnScreenTests
         End Using
     End Sub
 
+    ' Mono raises no TextChanged for a pick in a drop-down list; the pick still reaches the service.
+    <Fact>
+    Public Sub APickInADropDownListReachesTheService()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPageA2")
+            Dim cmb = Find(Of ComboBox)(frm, "cmbReceiverUnder68")
+            cmb.Focus()
+            cmb.SelectedIndex = cmb.FindStringExact(clsServicePart.Yes)
+            Assert.Equal(clsServicePart.Yes, r.ServicePart(0).A10_2)
+            Assert.Contains(tabs.TabPages.Cast(Of TabPage), Function(p) p.Name = "TabPageB2")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ATotalTheReturnComputesShowsOnScreen()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPageC")
+            For Each box In {"ntbC1_0", "ntbC1_1"}
+                Find(Of TextBox)(frm, box).Focus()
+                Find(Of TextBox)(frm, box).Text = If(box = "ntbC1_0", "1000", "2500")
+            Next
+            Find(Of TextBox)(frm, "ntbC1_1_0").Focus()
+            Assert.Equal(3500.0, r.PartC.C1_Total)
+            Assert.Equal("3,500", Find(Of TextBox)(frm, "ntbC1_Total").Text)
+        End Using
+    End Sub
+
+    ' Mono's Form.Validate commits nothing, and the toolbar takes no focus.
+    <Fact>
+    Public Sub TheBoxBeingEditedReachesTheReturnOnToolbarValidate()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim box = Find(Of TextBox)(frm, "txtAssesseeName")
+            box.Focus()
+            box.Text = "NEW NAME"
+            Click(frm, "ValidateToolStripButton")
+            Assert.Equal("NEW NAME", r.PartA.AssesseeName)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheInterestCalculatorsRowsCanBeSeen()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPageG")
+            Find(Of CheckBox)(frm, "chkInterest").Checked = True
+            Dim calc = GetType(frmST3Return).GetProperty("InterestCalculatorControl1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm)
+            Dim grid = CType(calc.GetType().GetProperty("DataGridView1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(calc), DataGridView)
+            Dim open = grid.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.ReadOnly).ToList
+            Assert.NotEmpty(open)
+            Assert.All(open, Sub(x) Assert.True(x.Height >= grid.Font.Height))
+        End Using
+    End Sub
+
 End Class

@@ -9,7 +9,9 @@ Partial Public Class StartupTests
     ''' <summary>
     ''' One start's licence step (frmStartUp.IsProductActivated) on the given database; it must
     ''' refuse. It runs on a thread of its own: on expiry it calls Application.ExitThread, which
-    ''' closes that thread's forms and ends its message loop only. Returns the clsProductKey.
+    ''' closes that thread's forms; Mono posts its quit message to the queue of the thread that
+    ''' started Windows Forms, where it would end the next dialog of a later test, so it is taken
+    ''' off here. Returns the clsProductKey.
     ''' </summary>
     Private Shared Function CheckLicence(file As String, ByRef keyRows As DataTable, ByRef programEnds As Boolean) As Object
         Dim result As Boolean = True, pk As Object = Nothing, ends As Boolean, err As Exception = Nothing
@@ -27,6 +29,7 @@ Partial Public Class StartupTests
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         Assert.True(t.Join(60000), "the licence check did not end")
+        System.Windows.Forms.Application.DoEvents()
         If err IsNot Nothing Then Throw New Exception("licence check failed", err)
         Assert.False(result)
         pk.GetType().GetMethod("ReFillDataset", Flags).Invoke(pk, Nothing)

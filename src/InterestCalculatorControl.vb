@@ -31,6 +31,8 @@ Public Class InterestCalculatorControl
         AddHandler lnklblReset.LinkClicked, AddressOf lnklblReset_LinkClicked
         AddHandler llblFillIn.LinkClicked, AddressOf llblFillIn_LinkClicked
         AddHandler Me.DataGridView1.DataSourceChanged, AddressOf DataGridView1_DataSourceChanged
+        ' Mono makes the rows after DataSourceChanged, so they are worked out again once bound.
+        AddHandler Me.DataGridView1.DataBindingComplete, AddressOf DataGridView1_DataSourceChanged
         AddHandler Me.LinkLabel1.LinkClicked, AddressOf LinkLabel1_LinkClicked
     End Sub
 

@@ -18,6 +18,8 @@ Public Class PenaltyCalculatorControl
         AddHandler lnklblReset.LinkClicked, AddressOf lnklblReset_LinkClicked
         AddHandler llblFillIn.LinkClicked, AddressOf llblFillIn_LinkClicked
         AddHandler DataGridView1.DataSourceChanged, AddressOf DataGridView1_DataSourceChanged
+        ' Mono makes the rows after DataSourceChanged, so they are worked out again once bound.
+        AddHandler DataGridView1.DataBindingComplete, AddressOf DataGridView1_DataSourceChanged
 
     End Sub
 

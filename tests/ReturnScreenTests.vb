@@ -157,14 +157,16 @@ Public Class ReturnScreenTests
             clsGlobals.MySettings.XmlSettings.XmlOutputLocation = folder
             r.ReturnFileName = IO.Path.Combine(folder, "r.st3")
             r.AssesseeDatabaseRow = New clsAssesseeInfo("21", "SAMPLE ASSESSEE", "AAAPL1234CST001", "", "", "", "", "", "", "", "", "", "")
-            ' Set on the service: the A10 drop-downs don't reach it from the screen yet under Mono.
+            ' A2's answers, set on the service.
             With r.ServicePart(0) : .A10_2 = clsServicePart.No : .A10_3 = clsServicePart.No : .A10_4 = clsServicePart.No : End With
             Dim tabs = Find(Of TabControl)(frm, "TabControl1")
             tabs.SelectedTab = tabs.TabPages("TabPageK")
-            Find(Of TextBox)(frm, "txtName").Text = "A. SIGNER"
-            Find(Of TextBox)(frm, "txtPlace").Text = "MUMBAI"
+            For Each box In {"txtName", "txtPlace"}
+                Find(Of TextBox)(frm, box).Focus()
+                Find(Of TextBox)(frm, box).Text = If(box = "txtName", "A. SIGNER", "MUMBAI")
+            Next
+            Find(Of DateTimePicker)(frm, "dtpDate").Focus()
             Find(Of DateTimePicker)(frm, "dtpDate").Value = Date.ParseExact(FiledOn, "dd/MM/yyyy", Nothing)
-            frm.ValidateChildren()
             Dim boxes As New List(Of String)
             Click(frm, "GenerateXmlToolStripMenuItem", Sub(f)
                                                            boxes.Add(f.Text)
@@ -243,6 +245,8 @@ Public Class ReturnScreenTests
             Dim open = grid.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.ReadOnly).ToList
             Assert.NotEmpty(open)
             Assert.All(open, Sub(x) Assert.True(x.Height >= grid.Font.Height))
+            ' An October-March return edits only the rows of its own half-year.
+            Assert.All(open, Sub(x) Assert.DoesNotContain(x.Cells(1).Value.ToString.ToLower, {"apr-jun", "jul-sep", "april", "may", "june", "july", "august", "september"}))
         End Using
     End Sub
 

@@ -19,6 +19,11 @@ Partial Public Class frmAbtCalculator
             ' the same current service part.
             ServiceBindSrc = New BindingSource
             ServiceBindSrc.DataSource = ServicePart
+            ' Mono makes the source behind a Binding's path ("ProviderCalculator.B1_1_First") once
+            ' and never moves it with ServiceBindSrc, so the gross boxes bind through sources
+            ' chained by DataMember, which follow the current service.
+            Dim ProviderSrc As New BindingSource With {.DataSource = ServiceBindSrc, .DataMember = "ProviderCalculator"}
+            Dim ReceiverSrc As New BindingSource With {.DataSource = ServiceBindSrc, .DataMember = "ReceiverCalculator"}
             ' DisplayMember is set before the list arrives, so the items show ServiceName from the
             ' first fill.
             MouseWheelLessComboService.DisplayMember = "ServiceName"
@@ -240,62 +245,62 @@ Partial Public Class frmAbtCalculator
             ' first value would appear without currency formatting. This constructor leaves
             ' DataSourceUpdateMode at OnValidation, so a typed amount reaches the data only when
             ' the box validates, normally on leaving it.
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ProviderCalculator.B1_1_First")
+            currencyBinding = New Binding("Text", ProviderSrc, "B1_1_First")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB1_0.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ProviderCalculator.B1_1_Second")
+            currencyBinding = New Binding("Text", ProviderSrc, "B1_1_Second")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB1_1.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ProviderCalculator.B1_1_Third")
+            currencyBinding = New Binding("Text", ProviderSrc, "B1_1_Third")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB1_2.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ProviderCalculator.B1_1_Fourth")
+            currencyBinding = New Binding("Text", ProviderSrc, "B1_1_Fourth")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB1_3.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ProviderCalculator.B1_1_Fifth")
+            currencyBinding = New Binding("Text", ProviderSrc, "B1_1_Fifth")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB1_4.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ProviderCalculator.B1_1_Sixth")
+            currencyBinding = New Binding("Text", ProviderSrc, "B1_1_Sixth")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB1_5.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ProviderCalculator.B1_1_Total")
+            currencyBinding = New Binding("Text", ProviderSrc, "B1_1_Total")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB1_Total.DataBindings.Add(currencyBinding)
 
             ' Receiver gross amounts come from ReceiverCalculator on the current service part. The
             ' provider amounts above come from ProviderCalculator.
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ReceiverCalculator.B2_1_First")
+            currencyBinding = New Binding("Text", ReceiverSrc, "B2_1_First")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB2_0.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ReceiverCalculator.B2_1_Second")
+            currencyBinding = New Binding("Text", ReceiverSrc, "B2_1_Second")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB2_1.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ReceiverCalculator.B2_1_Third")
+            currencyBinding = New Binding("Text", ReceiverSrc, "B2_1_Third")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB2_2.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ReceiverCalculator.B2_1_Fourth")
+            currencyBinding = New Binding("Text", ReceiverSrc, "B2_1_Fourth")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB2_3.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ReceiverCalculator.B2_1_Fifth")
+            currencyBinding = New Binding("Text", ReceiverSrc, "B2_1_Fifth")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB2_4.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ReceiverCalculator.B2_1_Sixth")
+            currencyBinding = New Binding("Text", ReceiverSrc, "B2_1_Sixth")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB2_5.DataBindings.Add(currencyBinding)
-            currencyBinding = New Binding("Text", ServiceBindSrc, "ReceiverCalculator.B2_1_Total")
+            currencyBinding = New Binding("Text", ReceiverSrc, "B2_1_Total")
             AddHandler currencyBinding.Parse, AddressOf CurrencyStringToDouble
             AddHandler currencyBinding.Format, AddressOf DoubleToCurrencyString
             txtGrossB2_Total.DataBindings.Add(currencyBinding)

@@ -288,6 +288,20 @@ Partial Public Class frmST3Return
         ResizeDgvAsync(dgvSpecificRateB2)
     End Sub
 
+    ' Mono's DataGridView adds and removes the rows of its bound list without RowsAdded and
+    ' RowsRemoved, which fit A2's grids on Windows.
+    Private Sub m_ServiceExcemptionBindSrc_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles m_ServiceExcemptionBindSrc.ListChanged
+        ResizeDgvAsync(dgvExcemptionNotifications)
+    End Sub
+
+    Private Sub m_ServiceAbatemantBindSrc_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles m_ServiceAbatemantBindSrc.ListChanged
+        ResizeDgvAsync(dgvAbatementNotifications)
+    End Sub
+
+    Private Sub m_ServiceProvisionalOrderBindSrc_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles m_ServiceProvisionalOrderBindSrc.ListChanged
+        ResizeDgvAsync(dgvProvisionalAssessment)
+    End Sub
+
     Private Sub m_CChallanListBindSrc_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles m_CChallanListBindSrc.ListChanged
         ResizeDgvAsync(dgvC4Challans)
     End Sub

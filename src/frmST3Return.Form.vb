@@ -16,9 +16,9 @@ Partial Public Class frmST3Return
     Private m_A11_1ListBindSrc As BindingSource
     Private m_A12_1ListBindSrc As BindingSource
     Private m_A13_1ListBindSrc As BindingSource
-    Private m_ServiceAbatemantBindSrc As BindingSource
-    Private m_ServiceExcemptionBindSrc As BindingSource
-    Private m_ServiceProvisionalOrderBindSrc As BindingSource
+    Private WithEvents m_ServiceAbatemantBindSrc As BindingSource
+    Private WithEvents m_ServiceExcemptionBindSrc As BindingSource
+    Private WithEvents m_ServiceProvisionalOrderBindSrc As BindingSource
 
     ''' <summary>
     ''' Raised while the calculator's own hiding unchecks the two calculator boxes, so their

@@ -155,6 +155,22 @@ Partial Public Class frmST3Return
                                                         r("Interest").ToString, r("Penalty").ToString, r("Deduction").ToString, _
                                                         r("AcCodeModified").ToString, r("Modified").ToString)
             ServiceBindSrc.Add(svc)
+            ' Mono's CurrencyManager reports no change of current item for the first item added,
+            ' so the sources chained to ServiceBindSrc keep the empty lists (of a wrong item type)
+            ' they got with no service, and the grids keep the columns mapped against those. With
+            ' the first service the chain is reset (the sources chained to the provider and the
+            ' receiver held back until theirs hold the service), the calculator's too, and A2's
+            ' grids are bound again.
+            If ServiceBindSrc.Count = 1 Then
+                Dim held() As ComponentModel.ISupportInitialize = {B1AdvaloremListBindSrc, B1SpecificListBindSrc, B2AdvaloremListBindSrc, B2SpecificListBindSrc}
+                Array.ForEach(held, Sub(b) b.BeginInit())
+                ServiceBindSrc.ResetBindings(False)
+                Array.ForEach(held, Sub(b) b.EndInit())
+                frmAbtRevCalculator.ServiceBindSrc.ResetBindings(False)
+                For Each g As DataGridView In {dgvExcemptionNotifications, dgvAbatementNotifications, dgvProvisionalAssessment}
+                    Dim src As Object = g.DataSource : g.DataSource = Nothing : g.DataSource = src
+                Next
+            End If
             ServiceBindSrc.Position = ServiceBindSrc.IndexOf(svc)
         Catch ex As Exception
             If Debugger.IsAttached Then

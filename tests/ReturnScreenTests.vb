@@ -3,8 +3,8 @@ Imports System.Windows.Forms
 
 Public Class ReturnScreenTests
 
-    ' A 2015-2016 October-March return with one service the assessee provides, open in its screen.
-    Private Shared Function OpenScreen(ByRef r As clsReturn) As frmST3Return
+    ' A 2015-2016 October-March return with one service the assessee provides (or, new, none), open in its screen.
+    Private Shared Function OpenScreen(ByRef r As clsReturn, Optional ByVal WithService As Boolean = True) As frmST3Return
         r = New clsReturn
         r.InitNew()
         With r.PartA
@@ -16,9 +16,11 @@ Public Class ReturnScreenTests
             .LargeTaxPayer = clsPartA.No
             .Constitution = "Registered Public Limited Company"
         End With
-        Dim svc As New clsServicePart With {.ServiceName = "Renting", .SubClause = "(zzzz)", .ServiceID = "1"}
-        r.ServicePart.Add(svc)
-        svc.A10_1 = clsServicePart.Yes
+        If WithService Then
+            Dim svc As New clsServicePart With {.ServiceName = "Renting", .SubClause = "(zzzz)", .ServiceID = "1"}
+            r.ServicePart.Add(svc)
+            svc.A10_1 = clsServicePart.Yes
+        End If
         Dim frm As New frmST3Return
         GetType(frmST3Return).GetMethod("Init", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, Nothing)
         frm.Show()
@@ -26,6 +28,28 @@ Public Class ReturnScreenTests
         Application.DoEvents()
         Return frm
     End Function
+
+    ' Adds a service as a user does: A1's ADD, the shipped database's list narrowed by the name typed, OK.
+    Private Shared Function AddService(ByVal frm As frmST3Return, ByVal Name As String) As clsServicePart
+        Dim folder = GetType(clsST3Data).Assembly.GetType("EvsaTia.clsGlobals").GetField("m_DatabaseFolder", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim old = folder.GetValue(Nothing)
+        folder.SetValue(Nothing, IO.Path.GetDirectoryName(GetType(ReturnScreenTests).Assembly.Location))
+        Try
+            Assert.Equal({"frmAddServiceDialog"}, Click(frm, "ButtonAddService1", Sub(dlg)
+                                                                                  If TypeOf dlg Is frmAddServiceDialog Then Find(Of TextBox)(dlg, "txtFind").Text = Name
+                                                                                  Accept(dlg)
+                                                                              End Sub))
+        Finally
+            folder.SetValue(Nothing, old)
+        End Try
+        Return frm.CurrentServicePart
+    End Function
+
+    ' Answers a dialog with its OK button, a message box with its Yes; closes any other.
+    Private Shared Sub Accept(ByVal dlg As Form)
+        Dim ok = dlg.Controls.Find("OK_Button", True).Concat(dlg.Controls.OfType(Of Button).Where(Function(b) b.Text.Replace("&", "") = "Yes")).FirstOrDefault()
+        If ok Is Nothing Then dlg.Close() Else CType(ok, Button).PerformClick()
+    End Sub
 
     Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal Name As String) As T
         Return CType(frm.Controls.Find(Name, True).Single(), T)
@@ -45,6 +69,11 @@ Public Class ReturnScreenTests
         Action()
         t.Stop()
         Return seen
+    End Function
+
+    ' A control of the screen, also on a page not shown: its WithEvents member, reached by name.
+    Private Shared Function Member(Of T)(ByVal frm As frmST3Return, ByVal Name As String) As T
+        Return CType(GetType(frmST3Return).GetProperty(Name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm), T)
     End Function
 
     ' Clicks a button or menu item of the screen: its WithEvents members, reached by name.
@@ -150,6 +179,109 @@ Public Class ReturnScreenTests
         Dim r As clsReturn = Nothing
         Using frm = OpenScreen(r)
             Assert.Equal({"frmProperties"}, Click(frm, "PropertiesToolStripMenuItem"))
+        End Using
+    End Sub
+
+    ' A new return: the service added on the screen takes an abatement and an exemption row, shown in A2's grids.
+    <Fact>
+    Public Sub NewReturnsServiceTakesNotificationRows()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r, False)
+            Dim svc = AddService(frm, "Goods Transport")
+            Assert.Equal({"frmAbatementNotificDialog"}, Click(frm, "tsbAddAbate1", AddressOf Accept))
+            Assert.Equal({"frmAddNotificDialog"}, Click(frm, "tsbAddExcemp1", AddressOf Accept))
+            Dim abt = svc.AbatementGridBindingList.Single(), exc = svc.ExcemptionGridBindingList.Single()
+            Assert.Equal({"26/2012-ST", "7", "75"}, {abt.Notification, abt.SerialNo, CStr(abt.Percent)})
+            Assert.Equal({"25/2012-ST", "21"}, {exc.Notification, exc.SerialNo})
+            For Each shown In {"dgvAbatementNotifications 26/2012-ST 7", "dgvExcemptionNotifications 25/2012-ST 21"}
+                Dim grid = Find(Of DataGridView)(frm, shown.Split(" "c)(0)), row = grid.Rows(0)
+                Assert.Equal(shown, grid.Name & " " & row.Cells(0).FormattedValue & " " & row.Cells(1).FormattedValue)
+                Assert.Equal(grid.ColumnHeadersHeight + row.Height, grid.Height)
+            Next
+        End Using
+    End Sub
+
+    ' A new return's service: ad valorem rows added and deleted on B1's and B2's grids, and a specific-rate row.
+    <Fact>
+    Public Sub NewReturnsServiceAddsAndDeletesRateRows()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r, False)
+            Dim svc = AddService(frm, "Goods Transport")
+            Dim b1 = svc.ProviderCalculator, b2 = svc.ReceiverCalculator
+            For Each item In {"tsbB1AdvAdd1", "tsbB2AdvAdd2", "tsbB1SpcAdd1"}
+                Assert.Empty(Click(frm, item))
+            Next
+            Dim grids = {"dgvAdvaloremRateB1", "dgvAdvaloremRateB2", "dgvSpecificRateB1"}.Select(Function(g) Member(Of DataGridView)(frm, g)).ToArray
+            Assert.Equal({2, 2, 2}, {b1.AdvaloremList.Count, b2.AdvaloremList.Count, b1.SpecificList.Count})
+            Assert.Equal({2, 2, 2}, grids.Select(Function(g) g.Rows.Count))
+            Assert.Equal({"MessageBoxForm"}, Click(frm, "tsbB1AdvDel1", AddressOf Accept))
+            Assert.Equal({"MessageBoxForm"}, Click(frm, "tsbB2AdvDel2", AddressOf Accept))
+            Assert.Equal({1, 1}, {b1.AdvaloremList.Count, b2.AdvaloremList.Count})
+            Assert.Equal({1, 1}, grids.Take(2).Select(Function(g) g.Rows.Count))
+        End Using
+    End Sub
+
+    ' A new return's service provided: amounts typed into B1 reach it and give its tax payable. (Its A10.1
+    ' answer is set on the service: Mono's drop-down pick is issue 18's; a pick of the service reads it.)
+    <Fact>
+    Public Sub NewReturnsB1FiguresGiveTheServiceTaxPayable()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r, False)
+            Dim gta = AddService(frm, "Goods Transport")
+            gta.A10_1 = clsServicePart.Yes
+            Dim tour = AddService(frm, "Tour Operator")
+            Find(Of ComboBox)(frm, "AServiceMouseWheelLessCombo").SelectedIndex = 0
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPageB1")
+            Dim box = Find(Of TextBox)(frm, "ntbB1_1_0")
+            Assert.Empty(Closing(Sub()
+                                     box.Focus()
+                                     box.Text = "100,000"
+                                     Find(Of TextBox)(frm, "ntbB1_1_1").Focus()
+                                     frm.ValidateChildren()
+                                 End Sub))
+            Assert.Equal(100000.0, gta.ProviderCalculator.B1_1_First)
+            ' 14% on the default ad valorem row.
+            Assert.Equal(14000.0, gta.ProviderCalculator.B1_17_First)
+            Assert.Equal(0.0, tour.ProviderCalculator.B1_1_First)
+        End Using
+    End Sub
+
+    ' A new return: the abatement calculator's gross amount reaches the service's B1.1, its Fill the abatement in B1.11.
+    <Fact>
+    Public Sub NewReturnsAbatementCalculatorFillsB1()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r, False), calc = Member(Of frmAbtCalculator)(frm, "frmAbtRevCalculator")
+            Dim svc = AddService(frm, "Goods Transport")
+            Click(frm, "tsbAddAbate1", AddressOf Accept)
+            Member(Of CheckBox)(frm, "CheckBoxCalcProvider").Checked = True
+            Dim gross = Find(Of TextBox)(calc, "txtGrossB1_0")
+            gross.Focus()
+            gross.Text = "80,000"
+            Find(Of TextBox)(calc, "txtGrossB1_1").Focus()
+            calc.ValidateChildren()
+            Assert.Equal(80000.0, svc.ProviderCalculator.B1_1_First)
+            Find(Of DataGridView)(calc, "DataGridViewB1Abt").Rows(0).Cells("AmountApplicableFirstAbt").Value = 50000.0
+            GetType(frmAbtCalculator).GetMethod("LinkLabelFillB1_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(calc, {Nothing, Nothing})
+            ' 75% of 50,000 under 26/2012-ST Sl. No. 7.
+            Assert.Equal(37500.0, svc.ProviderCalculator.B1_11_First)
+        End Using
+    End Sub
+
+    ' A new return: a second service added, then each service drop-down switches the current service and the parts that follow it.
+    <Fact>
+    Public Sub NewReturnsServicesSwitchInTheDropDowns()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r, False)
+            Dim gta = AddService(frm, "Goods Transport"), tour = AddService(frm, "Tour Operator")
+            Assert.Same(tour, frm.CurrentServicePart)
+            For Each combo In {"B1ServiceMouseWheelLessCombo", "B2ServiceMouseWheelLessCombo", "AServiceMouseWheelLessCombo"}
+                Dim other = If(frm.CurrentServicePart Is gta, tour, gta)
+                Member(Of ComboBox)(frm, combo).SelectedItem = other
+                Assert.Same(other, frm.CurrentServicePart)
+                Assert.Same(other.ProviderCalculator.AdvaloremList(0), Member(Of DataGridView)(frm, "dgvAdvaloremRateB1").Rows(0).DataBoundItem)
+                Assert.Same(other.ReceiverCalculator.AdvaloremList(0), Member(Of DataGridView)(frm, "dgvAdvaloremRateB2").Rows(0).DataBoundItem)
+            Next
         End Using
     End Sub
 

@@ -49,6 +49,9 @@ Partial Public Class frmAbtCalculator
                 .AllowUserToResizeColumns = False
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                ' Mono's MinimumHeight also lifts a template height still unset up to it (rows 3 px
+                ' tall), so the default height is set first.
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
                 ' EditOnEnter starts editing as soon as a cell gets focus. One click or arrow key
                 ' into an amount cell is enough to start typing.
@@ -154,6 +157,7 @@ Partial Public Class frmAbtCalculator
                 .AllowUserToResizeColumns = False
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
                 .EditMode = DataGridViewEditMode.EditOnEnter
                 .BorderStyle = BorderStyle.None
@@ -378,6 +382,7 @@ Partial Public Class frmAbtCalculator
                 .AllowUserToResizeColumns = True
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
                 .BorderStyle = BorderStyle.None
                 .CellBorderStyle = DataGridViewCellBorderStyle.Single
@@ -432,6 +437,7 @@ Partial Public Class frmAbtCalculator
                 .AllowUserToResizeColumns = True
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
                 .BorderStyle = BorderStyle.None
                 .CellBorderStyle = DataGridViewCellBorderStyle.Single
@@ -475,6 +481,7 @@ Partial Public Class frmAbtCalculator
                 .AllowUserToResizeColumns = False
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
                 .EditMode = DataGridViewEditMode.EditOnEnter
                 .BorderStyle = BorderStyle.None
@@ -564,6 +571,7 @@ Partial Public Class frmAbtCalculator
                 .AllowUserToResizeColumns = False
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
                 .EditMode = DataGridViewEditMode.EditOnEnter
                 .BorderStyle = BorderStyle.None
@@ -712,6 +720,7 @@ Partial Public Class frmAbtCalculator
                 .AllowUserToResizeColumns = True
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
                 .BorderStyle = BorderStyle.None
                 .CellBorderStyle = DataGridViewCellBorderStyle.Single
@@ -755,6 +764,7 @@ Partial Public Class frmAbtCalculator
                 .AllowUserToResizeColumns = True
                 .AllowUserToDeleteRows = False
                 .AllowUserToAddRows = False
+                .RowTemplate.Height = .RowTemplate.Height
                 .RowTemplate.MinimumHeight = 2
                 .BorderStyle = BorderStyle.None
                 .CellBorderStyle = DataGridViewCellBorderStyle.Single
@@ -809,6 +819,8 @@ Partial Public Class frmAbtCalculator
             lblFifthB2.DataBindings.Add(New Binding("Text", Headings, "SheetColumns.ColumnFifth"))
             lblSixthB2.DataBindings.Add(New Binding("Text", Headings, "SheetColumns.ColumnSixth"))
             lblTotalB2.DataBindings.Add(New Binding("Text", Headings, "SheetColumns.ColumnTotal"))
+            ' The boxes follow the service where Mono's binding does not.
+            frmST3Return.FollowBindings(Me)
 
         Catch ex As Exception
             ' Outside a debugger any exception here is dropped without a message. The steps run in

@@ -367,6 +367,11 @@ Partial Public Class frmST3Return
     End Sub
 
     Private Sub m_ServiceBindSrc_CurrentChanged(sender As Object, e As EventArgs) Handles m_ServiceBindSrc.CurrentChanged
+        ' Mono's grids move to the position their source had in the service left, past the end of
+        ' a shorter list of the service picked; so each goes to its first row before the lists change.
+        For Each b As BindingSource In {ServiceAbatemantBindSrc, ServiceExcemptionBindSrc, ServiceProvisionalOrderBindSrc, B1AdvaloremListBindSrc, B1SpecificListBindSrc, B2AdvaloremListBindSrc, B2SpecificListBindSrc}
+            If b IsNot Nothing Then b.Position = 0
+        Next
         If ST3Return IsNot Nothing Then
             ' This local hides the form's own CurrentServicePart, which the help popups read. That
             ' member is not changed here.

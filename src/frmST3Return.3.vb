@@ -351,6 +351,8 @@ Partial Public Class frmST3Return
                 For Each r As DataGridViewRow In dgvThis.SelectedRows
                     If Not r.IsNewRow Then clist.Add(DirectCast(r.DataBoundItem, clsAdvalorem))
                 Next
+                ' An edit Mono can't commit would keep the current cell on a removed row.
+                If Not dgvThis.EndEdit() Then dgvThis.CancelEdit()
                 For Each c As clsAdvalorem In clist
                     ' An item no longer in the binding source is skipped rather than raising an
                     ' error.

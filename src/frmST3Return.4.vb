@@ -50,6 +50,8 @@ Partial Public Class frmST3Return
                         If (Not CurrentRow.IsNewRow) Then mRemoveSesors.Add(CType(CurrentRow.DataBoundItem, clsAdvalorem))
                     Next
 
+                    ' An edit Mono can't commit would keep the current cell on a removed row.
+                    If Not mGd.EndEdit() Then mGd.CancelEdit()
                     For Each CurrentSensor As clsAdvalorem In mRemoveSesors
                         ' The Contains check skips items no longer in the list, so a stale
                         ' selection does not throw.

@@ -359,7 +359,11 @@ Partial Public Class frmST3Return
     ''' a control is read again when its object reports a change (any change through its
     ''' BindingSource, a change of its own property when bound directly), and a pick in a
     ''' drop-down list bound on Text that writes on each change reaches the object at once (Mono
-    ''' raises no TextChanged for it).
+    ''' raises no TextChanged for it). A grid that edits on enter edits only while it has focus, and
+    ''' an edit is ended (or dropped) when focus leaves the grid: Mono begins an edit on every cell
+    ''' it makes current and commits it without the grid's CellParsing, so a shown blank (0) or
+    ''' grouped figure stays in edit, the current cell can't move, and a reset of the grid's list
+    ''' (a service picked) throws.
     ''' </summary>
     Friend Shared Sub FollowBindings(ByVal Root As Control)
         For Each b As Binding In Root.DataBindings
@@ -373,6 +377,14 @@ Partial Public Class frmST3Return
                 AddHandler CType(Root, ComboBox).SelectedIndexChanged, Sub() If Root.Focused Then bnd.WriteValue()
             End If
         Next
+        If TypeOf Root Is DataGridView Then
+            Dim g = CType(Root, DataGridView)
+            AddHandler g.CellBeginEdit, Sub(s, e) e.Cancel = e.Cancel OrElse (g.EditMode = DataGridViewEditMode.EditOnEnter AndAlso Not g.ContainsFocus)
+            AddHandler g.Leave, Sub()
+                                    If Not g.IsCurrentCellInEditMode Then Return
+                                    If g.CommitEdit(DataGridViewDataErrorContexts.LeaveControl) Then g.EndEdit(DataGridViewDataErrorContexts.LeaveControl) Else g.CancelEdit()
+                                End Sub
+        End If
         For Each c As Control In Root.Controls
             FollowBindings(c)
         Next

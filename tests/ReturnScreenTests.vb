@@ -311,7 +311,15 @@ Public Class ReturnScreenTests
             Dim grids = {"dgvAdvaloremRateB1", "dgvAdvaloremRateB2", "dgvSpecificRateB1"}.Select(Function(g) Member(Of DataGridView)(frm, g)).ToArray
             Assert.Equal({2, 2, 2}, {b1.AdvaloremList.Count, b2.AdvaloremList.Count, b1.SpecificList.Count})
             Assert.Equal({2, 2, 2}, grids.Select(Function(g) g.Rows.Count))
+            ' B1's added row picked on the screen, then deleted; the row left can be picked.
+            svc.A10_1 = clsServicePart.Yes
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPageB1")
+            grids(0).Focus()
+            grids(0).CurrentCell = grids(0).Rows(1).Cells(0)
             Assert.Equal({"MessageBoxForm"}, Click(frm, "tsbB1AdvDel1", AddressOf Accept))
+            grids(0).CurrentCell = grids(0).Rows(0).Cells(0)
+            Assert.Equal(14D, b1.AdvaloremList.Single.TaxRate)
             Assert.Equal({"MessageBoxForm"}, Click(frm, "tsbB2AdvDel2", AddressOf Accept))
             Assert.Equal({1, 1}, {b1.AdvaloremList.Count, b2.AdvaloremList.Count})
             Assert.Equal({1, 1}, grids.Take(2).Select(Function(g) g.Rows.Count))
@@ -358,7 +366,10 @@ Public Class ReturnScreenTests
             Find(Of TextBox)(calc, "txtGrossB1_1").Focus()
             calc.ValidateChildren()
             Assert.Equal(80000.0, svc.ProviderCalculator.B1_1_First)
-            Find(Of DataGridView)(calc, "DataGridViewB1Abt").Rows(0).Cells("AmountApplicableFirstAbt").Value = 50000.0
+            Assert.Equal("80,000", Find(Of TextBox)(calc, "txtGrossB1_Total").Text)
+            Dim abt = Find(Of DataGridView)(calc, "DataGridViewB1Abt")
+            Assert.True(abt.Rows(0).Height >= abt.Font.Height)
+            abt.Rows(0).Cells("AmountApplicableFirstAbt").Value = 50000.0
             GetType(frmAbtCalculator).GetMethod("LinkLabelFillB1_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(calc, {Nothing, Nothing})
             ' 75% of 50,000 under 26/2012-ST Sl. No. 7.
             Assert.Equal(37500.0, svc.ProviderCalculator.B1_11_First)
@@ -372,8 +383,19 @@ Public Class ReturnScreenTests
         Using frm = OpenScreen(r, False)
             Dim gta = AddService(frm, "Goods Transport"), tour = AddService(frm, "Tour Operator")
             Assert.Same(tour, frm.CurrentServicePart)
+            ' The tour operator's B1 gets a second rate row, picked on the screen (its rate shows blank).
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1"), a101 = Find(Of ComboBox)(frm, "cmbProviderUnder68")
+            tabs.SelectedTab = tabs.TabPages("TabPageA2")
+            a101.Focus()
+            a101.SelectedIndex = a101.FindStringExact(clsServicePart.Yes)
+            tabs.SelectedTab = tabs.TabPages("TabPageB1")
+            Click(frm, "tsbB1AdvAdd1")
+            Dim grid = Member(Of DataGridView)(frm, "dgvAdvaloremRateB1")
+            grid.Focus()
+            grid.CurrentCell = grid.Rows(1).Cells(0)
             For Each combo In {"B1ServiceMouseWheelLessCombo", "B2ServiceMouseWheelLessCombo", "AServiceMouseWheelLessCombo"}
                 Dim other = If(frm.CurrentServicePart Is gta, tour, gta)
+                Member(Of ComboBox)(frm, combo).Focus()
                 Member(Of ComboBox)(frm, combo).SelectedItem = other
                 Assert.Same(other, frm.CurrentServicePart)
                 Assert.Same(other.ProviderCalculator.AdvaloremList(0), Member(Of DataGridView)(frm, "dgvAdvaloremRateB1").Rows(0).DataBoundItem)

@@ -294,7 +294,7 @@ Partial Public Class clsReturn
 
     ''' <summary>
     ''' Takes the values of the properties dialog and applies them to the return: STC number,
-    ''' name, financial year, return period, the AutoCalc flags and the auto-fill rows.
+    ''' name, financial year, large taxpayer, return period, the AutoCalc flags and the auto-fill rows.
     ''' </summary>
     Public Sub AcceptReturnProperties(ByVal value As clsReturnProperty)
         If value Is Nothing Then Exit Sub
@@ -306,6 +306,7 @@ Partial Public Class clsReturn
                     PartA.STCNumber = .STCNumber
                     PartA.AssesseeName = .AssesseeName
                     PartA.FinancialYear = .FinancialYear
+                    PartA.LargeTaxPayer = If(.LargeTaxPayer, clsPartA.Yes, clsPartA.No)
                 End If
                 Me.ReturnPeriod = .ReturnPeriod
 

@@ -8,6 +8,11 @@ Partial Class frmST3Return
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' The calculators' drop-downs go with the form: left to the finalizer, Mono's
+            ' ToolStripControlHost disposes its control there, which throws and ends the program.
+            For Each p In {LateFeePopup, InterestPopup, PenaltyPopup}
+                If disposing AndAlso p IsNot Nothing Then p.Dispose()
+            Next
         Finally
             MyBase.Dispose(disposing)
         End Try

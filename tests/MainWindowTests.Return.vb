@@ -37,6 +37,7 @@ Partial Public Class MainWindowTests
                 Dim made = NewSampleReturn(dlg, folder, "2015-2016"), err = ""
                 Assert.Equal("Proprietorship/Individual", made.Constitution)
                 Assert.Equal(enmST_Return_Period.October_March, made.ReturnPeriod)
+                Assert.Equal(clsPartA.Yes, made.PartA.LargeTaxPayer)
                 Assert.True(dlg.ValidateAndOpenReturnFile(made.ReturnFileName, err, False), err)
                 Assert.Equal("AAAAA0000AST001", dlg.ReturnObject.STCNumber)
                 Assert.Equal("2015-2016", dlg.ReturnObject.FinancialYear)

@@ -363,7 +363,9 @@ Partial Public Class frmST3Return
     ''' an edit is ended (or dropped) when focus leaves the grid: Mono begins an edit on every cell
     ''' it makes current and commits it without the grid's CellParsing, so a shown blank (0) or
     ''' grouped figure stays in edit, the current cell can't move, and a reset of the grid's list
-    ''' (a service picked) throws.
+    ''' (a service picked) throws. Where Mono's commit fails (its cells parse neither through
+    ''' CellParsing nor a combo's ValueMember), the grid's own parsing, else the combo's pick, is
+    ''' written to the cell; a click on the grid ends the edit first, so the click still moves.
     ''' </summary>
     Friend Shared Sub FollowBindings(ByVal Root As Control)
         For Each b As Binding In Root.DataBindings
@@ -384,6 +386,17 @@ Partial Public Class frmST3Return
                                     If Not g.IsCurrentCellInEditMode Then Return
                                     If g.CommitEdit(DataGridViewDataErrorContexts.LeaveControl) Then g.EndEdit(DataGridViewDataErrorContexts.LeaveControl) Else g.CancelEdit()
                                 End Sub
+            AddHandler g.DataError, Sub(s, e)
+                                        If e.Context <> DataGridViewDataErrorContexts.Commit OrElse Not g.IsCurrentCellInEditMode Then Return
+                                        Dim c = g.CurrentCell, p As New DataGridViewCellParsingEventArgs(c.RowIndex, c.ColumnIndex, c.EditedFormattedValue, c.ValueType, c.InheritedStyle)
+                                        GetType(DataGridView).GetMethod("OnCellParsing", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {p})
+                                        If Not p.ParsingApplied AndAlso TypeOf g.EditingControl Is ComboBox Then p.Value = CType(g.EditingControl, ComboBox).SelectedValue : p.ParsingApplied = p.Value IsNot Nothing
+                                        If Not p.ParsingApplied Then Return
+                                        c.Value = p.Value
+                                        If g.EditingControl.ContainsFocus Then g.Focus()
+                                        g.CancelEdit()
+                                    End Sub
+            AddHandler g.MouseDown, Sub() g.EndEdit()
         End If
         For Each c As Control In Root.Controls
             FollowBindings(c)

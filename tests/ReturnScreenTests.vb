@@ -210,6 +210,34 @@ Public Class ReturnScreenTests
         End Using
     End Sub
 
+    ' Mono's grid commits a cell without its CellParsing and a combo cell without its ValueMember: a
+    ' challan's quarter picked and its amount typed with grouping still reach Part H.
+    <Fact>
+    Public Sub AChallanPickedAndTypedIntoH1ReachesPartH()
+        Dim r As clsReturn = Nothing
+        Using frm = OpenScreen(r)
+            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPageH")
+            Assert.Empty(Click(frm, "tsbH1Add1"))
+            Dim g = Member(Of DataGridView)(frm, "dgvHChallan")
+            g.Focus()
+            g.CurrentCell = g.Rows(0).Cells("colH1Period")
+            g.BeginEdit(True)
+            Dim cmb = CType(g.EditingControl, ComboBox)
+            cmb.SelectedIndex = cmb.FindStringExact("Apr-Jun")
+            ' The amount's cell clicked, "14,000" typed, then a click outside the grid.
+            Dim box = g.GetCellDisplayRectangle(g.Columns("colH1Amount").Index, 0, False)
+            Dim at As New MouseEventArgs(MouseButtons.Left, 1, box.X + 5, box.Y + 5, 0)
+            For Each name In {"OnMouseDown", "OnMouseUp"}
+                GetType(DataGridView).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {at})
+            Next
+            g.EditingControl.Text = "14,000"
+            tabs.Focus()
+            Dim h = r.PartH.HChallanList.Single
+            Assert.Equal({CObj(enmHChallanPeriods.Apr_Jun), 14000.0}, {CObj(h.Period), h.ChallanAmount})
+        End Using
+    End Sub
+
     <Fact>
     Public Sub F4OpensTheProperties()
         Dim r As clsReturn = Nothing

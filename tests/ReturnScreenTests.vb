@@ -297,7 +297,7 @@ Public Class ReturnScreenTests
             Dim tabs = Find(Of TabControl)(frm, "TabControl1")
             tabs.SelectedTab = tabs.TabPages("TabPageG")
             Find(Of CheckBox)(frm, "chkInterest").Checked = True
-            Dim calc = GetType(frmST3Return).GetProperty("InterestCalculatorControl1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm)
+            Dim calc = Member(Of Object)(frm, "InterestCalculatorControl1")
             Dim grid = CType(calc.GetType().GetProperty("DataGridView1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(calc), DataGridView)
             Dim open = grid.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.ReadOnly).ToList
             Assert.NotEmpty(open)

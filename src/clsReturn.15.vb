@@ -55,9 +55,6 @@ Partial Public Class clsReturn
                     For Each m_servicePart In Me.ServicePart
                         m_servicePart.FinancialYear = Me.FinancialYear
 
-                        If m_servicePart.Initialized() = False Then
-                            m_servicePart.InitNew()
-                        End If
                         m_servicePart.ReturnUnitPeriod = Me.ReturnUnitPeriod
                         m_servicePart.ProviderCalculator.ReturnUnitPeriod = Me.ReturnUnitPeriod
                         m_servicePart.ReceiverCalculator.ReturnUnitPeriod = Me.ReturnUnitPeriod
@@ -66,6 +63,9 @@ Partial Public Class clsReturn
                         m_servicePart.ProviderCalculator.ReturnPeriod = Me.ReturnPeriod
                         m_servicePart.ReceiverCalculator.ReturnPeriod = Me.ReturnPeriod
 
+                        If m_servicePart.Initialized() = False Then
+                            m_servicePart.InitNew()
+                        End If
 
                         m_servicePart.ProviderCalculator.AutoCalcReverseCharge = False
                         m_servicePart.ReceiverCalculator.AutoCalcReverseCharge = False

@@ -111,7 +111,10 @@ Public Class frmProjectDialog
     ''' </summary>
     Private Function CreateNewReturn(ByRef ErrorString As String) As Boolean
         Dim Client As DataRowView = TryCast(cmbClient.SelectedItem, DataRowView)
-        Dim Prop As New clsReturnProperty
+        Dim RetObj As New clsReturn
+        RetObj.InitNew()
+        ' The settings' choices InitNew took, with the dialog's values on top.
+        Dim Prop As clsReturnProperty = RetObj.ReturnProperties.Copy
         Dim msg As String = ""
 
         If Client Is Nothing Then
@@ -143,8 +146,6 @@ Public Class frmProjectDialog
             Return False
         End If
 
-        Dim RetObj As New clsReturn
-        RetObj.InitNew()
         Prop.FileName = FileName
         RetObj.AcceptReturnProperties(Prop)
         RetObj.PartA.PremisesCode = Client.Item("PremisesCode").ToString

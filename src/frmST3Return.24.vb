@@ -361,8 +361,9 @@ Partial Public Class frmST3Return
         ' Only a right click shows the calculation popup, and only once a return is loaded.
         If e.Button <> Windows.Forms.MouseButtons.Right Then Return
         If ST3Return Is Nothing Then Return
-        ' Totals are recalculated first, so the popup shows figures for the current data.
+        ' Totals and the current service's payables are recalculated first, so the popup shows figures for the current data.
         ST3Return.CalculateTotalServicePayable()
+        If CurrentServicePart IsNot Nothing Then CurrentServicePart.UpdatePayablesValues()
         CalculationInfoPopup1.Show(btnGenrateXml, Point.Empty)
     End Sub
 

@@ -309,7 +309,7 @@ Partial Public Class frmST3Return
 
     Private Sub LateFeeControl_CloseButtonClicked(Sender As LateFeeControl, e As System.EventArgs)
         Try
-            If LateFeePopup.Visible Then LateFeePopup.Hide()
+            If LateFeePopup.Visible Then LateFeePopup.Close()
         Catch ex As Exception
             MessageBox.Show("LateFee popup close " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -379,6 +379,10 @@ Partial Public Class frmST3Return
                     End If
                 End Try
                 InterestPopup.Show(chkInterest, aRect.Location)
+                ' Mono's host takes the control's preferred size but leaves the control at its
+                ' designer's height inside, cutting off the links below; Windows Forms gives the
+                ' control the host's bounds.
+                InterestCalculatorControl1.Bounds = InterestPopuphost.Bounds
             Else
                 If InterestPopup.Visible Then InterestPopup.Hide()
             End If
@@ -389,7 +393,7 @@ Partial Public Class frmST3Return
 
     Private Sub InterestCalculatorControl_CloseButtonClicked(Sender As InterestCalculatorControl, e As System.EventArgs)
         Try
-            If InterestPopup.Visible Then InterestPopup.Hide()
+            If InterestPopup.Visible Then InterestPopup.Close()
         Catch ex As Exception
             MessageBox.Show("Interest popup close " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -461,7 +465,7 @@ Partial Public Class frmST3Return
 
     Private Sub PenaltyCalculatorControl_CloseButtonClicked(Sender As PenaltyCalculatorControl, e As System.EventArgs)
         Try
-            If PenaltyPopup.Visible Then PenaltyPopup.Hide()
+            If PenaltyPopup.Visible Then PenaltyPopup.Close()
         Catch ex As Exception
             MessageBox.Show("Penalty popup close " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

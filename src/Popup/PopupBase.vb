@@ -79,7 +79,12 @@ Namespace Popup
         Private Sub FitContent()
             If m_ContentHost Is Nothing Then Return
             Dim inner As Size = Me.Size - Me.Padding.Size
-            If inner.Width > 0 AndAlso inner.Height > 0 Then m_ContentHost.Size = inner
+            If inner.Width > 0 AndAlso inner.Height > 0 Then
+                m_ContentHost.Size = inner
+                ' Mono's host sizes the content but places it for its old size, off the top of a
+                ' larger drop-down; Windows Forms gives the content the host's bounds.
+                m_Content.Bounds = m_ContentHost.Bounds
+            End If
         End Sub
     End Class
 End Namespace

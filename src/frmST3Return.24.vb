@@ -289,7 +289,11 @@ Partial Public Class frmST3Return
     End Sub
 
     ' Mono's DataGridView adds and removes the rows of its bound list without RowsAdded and
-    ' RowsRemoved, which fit A2's grids on Windows.
+    ' RowsRemoved, which fit A1's and A2's grids on Windows; A1's list, shown first, also when bound.
+    Private Sub m_ServiceBindSrc_ListChanged(ByVal sender As Object, ByVal e As EventArgs) Handles m_ServiceBindSrc.ListChanged, dgvService.DataBindingComplete
+        ResizeDgvAsync(dgvService)
+    End Sub
+
     Private Sub m_ServiceExcemptionBindSrc_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles m_ServiceExcemptionBindSrc.ListChanged
         ResizeDgvAsync(dgvExcemptionNotifications)
     End Sub

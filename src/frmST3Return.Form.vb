@@ -365,9 +365,10 @@ Partial Public Class frmST3Return
     ''' grouped figure stays in edit, the current cell can't move, and a reset of the grid's list
     ''' (a service picked) throws. Where Mono's commit fails (its cells parse neither through
     ''' CellParsing nor a combo's ValueMember), the grid's own parsing, else the combo's pick, is
-    ''' written to the cell; a click on the grid ends the edit first, so the click still moves. The
-    ''' editing control of an edit Mono began before (the screen shown, its grid's rows not yet bound)
-    ''' and dropped with those rows is hidden: shown, it would lie over a row filled in later.
+    ''' written to the cell; a click on the grid ends the edit first, so the click still moves. An
+    ''' edit Mono began before (the screen shown) is dropped and its editing control hidden: kept, a
+    ''' reset of the grid's list (a service added to an opened return) throws, and a control dropped
+    ''' with its grid's rows would lie over a row filled in later.
     ''' </summary>
     Friend Shared Sub FollowBindings(ByVal Root As Control)
         For Each b As Binding In Root.DataBindings
@@ -383,6 +384,7 @@ Partial Public Class frmST3Return
         Next
         If TypeOf Root Is DataGridView Then
             Dim g = CType(Root, DataGridView)
+            If g.IsCurrentCellInEditMode AndAlso Not g.ContainsFocus Then g.CancelEdit()
             If g.EditingControl IsNot Nothing AndAlso Not g.IsCurrentCellInEditMode Then g.EditingControl.Hide()
             AddHandler g.CellBeginEdit, Sub(s, e) e.Cancel = e.Cancel OrElse (g.EditMode = DataGridViewEditMode.EditOnEnter AndAlso Not g.ContainsFocus)
             AddHandler g.Leave, Sub()

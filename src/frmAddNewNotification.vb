@@ -126,6 +126,14 @@ Public Class frmAddNewNotification
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Ends the edit of the row the grid leaves, as Windows Forms does: Mono's grid leaves it open,
+    ''' and the AddNew of the grid's new row then cancels it.
+    ''' </summary>
+    Private Sub dgvSerlalNos_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvSerlalNos.RowLeave
+        BindingContext(dgvSerlalNos.DataSource).EndCurrentEdit()
+    End Sub
+
     Public Function ValidateEntries() As Boolean
         Dim sbMsg As New Text.StringBuilder("")
         Try

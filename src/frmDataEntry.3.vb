@@ -202,6 +202,7 @@ EndNot:
             NotifyBindingSource = New BindingSource
             NotifyBindingSource.DataSource = ExcemptionBindSrc
             NotifyBindingSource.DataMember = "Exc_Notification_Service"
+            FollowFirstNotification(NotifyBindingSource)
 
             SerialBindingSource = New BindingSource
             SerialBindingSource.DataSource = NotifyBindingSource
@@ -243,6 +244,15 @@ EndNot:
             Return False
         End Try
     End Function
+
+    ''' <summary>
+    ''' Mono's CurrencyManager keeps no position when a service's empty list of notifications is replaced
+    ''' by one with rows, and the serial source chained to it then reads its current row and throws; the
+    ''' first notification is made current before, as Windows Forms does.
+    ''' </summary>
+    Private Shared Sub FollowFirstNotification(ByVal Notifications As BindingSource)
+        AddHandler Notifications.CurrencyManager.MetaDataChanged, Sub() If Notifications.Position = -1 AndAlso Notifications.Count > 0 Then Notifications.Position = 0
+    End Sub
 
     Private Sub btnExcNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcNew.Click
         AddNewExcNotification()
@@ -297,6 +307,7 @@ EndNot:
             AbtNotifyBindingSource = New BindingSource
             AbtNotifyBindingSource.DataSource = AbatementBindSrc
             AbtNotifyBindingSource.DataMember = "Abt_Notification_Service"
+            FollowFirstNotification(AbtNotifyBindingSource)
 
             AbtSerialBindingSource = New BindingSource
             AbtSerialBindingSource.DataSource = AbtNotifyBindingSource

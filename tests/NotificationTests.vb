@@ -56,18 +56,18 @@ Public Class NotificationTests
         Loop
     End Sub
 
-    ''' <summary>Answers the dialogs of a job (on this thread): fills and accepts frmAddNewNotification
+    ''' <summary>Answers the dialogs of a job (on this thread): fills (or types into) and accepts frmAddNewNotification
     ''' (cancels it if refused), picks Folder in a folder dialog, Yes to message boxes (text kept).</summary>
     Private Class Answerer
         Implements IDisposable
-        Public Messages As New List(Of String), Fill As Action(Of dortazaNotifications), Folder As String
+        Public Messages As New List(Of String), Fill As Action(Of dortazaNotifications), Folder As String, Typing As Action(Of Form)
         Private Seen As New HashSet(Of Form)
         Private WithEvents T As New Timer With {.Interval = 50, .Enabled = True}
         Private Sub Tick(s As Object, e As EventArgs) Handles T.Tick
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList().Where(Function(x) x.Visible AndAlso Not x.InvokeRequired)
                 If TypeOf f Is frmAddNewNotification Then
                     If Not Seen.Add(f) Then Click(f, "Cancel_Button_Click") : Continue For
-                    Fill(DirectCast(f, frmAddNewNotification).SourceRow)
+                    If Typing IsNot Nothing Then Typing(f) Else Fill(DirectCast(f, frmAddNewNotification).SourceRow)
                     f.BeginInvoke(New Action(Sub() Click(f, "OK_Button_Click")))
                 ElseIf f.GetType().Name = "MessageBoxForm" Then
                     Messages.Add(CStr(M(f, "msgbox_text")))
@@ -114,6 +114,49 @@ Public Class NotificationTests
                              Assert.Equal(1L, CLng(dlg.ReturnRow("Service_ID")))
                              Assert.Equal(70D, CDec(dlg.ReturnRow("AbatePercent")))
                          End Using
+                     End Sub)
+    End Sub
+
+    ''' <summary>Clicks a cell of a grid, as the mouse does.</summary>
+    Private Shared Sub ClickCell(g As DataGridView, Column As Integer, Row As Integer)
+        Dim box = g.GetCellDisplayRectangle(Column, Row, False), at As New MouseEventArgs(MouseButtons.Left, 1, box.X + 5, box.Y + 5, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(name, Any).Invoke(g, {at})
+        Next
+    End Sub
+
+    ''' <summary>Types Text into the cell being edited, then presses Tab.</summary>
+    Private Shared Sub TypeAndTab(g As DataGridView, Text As String)
+        g.EditingControl.Text = Text
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Any).Invoke(g, {Keys.Tab})
+    End Sub
+
+    ' Mono's grid left the edit of the row it leaves open, and its next new row cancelled it: serial rows typed one
+    ' after another into the editor are saved once each. A service whose notification list gains its first item
+    ' when picked no longer throws.
+    <Fact>
+    Public Sub SerialRowsTypedIntoTheEditorAreSavedOnceEachAndEveryServiceCanBePicked()
+        WithDatabase(Sub(dir)
+                         Using a As New Answerer, frm As New frmDataEntry
+                             Assert.True(frm.CreateAbatementDatabase() AndAlso frm.GenerteAbatementDataset())
+                             a.Typing = Sub(editor)
+                                            Dim n = DirectCast(M(editor, "dgvNot"), DataGridView), g = DirectCast(M(editor, "dgvSerlalNos"), DataGridView)
+                                            ClickCell(n, 0, 0)
+                                            TypeAndTab(n, "99/2099-ST")
+                                            ClickCell(g, 0, 0)
+                                            TypeAndTab(g, "7A")
+                                            TypeAndTab(g, "70")
+                                            g.EditingControl.Text = "7B"
+                                            ClickCell(g, 1, 1)
+                                            TypeAndTab(g, "65")
+                                        End Sub
+                             Assert.True(frm.AddNewAbtNotification())
+                             Dim services = DirectCast(M(frm, "cmbAbateService"), ComboBox)
+                             For i = 0 To services.Items.Count - 1
+                                 services.SelectedIndex = i
+                             Next
+                         End Using
+                         Assert.Equal({"7A=70", "7B=65"}, Serials(New clsST3Data().AbatementDataset, 1, "99/2099-ST"))
                      End Sub)
     End Sub
 

@@ -134,6 +134,15 @@ Public Class frmAddNewNotification
         BindingContext(dgvSerlalNos.DataSource).EndCurrentEdit()
     End Sub
 
+    ''' <summary>
+    ''' Drops the edit Mono's grid begins on the row next to a deleted one: it moves there while the deleted
+    ''' row is still shown but already gone from the table, so the edit holds the value of the row after
+    ''' (a blank, or 0 for the percent) and writes it over the row's own when the grid is left.
+    ''' </summary>
+    Private Sub dgvSerlalNos_RowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs) Handles dgvSerlalNos.RowsRemoved
+        If dgvSerlalNos.IsCurrentCellInEditMode Then dgvSerlalNos.CancelEdit()
+    End Sub
+
     Public Function ValidateEntries() As Boolean
         Dim sbMsg As New Text.StringBuilder("")
         Try

@@ -117,9 +117,9 @@ Public Class NotificationTests
                      End Sub)
     End Sub
 
-    ''' <summary>Clicks a cell of a grid, as the mouse does.</summary>
+    ''' <summary>Clicks a cell of a grid (Column -1: the row's header), as the mouse does.</summary>
     Private Shared Sub ClickCell(g As DataGridView, Column As Integer, Row As Integer)
-        Dim box = g.GetCellDisplayRectangle(Column, Row, False), at As New MouseEventArgs(MouseButtons.Left, 1, box.X + 5, box.Y + 5, 0)
+        Dim box = If(Column < 0, g.GetRowDisplayRectangle(Row, False), g.GetCellDisplayRectangle(Column, Row, False)), at As New MouseEventArgs(MouseButtons.Left, 1, box.X + 5, box.Y + 5, 0)
         For Each name In {"OnMouseDown", "OnMouseUp"}
             GetType(DataGridView).GetMethod(name, Any).Invoke(g, {at})
         Next
@@ -132,8 +132,9 @@ Public Class NotificationTests
     End Sub
 
     ' Mono's grid left the edit of the row it leaves open, and its next new row cancelled it: serial rows typed one
-    ' after another into the editor are saved once each. A service whose notification list gains its first item
-    ' when picked no longer throws.
+    ' after another into the editor are saved once each. A mistyped row deleted (its header, Delete) leaves the next
+    ' row's percent as typed: Mono began an edit there holding another row's value, written when the grid was left.
+    ' A service whose notification list gains its first item when picked no longer throws.
     <Fact>
     Public Sub SerialRowsTypedIntoTheEditorAreSavedOnceEachAndEveryServiceCanBePicked()
         WithDatabase(Sub(dir)
@@ -146,9 +147,15 @@ Public Class NotificationTests
                                             ClickCell(g, 0, 0)
                                             TypeAndTab(g, "7A")
                                             TypeAndTab(g, "70")
+                                            TypeAndTab(g, "7X")
+                                            TypeAndTab(g, "99")
+                                            ClickCell(g, 0, 2)
                                             g.EditingControl.Text = "7B"
-                                            ClickCell(g, 1, 1)
-                                            TypeAndTab(g, "65")
+                                            ClickCell(g, 1, 2)
+                                            g.EditingControl.Text = "65"
+                                            ClickCell(g, -1, 1)
+                                            GetType(DataGridView).GetMethod("OnKeyDown", Any).Invoke(g, {New KeyEventArgs(Keys.Delete)})
+                                            DirectCast(M(editor, "OK_Button"), Button).Select()  ' (as the mouse does before OK's click)
                                         End Sub
                              Assert.True(frm.AddNewAbtNotification())
                              Dim services = DirectCast(M(frm, "cmbAbateService"), ComboBox)

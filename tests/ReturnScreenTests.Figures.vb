@@ -19,10 +19,7 @@ Partial Public Class ReturnScreenTests
                 box.Text = typed.Split(" "c)(1)
                 Find(Of TextBox)(frm, "ntbB1_2_0").Focus()
             Next
-            Dim btn = Member(Of Button)(frm, "btnGenrateXml"), at As New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)
-            For Each name In {"OnMouseDown", "OnMouseUp"}
-                GetType(Button).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(btn, {at})
-            Next
+            Press(Member(Of Button)(frm, "btnGenrateXml"), MouseButtons.Right, 5, 5)
             Dim popup = Member(Of ToolStripDropDown)(frm, "CalculationInfoPopup1")
             Assert.True(popup.Visible)
             Dim info = CType(popup.GetType().GetProperty("CalculationInfo1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(popup), Control)
@@ -62,11 +59,7 @@ Partial Public Class ReturnScreenTests
                 Find(Of Button)(dlg, "OK_Button").PerformClick()
                 made = dlg.ReturnObject
             End Using
-            Using frm As New frmST3Return
-                GetType(frmST3Return).GetMethod("Init", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, Nothing)
-                frm.Show()
-                frm.ST3Return = made
-                Application.DoEvents()
+            Using frm = ShowScreen(made)
                 Dim tabs = Find(Of TabControl)(frm, "TabControl1")
                 tabs.SelectedTab = tabs.TabPages("TabPageDEF")
                 Dim box = Find(Of TextBox)(frm, "ntbD1_0")
@@ -90,13 +83,19 @@ Partial Public Class ReturnScreenTests
         Using frm = OpenScreen(r, False)
             Dim svc = AddService(frm, "Goods Transport")
             Assert.Equal(0.5, CDbl(svc.ProviderCalculator.AdvaloremList.Single.SBCessRate))
-            svc.A10_1 = clsServicePart.Yes
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageB1")
-            Dim grid = Member(Of DataGridView)(frm, "dgvAdvaloremRateB1")
-            Dim sbc = grid.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.DataPropertyName = "SBCessRate")
-            Assert.Equal("0.5", grid.Rows(0).Cells(sbc.Index).FormattedValue)
+            Assert.Equal("0.5", ShownB1SBCRate(frm, svc))
         End Using
     End Sub
+
+    ' The SBC rate B1's grid shows in the service's first ad valorem row (the service provided, B1 shown).
+    Private Shared Function ShownB1SBCRate(ByVal frm As frmST3Return, ByVal svc As clsServicePart) As Object
+        svc.A10_1 = clsServicePart.Yes
+        Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+        tabs.SelectedTab = tabs.TabPages("TabPageB1")
+        Dim grid = Member(Of DataGridView)(frm, "dgvAdvaloremRateB1")
+        Dim sbc = grid.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.DataPropertyName = "SBCessRate")
+        Assert.Same(svc.ProviderCalculator.AdvaloremList(0), grid.Rows(0).DataBoundItem)
+        Return grid.Rows(0).Cells(sbc.Index).FormattedValue
+    End Function
 
 End Class

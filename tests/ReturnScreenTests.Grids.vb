@@ -7,18 +7,20 @@ Partial Public Class ReturnScreenTests
     <Fact>
     Public Sub A9ShowsEveryServiceOpenedOrAdded()
         Dim r As clsReturn = Nothing
-        Dim shown = Function(frm As frmST3Return)
-                        Dim g = Member(Of DataGridView)(frm, "dgvService")
-                        Return g.Rows.Cast(Of DataGridViewRow).Take(g.DisplayedRowCount(False)).Select(Function(x) CStr(x.Cells("colServiceName").FormattedValue)).ToArray
-                    End Function
         Using frm = OpenScreen(r)
-            Assert.Equal({"Renting"}, shown(frm))
+            Assert.Equal({"Renting"}, ShownServices(frm))
         End Using
         Using frm = OpenScreen(r, False)
             Dim gta = AddService(frm, "Goods Transport"), tour = AddService(frm, "Tour Operator")
-            Assert.Equal({gta.ServiceName, tour.ServiceName}, shown(frm))
+            Assert.Equal({gta.ServiceName, tour.ServiceName}, ShownServices(frm))
         End Using
     End Sub
+
+    ' The service names in the rows A9 shows whole.
+    Private Shared Function ShownServices(ByVal frm As frmST3Return) As String()
+        Dim g = Member(Of DataGridView)(frm, "dgvService")
+        Return g.Rows.Cast(Of DataGridViewRow).Take(g.DisplayedRowCount(False)).Select(Function(x) CStr(x.Cells("colServiceName").FormattedValue)).ToArray
+    End Function
 
     ' After Action > Populate Part H no drop-down Mono began editing when the screen was shown lies
     ' over a row: each grid's second row shows the return's second challan and document.

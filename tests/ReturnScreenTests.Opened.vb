@@ -11,15 +11,8 @@ Partial Public Class ReturnScreenTests
             Dim svc = AddService(frm, "Goods Transport")
             Assert.Equal({"Renting", svc.ServiceName}, r.ServicePart.Select(Function(s) s.ServiceName).ToArray)
             Assert.Equal(0.5, CDbl(svc.ProviderCalculator.AdvaloremList.Single.SBCessRate))
-            Dim a9 = Member(Of DataGridView)(frm, "dgvService")
-            Assert.Equal({"Renting", svc.ServiceName}, a9.Rows.Cast(Of DataGridViewRow).Take(a9.DisplayedRowCount(False)).Select(Function(x) CStr(x.Cells("colServiceName").FormattedValue)).ToArray)
-            svc.A10_1 = clsServicePart.Yes
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageB1")
-            Dim grid = Member(Of DataGridView)(frm, "dgvAdvaloremRateB1")
-            Dim sbc = grid.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.DataPropertyName = "SBCessRate")
-            Assert.Same(svc.ProviderCalculator.AdvaloremList.Single, grid.Rows(0).DataBoundItem)
-            Assert.Equal("0.5", grid.Rows(0).Cells(sbc.Index).FormattedValue)
+            Assert.Equal({"Renting", svc.ServiceName}, ShownServices(frm))
+            Assert.Equal("0.5", ShownB1SBCRate(frm, svc))
         End Using
     End Sub
 

@@ -18,10 +18,7 @@ Partial Public Class ReturnScreenTests
     ' A click on a control: on a link label, pressed and let go over its middle.
     Private Shared Sub ClickOn(ByVal c As Control)
         If TypeOf c Is LinkLabel Then
-            Dim at As New MouseEventArgs(MouseButtons.Left, 1, c.Width \ 2, c.Height \ 2, 0)
-            For Each name In {"OnMouseDown", "OnMouseUp"}
-                GetType(LinkLabel).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {at})
-            Next
+            Press(c, MouseButtons.Left, c.Width \ 2, c.Height \ 2)
         Else
             GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
         End If
@@ -58,11 +55,7 @@ Partial Public Class ReturnScreenTests
     Public Sub CalculationInfoShowsItsCaptionCloseAndEveryLine()
         Dim r As clsReturn = Nothing
         Using frm = OpenScreen(r)
-            Dim btn = Find(Of Button)(frm, "btnGenrateXml")
-            Dim at As New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)
-            For Each name In {"OnMouseDown", "OnMouseUp"}
-                GetType(Button).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(btn, {at})
-            Next
+            Press(Find(Of Button)(frm, "btnGenrateXml"), MouseButtons.Right, 5, 5)
             Application.DoEvents()
             Dim popup = Member(Of Popup.CalculationInfoPopup)(frm, "CalculationInfoPopup1")
             Dim shown = AllControls(popup.Content).OfType(Of Label).ToList

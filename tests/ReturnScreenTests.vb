@@ -21,6 +21,11 @@ Public Class ReturnScreenTests
             r.ServicePart.Add(svc)
             svc.A10_1 = clsServicePart.Yes
         End If
+        Return ShowScreen(r)
+    End Function
+
+    ' A return shown in its screen, as the main window shows it.
+    Private Shared Function ShowScreen(ByVal r As clsReturn) As frmST3Return
         Dim frm As New frmST3Return
         GetType(frmST3Return).GetMethod("Init", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, Nothing)
         frm.Show()
@@ -83,6 +88,14 @@ Public Class ReturnScreenTests
                            If TypeOf member Is Button Then CType(member, Button).PerformClick() Else CType(member, ToolStripItem).PerformClick()
                        End Sub, OnModal)
     End Function
+
+    ' A mouse button pressed and let go over a point of a control.
+    Private Shared Sub Press(ByVal c As Control, ByVal Button As MouseButtons, ByVal X As Integer, ByVal Y As Integer)
+        Dim at As New MouseEventArgs(Button, 1, X, Y, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {at})
+        Next
+    End Sub
 
     <Fact>
     Public Sub AReturnOpensInItsScreen()
@@ -227,10 +240,7 @@ Public Class ReturnScreenTests
             cmb.SelectedIndex = cmb.FindStringExact("Apr-Jun")
             ' The amount's cell clicked, "14,000" typed, then a click outside the grid.
             Dim box = g.GetCellDisplayRectangle(g.Columns("colH1Amount").Index, 0, False)
-            Dim at As New MouseEventArgs(MouseButtons.Left, 1, box.X + 5, box.Y + 5, 0)
-            For Each name In {"OnMouseDown", "OnMouseUp"}
-                GetType(DataGridView).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {at})
-            Next
+            Press(g, MouseButtons.Left, box.X + 5, box.Y + 5)
             g.EditingControl.Text = "14,000"
             tabs.Focus()
             Dim h = r.PartH.HChallanList.Single

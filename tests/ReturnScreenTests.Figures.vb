@@ -11,8 +11,7 @@ Partial Public Class ReturnScreenTests
         Using frm = OpenScreen(r, False)
             Dim svc = AddService(frm, "Goods Transport")
             svc.A10_1 = clsServicePart.Yes
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageB1")
+            ShowPage(frm, "TabPageB1")
             For Each typed In {"ntbB1_1_0 120000", "ntbB1_1_1 80000"}
                 Dim box = Find(Of TextBox)(frm, typed.Split(" "c)(0))
                 box.Focus()
@@ -60,8 +59,7 @@ Partial Public Class ReturnScreenTests
                 made = dlg.ReturnObject
             End Using
             Using frm = ShowScreen(made)
-                Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-                tabs.SelectedTab = tabs.TabPages("TabPageDEF")
+                ShowPage(frm, "TabPageDEF")
                 Dim box = Find(Of TextBox)(frm, "ntbD1_0")
                 box.Focus()
                 box.Text = "5000"
@@ -90,8 +88,7 @@ Partial Public Class ReturnScreenTests
     ' The SBC rate B1's grid shows in the service's first ad valorem row (the service provided, B1 shown).
     Private Shared Function ShownB1SBCRate(ByVal frm As frmST3Return, ByVal svc As clsServicePart) As Object
         svc.A10_1 = clsServicePart.Yes
-        Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-        tabs.SelectedTab = tabs.TabPages("TabPageB1")
+        ShowPage(frm, "TabPageB1")
         Dim grid = Member(Of DataGridView)(frm, "dgvAdvaloremRateB1")
         Dim sbc = grid.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.DataPropertyName = "SBCessRate")
         Assert.Same(svc.ProviderCalculator.AdvaloremList(0), grid.Rows(0).DataBoundItem)

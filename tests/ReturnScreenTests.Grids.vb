@@ -31,8 +31,7 @@ Partial Public Class ReturnScreenTests
             r.PartD.D4_First = 300 : r.PartD.D4_Second = 400
             r.PartG.G1_First = 1000 : r.PartG.G1_Second = 2000
             Assert.Equal({"MessageBoxForm"}, Click(frm, "PopulatePartHToolStripMenuItem", AddressOf Accept))
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageH")
+            ShowPage(frm, "TabPageH")
             Application.DoEvents()
             For Each shown In {Tuple.Create("dgvHChallan", CObj(r.PartH.HChallanList(1))), Tuple.Create("dgvHDocument", CObj(r.PartH.HDocumentList(1)))}
                 Dim g = Member(Of DataGridView)(frm, shown.Item1)

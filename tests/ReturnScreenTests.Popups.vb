@@ -30,8 +30,7 @@ Partial Public Class ReturnScreenTests
     Public Sub TheInterestCalculatorsLinksCanBeSeenAndFillG8()
         Dim r As clsReturn = Nothing
         Using frm = OpenScreen(r)
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageG")
+            ShowPage(frm, "TabPageG")
             ClickOn(Find(Of CheckBox)(frm, "chkInterest"))
             Dim calc = Member(Of InterestCalculatorControl)(frm, "InterestCalculatorControl1")
             Dim links = {"llblCalculate", "llblFillIn", "LinkLabel1"}.Select(Function(n) CType(calc.Controls.Find(n, True).Single(), LinkLabel)).ToArray
@@ -76,8 +75,7 @@ Partial Public Class ReturnScreenTests
     Public Sub ACalculatorClosedByItsLabelUnticksItsBoxAndOneClickOpensItAgain()
         Dim r As clsReturn = Nothing
         Using frm = OpenScreen(r)
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageG")
+            ShowPage(frm, "TabPageG")
             For Each pair In {"chkInterest InterestCalculatorControl1", "chkPenalty PenaltyCalculatorControl1", "chkLateFee LateFeeControl1"}
                 Dim box = Find(Of CheckBox)(frm, pair.Split(" "c)(0)), calc = Member(Of Control)(frm, pair.Split(" "c)(1))
                 ClickOn(box)

@@ -97,6 +97,12 @@ Public Class ReturnScreenTests
         Next
     End Sub
 
+    ' Picks a part's page of the screen, as a click on its tab does.
+    Private Shared Sub ShowPage(ByVal frm As frmST3Return, ByVal Page As String)
+        Dim tabs = Find(Of TabControl)(frm, "TabControl1")
+        tabs.SelectedTab = tabs.TabPages(Page)
+    End Sub
+
     <Fact>
     Public Sub AReturnOpensInItsScreen()
         Dim r As clsReturn = Nothing
@@ -201,8 +207,7 @@ Public Class ReturnScreenTests
             r.AssesseeDatabaseRow = New clsAssesseeInfo("21", "SAMPLE ASSESSEE", "AAAPL1234CST001", "", "", "", "", "", "", "", "", "", "")
             ' A2's answers, set on the service.
             With r.ServicePart(0) : .A10_2 = clsServicePart.No : .A10_3 = clsServicePart.No : .A10_4 = clsServicePart.No : End With
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageK")
+            ShowPage(frm, "TabPageK")
             For Each box In {"txtName", "txtPlace"}
                 Find(Of TextBox)(frm, box).Focus()
                 Find(Of TextBox)(frm, box).Text = If(box = "txtName", "A. SIGNER", "MUMBAI")
@@ -275,8 +280,7 @@ Public Class ReturnScreenTests
     Public Sub ATotalTheReturnComputesShowsOnScreen()
         Dim r As clsReturn = Nothing
         Using frm = OpenScreen(r)
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageC")
+            ShowPage(frm, "TabPageC")
             For Each box In {"ntbC1_0", "ntbC1_1"}
                 Find(Of TextBox)(frm, box).Focus()
                 Find(Of TextBox)(frm, box).Text = If(box = "ntbC1_0", "1000", "2500")
@@ -304,8 +308,7 @@ Public Class ReturnScreenTests
     Public Sub TheInterestCalculatorsRowsCanBeSeen()
         Dim r As clsReturn = Nothing
         Using frm = OpenScreen(r)
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageG")
+            ShowPage(frm, "TabPageG")
             Find(Of CheckBox)(frm, "chkInterest").Checked = True
             Dim calc = Member(Of Object)(frm, "InterestCalculatorControl1")
             Dim grid = CType(calc.GetType().GetProperty("DataGridView1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(calc), DataGridView)
@@ -351,8 +354,7 @@ Public Class ReturnScreenTests
             Assert.Equal({2, 2, 2}, grids.Select(Function(g) g.Rows.Count))
             ' B1's added row picked on the screen, then deleted; the row left can be picked.
             svc.A10_1 = clsServicePart.Yes
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageB1")
+            ShowPage(frm, "TabPageB1")
             grids(0).Focus()
             grids(0).CurrentCell = grids(0).Rows(1).Cells(0)
             Assert.Equal({"MessageBoxForm"}, Click(frm, "tsbB1AdvDel1", AddressOf Accept))
@@ -374,8 +376,7 @@ Public Class ReturnScreenTests
             gta.A10_1 = clsServicePart.Yes
             Dim tour = AddService(frm, "Tour Operator")
             Find(Of ComboBox)(frm, "AServiceMouseWheelLessCombo").SelectedIndex = 0
-            Dim tabs = Find(Of TabControl)(frm, "TabControl1")
-            tabs.SelectedTab = tabs.TabPages("TabPageB1")
+            ShowPage(frm, "TabPageB1")
             Dim box = Find(Of TextBox)(frm, "ntbB1_1_0")
             Assert.Empty(Closing(Sub()
                                      box.Focus()

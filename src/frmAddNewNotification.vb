@@ -59,6 +59,7 @@ Public Class frmAddNewNotification
                 Dim newBinding As Binding = New Binding("DataSource", BindSrc, "SlNoTable")
                 .DataBindings.Add(newBinding)
             End With
+            AddHandler DirectCast(DirectCast(BindingContext(SourceRow.SlNoTable), CurrencyManager).List, DataView).ListChanged, AddressOf SlNoView_ListChanged
 
             Return True
 
@@ -127,20 +128,41 @@ Public Class frmAddNewNotification
     End Sub
 
     ''' <summary>
-    ''' Ends the edit of the row the grid leaves, as Windows Forms does: Mono's grid leaves it open,
-    ''' and the AddNew of the grid's new row then cancels it.
+    ''' Ends the edit of the row the grid leaves, as Windows Forms does: Mono's grid leaves it open (and raises this on
+    ''' each cell it leaves). A new row not yet committed is left alone, so a blank one is not saved.
     ''' </summary>
     Private Sub dgvSerlalNos_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvSerlalNos.RowLeave
-        BindingContext(dgvSerlalNos.DataSource).EndCurrentEdit()
+        Dim view = DirectCast(DirectCast(BindingContext(dgvSerlalNos.DataSource), CurrencyManager).List, DataView)
+        If e.RowIndex < view.Count AndAlso Not view(e.RowIndex).IsNew Then view(e.RowIndex).EndEdit()
     End Sub
 
     ''' <summary>
-    ''' Drops the edit Mono's grid begins on the row next to a deleted one: it moves there while the deleted
-    ''' row is still shown but already gone from the table, so the edit holds the value of the row after
-    ''' (a blank, or 0 for the percent) and writes it over the row's own when the grid is left.
+    ''' Commits a new serial row once its serial number is typed, so the row is saved once whatever the grid does next.
     ''' </summary>
-    Private Sub dgvSerlalNos_RowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs) Handles dgvSerlalNos.RowsRemoved
-        If dgvSerlalNos.IsCurrentCellInEditMode Then dgvSerlalNos.CancelEdit()
+    Private Sub dgvSerlalNos_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvSerlalNos.CellValueChanged
+        Dim view = DirectCast(DirectCast(BindingContext(dgvSerlalNos.DataSource), CurrencyManager).List, DataView)
+        If e.RowIndex < view.Count AndAlso view(e.RowIndex).IsNew AndAlso view(e.RowIndex)("SerialNo").ToString.Trim <> "" Then view(e.RowIndex).EndEdit()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps Mono's serial grid at one row per serial plus the empty row to type the next one in:
+    ''' - a row deleted by its header and Delete: Mono's grid moves to the next row while the deleted one is still shown
+    '''   but already gone from the table, and begins an edit there holding another row's value (a blank, or 0 for the
+    '''   percent) that it would write over the row's own when the grid is left; that edit is dropped.
+    ''' - a new row begun (AddNew): Mono's grid shows it as its last row, and its own handling of that row cancels or
+    '''   doubles it when it is left; an empty row is added after it, as Windows Forms shows.
+    ''' - a new row committed: Mono's grid adds a second row for it (the ItemAdded of the commit), which is removed.
+    ''' </summary>
+    Private Sub SlNoView_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        Dim view = DirectCast(sender, DataView)
+        If e.ListChangedType = ListChangedType.ItemDeleted AndAlso dgvSerlalNos.IsCurrentCellInEditMode Then
+            dgvSerlalNos.CancelEdit()
+        ElseIf e.ListChangedType = ListChangedType.ItemAdded AndAlso view(e.NewIndex).IsNew Then
+            GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgvSerlalNos, New Object() {False, False})
+        ElseIf e.ListChangedType = ListChangedType.ItemAdded AndAlso dgvSerlalNos.RowCount > view.Count + 1 Then
+            dgvSerlalNos.Rows.RemoveAt(dgvSerlalNos.RowCount - 2)
+        End If
     End Sub
 
     Public Function ValidateEntries() As Boolean

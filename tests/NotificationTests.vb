@@ -131,9 +131,10 @@ Public Class NotificationTests
         GetType(DataGridView).GetMethod("ProcessDialogKey", Any).Invoke(g, {Keys.Tab})
     End Sub
 
-    ' Mono's grid left the edit of the row it leaves open, and its next new row cancelled it: serial rows typed one
-    ' after another into the editor are saved once each. A mistyped row deleted (its header, Delete) leaves the next
-    ' row's percent as typed: Mono began an edit there holding another row's value, written when the grid was left.
+    ' Mono's grid left the edit of the row it leaves open, and its next new row cancelled it; from the fourth row on it
+    ' showed rows with no serial behind them: serial rows typed one after another into the editor are saved once each.
+    ' A mistyped row deleted (its header, Delete) leaves the next row's percent as typed: Mono began an edit there
+    ' holding another row's value, written when the grid was left.
     ' A service whose notification list gains its first item when picked no longer throws.
     <Fact>
     Public Sub SerialRowsTypedIntoTheEditorAreSavedOnceEachAndEveryServiceCanBePicked()
@@ -152,7 +153,9 @@ Public Class NotificationTests
                                             ClickCell(g, 0, 2)
                                             g.EditingControl.Text = "7B"
                                             ClickCell(g, 1, 2)
-                                            g.EditingControl.Text = "65"
+                                            For Each key In {"65", "7C", "60", "7D", "55", "7E", "50"}
+                                                TypeAndTab(g, key)
+                                            Next
                                             ClickCell(g, -1, 1)
                                             GetType(DataGridView).GetMethod("OnKeyDown", Any).Invoke(g, {New KeyEventArgs(Keys.Delete)})
                                             DirectCast(M(editor, "OK_Button"), Button).Select()  ' (as the mouse does before OK's click)
@@ -163,7 +166,7 @@ Public Class NotificationTests
                                  services.SelectedIndex = i
                              Next
                          End Using
-                         Assert.Equal({"7A=70", "7B=65"}, Serials(New clsST3Data().AbatementDataset, 1, "99/2099-ST"))
+                         Assert.Equal({"7A=70", "7B=65", "7C=60", "7D=55", "7E=50"}, Serials(New clsST3Data().AbatementDataset, 1, "99/2099-ST"))
                      End Sub)
     End Sub
 

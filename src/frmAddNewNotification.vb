@@ -59,6 +59,7 @@ Public Class frmAddNewNotification
                 Dim newBinding As Binding = New Binding("DataSource", BindSrc, "SlNoTable")
                 .DataBindings.Add(newBinding)
             End With
+            ' The table's CurrencyManager (the grid's) is made first, so the grid has its rows before this handler runs.
             AddHandler DirectCast(DirectCast(BindingContext(SourceRow.SlNoTable), CurrencyManager).List, DataView).ListChanged, AddressOf SlNoView_ListChanged
 
             Return True
@@ -132,7 +133,7 @@ Public Class frmAddNewNotification
     ''' each cell it leaves). A new row not yet committed is left alone, so a blank one is not saved.
     ''' </summary>
     Private Sub dgvSerlalNos_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvSerlalNos.RowLeave
-        Dim view = DirectCast(DirectCast(BindingContext(dgvSerlalNos.DataSource), CurrencyManager).List, DataView)
+        Dim view = SourceRow.SlNoTable.DefaultView
         If e.RowIndex < view.Count AndAlso Not view(e.RowIndex).IsNew Then view(e.RowIndex).EndEdit()
     End Sub
 
@@ -140,7 +141,7 @@ Public Class frmAddNewNotification
     ''' Commits a new serial row once its serial number is typed, so the row is saved once whatever the grid does next.
     ''' </summary>
     Private Sub dgvSerlalNos_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvSerlalNos.CellValueChanged
-        Dim view = DirectCast(DirectCast(BindingContext(dgvSerlalNos.DataSource), CurrencyManager).List, DataView)
+        Dim view = SourceRow.SlNoTable.DefaultView
         If e.RowIndex < view.Count AndAlso view(e.RowIndex).IsNew AndAlso view(e.RowIndex)("SerialNo").ToString.Trim <> "" Then view(e.RowIndex).EndEdit()
     End Sub
 

@@ -151,8 +151,10 @@ Public Class frmAddNewNotification
     '''   but already gone from the table, and begins an edit there holding another row's value (a blank, or 0 for the
     '''   percent) that it would write over the row's own when the grid is left; that edit is dropped.
     ''' - a new row begun (AddNew): Mono's grid shows it as its last row, and its own handling of that row cancels or
-    '''   doubles it when it is left; an empty row is added after it, as Windows Forms shows.
-    ''' - a new row committed: Mono's grid adds a second row for it (the ItemAdded of the commit), which is removed.
+    '''   doubles it when it is left; an empty row is added after it until the grid stops adding rows (UserAddedRow).
+    ''' - a new row committed: Mono's grid adds a second row for it (the ItemAdded of the commit), which is removed, and
+    '''   the grid adds rows again. A row committed with nothing typed in it (the grid was left by a click or key into
+    '''   another row) is deleted once that row is entered, as Windows Forms drops it.
     ''' </summary>
     Private Sub SlNoView_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
@@ -161,9 +163,27 @@ Public Class frmAddNewNotification
             dgvSerlalNos.CancelEdit()
         ElseIf e.ListChangedType = ListChangedType.ItemAdded AndAlso view(e.NewIndex).IsNew Then
             GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgvSerlalNos, New Object() {False, False})
-        ElseIf e.ListChangedType = ListChangedType.ItemAdded AndAlso dgvSerlalNos.RowCount > view.Count + 1 Then
-            dgvSerlalNos.Rows.RemoveAt(dgvSerlalNos.RowCount - 2)
+        ElseIf e.ListChangedType = ListChangedType.ItemAdded AndAlso Not dgvSerlalNos.AllowUserToAddRows Then
+            dgvSerlalNos.Rows.RemoveAt(dgvSerlalNos.RowCount - 1)
+            dgvSerlalNos.AllowUserToAddRows = True
+            If view(e.NewIndex)("SerialNo").ToString.Trim = "" AndAlso Val(view(e.NewIndex)(dgvSerlalNos.Columns(1).DataPropertyName).ToString) = 0 Then BlankRow = view(e.NewIndex).Row
         End If
+    End Sub
+
+    ''' <summary>A new serial row committed blank as the grid left it; deleted when the list has moved on (RowEnter).</summary>
+    Private BlankRow As DataRow
+
+    Private Sub dgvSerlalNos_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvSerlalNos.RowEnter
+        If BlankRow IsNot Nothing Then BlankRow.Delete() : BlankRow = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono, the grid adds no row while the new serial row it has begun is not committed: that row stays its last,
+    ''' so Tab from its last cell leaves the grid (Mono's grid threw entering a row after it), and Mono's new-row handling
+    ''' does not touch it.
+    ''' </summary>
+    Private Sub dgvSerlalNos_UserAddedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) Handles dgvSerlalNos.UserAddedRow
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then dgvSerlalNos.AllowUserToAddRows = False
     End Sub
 
     Public Function ValidateEntries() As Boolean

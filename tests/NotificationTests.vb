@@ -125,9 +125,9 @@ Public Class NotificationTests
         Next
     End Sub
 
-    ''' <summary>Types Text into the cell being edited, then presses Tab.</summary>
+    ''' <summary>Types Text (if any) into the cell being edited, then presses Tab.</summary>
     Private Shared Sub TypeAndTab(g As DataGridView, Text As String)
-        g.EditingControl.Text = Text
+        If Text IsNot Nothing Then g.EditingControl.Text = Text
         GetType(DataGridView).GetMethod("ProcessDialogKey", Any).Invoke(g, {Keys.Tab})
     End Sub
 
@@ -135,6 +135,8 @@ Public Class NotificationTests
     ' showed rows with no serial behind them: serial rows typed one after another into the editor are saved once each.
     ' A mistyped row deleted (its header, Delete) leaves the next row's percent as typed: Mono began an edit there
     ' holding another row's value, written when the grid was left.
+    ' The empty row the last Tab entered, left untouched, is not saved: Tab on through its cells (98/2098-ST) threw
+    ' inside Mono's grid and closed every window; a click back into the first row (97/2097-ST) committed it blank.
     ' A service whose notification list gains its first item when picked no longer throws.
     <Fact>
     Public Sub SerialRowsTypedIntoTheEditorAreSavedOnceEachAndEveryServiceCanBePicked()
@@ -161,12 +163,35 @@ Public Class NotificationTests
                                             DirectCast(M(editor, "OK_Button"), Button).Select()  ' (as the mouse does before OK's click)
                                         End Sub
                              Assert.True(frm.AddNewAbtNotification())
+                             For Each notification In {"98/2098-ST", "97/2097-ST"}
+                                 a.Typing = Sub(editor)
+                                                Dim n = DirectCast(M(editor, "dgvNot"), DataGridView), g = DirectCast(M(editor, "dgvSerlalNos"), DataGridView)
+                                                ClickCell(n, 0, 0)
+                                                TypeAndTab(n, notification)
+                                                ClickCell(g, 0, 0)
+                                                For Each key In {"7A", "70", "7B", "65"}
+                                                    TypeAndTab(g, key)
+                                                Next
+                                                If notification = "98/2098-ST" Then
+                                                    TypeAndTab(g, Nothing)
+                                                    TypeAndTab(g, Nothing)
+                                                Else
+                                                    ClickCell(g, 1, 0)
+                                                    g.EditingControl.Text = "75"
+                                                End If
+                                                DirectCast(M(editor, "OK_Button"), Button).Select()
+                                            End Sub
+                                 Assert.True(frm.AddNewAbtNotification())
+                             Next
                              Dim services = DirectCast(M(frm, "cmbAbateService"), ComboBox)
                              For i = 0 To services.Items.Count - 1
                                  services.SelectedIndex = i
                              Next
                          End Using
-                         Assert.Equal({"7A=70", "7B=65", "7C=60", "7D=55", "7E=50"}, Serials(New clsST3Data().AbatementDataset, 1, "99/2099-ST"))
+                         Dim saved = New clsST3Data().AbatementDataset
+                         Assert.Equal({"7A=70", "7B=65", "7C=60", "7D=55", "7E=50"}, Serials(saved, 1, "99/2099-ST"))
+                         Assert.Equal({"7A=70", "7B=65"}, Serials(saved, 1, "98/2098-ST"))
+                         Assert.Equal({"7A=75", "7B=65"}, Serials(saved, 1, "97/2097-ST"))
                      End Sub)
     End Sub
 

@@ -180,10 +180,13 @@ Public Class frmAddNewNotification
     ''' <summary>
     ''' Under Mono, the grid adds no row while the new serial row it has begun is not committed: that row stays its last,
     ''' so Tab from its last cell leaves the grid (Mono's grid threw entering a row after it), and Mono's new-row handling
-    ''' does not touch it.
+    ''' does not touch it. That handling's flag is cleared first: set (the row was begun by a click), it would end the
+    ''' edit begun in the row, and keep the grid from adding its empty row once the row is committed.
     ''' </summary>
     Private Sub dgvSerlalNos_UserAddedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) Handles dgvSerlalNos.UserAddedRow
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then dgvSerlalNos.AllowUserToAddRows = False
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(dgvSerlalNos, False)
+        dgvSerlalNos.AllowUserToAddRows = False
     End Sub
 
     Public Function ValidateEntries() As Boolean

@@ -67,7 +67,11 @@ Public Class NotificationTests
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList().Where(Function(x) x.Visible AndAlso Not x.InvokeRequired)
                 If TypeOf f Is frmAddNewNotification Then
                     If Not Seen.Add(f) Then Click(f, "Cancel_Button_Click") : Continue For
-                    If Typing IsNot Nothing Then Typing(f) Else Fill(DirectCast(f, frmAddNewNotification).SourceRow)
+                    Try
+                        If Typing IsNot Nothing Then Typing(f) Else Fill(DirectCast(f, frmAddNewNotification).SourceRow)
+                    Catch ex As Exception  ' (kept, so the editor is still answered: a timer whose tick throws ticks no more)
+                        Messages.Add(ex.ToString())
+                    End Try
                     f.BeginInvoke(New Action(Sub() Click(f, "OK_Button_Click")))
                 ElseIf f.GetType().Name = "MessageBoxForm" Then
                     Messages.Add(CStr(M(f, "msgbox_text")))
@@ -137,6 +141,7 @@ Public Class NotificationTests
     ' holding another row's value, written when the grid was left.
     ' The empty row the last Tab entered, left untouched, is not saved: Tab on through its cells (98/2098-ST) threw
     ' inside Mono's grid and closed every window; a click back into the first row (97/2097-ST) committed it blank.
+    ' The empty row clicked into then takes a third serial.
     ' A service whose notification list gains its first item when picked no longer throws.
     <Fact>
     Public Sub SerialRowsTypedIntoTheEditorAreSavedOnceEachAndEveryServiceCanBePicked()
@@ -178,6 +183,9 @@ Public Class NotificationTests
                                                 Else
                                                     ClickCell(g, 1, 0)
                                                     g.EditingControl.Text = "75"
+                                                    ClickCell(g, 0, 2)
+                                                    TypeAndTab(g, "7C")
+                                                    TypeAndTab(g, "60")
                                                 End If
                                                 DirectCast(M(editor, "OK_Button"), Button).Select()
                                             End Sub
@@ -191,7 +199,7 @@ Public Class NotificationTests
                          Dim saved = New clsST3Data().AbatementDataset
                          Assert.Equal({"7A=70", "7B=65", "7C=60", "7D=55", "7E=50"}, Serials(saved, 1, "99/2099-ST"))
                          Assert.Equal({"7A=70", "7B=65"}, Serials(saved, 1, "98/2098-ST"))
-                         Assert.Equal({"7A=75", "7B=65"}, Serials(saved, 1, "97/2097-ST"))
+                         Assert.Equal({"7A=75", "7B=65", "7C=60"}, Serials(saved, 1, "97/2097-ST"))
                      End Sub)
     End Sub
 

@@ -148,46 +148,40 @@ Public Class NotificationTests
         WithDatabase(Sub(dir)
                          Using a As New Answerer, frm As New frmDataEntry
                              Assert.True(frm.CreateAbatementDatabase() AndAlso frm.GenerteAbatementDataset())
-                             a.Typing = Sub(editor)
-                                            Dim n = DirectCast(M(editor, "dgvNot"), DataGridView), g = DirectCast(M(editor, "dgvSerlalNos"), DataGridView)
-                                            ClickCell(n, 0, 0)
-                                            TypeAndTab(n, "99/2099-ST")
-                                            ClickCell(g, 0, 0)
-                                            TypeAndTab(g, "7A")
-                                            TypeAndTab(g, "70")
-                                            TypeAndTab(g, "7X")
-                                            TypeAndTab(g, "99")
-                                            ClickCell(g, 0, 2)
-                                            g.EditingControl.Text = "7B"
-                                            ClickCell(g, 1, 2)
-                                            For Each key In {"65", "7C", "60", "7D", "55", "7E", "50"}
-                                                TypeAndTab(g, key)
-                                            Next
-                                            ClickCell(g, -1, 1)
-                                            GetType(DataGridView).GetMethod("OnKeyDown", Any).Invoke(g, {New KeyEventArgs(Keys.Delete)})
-                                            DirectCast(M(editor, "OK_Button"), Button).Select()  ' (as the mouse does before OK's click)
-                                        End Sub
-                             Assert.True(frm.AddNewAbtNotification())
-                             For Each notification In {"98/2098-ST", "97/2097-ST"}
+                             For Each notification In {"99/2099-ST", "98/2098-ST", "97/2097-ST"}
                                  a.Typing = Sub(editor)
                                                 Dim n = DirectCast(M(editor, "dgvNot"), DataGridView), g = DirectCast(M(editor, "dgvSerlalNos"), DataGridView)
                                                 ClickCell(n, 0, 0)
                                                 TypeAndTab(n, notification)
                                                 ClickCell(g, 0, 0)
-                                                For Each key In {"7A", "70", "7B", "65"}
-                                                    TypeAndTab(g, key)
-                                                Next
-                                                If notification = "98/2098-ST" Then
-                                                    TypeAndTab(g, Nothing)
-                                                    TypeAndTab(g, Nothing)
-                                                Else
-                                                    ClickCell(g, 1, 0)
-                                                    g.EditingControl.Text = "75"
-                                                    ClickCell(g, 0, 2)
-                                                    TypeAndTab(g, "7C")
-                                                    TypeAndTab(g, "60")
-                                                End If
-                                                DirectCast(M(editor, "OK_Button"), Button).Select()
+                                                Select Case notification
+                                                    Case "99/2099-ST"
+                                                        For Each key In {"7A", "70", "7X", "99"}
+                                                            TypeAndTab(g, key)
+                                                        Next
+                                                        ClickCell(g, 0, 2)
+                                                        g.EditingControl.Text = "7B"
+                                                        ClickCell(g, 1, 2)
+                                                        For Each key In {"65", "7C", "60", "7D", "55", "7E", "50"}
+                                                            TypeAndTab(g, key)
+                                                        Next
+                                                        ClickCell(g, -1, 1)
+                                                        GetType(DataGridView).GetMethod("OnKeyDown", Any).Invoke(g, {New KeyEventArgs(Keys.Delete)})
+                                                    Case "98/2098-ST"
+                                                        For Each key In {"7A", "70", "7B", "65", Nothing, Nothing}  ' (then Tab, Tab on through the empty row)
+                                                            TypeAndTab(g, key)
+                                                        Next
+                                                    Case Else
+                                                        For Each key In {"7A", "70", "7B", "65"}
+                                                            TypeAndTab(g, key)
+                                                        Next
+                                                        ClickCell(g, 1, 0)
+                                                        g.EditingControl.Text = "75"
+                                                        ClickCell(g, 0, 2)
+                                                        TypeAndTab(g, "7C")
+                                                        TypeAndTab(g, "60")
+                                                End Select
+                                                DirectCast(M(editor, "OK_Button"), Button).Select()  ' (as the mouse does before OK's click)
                                             End Sub
                                  Assert.True(frm.AddNewAbtNotification())
                              Next

@@ -9,7 +9,14 @@ runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.conso
 run="timeout 1800 mono $runner tests/bin/Debug/net48/EvsaTia.Tests.dll -noappdomain -xml tests/bin/results.xml"
 export MONO_IOMAP=all
 go() { if [ -z "${DISPLAY:-}" ]; then xvfb-run -a $run "$@"; else $run "$@"; fi; }
+rm -f tests/bin/results.xml
 rc=0; rerun=no; go || rc=$?
+if [ ! -f tests/bin/results.xml ]; then
+  # Mono's libgdiplus now and then crashes the whole runner (seen once: a Font freed by the finalizer
+  # thread, in GdipDeleteFont): with no results to read, all the tests are run once more.
+  echo "The test runner stopped without results (exit $rc): running all the tests once more"
+  rc=0; go || rc=$?
+fi
 failed=$(python3 -c "import xml.etree.ElementTree as E; print(' '.join(t.get('name') for t in E.parse('tests/bin/results.xml').iter('test') if t.get('result') == 'Fail'))")
 passed_first=$(python3 -c "import xml.etree.ElementTree as E; print(E.parse('tests/bin/results.xml').getroot().find('assembly').get('passed'))")
 if [ $rc != 0 ] && [ -n "$failed" ]; then

@@ -81,8 +81,8 @@ Partial Public Class ACES
     Public Shared Function Deserialize(ByVal FileName As String, Optional ByRef exMessage As String = "") As ACES
 
         Dim serializer As XmlSerializer = Nothing
-        ' This two-argument FileStream constructor with FileMode.Open needs an existing file and
-        ' asks for read and write access, so a read-only file fails to open.
+        ' The FileStream is opened with FileMode.Open, which needs an existing file, and asks only
+        ' for read access, so a read-only file can still be opened.
         Dim fStream As FileStream = Nothing
         Dim onj As ACES = Nothing
 
@@ -91,7 +91,7 @@ Partial Public Class ACES
             serializer = New XmlSerializer(GetType(ACES))
 
             ' A FileStream is needed to read the XML document.
-            fStream = New FileStream(FileName, FileMode.Open)
+            fStream = New FileStream(FileName, FileMode.Open, FileAccess.Read)
 
             ' Use the Deserialize method to restore the object's state.
             onj = CType(serializer.Deserialize(fStream), ACES)

@@ -21,7 +21,7 @@ Public Class CustomDataGridView
     ''' <summary>
     ''' Enter is handled like Tab so the cursor steps to the next cell instead of the row below.
     ''' </summary>
-    Protected Overridable Function ProcessDataGridViewKey(ByVal keyEventArgs As KeyEventArgs) As Boolean
+    Protected Overrides Function ProcessDataGridViewKey(ByVal keyEventArgs As KeyEventArgs) As Boolean
         'we need to avoid down enter an edit cell
         Dim key As Keys = (keyEventArgs.KeyCode And Keys.KeyCode)
 

@@ -104,7 +104,7 @@ Public Class ErrorDialog
         Dim r As System.Windows.Forms.DialogResult
 
         Try
-            Dim errDlg As New ErrorDialog
+            Using errDlg As New ErrorDialog
             errDlg.ErrorPart = ErrorRegion
             errDlg.ErrorMessage = ErrorMessage
             errDlg.ErrorsList = ErrorList
@@ -113,6 +113,7 @@ Public Class ErrorDialog
             ' returns None.
             errDlg.ErrorCount = CStr(ErrorList.Count)
             r = errDlg.ShowDialog()
+            End Using
         Catch ex As Exception
             MessageBox.Show("ErrorDialog " & ex.Message)
             r = DialogResult.None

@@ -405,7 +405,7 @@ Public Class InterestCalculatorControl
 
                 With tip
                     .Text = String.Format("Explanation of Interest Calculation.", Me.Text)
-                    .ShowHtml(infoText, Me.PointToScreen(Me.Location))
+                    .ShowHtml(infoText, Me.Parent.PointToScreen(Me.Location))
                     .Show(Me.Parent)
                     .Activate()
                     .CloseOnDeactivation = True

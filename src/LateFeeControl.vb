@@ -107,7 +107,7 @@ Public Class LateFeeControl
                     If e.Type = CalculatorNotifyEventArgs.NotifyType.OutputError Then
                         ErrorProvider1.SetError(ntxtLateFee, e.Message)
                         ntxtLateFee.ForeColor = Color.Red
-                        MessageBox.Show(e.Message, "Late fee", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
+                        MessageBox.Show(e.Message, "Late fee", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
             End Select
 

@@ -356,13 +356,13 @@ Public Class PenaltyCalculatorControl
             Dim grd As DataGridView = TryCast(sender, DataGridView)
             If (grd IsNot Nothing) Then
                 Dim xx As String = e.Value
-                ' Empty input becomes 0. Non-numeric input keeps only its digits, so "12a34"
-                ' becomes 1234 and "-5x" becomes 5, losing the sign. Fix then truncates toward
-                ' zero, so 99.9 becomes 99.
+                ' Empty input becomes 0. Non-numeric input keeps its first number, with its decimal
+                ' point and minus sign and without group commas, so "Rs. 1,500" becomes 1500 and "-5x"
+                ' becomes -5. Fix then truncates toward zero, so 99.9 becomes 99.
                 If String.IsNullOrEmpty(xx) Then
                     xx = "0"
                 ElseIf Not IsNumeric(xx.Trim) Then
-                    xx = Val(System.Text.RegularExpressions.Regex.Replace(xx, String.Format("[^0-9]"), ""))
+                    xx = Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(xx, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", ""))
                 End If
                 Dim i As Integer = e.ColumnIndex '  Your column index for desired column
                 If (i = 0) Then

@@ -71,15 +71,16 @@ Namespace SetFolderIcon
             If Not bGetIconFromDLL Then
                 Try
                     Dim sDestination As String
+                    Dim sSource As String = iconFilePath
                     ' The .ico is copied into the folder, hidden, and referenced by bare file
                     ' name, so desktop.ini points at a file inside the folder. Copy errors are
                     ' swallowed.
                     sDestination = System.IO.Path.Combine(FolderPath, System.IO.Path.GetFileName(iconFilePath))
                     If System.IO.File.Exists(sDestination) Then
                         iconFilePath = System.IO.Path.GetFileName(sDestination)
-                        SetFileHidden(iconFilePath)
+                        SetFileHidden(sDestination)
                     End If
-                    System.IO.File.Copy(iconFilePath, sDestination, True)     'copies the icon file to the desired folder
+                    System.IO.File.Copy(sSource, sDestination, True)     'copies the icon file to the desired folder
                     iconFilePath = System.IO.Path.GetFileName(sDestination)                'updates the iconFilePath path, since it is now changed
                     SetFileHidden(sDestination)
                 Catch ex As Exception
@@ -105,7 +106,7 @@ Namespace SetFolderIcon
         Private Function CreateDesktopIniFile(ByVal iconFilePath As String, ByVal getIconFromDLL As Boolean, ByVal iconIndex As Integer, ByVal infoTip As String, Optional ByVal sNoSharing As String = "0", Optional ByVal sConfirmFileOp As String = "1") As Boolean
             'checking to make sure valid file names were given as arguments
             If Not IO.Directory.Exists(FolderPath) Then Return False
-            If Not IO.File.Exists(iconFilePath) Then Return False
+            If Not IO.File.Exists(If(getIconFromDLL, iconFilePath, IO.Path.Combine(FolderPath, iconFilePath))) Then Return False
             'Resetting the icon index if it isn't neccessary to extract en icon
             If Not getIconFromDLL Then iconIndex = 0
 

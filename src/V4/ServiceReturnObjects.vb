@@ -87,10 +87,10 @@ Namespace V4
 
             Try
                 ser = New System.Xml.Serialization.XmlSerializer(GetType(ACES))
-                ' A FileStream opened with only a FileMode asks for read and write access, so a
-                ' read-only file fails here. It is reported like any other read error.
+                ' The FileStream asks for read access only and lets other readers share the
+                ' file, so a read-only file or one already open for reading can still be loaded.
                 ' FileMode.Open throws when the file does not exist instead of creating it.
-                reader = New System.IO.FileStream(FileName, System.IO.FileMode.Open)
+                reader = New System.IO.FileStream(FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
                 ' ser.Deserialize returns Object. Assigning it straight to p relies on an implicit
                 ' narrowing conversion, which compiles only with Option Strict Off.
                 p = ser.Deserialize(reader)

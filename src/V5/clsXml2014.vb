@@ -191,7 +191,7 @@ Namespace V5
         Try
             mySerializer = New System.Xml.Serialization.XmlSerializer(GetType(ACES))
             ' Open the file stream to read the serialized object from.
-            myFileStream = New System.IO.FileStream(FileName, System.IO.FileMode.Open)
+            myFileStream = New System.IO.FileStream(FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             myObject = CType(mySerializer.Deserialize(myFileStream), ACES)
             exMessage = "Success"
             return myObject

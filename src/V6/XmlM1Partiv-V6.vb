@@ -185,9 +185,9 @@ Public Class ACES
         Dim Result As ACES = Nothing
         Try
             Reader = New XmlSerializer(GetType(ACES))
-            ' FileMode.Open throws if the file does not exist. This overload also opens for read
-            ' and write, so a read-only or locked file fails here too and ends in Catch.
-            file = New FileStream(FileName, FileMode.Open)
+            ' FileMode.Open throws if the file does not exist. The file is opened for reading
+            ' only, so a read-only file loads; a locked file still fails here and ends in Catch.
+            file = New FileStream(FileName, FileMode.Open, FileAccess.Read)
             ' Throws InvalidOperationException when the root element is not ACES or the content
             ' does not match these classes; that is caught below as well.
             Result = CType(Reader.Deserialize(file), ACES)

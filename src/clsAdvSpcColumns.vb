@@ -173,5 +173,6 @@ Public Class clsAdvSpcColumns
     ''' <summary>
     ''' Raised only by the setters, and only after the new value has been stored.
     ''' </summary>
+    <NonSerialized()> _
     Public Event PropertyChanged(ByVal sender As Object, ByVal e As System.ComponentModel.PropertyChangedEventArgs) Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
 End Class

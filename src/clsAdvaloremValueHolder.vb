@@ -596,13 +596,14 @@ Public Class clsAdvaloremValueHolder
                     sb.Append(s)
                 Next
             End If
-            ' The first total adds the six STPayble values, and the other two add the six stored
-            ' Ed cess and SHEC rate fields. N4 uses the current culture with four decimals, so
-            ' 1234.5 shows as 1,234.5000 under an en-US culture.
+            ' The first total adds the STPayble values of the periods whose flag is True, and the
+            ' other two add the stored Ed cess and SHEC rate fields of those periods. N4 uses the
+            ' current culture with four decimals, so 1234.5 shows as 1,234.5000 under an en-US
+            ' culture.
             sb.AppendFormat("<tr><td><b>Advalorem</b></td><td><b><div><span class='sum'>{0}</span></div></b></td><td><b><div><span class='sum'>{1}</span></div></b></td><td><b><div><span class='sum'>{2}</span></div></b></td></tr></table>",
-                             ((Me.STPaybleFirst + Me.STPaybleSecond + Me.STPaybleThird + Me.STPaybleFourth + Me.STPaybleFifth + Me.STPaybleSixth).ToString("N4")),
-                             ((Me.EdCessRateFirst + Me.EdCessRateSecond + Me.EdCessRateThird + Me.EdCessRateFourth + Me.EdCessRateFifth + Me.EdCessRateSixth).ToString("N4")),
-                              ((Me.SHECRateFirst + Me.SHECRateSecond + Me.SHECRateThird + Me.SHECRateFourth + Me.SHECRateFifth + Me.SHECRateSixth).ToString("N4")))
+                             ((If(C_1, Me.STPaybleFirst, 0.0) + If(C_2, Me.STPaybleSecond, 0.0) + If(C_3, Me.STPaybleThird, 0.0) + If(C_4, Me.STPaybleFourth, 0.0) + If(C_5, Me.STPaybleFifth, 0.0) + If(C_6, Me.STPaybleSixth, 0.0)).ToString("N4")),
+                             ((If(C_1, Me.EdCessRateFirst, 0.0) + If(C_2, Me.EdCessRateSecond, 0.0) + If(C_3, Me.EdCessRateThird, 0.0) + If(C_4, Me.EdCessRateFourth, 0.0) + If(C_5, Me.EdCessRateFifth, 0.0) + If(C_6, Me.EdCessRateSixth, 0.0)).ToString("N4")),
+                              ((If(C_1, Me.SHECRateFirst, 0.0) + If(C_2, Me.SHECRateSecond, 0.0) + If(C_3, Me.SHECRateThird, 0.0) + If(C_4, Me.SHECRateFourth, 0.0) + If(C_5, Me.SHECRateFifth, 0.0) + If(C_6, Me.SHECRateSixth, 0.0)).ToString("N4")))
         Catch ex As Exception
             ' Any exception is swallowed, and a message box appears only when a debugger is
             ' attached. The caller gets whatever markup was built before the failure, which may

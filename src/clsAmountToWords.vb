@@ -109,8 +109,8 @@ Public NotInheritable Class clsAmountToWords
 
     Public Shared Function GetNumberWords(ByVal number As Decimal) As String
 
-        ' Above the limit, the text Overflow is returned instead of an exception being thrown.
-        If number > MAX_DECIMAL_VALUE Then
+        ' Outside the limits, the text Overflow is returned instead of an exception being thrown.
+        If number > MAX_DECIMAL_VALUE OrElse number <= Int32.MinValue Then
             Return "Overflow"
         Else
             Dim _StrNumDecValue As String()
@@ -121,6 +121,10 @@ Public NotInheritable Class clsAmountToWords
             _StrNumDecValue = (number.ToString().Split(
                             New String() {DecimalSeparator}, StringSplitOptions.None))
 
+            If number < 0 AndAlso CInt(_StrNumDecValue(0)) = 0 Then
+                resultbuilder.Append(NegativeString)
+                resultbuilder.Append(SpaceString)
+            End If
             resultbuilder.Append(GetNumberWords(CInt(_StrNumDecValue(0))))
 
             If _StrNumDecValue.Length > 1 Then
@@ -137,6 +141,10 @@ Public NotInheritable Class clsAmountToWords
                     DecimalValString = DecimalValString.Substring(0, 9)
                 End If
                 If DecimalValString.Length > 0 Then
+                    For z As Integer = 1 To DecimalValString.Length - DecimalValString.TrimStart("0"c).Length
+                        resultbuilder.Append(GetRootNumberWord(RootNumbers.zero))
+                        resultbuilder.Append(SpaceString)
+                    Next
                     resultbuilder.Append(GetDigitWords(CInt(DecimalValString)))
                 End If
 

@@ -239,13 +239,13 @@ Public Class clsCheckUpdatesSLM
 
 
                         Using reader As SqlDataReader = cmd.EndExecuteReader(asyncResult)
-                            ' @Code is BigInt but Code is Integer, so the value is narrowed on
-                            ' assignment.
-                            workParam.Code = cmd.Parameters("@Code").Value
-                            workParam.Mesg = cmd.Parameters("@Mesg").Value
-                            workParam.More = cmd.Parameters("@More").Value
-                            workParam.Xdt = cmd.Parameters("@Xdt").Value
                         End Using
+                        ' @Code is BigInt but Code is Integer, so the value is narrowed on
+                        ' assignment.
+                        workParam.Code = cmd.Parameters("@Code").Value
+                        workParam.Mesg = cmd.Parameters("@Mesg").Value
+                        workParam.More = cmd.Parameters("@More").Value
+                        workParam.Xdt = cmd.Parameters("@Xdt").Value
 
                         e.Result = workParam
 
@@ -347,7 +347,6 @@ Public Class clsCheckUpdatesSLM
             Try
                 UpdateResult = resultObj
                 Me.bgChkUpdateProgressBarCtrl.Visible = False
-                RaiseEvent CheckingCompleted(Me, 0)
             Catch ex As Exception
             End Try
 

@@ -153,7 +153,7 @@ Public Class clsCompareAbatementRows
                         ' large file is parsed twice.
                         ds.ReadXml(m_XMLFileName)
                     Catch ex As Exception
-                        eMsg.AppendFormat("Invalid XMLFile, reading failed. {0}", ex.Message)
+                        eMsg.AppendLine(String.Format("Invalid XMLFile, reading failed. {0}", ex.Message))
                     Finally
                         ds = Nothing
                     End Try
@@ -169,7 +169,7 @@ Public Class clsCompareAbatementRows
                     ConnectionObject = New SqlCeConnection(m_SqlCeConnectionString)
                     ConnectionObject.Open()
                 Catch ex As Exception
-                    eMsg.AppendFormat("Invalid ConnectionString, opening failed. {0}", ex.Message)
+                    eMsg.AppendLine(String.Format("Invalid ConnectionString, opening failed. {0}", ex.Message))
                 Finally
                     ' Errors while closing are swallowed so that cleanup cannot replace the
                     ' opening error already recorded.
@@ -213,6 +213,9 @@ Public Class clsCompareAbatementRows
             ' the caller.
             Using cmd As SqlCeCommand = Ocmd
                 If cmd.Connection.State = ConnectionState.Closed Then cmd.Connection.Open()
+                ds = New DataSet()
+                Dim selDa As New SqlCeDataAdapter(cmd)
+                selDa.Fill(ds)
 
 
                 '---Write all data to xml file start----
@@ -221,12 +224,12 @@ Public Class clsCompareAbatementRows
                 Dim da As New SqlCeDataAdapter()
                 da.SelectCommand = cmd
                 Using da
-                    ds = New DataSet()
+                    Dim dsTables As New DataSet()
                     Dim Cntr As String = ""
-                    da.Fill(ds)
+                    da.Fill(dsTables)
 
                     Dim dsdata As New DataSet
-                    For Each drow In ds.Tables(0).Rows
+                    For Each drow In dsTables.Tables(0).Rows
                         Using dAdp As New SqlCeDataAdapter With {.SelectCommand = New SqlCeCommand(String.Format("SELECT * FROM {0};", drow("TABLE_NAME")), Con)}
                             dAdp.Fill(dsdata, drow("TABLE_NAME"))
                             Cntr &= dAdp.SelectCommand.CommandText & vbCrLf
@@ -292,11 +295,16 @@ Public Class clsCompareAbatementRows
                     .Item("Notification") = row("V2")
                     .Item("SerialNo") = row("V3")
                 End With
+                Dim matched As Boolean = False
+                serialNoRow = Nothing
+                notificRow = Nothing
+                serviceRow = Nothing
                 For Each drow As DataRow In DbDataset.Tables(0).Rows
-                    Message = String.Format("Comparing...[ {0} | {1} ]{2}{3}/{4} {5}", row("V1"), drow("Service"), Environment.NewLine, ProcessedCount, ProcessingCount, FormatPercent(sngProcessed))
+                    Message = String.Format("Comparing...[ {0} | {1} ]{2}{3}/{4} {5}", row("V1"), drow("Service"), Environment.NewLine, ProcessedCount, ProcessingCount, FormatPercent(sngProcessed / 100))
                     ' Matching ignores case and leading or trailing spaces. A full match stops the
                     ' scan of database rows for this XML row.
                     If Trim(LCase(drow("Service"))) = Trim(LCase(row("V1"))) AndAlso Trim(LCase(drow("Notification"))) = Trim(LCase(row("V2"))) AndAlso Trim(LCase(drow("SerialNo"))) = Trim(LCase(row("V3"))) Then
+                        matched = True
                         Exit For
                     End If
                     ' The order of these tests matters. The service-and-notification test is
@@ -316,7 +324,6 @@ Public Class clsCompareAbatementRows
                                 End If
                             Next
                         End With
-                        newSerialNoRowsTable.Rows.Add(serialNoRow)
                     Else
                         If Trim(LCase(drow("Service"))) = Trim(LCase(row("V1"))) Then
                             notificRow = newNotificRowsTable.NewRow
@@ -334,7 +341,6 @@ Public Class clsCompareAbatementRows
                                     End If
                                 Next
                             End With
-                            newNotificRowsTable.Rows.Add(notificRow)
                         Else
                             serviceRow = newServiceRowsTable.NewRow
                             With serviceRow
@@ -352,10 +358,19 @@ Public Class clsCompareAbatementRows
                                     End If
                                 Next
                             End With
-                            newServiceRowsTable.Rows.Add(serviceRow)
                         End If
                     End If
                 Next
+                If Not matched Then
+                    If serialNoRow IsNot Nothing Then
+                        newSerialNoRowsTable.Rows.Add(serialNoRow)
+                    ElseIf notificRow IsNot Nothing Then
+                        newNotificRowsTable.Rows.Add(notificRow)
+                    ElseIf serviceRow IsNot Nothing Then
+                        newServiceRowsTable.Rows.Add(serviceRow)
+                    End If
+                End If
+                newXmlTable.Rows.Add(newXmlRow)
 
                 ProcessedCount += 1
                 ' Rounds down. Example: 3 of 8 rows gives 3*100/8 = 37.5, which becomes 37. 100 is
@@ -365,12 +380,24 @@ Public Class clsCompareAbatementRows
             Next
             ' Ensures the final value is 100 even when there were no rows.
             Percent = 100
+            m_AllRowsTable = newXmlTable
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("AllRowsTable"))
+            m_NewServiceRowsTable = newServiceRowsTable
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("NewServiceRowsTable"))
+            m_NewNotificRowsTable = newNotificRowsTable
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("NewNotificRowsTable"))
+            m_NewSerialNoRowsTable = newSerialNoRowsTable
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("NewSerialNoRowsTable"))
 
             Return True
         Catch ex As Exception
             If Debugger.IsAttached Then MessageBox.Show(("Src: " & Environment.NewLine & ex.Message), "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return False
         Finally
+            If _ConnectionObject IsNot Nothing Then
+                _ConnectionObject.Dispose()
+                _ConnectionObject = Nothing
+            End If
             ISWorking = False
             ' This runs on success and on failure, and only after ISWorking is cleared, so
             ' handlers may set properties again.

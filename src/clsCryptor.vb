@@ -240,11 +240,15 @@ Public Class clsCryptor
 
         Catch exError As Exception When Err.Number = 53
 
+            'Inform the user that the file could not be found.
+            MsgBox("Please check to make sure the path and filename are correct " _
+                & "and that the file exists.", MsgBoxStyle.Exclamation, "Invalid Path or Filename")
+
         Catch exError As Exception
 
             'Make sure the streams are closed.
-            fsInput.Close()
-            fsOutput.Close()
+            If fsInput IsNot Nothing Then fsInput.Close()
+            If fsOutput IsNot Nothing Then fsOutput.Close()
 
             'Delete the output file (encrypted file) when there is an error.
             If Direction = CryptoAction.ActionDecrypt Then

@@ -37,7 +37,7 @@ Public Class clsEntryValidator
     Public Shared Function IsNumerical(ByRef Value As String, Optional ByVal EntryName As String = "", Optional ByRef Message As String = "") As Boolean
 
         If Not IsNumeric(Value) Then
-            Message = String.Format("Invalid entry, Numeric input is required.", IIf(EntryName = "", "Value", EntryName.Trim))
+            Message = String.Format("Invalid entry, Numeric input is required for {0}.", IIf(EntryName = "", "Value", EntryName.Trim))
             Return True
         Else
             Message = String.Empty

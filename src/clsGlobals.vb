@@ -308,6 +308,7 @@ Public Class clsGlobals
             Dim bFileFullPath As String = ""
             If Not System.IO.Directory.Exists(bFolder) Then
                 strb.AppendLine("Backup Directory '" & bFolder & "' is not exists !")
+                If showMessage Then System.Windows.Forms.MessageBox.Show(strb.ToString())
                 Return False
             End If
             bFileFullPath = System.IO.Path.Combine(clsGlobals.MySettings.XmlSettings.BackupLocation, DORTAZA_CLIENT_BACKUPFILENAME)
@@ -315,6 +316,7 @@ Public Class clsGlobals
 
         Catch ex As Exception
             strb.AppendLine(ex.Message)
+            If showMessage Then System.Windows.Forms.MessageBox.Show(strb.ToString())
             Return False
         End Try
 

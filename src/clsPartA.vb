@@ -7,6 +7,7 @@ Imports System.ComponentModel
 Public Class clsPartA
   Implements ComponentModel.INotifyPropertyChanged
 
+  <NonSerialized()> _
   Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
 
   Public Const OriginalReturn As String = "Original Return"

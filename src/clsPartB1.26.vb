@@ -132,9 +132,9 @@ Partial Public Class clsPartB1
                         End If
                     Case "2015-2016"
                         If Me.ReturnPeriod = enmST_Return_Period.April_September Then
-                            If ithAdvalorem.KrishiKalyanRate <> 0 Then
+                            If ithAdvalorem.SBCessRate <> 0 Then
                                 lvValidateList.Add(New clsValidateInfo(Me, "B1.15 Advalorem Row",
-                                                               String.Format("Krishi Kalyan Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, Me.ServiceName, Me.FinancialYear), ValidationResultType.Error))
+                                                               String.Format("Swachh Bharat Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, Me.ServiceName, Me.FinancialYear), ValidationResultType.Error))
                             End If
                         End If
 
@@ -281,9 +281,9 @@ Partial Public Class clsPartB1
                         End If
                     Case "2015-2016"
                         If ReturnPeriod = enmST_Return_Period.April_September Then
-                            If ithSpecific.SpcKrishiKalyanCessRate <> 0 Then
+                            If ithSpecific.SpcSBCessRate <> 0 Then
                                 lvValidateList.Add(New clsValidateInfo(Me, "B1.16 Specific Rate Row",
-                                                       String.Format("Krishi Kalyan Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, ServiceName, FinancialYear), ValidationResultType.Error))
+                                                       String.Format("Swachh Bharat Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, ServiceName, FinancialYear), ValidationResultType.Error))
                             End If
                         End If
 

@@ -5,12 +5,11 @@ Partial Public Class clsPartB1
     ''' <summary>
     ''' Builds the rows for the gross taxable amount from the B1_7 fields. In the monthly branch the
     ''' result has seven rows (six periods plus a total), otherwise three. Errors are reported in a
-    ''' message box and not rethrown.
+    ''' message box and then rethrown.
     ''' </summary>
     Public Function V5_getGrossTaxableAmount() As V5.T_GENERAL_DATA_TWO()
 
-        ' The list is created outside the Try, so the Return below still has something to return
-        ' after a failure.
+        ' The list is created outside the Try, so the Return below can reach it.
         Dim lstItemsContainer As New List(Of V5.T_GENERAL_DATA_TWO)
 
         Try
@@ -163,12 +162,12 @@ Partial Public Class clsPartB1
             Else
                 MessageBox.Show("V5.getGrossTaxableAmount " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Throw
 
         End Try
 
-        ' Rows added before a failure stay in the list. A bad value yields a partial array or an
-        ' empty one, never an exception, and the caller cannot tell a partial array from a full
-        ' one.
+        ' A bad value is reported and rethrown in the Catch block, so only a full array is
+        ' returned here.
         Return lstItemsContainer.ToArray()
 
     End Function
@@ -314,6 +313,7 @@ Partial Public Class clsPartB1
             Else
                 MessageBox.Show("V5.getExportService " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Throw
 
         End Try
 
@@ -458,6 +458,7 @@ Partial Public Class clsPartB1
             Else
                 MessageBox.Show("V5.getExcemptService " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Throw
 
         End Try
 
@@ -467,7 +468,7 @@ Partial Public Class clsPartB1
 
     ''' <summary>
     ''' Same layout as V5_getExportService, fed by the B1_10 fields. The seven-row or three-row
-    ''' shape and the partial result on error match the other three methods.
+    ''' shape and the error handling match the other three methods.
     ''' </summary>
     Public Function V5_getPureAgentAmount() As V5.T_GENERAL_DATA_PAYABLE()
 
@@ -602,6 +603,7 @@ Partial Public Class clsPartB1
             Else
                 MessageBox.Show("V5.getPureAgentAmount " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Throw
 
         End Try
 

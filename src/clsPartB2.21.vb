@@ -95,9 +95,8 @@ Partial Public Class clsPartB2
                 .Duration = ST3V3.T_GENERAL_DATA_SPECDuration.JulJan
                 .DurationSpecified = True
                 .DescriptionSpecified = False
-                ' Trim throws when the specification is Nothing, which leaves an empty array after
-                ' the message.
-                .Value = B12_Specification.Trim
+                ' A specification of Nothing is written out as an empty value.
+                .Value = If(B12_Specification, "").Trim
             End With
             tList.Add(t)
 

@@ -722,6 +722,9 @@ Partial Public Class clsPartB2
                 m_B2_19_First = value
                 m_Changed = True
                 RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("B2_19_First"))
+                If IsBusyInCalculating = False Then
+                    ReCalculate()
+                End If
 
 
             End If

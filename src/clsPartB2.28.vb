@@ -104,12 +104,12 @@ Partial Public Class clsPartB2
                         If advRow.KrishiKalyanRate <> 0 Then
                             errQ.Add(New clsValidateInfo(Me, "B2.15 Advalorem Row", String.Format("Krishi Kalyan Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, Me.ServiceName, Me.FinancialYear), ValidationResultType.Error))
                         End If
-                    ' For 2015-2016 only the Krishi Kalyan rate is checked. A Swachh Bharat rate
-                    ' is accepted for any return period of that year.
+                    ' For 2015-2016 a Swachh Bharat rate is refused for April-September, and a
+                    ' Krishi Kalyan rate for any return period of that year.
                     Case "2015-2016"
                         If Me.ReturnPeriod = enmST_Return_Period.April_September Then
-                            If advRow.KrishiKalyanRate <> 0 Then
-                                errQ.Add(New clsValidateInfo(Me, "B2.15 Advalorem Row", String.Format("Krishi Kalyan Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, Me.ServiceName, Me.FinancialYear), ValidationResultType.Error))
+                            If advRow.SBCessRate <> 0 Then
+                                errQ.Add(New clsValidateInfo(Me, "B2.15 Advalorem Row", String.Format("Swachh Bharat Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, Me.ServiceName, Me.FinancialYear), ValidationResultType.Error))
                             End If
                         End If
                         If advRow.KrishiKalyanRate <> 0 Then
@@ -223,8 +223,8 @@ Partial Public Class clsPartB2
                         End If
                     Case "2015-2016"
                         If Me.ReturnPeriod = enmST_Return_Period.April_September Then
-                            If specif.SpcKrishiKalyanCessRate <> 0 Then
-                                errQ.Add(New clsValidateInfo(Me, "B2.16 Specific Rate Row", String.Format("Krishi Kalyan Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, Me.ServiceName, Me.FinancialYear), ValidationResultType.Error))
+                            If specif.SpcSBCessRate <> 0 Then
+                                errQ.Add(New clsValidateInfo(Me, "B2.16 Specific Rate Row", String.Format("Swachh Bharat Cess may not be applicable to Financial Year {2}.{0}Service : {1}", Environment.NewLine, Me.ServiceName, Me.FinancialYear), ValidationResultType.Error))
                             End If
                         End If
                         If specif.SpcKrishiKalyanCessRate <> 0 Then

@@ -315,6 +315,7 @@ Partial Class clsPartF
         Set(ByVal value As enReturnUnitPeriod)
             If Not (m_ReturnUnitPeriod = value) Then
                 m_ReturnUnitPeriod = value
+                RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("ReturnUnitPeriod"))
             End If
 
         End Set

@@ -9,8 +9,8 @@ Partial Public Class clsPartG
 #Region "Version 5"
     ''' <summary>
     ''' Builds the rows for the other amounts paid: six period rows plus a total for monthly filers,
-    ''' and two period rows plus a total otherwise. It never throws. On error it shows a message and
-    ''' returns whatever rows were added before the failure.
+    ''' and two period rows plus a total otherwise. On error it shows a message and then rethrows
+    ''' the exception, so no partial array is returned.
     ''' </summary>
     Public Function V5_getTotalOtherPaids() As V5.T_GENERAL_DATA_THREE()
         Dim objList As New List(Of V5.T_GENERAL_DATA_THREE)
@@ -133,21 +133,20 @@ Partial Public Class clsPartG
             Return objList.ToArray
         Catch ex As Exception
             ' Under a debugger the message includes the stack trace. Either way the exception is
-            ' swallowed and the caller gets the partial list. For example, if G12_Third fails in
-            ' the monthly layout, the array holds only the AprOct and MayNov rows.
+            ' rethrown after the message, so the caller never gets a partial list.
             If Diagnostics.Debugger.IsAttached Then
-                ' The chosen button is not read, so OK and Cancel both lead to the same return.
+                ' The chosen button is not read, so OK and Cancel both lead to the same rethrow.
                 MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", System.Environment.NewLine, "V5.getTotalOtherPaids ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Stop)
             Else
                 MessageBox.Show("V5.getTotalOtherPaids " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Throw
         End Try
-        ' Reached only after the Catch. It returns the rows added before the failure, possibly
-        ' none.
+        ' Not reached, since the Catch rethrows.
         Return objList.ToArray
     End Function
     ''' <summary>
-    ''' Same layout, row order and error handling as V5_getTotalOtherPaids, fed from the G13 fields.
+    ''' Same layout and row order as V5_getTotalOtherPaids, fed from the G13 fields.
     ''' A partial array comes back if any conversion fails.
     ''' </summary>
     Public Function V5_getSBCCashArrears() As V5.T_GENERAL_DATA_THREE()
@@ -272,7 +271,7 @@ Partial Public Class clsPartG
         Return objList.ToArray
     End Function
     ''' <summary>
-    ''' Same layout, row order and error handling as V5_getTotalOtherPaids, fed from the G14 fields.
+    ''' Same layout and row order as V5_getTotalOtherPaids, fed from the G14 fields.
     ''' A partial array comes back if any conversion fails.
     ''' </summary>
     Public Function V5_getSBCInterestPaid() As V5.T_GENERAL_DATA_THREE()
@@ -396,7 +395,7 @@ Partial Public Class clsPartG
         Return objList.ToArray
     End Function
     ''' <summary>
-    ''' Same layout, row order and error handling as V5_getTotalOtherPaids, fed from the G15 fields.
+    ''' Same layout and row order as V5_getTotalOtherPaids, fed from the G15 fields.
     ''' A partial array comes back if any conversion fails.
     ''' </summary>
     Public Function V5_getSBCPenaltyPaid() As V5.T_GENERAL_DATA_THREE()

@@ -153,9 +153,10 @@ Imports System.ComponentModel
         Set(ByVal value As BindingList(Of clsHChallans))
             ' Always raises PropertyChanged and marks the part changed, even when the same list is
             ' assigned again. Assigning to the WithEvents field moves the ListChanged handler to
-            ' the new list. Only validation reruns; HChallanTotal is not recomputed for the rows
-            ' of the new list.
+            ' the new list. HChallanTotal is recomputed for the rows of the new list and
+            ' validation reruns.
             m_HChallanList = value
+            HChallanReCalculate()
             RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("HChallanList"))
             If Not IsBusyInCalculating Then
                 Me.ReCalculate()
@@ -171,9 +172,9 @@ Imports System.ComponentModel
     ''' A new row has been added to the list, set Return_Period
     ''' </summary>
     Private Sub HChallanList_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles m_HChallanList.ListChanged
-        ' Totals are kept current only by this handler, because ReCalculate and Validate do not
-        ' recompute them. Reset, which Clear raises, and ItemMoved are not handled here, so they
-        ' leave HChallanTotal as it was.
+        ' Totals are kept current by this handler and the list setter, because ReCalculate and
+        ' Validate do not recompute them. Reset, which Clear raises, and ItemMoved are not
+        ' handled here, so they leave HChallanTotal as it was.
         Try
             Select Case e.ListChangedType
                 Case ListChangedType.ItemAdded
@@ -255,9 +256,10 @@ Imports System.ComponentModel
             Return m_HDocumentList
         End Get
         Set(ByVal value As BindingList(Of clsHDocuments))
-            ' Same as the challan list: the handler follows the new list, validation reruns and
-            ' HDocumentTotal keeps its old value until the next list change.
+            ' As with the challan list, the handler follows the new list, HDocumentTotal is
+            ' recomputed for its rows and validation reruns.
             m_HDocumentList = value
+            HDocumentReCalculate()
             RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("HDocumentList"))
             If Not IsBusyInCalculating Then
                 Me.ReCalculate()
@@ -570,7 +572,7 @@ Imports System.ComponentModel
                 ' same number under another entry or period is not a duplicate. " 123" and "123"
                 ' under the same entry and period are.
                 If (objH2.PaymentEntry <> enmHDocumentsPayEntry.PleaseSelect) AndAlso (objH2.Period <> enmHChallanPeriods.PleaseSelect) Then
-                    Dim entryKey As String = Val(objH2.PaymentEntry) & Val(objH2.Period) & Trim(objH2.ChallanNo)
+                    Dim entryKey As String = Val(objH2.PaymentEntry) & "|" & Val(objH2.Period) & "|" & Trim(objH2.ChallanNo)
                     If aDocEntryChallanNoList.Contains(entryKey) Then
                         ' The message names the challan number but not the row that holds the
                         ' first copy.

@@ -187,11 +187,12 @@ Partial Public Class clsPartI12
             Else
                 MessageBox.Show("V6.V6_get_CENVAT " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Throw
         End Try
 
-        ' The object is returned even after an exception, so the caller gets a partly filled
-        ' CENVAT and never Nothing. Fields set before the failing step keep their values and later
-        ' ones stay unset. The return value alone cannot show that building failed.
+        ' The object is returned only when every step succeeded. After an exception the message
+        ' is shown and the exception is passed on to the caller, so a partly filled CENVAT is
+        ' never returned.
         Return retobj
     End Function
 End Class

@@ -575,6 +575,7 @@ Partial Public Class clsPartI12
             If Me.ExcemptedOrNonTaxableList Is Nothing Then
                 Me.ExcemptedOrNonTaxableList = New BindingList(Of String)
             End If
+            Me.ExcemptedOrNonTaxableList.Clear()
             With Me.ExcemptedOrNonTaxableList
                 ' The order of these entries is relied on: index 0 is PleaseSelect, 1 is Yes and 2
                 ' is No. The defaults below pick entries by index.
@@ -589,6 +590,7 @@ Partial Public Class clsPartI12
             If Me.ExcemptedExcisableGoodsList Is Nothing Then
                 Me.ExcemptedExcisableGoodsList = New BindingList(Of String)
             End If
+            Me.ExcemptedExcisableGoodsList.Clear()
             With Me.ExcemptedExcisableGoodsList
                 .Add(PleaseSelect)
                 .Add(Yes)
@@ -599,6 +601,7 @@ Partial Public Class clsPartI12
             If Me.MaintainingSepAccList Is Nothing Then
                 Me.MaintainingSepAccList = New BindingList(Of String)
             End If
+            Me.MaintainingSepAccList.Clear()
             With Me.MaintainingSepAccList
                 .Add(PleaseSelect)
                 .Add(Yes)
@@ -610,6 +613,7 @@ Partial Public Class clsPartI12
             If Me.PayingAmntEqualTo6PercList Is Nothing Then
                 Me.PayingAmntEqualTo6PercList = New BindingList(Of String)
             End If
+            Me.PayingAmntEqualTo6PercList.Clear()
             With Me.PayingAmntEqualTo6PercList
                 .Add(PleaseSelect)
                 .Add(Yes)
@@ -621,6 +625,7 @@ Partial Public Class clsPartI12
             If Me.PayingAmntEqualToCenvatList Is Nothing Then
                 Me.PayingAmntEqualToCenvatList = New BindingList(Of String)
             End If
+            Me.PayingAmntEqualToCenvatList.Clear()
             With Me.PayingAmntEqualToCenvatList
                 .Add(PleaseSelect)
                 .Add(Yes)
@@ -632,6 +637,7 @@ Partial Public Class clsPartI12
             If Me.CenvatMainainSepAccList Is Nothing Then
                 Me.CenvatMainainSepAccList = New BindingList(Of String)
             End If
+            Me.CenvatMainainSepAccList.Clear()
             With Me.CenvatMainainSepAccList
                 .Add(PleaseSelect)
                 .Add(Yes)

@@ -188,6 +188,8 @@ Public Class clsRecentFiles
             .FileNameWithoutPath = FileNameWithoutPath
             .Assessee = Assessee
             .EntryTime = EntryTime
+            .FileCreated = FileCreated
+            .FileModified = FileModified
 
         End With
 

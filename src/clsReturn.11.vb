@@ -61,8 +61,9 @@ Partial Public Class clsReturn
                 ' F0 drops the decimals in the shown amount. An entered 1250.60 appears as
                 ' Rs.1251.
                 msg = String.Format("Please enter Challan/SourceDocumentNumber for D3 in (H2) as you have entered the amount Rs.{0} in PartD.D3 First. ", PartD.D3_First.ToString("F0"))
-            ElseIf totH2amt <> PartD.D3_First Then
-                ' The comparison is exact on Double values, with no tolerance. Entries of 600.2
+            ElseIf CDec(totH2amt) <> CDec(PartD.D3_First) Then
+                ' The comparison is made on Decimal values converted from the Doubles, with no
+                ' further tolerance. Entries of 600.2
                 ' and 400.2 total 1000.4 against an entered 1000, which raises this message even
                 ' though F0 prints both sides as Rs.1000. Entries present while the entered amount
                 ' is 0 also land here: one challan of 500 gives "Rs.0 does not match with Rs.500".

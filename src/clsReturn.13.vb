@@ -30,9 +30,8 @@ Partial Public Class clsReturn
                 ' the next check.
                 totvalue = 0
                 For Each item As clsHDocuments In fdocumentList
-                    ' The sum is kept as a Double and compared exactly below. Totals built from
-                    ' fractional amounts must match the entered value to the last bit, or the
-                    ' check fails.
+                    ' The sum is kept as a Double. Below, both sides are rounded to whole paise
+                    ' before they are compared.
                     totvalue = totvalue + item.ChallanAmount
                 Next
                 sError = ""
@@ -42,7 +41,7 @@ Partial Public Class clsReturn
                 ' mismatch message, which shows both amounts rounded by F0.
                 If (fdocumentList Is Nothing OrElse fdocumentList.Count = 0) AndAlso PartF.F3_First >= 1 Then
                     sError = String.Format("Please enter Challan/SourceDocumentNumber for F3 in (H2) as you have entered the amount Rs.{0} in PartF.F3 First. ", PartF.F3_First.ToString("F0"))
-                ElseIf (totvalue <> PartF.F3_First) Then
+                ElseIf (Math.Round(totvalue, 2) <> Math.Round(PartF.F3_First, 2)) Then
                     ' Both amounts are shown with F0, which rounds to whole rupees. A mismatch of
                     ' 100.4 against 100 is reported as "Rs.100 does not match with Rs.100". An
                     ' amount of 0 with no documents gives 0 = 0, so no message is raised.

@@ -55,7 +55,7 @@ Partial Public Class clsReturn
             ' branch as not matching Rs.0.
             If (attList Is Nothing OrElse attList.Count = 0) AndAlso (PartG.G1_First >= 1) Then
                 emsg = String.Format("Please enter Challan/SourceDocumentNumber for G8 in (H2) as you have entered the amount Rs.{0} in PartG.G1 First. ", PartG.G1_First.ToString("F0"))
-            ElseIf (txAmt <> PartG.G1_First) Then
+            ElseIf (Math.Round(txAmt, 2) <> Math.Round(PartG.G1_First, 2)) Then
                 emsg = String.Format("The entered amount Rs.{0} in PartG.G1 First does not match with Rs.{1} ( total G1 entry amount of (H2) ). ", PartG.G1_First.ToString("F0"), txAmt.ToString("F0"))
             End If
             ' An empty emsg means this period reconciled. Only a non-empty text becomes a

@@ -267,10 +267,8 @@ Partial Public Class clsReturn
                     AllWarnings.AppendLine(ex.Message)
                 End Try
             Next
-            If Debugger.IsAttached Then
-                If AllWarnings.ToString.Trim.Length > 0 Then
-                    MessageBox.Show(AllWarnings.ToString, "Warnings", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                End If
+            If AllWarnings.ToString.Trim.Length > 0 Then
+                MessageBox.Show(AllWarnings.ToString, "Warnings", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
 
 
@@ -329,8 +327,14 @@ Partial Public Class clsReturn
             ' whether or not an exception occurs.
 
             Try
+                If (cryptStream IsNot Nothing) Then cryptStream.Close()
+            Catch exCry As Exception
+
+            End Try
+            Try
                 If (cryptStream IsNot Nothing) Then cryptStream = Nothing
                 If (fileStrm IsNot Nothing) Then
+                    fileStrm.Close()
                     fileStrm = Nothing
                 End If
             Catch exFin As Exception
@@ -365,11 +369,18 @@ Partial Public Class clsReturn
         Dim tdesProvider As TripleDESCryptoServiceProvider = New TripleDESCryptoServiceProvider
         decryptor = tdesProvider.CreateDecryptor(key, IV)
         fileStrm = New FileStream(FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+        Try
+            cryptStream = New CryptoStream(fileStrm, decryptor, CryptoStreamMode.Read)
 
-        cryptStream = New CryptoStream(fileStrm, decryptor, CryptoStreamMode.Read)
-
-        strReader = New StreamReader(cryptStream)
-        Return strReader.ReadToEnd
+            strReader = New StreamReader(cryptStream)
+            Return strReader.ReadToEnd
+        Finally
+            Try
+                If cryptStream IsNot Nothing Then cryptStream.Close()
+            Finally
+                fileStrm.Close()
+            End Try
+        End Try
     End Function
 
     ''' <summary>

@@ -29,7 +29,7 @@ Partial Public Class clsReturn
             Dim des As New Security.Cryptography.TripleDESCryptoServiceProvider()
             Dim inDecryptor As ICryptoTransform = des.CreateDecryptor(key, IV)
 
-            f = New FileStream(FileName, FileMode.Open)
+            f = New FileStream(FileName, FileMode.Open, FileAccess.Read)
 
             cs = New Security.Cryptography.CryptoStream(f, inDecryptor, System.Security.Cryptography.CryptoStreamMode.Read)
             Serializer = New XmlSerializer(GetType(clsReturn))
@@ -38,13 +38,16 @@ Partial Public Class clsReturn
                 RetInstance.OnceSerialized = True
             Catch ex As InvalidOperationException
                 Dim ctempFileName As String = My.Computer.FileSystem.GetTempFileName()
-                writeDecrContent(FileName, ctempFileName)
-                Using fl = New System.IO.FileStream(ctempFileName, FileMode.Open)
-                    RetInstance = Serializer.Deserialize(fl)
-                End Using
                 Try
-                    System.IO.File.Delete(ctempFileName)
-                Catch exa As Exception
+                    writeDecrContent(FileName, ctempFileName)
+                    Using fl = New System.IO.FileStream(ctempFileName, FileMode.Open)
+                        RetInstance = Serializer.Deserialize(fl)
+                    End Using
+                Finally
+                    Try
+                        System.IO.File.Delete(ctempFileName)
+                    Catch exa As Exception
+                    End Try
                 End Try
             End Try
 
@@ -172,6 +175,9 @@ Partial Public Class clsReturn
                     cs.Close()
                     cs = Nothing
                 End If
+            Catch ex As Exception
+            End Try
+            Try
                 If f IsNot Nothing Then
                     f.Close()
                     f = Nothing

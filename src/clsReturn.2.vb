@@ -38,9 +38,8 @@ Partial Public Class clsReturn
             ' ----- HEADERDATA ---------------
             Dim x_HEADERDATA As New V4.HEADERDATA()
 
-            ' The header filler catches and reports its own errors and then returns normally. A
-            ' header failure therefore does not stop the file from being written, and the header
-            ' is left partly filled.
+            ' The header filler reports its own errors and then rethrows them. A
+            ' header failure therefore stops the file from being written.
             V4_fill_HEADERDATA(x_HEADERDATA)
 
             x_RETURN.HEADERDATA = x_HEADERDATA
@@ -225,7 +224,7 @@ Partial Public Class clsReturn
             '<END> ---------------------- PartK - Self assesment memorandum
 
             a_filepath = String.Format("{0}\{1}_{2}.xml",
-             clsGlobals.MySettings.XmlSettings.XmlOutputLocation, PartA.STCNumber.Trim(), DateTime.Now.ToString("Mdyyyyhmmsstt"))
+             clsGlobals.MySettings.XmlSettings.XmlOutputLocation, PartA.STCNumber.Trim(), DateTime.Now.ToString("MMddyyyyhhmmsstt"))
 
             Dim a_errmsg As String = ""
             ' Serialize reports failure through its return value and the text in a_errmsg.
@@ -271,7 +270,7 @@ Partial Public Class clsReturn
     End Function
 
     ''' <summary>
-    ''' Maps the Part A text fields onto the header enums. Errors are shown to the user here and not
+    ''' Maps the Part A text fields onto the header enums. Errors are shown to the user here and then
     ''' rethrown to the caller.
     ''' </summary>
     Private Sub V4_fill_HEADERDATA(_HEADERDATA As V4.HEADERDATA)
@@ -320,8 +319,7 @@ Partial Public Class clsReturn
 
                 ' The old text values are matched first so that returns saved before the enum
                 ' existed still load. Any other text must be the enum's integer value as a string.
-                ' Non-numeric text makes CInt throw; the header catch then reports it and leaves
-                ' ASSESSEECONSTITUTION at its default.
+                ' Non-numeric text makes CInt throw; the header catch then reports and rethrows it.
                 Select Case PartA.Constitution
                     Case Cons_ProprietorshipIndividual_Old, Cons_ProprietorshipIndividual_New
                         .ASSESSEECONSTITUTION = V4.T_ASSESSEECONSTITUTION.ProprietorshipIndividual
@@ -365,6 +363,7 @@ Partial Public Class clsReturn
                                 MessageBoxButtons.OK,
                                 MessageBoxIcon.Information)
             End If
+            Throw
         End Try
     End Sub
 

@@ -257,13 +257,13 @@ Partial Public Class clsReturn
             '-------------------------------
             Dim X As String
             ' The file name is the output folder, then the trimmed STC number, then a timestamp.
-            ' Month, day and hour are not zero-padded, so month 1 day 12 and month 11 day 2 both
-            ' give "112". The stamp has one-second resolution, and "tt" takes the current
+            ' Month, day and hour are zero-padded, so month 1 day 12 and month 11 day 2 give
+            ' "0112" and "1102". The stamp has one-second resolution, and "tt" takes the current
             ' culture's AM/PM designator.
             strXmlFileName = String.Format("{0}\{1}_{2}.xml", _
                                            clsGlobals.MySettings.XmlSettings.XmlOutputLocation, _
                                         Me.PartA.STCNumber.Trim, _
-                                           Date.Now.ToString("Mdyyyyhmmsstt"))
+                                           Date.Now.ToString("MMddyyyyhhmmsstt"))
 
             X = ""
             ' A False result becomes an exception so the catch block below shows the failure and
@@ -297,7 +297,7 @@ Partial Public Class clsReturn
         End Try
     End Function
     ''' <summary>
-    ''' Errors here are shown to the user and not rethrown, so the caller carries on and writes the
+    ''' Errors here are shown to the user and then rethrown, so the caller stops and writes no
     ''' XML with a partly filled header.
     ''' </summary>
     Private Sub V6_fill_HEADERDATA(ByVal _HEADERDATA As V6.HEADERDATA)
@@ -381,8 +381,7 @@ Partial Public Class clsReturn
 
                     Case Else
                         ' Any constitution text not matched above must be a numeric enum value.
-                        ' Other text makes CInt throw, the catch below reports it, and the header
-                        ' keeps whatever was set before this point.
+                        ' Other text makes CInt throw; the catch below reports and rethrows it.
                         .ASSESSEECONSTITUTION = CType(CInt(PartA.Constitution), V6.T_ASSESSEECONSTITUTION)
 
                 End Select
@@ -419,12 +418,13 @@ Partial Public Class clsReturn
             End With
         Catch ex As Exception
             ' The debugger branch shows the stack trace. The normal branch shows only the message
-            ' and lets header filling end quietly.
+            ' and both rethrow, so the caller writes no XML.
             If System.Diagnostics.Debugger.IsAttached Then
                 MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", Environment.NewLine, "V6.fill_HEADERDATA ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
             Else
                 MessageBox.Show("V6.fill_HEADERDATA " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Throw
         End Try
     End Sub
 

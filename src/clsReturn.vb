@@ -284,7 +284,7 @@ Partial Public Class clsReturn
             'Part A
             Dim hdr As New V5.HEADERDATA
             ' hdr is a reference, so the values set inside V5_fill_HEADERDATA appear in
-            ' xRETURN.HEADERDATA. A failure inside it does not stop this method.
+            ' xRETURN.HEADERDATA. A failure inside it is rethrown and ends in the catch below.
             V5_fill_HEADERDATA(hdr)
             xRETURN.HEADERDATA = hdr
 
@@ -505,10 +505,10 @@ Partial Public Class clsReturn
             xRETURN.DISTRIBUTOR = distr
 
             ' The name is the output folder, the trimmed STC number and the local time to the
-            ' second. Month, day and hour are not zero-padded, and tt adds the AM/PM
+            ' second. Month, day and hour are zero-padded, and tt adds the AM/PM
             ' designator of the current culture. A Nothing STCNumber throws here and ends in
             ' the catch with no file written.
-            xmlPath = String.Format("{0}\{1}_{2}.xml", clsGlobals.MySettings.XmlSettings.XmlOutputLocation, Me.PartA.STCNumber.Trim, DateTime.Now.ToString("Mdyyyyhmmsstt"))
+            xmlPath = String.Format("{0}\{1}_{2}.xml", clsGlobals.MySettings.XmlSettings.XmlOutputLocation, Me.PartA.STCNumber.Trim, DateTime.Now.ToString("MMddyyyyhhmmsstt"))
             Dim errDeserial As String = ""
             ' Serialize reports failure through its return value and errDeserial rather than
             ' by throwing. Throwing here sends that text to the catch below, so the caller
@@ -545,8 +545,7 @@ Partial Public Class clsReturn
 
     ''' <summary>
     ''' Fills the HEADERDATA object passed in, in place. Exceptions are shown in a message box
-    ''' and not rethrown, so the caller goes on to serialize with whatever header fields were
-    ''' set before the failure.
+    ''' and then rethrown, so the caller does not serialize a partly filled header.
     ''' </summary>
     Private Sub V5_fill_HEADERDATA(ByVal _HEADERDATA As V5.HEADERDATA)
         '' Set the local ACES object to assign values to this type of xml
@@ -637,6 +636,7 @@ Partial Public Class clsReturn
             Else
                 MessageBox.Show("V5.fill_HEADERDATA " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Throw
         End Try
     End Sub
 

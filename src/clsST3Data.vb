@@ -18,11 +18,11 @@ Public Class clsST3Data
     'Public Functions
     ReadOnly Property ServiceTable() As DataTable
         Get
-            ' The fill result is ignored here. The fill method assigns a new DataTable before it
-            ' queries, so after a failed load this field is no longer Nothing. Every later read
-            ' then returns the empty or partial table and never retries.
+            ' The fill method assigns a new DataTable before it queries, so after a failed load
+            ' the field is reset to Nothing. The failed read returns Nothing and the next read
+            ' tries the load again.
             If m_ServiceTable Is Nothing Then
-                __fillServiceTable()
+                If Not __fillServiceTable() Then m_ServiceTable = Nothing
             End If
             Return m_ServiceTable
         End Get
@@ -31,10 +31,10 @@ Public Class clsST3Data
 
     ReadOnly Property ExcemptionDataset() As DataSet
         Get
-            ' Same rule as ServiceTable: a failed load leaves a partly built DataSet that is
-            ' returned from then on. The only sign of the failure is the message box.
+            ' Same rule as ServiceTable: a failed load resets the field, so the next read
+            ' tries again.
             If m_ExcemptionDataset Is Nothing Then
-                __fillm_ExcemptionDataset()
+                If Not __fillm_ExcemptionDataset() Then m_ExcemptionDataset = Nothing
             End If
             Return m_ExcemptionDataset
         End Get
@@ -44,7 +44,7 @@ Public Class clsST3Data
     ReadOnly Property AbatementDataset() As DataSet
         Get
             If m_AbatementDataset Is Nothing Then
-                __fillm_AbatementDataset()
+                If Not __fillm_AbatementDataset() Then m_AbatementDataset = Nothing
             End If
             Return m_AbatementDataset
         End Get
@@ -53,7 +53,7 @@ Public Class clsST3Data
     ReadOnly Property UserExcemptionDataset() As DataSet
         Get
             If m_UserExcemptionDataset Is Nothing Then
-                __fillm_UserExcemptionDataset()
+                If Not __fillm_UserExcemptionDataset() Then m_UserExcemptionDataset = Nothing
             End If
             Return m_UserExcemptionDataset
         End Get
@@ -62,7 +62,7 @@ Public Class clsST3Data
     ReadOnly Property ReverseChargeDataset() As DataSet
         Get
             If m_ReverseChargeDataset Is Nothing Then
-                __fillm_ReverseChargeDataset()
+                If Not __fillm_ReverseChargeDataset() Then m_ReverseChargeDataset = Nothing
             End If
             Return m_ReverseChargeDataset
         End Get
@@ -496,12 +496,24 @@ Public Class clsST3Data
             cm.CommandText = "SELECT ID, Service_ID, Notification, Status FROM Tbl_Exc_Notification AS List1 ORDER BY Service_ID"
             cm.Connection = cn
             da.SelectCommand = cm
-            da.Fill(m_UserExcemptionDataset)
+            da.Fill(m_UserExcemptionDataset, "List1")
 
-            cm.CommandText = "SELECT ID, Service_ID, Notification, Status FROM Tbl_Exc_Notification AS List1 ORDER BY Service_ID"
+            cm.CommandText = " SELECT ID, Service_ID, Exc_NotificationID, Notification, SerialNo, ExcemptPercent, " & _
+                                "Status, Comment, EffectiveDate FROM  " & _
+                                "(   SELECT Tbl_Exc_Notification_SlNo.ID, Tbl_Exc_Notification.Service_ID, " & _
+                                "Tbl_Exc_Notification.Notification, Tbl_Exc_Notification_SlNo.Exc_NotificationID, " & _
+                                "Tbl_Exc_Notification_SlNo.SerialNo,  " & _
+                                " Tbl_Exc_Notification_SlNo.ExcemptPercent, Tbl_Exc_Notification_SlNo.Status, " & _
+                                "Tbl_Exc_Notification_SlNo.Comment, " & _
+                                "Tbl_Exc_Notification_SlNo.EffectiveDate  " & _
+                                " FROM Tbl_Exc_Notification INNER JOIN Tbl_Exc_Notification_SlNo ON " & _
+                                "Tbl_Exc_Notification.ID = Tbl_Exc_Notification_SlNo.Exc_NotificationID " & _
+                                " ) " & _
+                                " AS List2 " & _
+                                " ORDER BY Service_ID, Notification, SerialNo "
             cm.Connection = cn
             da.SelectCommand = cm
-            da.Fill(m_UserExcemptionDataset)
+            da.Fill(m_UserExcemptionDataset, "List2")
 
             m_UserExcemptionDataset.Relations.Add(New DataRelation("L1L2", _
                                                                m_UserExcemptionDataset.Tables("List1").Columns("ID"), _

@@ -104,6 +104,7 @@ Public Class clsStringCryptor
             Tbl.WriteXml(writer)
             strResult = strBuilder.ToString()
         Catch ex As Exception
+            Throw
         End Try
         Return strResult
     End Function

@@ -113,9 +113,9 @@ Public Class frmAddNewNotification
                 If IsDBNull(e.Value) OrElse String.IsNullOrEmpty(sValue) Then
                     sValue = "0"
                 ElseIf Not IsNumeric(sValue.Trim) Then
-                    ' Reached only when the text is not numeric. Every non-digit is removed, so
-                    ' "a1.5" becomes 15 and "abc" becomes 0.
-                    sValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(sValue, String.Format("[^0-9]"), "")))
+                    ' Reached only when the text is not numeric. Every character except digits and
+                    ' the decimal point is removed, so "a1.5" becomes 1.5 and "abc" becomes 0.
+                    sValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(sValue, String.Format("[^0-9.]"), "")))
                 End If
                 ' Rounded to four decimals, the same precision the cell displays.
                 e.Value = Math.Round(Decimal.Parse(sValue), 4)
@@ -195,6 +195,7 @@ Public Class frmAddNewNotification
             Dim cnt As Integer = 0
 
             For Each cRow As DataRow In SourceRow.NotTable.Rows
+                If cRow.RowState = DataRowState.Deleted Then Continue For
                 cnt += 1
                 ' A DBNull value gives an empty string, so it is reported as empty. Row numbers
                 ' start at 1.
@@ -205,6 +206,7 @@ Public Class frmAddNewNotification
 
             cnt = 0
             For Each cRow As DataRow In SourceRow.SlNoTable.Rows
+                If cRow.RowState = DataRowState.Deleted Then Continue For
                 cnt += 1
                 If cRow("SerialNo").ToString.Trim.Equals(String.Empty) Then
                     sbMsg.AppendLine(String.Format("Serial No Table Row:{0} - Serial No can not be empty.", cnt))

@@ -185,8 +185,8 @@ Public Class frmBrowser
     End Sub
     ''' <summary>
     ''' Runs for every finished load, including later user navigation. The autofill branch is picked
-    ''' from _Operation and the text in txtURL. If a lookup or fill throws, the inner Catch skips
-    ''' the txtURL update, and Finally still hides the progress bar.
+    ''' from _Operation, the loaded URL and the text in txtURL. If a lookup or fill throws, the inner
+    ''' Catch reports it, and Finally still hides the progress bar and updates txtURL.
     ''' </summary>
     Private Sub wb_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles wb.DocumentCompleted
         Try
@@ -196,8 +196,8 @@ Public Class frmBrowser
                         ' Credentials are refilled on every completed load whose address still
                         ' holds both parts, because no flag is cleared here. The match ignores
                         ' case.
-                        If txtURL.Text.ToLower.Contains("https://www.aces.gov.in") AndAlso _
-                            txtURL.Text.ToLower.Contains("loginpage.do") Then
+                        If e.Url.ToString.ToLower.Contains("https://www.aces.gov.in") AndAlso _
+                            e.Url.ToString.ToLower.Contains("loginpage.do") Then
                             GetCurrentWebDoc.GetElementById("userName").InnerText = AcesLogArgs.UName
                             GetCurrentWebDoc.GetElementById("password").InnerText = AcesLogArgs.PWD
                         End If
@@ -215,15 +215,15 @@ Public Class frmBrowser
                             End If
                         End If
                 End Select
-                ' Must stay after the Select. The URL checks above read the href that ShowEChallan
-                ' or ShowACESLogin put in txtURL, and this line then replaces it with the loaded
-                ' URL.
-                txtURL.Text = e.Url.ToString
             Catch ex As Exception
                 If Debugger.IsAttached Then MessageBox.Show("Src: " & Environment.NewLine & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
         Finally
             ProgressBar1.Visible = False
+            ' Must stay after the Select. The e-payment check above reads the href that
+            ' ShowEChallan put in txtURL, and this line then replaces it with the loaded
+            ' URL.
+            txtURL.Text = e.Url.ToString
         End Try
 
     End Sub

@@ -45,7 +45,7 @@ Public Class frmCustomLukUp
         Dim fields() As System.Reflection.PropertyInfo = _
             GetType(T).GetProperties()
         For Each field In fields
-            table.Columns.Add(field.Name, field.PropertyType)
+            table.Columns.Add(field.Name, If(Nullable.GetUnderlyingType(field.PropertyType), field.PropertyType))
         Next
         If AddSearchColumn Then
             table.Columns.Add(SearchFieldName, GetType(String))
@@ -58,7 +58,7 @@ Public Class frmCustomLukUp
                 SearchText = ""
                 For I As Integer = 0 To fields.Count - 1
                     Dim Field As System.Reflection.PropertyInfo = fields(I)
-                    row(Field.Name) = Field.GetValue(item, Nothing)
+                    row(Field.Name) = If(Field.GetValue(item, Nothing), DBNull.Value)
                     If Not NonSearchableIndices.Contains(I) Then
                         ' Each searchable value is followed by a space. Example: Code="S1" and
                         ' Name="Tax" with index 0 excluded give "Tax ". A value of Nothing adds an
@@ -69,7 +69,7 @@ Public Class frmCustomLukUp
                 row.Item(SearchFieldName) = SearchText
             Else
                 For Each Field As System.Reflection.PropertyInfo In fields
-                    row(Field.Name) = Field.GetValue(item, Nothing)
+                    row(Field.Name) = If(Field.GetValue(item, Nothing), DBNull.Value)
                 Next
             End If
 
@@ -207,11 +207,11 @@ Public Class frmCustomLukUp
     Friend Function FilterRows() As Boolean
         Try
             Dim Filter As String = String.Empty
-            ' Brackets are escaped first by way of "~", so the "[" added for "]" is not escaped
-            ' again. Example: "a[b]" becomes "a~b]", then "a~b[]]", then "a[[]b[]]". Bracketing %
+            ' Brackets, % and * are wrapped in brackets in a single pass, so the "[" added for "]"
+            ' is not escaped again. Example: "a[b]" becomes "a[[]b[]]". Bracketing %
             ' and * makes them literal characters rather than wildcards, and doubling ' keeps the
             ' text inside the quoted literal.
-            Filter = String.Format(" LIKE '%{0}%'", Me.txtFilter.Text.Replace("[", "~").Replace("]", "[]]").Replace("~", "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"))
+            Filter = String.Format(" LIKE '%{0}%'", System.Text.RegularExpressions.Regex.Replace(Me.txtFilter.Text, "[\[\]%*]", "[$0]").Replace("'", "''"))
             Filter = m_SearchColumnName & Filter
             m_LukUpSource.SourceDataView.RowFilter = Filter
             Return True
@@ -230,7 +230,9 @@ Public Class frmCustomLukUp
 
         If Me.DataGridView1.SelectedRows.Count > 0 Then
             If m_LukUpSource.IDColumnIndex >= 0 AndAlso m_LukUpSource.IDColumnIndex < Me.DataGridView1.Columns.Count Then
-                Me.DataGridView1.Columns(m_LukUpSource.FillColumnIndex).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                If m_LukUpSource.FillColumnIndex >= 0 AndAlso m_LukUpSource.FillColumnIndex < Me.DataGridView1.Columns.Count Then
+                    Me.DataGridView1.Columns(m_LukUpSource.FillColumnIndex).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                End If
 
                 Me.m_ReturnValue = Me.DataGridView1.SelectedRows(0)
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -310,17 +312,19 @@ Public Class frmCustomLukUp
 
     Private Const WM_NCLBUTTONUP As Long = 160
     Private Const WM_MOVING As Long = 534
+    Private Const WM_EXITSIZEMOVE As Long = 562
 
     Private Const WM_SIZE As Long = 5
 
     Private sizing As Boolean
     ''' <summary>
-    ''' The flag is set on a mouse press in the non-client area and cleared on release. While it is
+    ''' The flag is set on a mouse press in the non-client area and cleared on release or when the
+    ''' move or size loop ends. While it is
     ''' set, moving or sizing lowers the opacity. Otherwise the opacity goes back to full.
     ''' </summary>
     Protected Overrides Sub DefWndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_NCLBUTTONDOWN Then sizing = True Else _
-            If m.Msg = WM_NCLBUTTONUP Then sizing = False
+            If m.Msg = WM_NCLBUTTONUP OrElse m.Msg = WM_EXITSIZEMOVE Then sizing = False
 
         If sizing Then
             If m.Msg = WM_MOVING Then

@@ -23,8 +23,8 @@ Partial Public Class frmDataEntry
         'Get parameters
         Dim param As clsDataUpdator.clsBgWSaveAbtParam = e.Argument
 
-        ' A single state object is reused for every report, so a handler sees whatever values it
-        ' holds when the handler runs.
+        ' A fresh state object is created for every report, so a handler sees the values of its
+        ' own report.
         Dim userState As New clsDataUpdator.clsBgWSaveAbtUserState
         userState.WorkInfo = "Starting..."
         userState.WorkPercent = 0
@@ -71,12 +71,14 @@ Partial Public Class frmDataEntry
                         End If
                         ' Integer times 100 divided with "/" gives a Double, e.g. 3 of 8 rows
                         ' gives 37.5.
+                        userState = New clsDataUpdator.clsBgWSaveAbtUserState
                         userState.WorkPercent = currentWork * 100 / maxWork
                         userState.WorkInfo = userState.WorkPercent & "% completed."
                         bgW.ReportProgress(userState.WorkPercent, userState)
                     Else
                         e.Result = Nothing
                         e.Cancel = True
+                        userState = New clsDataUpdator.clsBgWSaveAbtUserState
                         userState.WorkPercent = currentWork * 100 / maxWork
                         userState.WorkInfo = "Cancelling..." & userState.WorkPercent & "% completed."
                         bgW.ReportProgress(userState.WorkPercent, userState)
@@ -311,9 +313,9 @@ Partial Public Class frmDataEntry
                                     .Parameters("@SerialNo").Value = row("V3")
 
                                     If hasAbatePercent Then
-                                        ' The check passes the raw V4 value, while the insert
-                                        ' stores Val(V4). A non-numeric V4 becomes 0 in both.
-                                        .Parameters("@AbatePercent").Value = IIf(IsNumeric(row("V4").ToString), row("V4"), 0)
+                                        ' The check and the insert both use Val(V4). A
+                                        ' non-numeric V4 becomes 0 in both.
+                                        .Parameters("@AbatePercent").Value = IIf(IsNumeric(row("V4").ToString), Val(row("V4")), 0)
                                     End If
 
                                     If hasEffectiveDate Then
@@ -408,12 +410,14 @@ Partial Public Class frmDataEntry
                             ' supplies the 1-based <id> in the log.
                             currentWork = currentWork + 1
 
+                            userState = New clsDataUpdator.clsBgWSaveAbtUserState
                             userState.WorkPercent = currentWork * 100 / maxWork
                             userState.WorkInfo = userState.WorkPercent & "% completed."
                             bgW.ReportProgress(userState.WorkPercent, userState)
                         Else
                             e.Result = Nothing
                             e.Cancel = True
+                            userState = New clsDataUpdator.clsBgWSaveAbtUserState
                             userState.WorkPercent = currentWork * 100 / maxWork
                             userState.WorkInfo = "Cancelling..." & userState.WorkPercent & "% completed."
                             bgW.ReportProgress(userState.WorkPercent, userState)

@@ -12,6 +12,7 @@ Partial Public Class frmDataEntry
         If Not System.Diagnostics.Debugger.IsAttached Then
             MessageBox.Show("No access to this form !", "Access denied !", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
+            Return
         End If
 
         Try
@@ -140,6 +141,7 @@ Partial Public Class frmDataEntry
                 End If
 
             End With
+            frm.Dispose()
             Return True
         Catch ex As Exception
             MessageBox.Show("AddNewExcNotification " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)

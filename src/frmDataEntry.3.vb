@@ -33,7 +33,7 @@ Partial Public Class frmDataEntry
             End If
 
             'Add row
-            Dim frmEdit As New frmAddNewNotification
+            Using frmEdit As New frmAddNewNotification
             With frmEdit
                 'Send datasource
                 Dim SourceRow As New dortazaNotifications
@@ -147,6 +147,7 @@ EndNot:
                     End If
                 End If
             End With
+            End Using
 
 #End Region
             ' True means the edit form was reached. Cancel, No and a failed save also return True.
@@ -357,7 +358,7 @@ EndNot:
             End If
 
             'Add notification and sl.no row
-            Dim frmAdd As New frmAddNewNotification
+            Using frmAdd As New frmAddNewNotification
             With frmAdd
                 'Send datasource
                 Dim SourceRow As New dortazaNotifications
@@ -449,6 +450,7 @@ EndNot:
                     End If
                 End If
             End With
+            End Using
             Return True
         Catch exp As Exception
             MessageBox.Show("AddNewAbtNotification " + exp.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -60,7 +60,7 @@ Partial Public Class frmDataEntry
             Dim bServiceAlert As Boolean = False
             For Each dr As DataRow In NewNots.Tables(0).Rows
                 Try
-                    If SdfXmlDataset.Tables(0).Select(String.Format("Service='{0}'", dr("Service"))).Length = 0 Then
+                    If SdfXmlDataset.Tables(0).Select(String.Format("Service='{0}'", dr("Service").ToString.Replace("'", "''"))).Length = 0 Then
                         If MessageBox.Show(String.Format("Service <{0}> is not exists in sdf Service table", dr("Service")), "Error", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Information, MessageBoxDefaultButton.Button3) = Windows.Forms.DialogResult.Abort Then
                             Exit Sub
                         Else
@@ -90,12 +90,10 @@ Partial Public Class frmDataEntry
             AbssTbl.Constraints.Clear()
             For Each dr As DataRow In NewNots.Tables(0).Rows
                 Try
-                    ' Single quotes are doubled so each value stays inside its quoted literal. "["
-                    ' goes to Chr(5) first, so the "[" that escaping "]" inserts is not escaped
-                    ' again. For example, a[b] becomes a,Chr(5),b] then a,Chr(5),b[]] and finally
-                    ' a[[]b[]]. The Replace calls are late-bound, so a DBNull value throws, and
+                    ' Single quotes are doubled so each value stays inside its quoted literal.
+                    ' The Replace calls are late-bound, so a DBNull value throws, and
                     ' the Catch below then ends the run.
-                    SQLAbt = String.Format("Service='{0}' And Notification='{1}' And SerialNo='{2}'", dr("Service").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"), dr("Notification").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"), dr("SerialNo").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"))
+                    SQLAbt = String.Format("Service='{0}' And Notification='{1}' And SerialNo='{2}'", dr("Service").Replace("'", "''"), dr("Notification").Replace("'", "''"), dr("SerialNo").Replace("'", "''"))
                     If SdfXmlDataset1.Tables(0).Select(SQLAbt).Length = 0 Then
                         Dim nr As DataRow = AbssTbl.NewRow
                         With nr
@@ -222,7 +220,7 @@ Partial Public Class frmDataEntry
         ' dr is Object, so the indexer and Replace calls are late-bound.
         For Each dr As Object In SdfXmlDataset1.Tables("Tbl_Exc_Notification").Rows
             Try
-                SQLAbt = String.Format("Service='{0}' And Notification='{1}' And SerialNo='{2}'", dr("Service").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"), dr("Notification").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"), dr("SerialNo").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"))
+                SQLAbt = String.Format("Service='{0}' And Notification='{1}' And SerialNo='{2}'", dr("Service").Replace("'", "''"), dr("Notification").Replace("'", "''"), dr("SerialNo").Replace("'", "''"))
                 If NewNotsTble.Select(SQLAbt).Length = 0 Then
                     Dim nr As DataRow = AbssTbl.NewRow
                     With nr
@@ -277,7 +275,7 @@ Partial Public Class frmDataEntry
         Else
             BgWComparerProgress = "Done!"
         End If
-        BgWComparerResult = e.Result
+        BgWComparerResult = If(e.Cancelled OrElse e.Error IsNot Nothing, Nothing, e.Result)
     End Sub
 
 #End Region

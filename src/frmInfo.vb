@@ -82,13 +82,13 @@ Public Class frmInfo
         ShowWindow = &H40
     End Enum
     Public Declare Function SetWindowPos Lib "user32.dll" (
-        ByVal hWnd As Long,
-        ByVal hWndInsertAfter As Long,
-        ByVal X As Long,
-        ByVal Y As Long,
-        ByVal cx As Long,
-        ByVal cy As Long,
-        ByVal wFlags As Long) As Long
+        ByVal hWnd As IntPtr,
+        ByVal hWndInsertAfter As IntPtr,
+        ByVal X As Integer,
+        ByVal Y As Integer,
+        ByVal cx As Integer,
+        ByVal cy As Integer,
+        ByVal wFlags As Integer) As Integer
 
     Private ReadOnly HWND_BOTTOM As IntPtr
     Private ReadOnly HWND_NOTOPMOST As IntPtr

@@ -17,6 +17,7 @@ Public Class frmNewRows
         If System.Diagnostics.Debugger.IsAttached = 0 Then
             MessageBox.Show("No access to this form !", "Access denied !", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
+            Exit Sub
         End If
         ' The comparer must exist before the bindings. Each Binding keeps this instance, so
         ' setting AbateComparer later does not rebind the controls.
@@ -174,7 +175,7 @@ Public Class frmNewRows
                         For Each drRow In ds.Tables(0).Rows
                             ' Doubling "]" inside the brackets keeps names with spaces or brackets
                             ' valid as one identifier.
-                            Using SqlCeDaTable As New SqlCeDataAdapter With {.SelectCommand = New SqlCeCommand With {.Connection = mCeCon, .CommandText = "SELECT * FROM [" & drRow("TABLE_NAME").ToString.Replace("]", "]]") & "]"}}
+                            Using SqlCeDaTable As New SqlCeDataAdapter With {.AcceptChangesDuringFill = False, .SelectCommand = New SqlCeCommand With {.Connection = mCeCon, .CommandText = "SELECT * FROM [" & drRow("TABLE_NAME").ToString.Replace("]", "]]") & "]"}}
                                 ' The DataTable is named after the source table. The Merge below
                                 ' looks it up by that same name.
                                 SqlCeDaTable.Fill(DsSqlData, drRow("TABLE_NAME"))
@@ -193,7 +194,7 @@ Public Class frmNewRows
                                 For Each drColumn As DataRow In dtColumns.Select("TABLE_NAME='" & drTable("TABLE_NAME") & "'", "ORDINAL_POSITION")
                                     mStrCmd += IIf(mStrCmd.Trim.Length = 0, "", ", ") & "[" & drColumn("COLUMN_NAME").ToString.Replace("]", "]]") & "]" & " " & drColumn("DATA_TYPE")
                                     'Handle the NVARCHAR MAX LENGTH
-                                    If drColumn("CHARACTER_MAXIMUM_LENGTH").ToString.Trim <> "" Then
+                                    If drColumn("CHARACTER_MAXIMUM_LENGTH").ToString.Trim <> "" AndAlso drColumn("DATA_TYPE").ToString.Trim.ToLower <> "ntext" AndAlso drColumn("DATA_TYPE").ToString.Trim.ToLower <> "image" Then
                                         mStrCmd &= " (" & drColumn("CHARACTER_MAXIMUM_LENGTH").ToString & ") "
                                     End If
                                     ' Handle the NOT NULL COLUMNS
@@ -240,6 +241,8 @@ Public Class frmNewRows
                                     ' from the adapter's SelectCommand.
                                     Dim Scb As New SqlClient.SqlCommandBuilder(SqlServerda)
                                     For Each drTable In ds.Tables(0).Rows
+                                        SqlServerda.SelectCommand = New SqlCommand With {.Connection = SqlServerCon, .CommandText = "SELECT * FROM [" & drTable("TABLE_NAME").ToString.Replace("]", "]]") & "]"}
+                                        Scb.RefreshSchema()
                                         SqlServerda.Update(DsMyDataSet, drTable("TABLE_NAME"))
                                     Next
 

@@ -365,11 +365,13 @@ Partial Public Class frmST3Return
                     Dim lastMessage = ""
                     Dim success = False
 
+                    ' Keeps the current name so the open-files list can map the old entry to
+                    ' the new file.
+                    Dim oldFileName = ST3Return.ReturnFileName
+                    Dim oldFileCreated = ST3Return.FileCtreated
+
                     Try
                         If ShowMsg Then clsProcessThread.Show(String.Format("Saving return as {0}, please wait...", SaveAsDialog.FileName))
-                        ' Keeps the current name so the open-files list can map the old entry to
-                        ' the new file.
-                        Dim oldFileName = ST3Return.ReturnFileName
                         ST3Return.ReturnFileName = SaveAsDialog.FileName
                         ' Stamps the saved copy as newly created.
                         ST3Return.FileCtreated = Now()
@@ -383,6 +385,7 @@ Partial Public Class frmST3Return
                         ErrMsg = ex.Message
                         Throw ex
                     Finally
+                        If Not success Then ST3Return.ReturnFileName = oldFileName : ST3Return.FileCtreated = oldFileCreated
                         If ShowMsg Then clsProcessThread.Close()
                     End Try
 

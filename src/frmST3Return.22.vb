@@ -244,6 +244,13 @@ Partial Public Class frmST3Return
             End If
 
         Catch ex As Exception
+            If _ProcessThreadShownOnTabControl1_Selecting Then
+                _ProcessThreadShownOnTabControl1_Selecting = False
+                Try
+                    clsProcessThread.Close()
+                Catch
+                End Try
+            End If
 
             If System.Diagnostics.Debugger.IsAttached Then
                 MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", Environment.NewLine, "Tab Change ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
@@ -375,8 +382,10 @@ Partial Public Class frmST3Return
             ValidatePasses = ValidatePasses And ST3Return.PartK.Validate()
             LstValidations.AddRange(ST3Return.PartK.ErrorMessages.ToList())
         Catch ex As Exception
-            ' On an exception, the entries gathered before it are still returned.
+            ' On an exception, the entries gathered before it are still returned, with an Error
+            ' entry for the exception so that the return does not pass as validated.
             MessageBox.Show("ValidateAllReturn " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            LstValidations.Add(New clsValidateInfo(Me, "Validation", ex.Message, ValidationResultType.Error))
         End Try
 
 

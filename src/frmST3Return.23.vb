@@ -126,8 +126,8 @@ Partial Public Class frmST3Return
 #End Region
 
     ''' <summary>
-    ''' Handles middle clicks on both chkPartD and chkPartDA, but the tooltip is always set on
-    ''' chkPartD. A middle click on chkPartDA therefore changes only the text shown over chkPartD.
+    ''' Handles middle clicks on both chkPartD and chkPartDA, and sets the tooltip on the
+    ''' checkbox that was clicked.
     ''' </summary>
     Private Sub chkPartD_MouseDown(sender As Object, e As MouseEventArgs) Handles chkPartD.MouseDown, chkPartDA.MouseDown
         ' An exception anywhere while building the report is dropped without a message, and the
@@ -207,9 +207,9 @@ Partial Public Class frmST3Return
                 IstaxDtls.ColumnWidth = MaxCol + 1
                 IstaxDtls.Report()
 
-                ToolTipMisc.SetToolTip(chkPartD, IstaxDtls.ReportString)
+                ToolTipMisc.SetToolTip(DirectCast(sender, Control), IstaxDtls.ReportString)
             Else
-                ToolTipMisc.SetToolTip(chkPartD, "")
+                ToolTipMisc.SetToolTip(DirectCast(sender, Control), "")
             End If
         Catch ex As Exception
 
@@ -220,7 +220,7 @@ Partial Public Class frmST3Return
     ''' middle click and not on plain hover.
     ''' </summary>
     Private Sub chkPartD_MouseLeave(sender As Object, e As System.EventArgs) Handles chkPartD.MouseLeave, chkPartDA.MouseLeave
-        ToolTipMisc.SetToolTip(chkPartD, "")
+        ToolTipMisc.SetToolTip(DirectCast(sender, Control), "")
     End Sub
 
     Private Sub SecretPanel_MouseEnter(sender As Object, e As System.EventArgs) Handles SecretPanel.MouseEnter

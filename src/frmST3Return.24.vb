@@ -252,7 +252,7 @@ Partial Public Class frmST3Return
                 AndAlso Not String.IsNullOrEmpty(CurrentServicePart.ServiceName) _
                         AndAlso CurrentServicePart.SubClause = "(zzzz)" Then
                 With RentingOfImmovableTip
-                    .Text = String.Format("Renting of immovable property Service, (zzzz)", ST3Return.AssesseeName)
+                    .Text = String.Format("Renting of immovable property Service, (zzzz) {0}", ST3Return.AssesseeName)
                     .ShowHtml(RentingOfImmovablePropertyHelpHtml, Me.PointToScreen(Me.Location))
                     .Show()
                     .Activate()

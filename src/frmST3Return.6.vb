@@ -381,10 +381,10 @@ Partial Public Class frmST3Return
                             colText = "0"
                         Else
                             If Not IsNumeric(colText.Trim()) Then
-                                ' Strips every non-digit, including any decimal point and minus
-                                ' sign. So "Rs 1500" becomes 1500 and "12.50x" becomes 1250. If no
-                                ' digits remain, Val("") yields 0.
-                                colText = CStr(Val(Regex.Replace(colText, String.Format("[^0-9]"), "")))
+                                ' Takes the first number in the text, keeping its minus sign and
+                                ' decimal part and dropping group commas. So "Rs 1500" becomes 1500
+                                ' and "12.50x" becomes 12.5. If no digits remain, Val("") yields 0.
+                                colText = CStr(Val(Regex.Replace(Regex.Match(colText, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
                             End If
                         End If
                         ' Reached only with text that IsNumeric accepted or with digits only.
@@ -395,6 +395,7 @@ Partial Public Class frmST3Return
                             colText = ""
                         Else
                             colText = colText.Trim()
+                            e.Value = colText
                         End If
 
                 End Select

@@ -284,9 +284,10 @@ Partial Public Class frmST3Return
                         ' number.
                         If String.IsNullOrEmpty(value) Then : value = "0"
                         Else
-                            ' Text that is not numeric has every non-digit character stripped
-                            ' before Val. For example, "Rs 2500" becomes 2500.
-                            If Not IsNumeric(value.Trim) Then value = Val(Regex.Replace(value, String.Format("[^0-9]"), ""))
+                            ' Text that is not numeric gives its first number, with its minus sign
+                            ' and decimals and without group commas. For example, "Rs.2,500.50"
+                            ' becomes 2500.5.
+                            If Not IsNumeric(value.Trim) Then value = Val(Regex.Replace(Regex.Match(value, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", ""))
                         End If
                         e.Value = Double.Parse(value) 'C2Amount and C4Amount should atleast have value zero
                         e.ParsingApplied = True
@@ -294,6 +295,7 @@ Partial Public Class frmST3Return
                         If String.IsNullOrEmpty(value) Then : value = ""
                         Else : value = value.Trim
                         End If
+                        e.Value = value
                         e.ParsingApplied = True
                 End Select
             End If

@@ -213,11 +213,11 @@ Partial Public Class frmST3Return
                             ' formatting shows zero as a blank cell again.
                             Value = "0"
                         ElseIf Not IsNumeric(Value.Trim) Then
-                            ' All non-digit characters are stripped, including the decimal point
-                            ' and minus sign. For example, "12abc3" becomes "123", "-45x" becomes
-                            ' "45", and "1.5kg" becomes "15". If no digits remain, Val("") gives
-                            ' 0, so "abc" is stored as 0.
-                            Value = CStr(Val(System.Text.RegularExpressions.Regex.Replace(Value, String.Format("[^0-9]"), "")))
+                            ' The first number in the text is taken, with its minus sign and
+                            ' decimals and without group commas. For example, "Rs. 1,500" becomes
+                            ' "1500", "-45x" becomes "-45", and "1.5kg" becomes "1.5". If no digits
+                            ' remain, Val("") gives 0, so "abc" is stored as 0.
+                            Value = CStr(Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(Value, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
                         End If
                         ' Double.Parse uses the current culture. A value that IsNumeric accepts
                         ' but Double.Parse rejects ends in the catch below.

@@ -140,7 +140,7 @@ Public Class frmSettings
 #Region "Backup restore"
     Private Sub btnChangeBakUpPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeBakUpPath.Click
         Try
-            bkfbd.SelectedPath = m_SettingsObj.XmlSettings.XmlOutputLocation
+            bkfbd.SelectedPath = m_SettingsObj.BackupRestoreSettings.BackupDirectory
             If bkfbd.ShowDialog = DialogResult.OK Then
                 txtBackupPath.Text = bkfbd.SelectedPath
             End If

@@ -128,10 +128,9 @@ Public Class frmStartUp
                     clsGlobals.MySettings.Save()
                 End If
             Else
-                ' Dots are removed and the rest is read as a number. For example, "3.1.2" becomes
-                ' 312. Settings are upgraded only when the stored version is lower than the
-                ' running one.
-                If Val(Replace(clsGlobals.MySettings.Version, ".", "", 1)) < Val(Replace(clsGlobals.GetVersionString, ".", "", 1)) Then
+                ' The dotted parts are compared one by one as numbers. Settings are upgraded only
+                ' when the stored version is lower than the running one.
+                If CompareVersionStrings(clsGlobals.MySettings.Version, clsGlobals.GetVersionString) < 0 Then
                     ret = clsGlobals.MySettings.UpgradeFromExisting(clsGlobals.MySettings.FileFolder, ".xml")
                     If ret Then
                         clsGlobals.MySettings.Version = clsGlobals.GetVersionString()
@@ -150,6 +149,17 @@ Public Class frmStartUp
         Finally
         End Try
 
+    End Function
+
+    Private Function CompareVersionStrings(ByVal a As String, ByVal b As String) As Integer
+        Dim pa = If(a, "").Split("."c)
+        Dim pb = If(b, "").Split("."c)
+        For i = 0 To Math.Max(pa.Length, pb.Length) - 1
+            Dim x As Double = If(i < pa.Length, Val(pa(i)), 0.0)
+            Dim y As Double = If(i < pb.Length, Val(pb(i)), 0.0)
+            If x <> y Then Return If(x < y, -1, 1)
+        Next
+        Return 0
     End Function
 
     Friend Function RestoreFromRecentBackup() As Boolean

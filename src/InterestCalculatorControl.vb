@@ -215,9 +215,9 @@ Public Class InterestCalculatorControl
                 If String.IsNullOrEmpty(strValue) Then
                     strValue = "0"
                 ElseIf Not IsNumeric(strValue.Trim) Then
-                    ' Text that is not numeric keeps only its digits. "Rs 1200" becomes 1200. A
-                    ' point or minus sign is dropped as well, so "-12.5x" becomes 125.
-                    strValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(strValue, String.Format("[^0-9]"), "")))
+                    ' Text that is not numeric keeps its first number, with its point and minus
+                    ' sign and without group commas. "Rs 1200" becomes 1200 and "-12.5x" -12.5.
+                    strValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(strValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
                 End If
 
                 Select Case e.ColumnIndex

@@ -454,9 +454,9 @@ Partial Public Class frmST3Return
                 Else
                     ' IsNumeric accepts group separators, so shown text such as "1,234" passes
                     ' unchanged and the Parse calls below read it with thousands allowed. Text
-                    ' that IsNumeric rejects keeps only its digits.
+                    ' that IsNumeric rejects keeps its first number, sign and decimals included.
                     If Not IsNumeric(tmpStr.Trim) Then
-                        tmpStr = Val(Regex.Replace(tmpStr, String.Format("[^0-9]"), "")) 'strip invalid char in the likes of 12.3asdf12  
+                        tmpStr = Val(Regex.Replace(Regex.Match(tmpStr, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")) 'first number in the likes of 12.3asdf12: 12.3
                     End If
                 End If
                 ' Column indices follow the order the columns are added in the grid setup, and 0

@@ -431,10 +431,10 @@ Partial Public Class frmST3Return
                 If String.IsNullOrEmpty(strValue) Then
                     strValue = "0"
                 ElseIf Not IsNumeric(strValue.Trim) Then
-                    ' Text that isn't numeric keeps only its digits, so the decimal point and
-                    ' minus sign are dropped. For example, "1.5 kg" becomes 15, "-3x" becomes 3,
-                    ' and "abc" becomes 0.
-                    strValue = Val(Regex.Replace(strValue, String.Format("[^0-9]"), ""))
+                    ' Text that isn't numeric keeps its first number, with its decimal point and
+                    ' minus sign and without group commas. For example, "1.5 kg" becomes 1.5, "-3x"
+                    ' becomes -3, and "abc" becomes 0.
+                    strValue = Val(Regex.Replace(Regex.Match(strValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", ""))
                 End If
 
                 Select Case e.ColumnIndex

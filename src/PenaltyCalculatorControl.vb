@@ -197,7 +197,7 @@ Public Class PenaltyCalculatorControl
             Next
             If Not Errormessage.Trim().Equals(String.Empty) Then
                 Errormessage &= "Refer proviso of Section 76 of Finance Act 1994."
-                MessageBox.Show(Errormessage, "Penalty", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
+                MessageBox.Show(Errormessage, "Penalty", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End If
         Catch ex As Exception

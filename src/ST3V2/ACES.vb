@@ -70,7 +70,7 @@ Public Class ACES
             xs = New Xml.Serialization.XmlSerializer(GetType(ACES))
             ' A missing file, malformed XML or a root other than ACES throws here, so the method
             ' returns Nothing after a message box. Callers must check for Nothing.
-            fs = New System.IO.FileStream(FileName, IO.FileMode.Open)
+            fs = New System.IO.FileStream(FileName, IO.FileMode.Open, IO.FileAccess.Read)
             obj = CType(xs.Deserialize(fs), ACES)
             exMessage = "Success"
             Return obj

@@ -75,7 +75,7 @@ Public Class ACES
         Dim Obj As ACES = Nothing
         Try
             xmlReader = New XmlSerializer(GetType(ACES))
-            txtReader = New FileStream(FileName, FileMode.Open)
+            txtReader = New FileStream(FileName, FileMode.Open, FileAccess.Read)
             Obj = CType(xmlReader.Deserialize(txtReader), ACES)
             'close the file after the read
             exMessage = "Success"

@@ -431,9 +431,9 @@ Public Class clsSpecificRateValueHolder
 
 
     ''' <summary>
-    ''' Builds an HTML fragment with a four-column table. The footer row sums the six periods for
-    ''' specific tax, Edu cess and SHE cess only; SBCess and KrishiKalyan amounts do not appear in
-    ''' it.
+    ''' Builds an HTML fragment with a four-column table. The footer row sums the periods whose
+    ''' flag is True for specific tax, Edu cess and SHE cess only; SBCess and KrishiKalyan amounts
+    ''' do not appear in it.
     ''' </summary>
     Friend Function getHtmExplanation(ByVal ChildRows As List(Of String),
                               Optional ByVal C_1 As Boolean = True,
@@ -464,9 +464,9 @@ Public Class clsSpecificRateValueHolder
             ' and 12345.6 shows as 12,345.6000 under en-US. The table is closed only here, so
             ' markup returned after an earlier exception has no closing table tag.
             sb.AppendFormat("<tr><td><b>Specific</b></td><td><b><div><span class='sum'>{0}</span></div></b></td><td><b><div><span class='sum'>{1}</span></div></b></td><td><b><div><span class='sum'>{2}</span></div></b></td></tr></table>",
-                            (SpecificTotalFirst + SpecificTotalSecond + SpecificTotalThird + SpecificTotalFourth + SpecificTotalFifth + SpecificTotalSixth).ToString("N4"),
-                            (EdCessAmountFirst + EdCessAmountSecond + EdCessAmountThird + EdCessAmountFourth + EdCessAmountFifth + EdCessAmountSixth).ToString("N4"),
-                            (SHECAmountFirst + SHECAmountSecond + SHECAmountThird + SHECAmountFourth + SHECAmountFifth + SHECAmountSixth).ToString("N4"))
+                            (If(C_1, SpecificTotalFirst, 0.0) + If(C_2, SpecificTotalSecond, 0.0) + If(C_3, SpecificTotalThird, 0.0) + If(C_4, SpecificTotalFourth, 0.0) + If(C_5, SpecificTotalFifth, 0.0) + If(C_6, SpecificTotalSixth, 0.0)).ToString("N4"),
+                            (If(C_1, EdCessAmountFirst, 0.0) + If(C_2, EdCessAmountSecond, 0.0) + If(C_3, EdCessAmountThird, 0.0) + If(C_4, EdCessAmountFourth, 0.0) + If(C_5, EdCessAmountFifth, 0.0) + If(C_6, EdCessAmountSixth, 0.0)).ToString("N4"),
+                            (If(C_1, SHECAmountFirst, 0.0) + If(C_2, SHECAmountSecond, 0.0) + If(C_3, SHECAmountThird, 0.0) + If(C_4, SHECAmountFourth, 0.0) + If(C_5, SHECAmountFifth, 0.0) + If(C_6, SHECAmountSixth, 0.0)).ToString("N4"))
         Catch ex As Exception
             ' A message box appears only when a debugger is attached. Otherwise the exception is
             ' dropped and the markup built so far is still returned.

@@ -133,10 +133,9 @@ Public Class clsDataUpdator
 
         Try
             Dim vParam As New clsBgWSaveExcParam
-            ' hh is the 12-hour clock with no AM/PM marker, so two runs twelve hours apart on the
-            ' same day share a log name. The name has no folder, so the file is written to the
-            ' process's current directory.
-            vParam.LogFileName = String.Format("Excemptions {0}.txt", Now.ToString("dd MMM yyyy @ hh mm ss"))
+            ' HH is the 24-hour clock, so two runs twelve hours apart get different log names. The
+            ' name has no folder, so the file is written to the process's current directory.
+            vParam.LogFileName = String.Format("Excemptions {0}.txt", Now.ToString("dd MMM yyyy @ HH mm ss"))
             vParam.ExcTable = Ds.Tables(tblName)
             vParam.DestCnStr = (String.Format(m_ConStr))
             Me.RunBgWSaveExc(vParam)
@@ -154,7 +153,7 @@ Public Class clsDataUpdator
 
         Try
             Dim vParam As New clsBgWSaveAbtParam
-            vParam.LogFileName = String.Format("Abatements {0}.txt", Now.ToString("dd MMM yyyy @ hh mm ss"))
+            vParam.LogFileName = String.Format("Abatements {0}.txt", Now.ToString("dd MMM yyyy @ HH mm ss"))
             vParam.AbtTable = Ds.Tables(tblName)
             vParam.DestCnStr = (String.Format(m_ConStr))
             RunBgWSaveAbt(vParam)
@@ -323,10 +322,11 @@ Public Class clsDataUpdator
                     If Not worker.CancellationPending Then
                         ' DataTable.Select compares strings case-insensitively unless the table's
                         ' CaseSensitive is set, so "abc" in the file matches a stored "ABC".
-                        If DtService.Select(String.Format("Service='{0}'", Dr("V1"))).Length = 0 Then
+                        If DtService.Select(String.Format("Service='{0}'", Dr("V1").ToString.Replace("'", "''"))).Length = 0 Then
                             Throw New Exception("Service not found ! " & Dr("V1"))
                         End If
 
+                        UserState = New clsBgWSaveAbtUserState
                         UserState.WorkPercent = (WorkedCount * 100) / RecordsCount
                         UserState.WorkInfo = UserState.WorkPercent & "% completed."
                         worker.ReportProgress(UserState.WorkPercent, UserState)
@@ -334,6 +334,7 @@ Public Class clsDataUpdator
                         ' Set Cancel to True
                         e.Result = Nothing
                         e.Cancel = True
+                        UserState = New clsBgWSaveAbtUserState
                         UserState.WorkPercent = (WorkedCount * 100) / RecordsCount
                         UserState.WorkInfo = "Cancelling..." & UserState.WorkPercent & "% completed."
                         worker.ReportProgress(UserState.WorkPercent, UserState)
@@ -469,7 +470,7 @@ Public Class clsDataUpdator
                             xLogAll.Append("</id>")
 
                             Dim srvArr() As DataRow
-                            srvArr = DtService.Select(String.Format("Service='{0}'", Dr("V1")))
+                            srvArr = DtService.Select(String.Format("Service='{0}'", Dr("V1").ToString.Replace("'", "''")))
                             If srvArr.Length > 0 Then
 
                                 ' The first matching service row is used. DtService is ordered by
@@ -537,7 +538,7 @@ Public Class clsDataUpdator
                                     If IsPercent Then
                                         ' A V4 that fails IsNumeric is looked up as 0, the same
                                         ' value the insert below stores for it.
-                                        .Parameters("@AbatePercent").Value = IIf(IsNumeric(Dr("V4").ToString), Dr("V4"), 0)
+                                        .Parameters("@AbatePercent").Value = IIf(IsNumeric(Dr("V4").ToString), Val(Dr("V4")), 0)
                                     End If
                                     If IsEffectiveDate Then
                                         .Parameters("@EffectiveDate").Value = IIf(Dr("V5").ToString.ToLower.Trim.Equals("null"), "", Trim(Dr("V5")))
@@ -628,6 +629,7 @@ Public Class clsDataUpdator
                             ' rounded when assigned to the Integer. Row 1 of 3 gives 33.33, stored
                             ' as 33; row 2 of 3 gives 66.67, stored as 67. With zero rows neither
                             ' loop runs, so RecordsCount is never used as a divisor.
+                            UserState = New clsBgWSaveAbtUserState
                             UserState.WorkPercent = (WorkedCount * 100) / RecordsCount
                             UserState.WorkInfo = UserState.WorkPercent & "% completed."
                             worker.ReportProgress(UserState.WorkPercent, UserState)
@@ -635,6 +637,7 @@ Public Class clsDataUpdator
                             ' Set Cancel to True
                             e.Result = Nothing
                             e.Cancel = True
+                            UserState = New clsBgWSaveAbtUserState
                             UserState.WorkPercent = (WorkedCount * 100) / RecordsCount
                             UserState.WorkInfo = "Cancelling..." & UserState.WorkPercent & "% completed."
                             worker.ReportProgress(UserState.WorkPercent, UserState)
@@ -857,10 +860,11 @@ Public Class clsDataUpdator
             For Each Dr As Object In Tbl.Rows
                 Try
                     If Not worker.CancellationPending Then
-                        If DtService.Select(String.Format("Service='{0}'", Dr("V1"))).Length = 0 Then
+                        If DtService.Select(String.Format("Service='{0}'", Dr("V1").ToString.Replace("'", "''"))).Length = 0 Then
                             Throw New Exception("Service not found ! " & Dr("V1"))
                         End If
 
+                        UserState = New clsBgWSaveExcUserState
                         UserState.WorkPercent = (WorkedCount * 100) / RecordsCount
                         UserState.WorkInfo = UserState.WorkPercent & "% completed."
                         worker.ReportProgress(UserState.WorkPercent, UserState)
@@ -868,6 +872,7 @@ Public Class clsDataUpdator
                         ' Set Cancel to True
                         e.Result = Nothing
                         e.Cancel = True
+                        UserState = New clsBgWSaveExcUserState
                         UserState.WorkPercent = (WorkedCount * 100) / RecordsCount
                         UserState.WorkInfo = "Cancelling..." & UserState.WorkPercent & "% completed."
                         worker.ReportProgress(UserState.WorkPercent, UserState)
@@ -993,7 +998,7 @@ Public Class clsDataUpdator
                             xLogAll.Append("</id>")
 
                             Dim srvArr() As DataRow
-                            srvArr = DtService.Select(String.Format("Service='{0}'", Dr("V1")))
+                            srvArr = DtService.Select(String.Format("Service='{0}'", Dr("V1").ToString.Replace("'", "''")))
                             If srvArr.Length > 0 Then
 
                                 xSrvId = srvArr(0)("ID")
@@ -1054,7 +1059,7 @@ Public Class clsDataUpdator
                                     .Parameters("@SerialNo").Value = Dr("V3")
 
                                     If IsPercent Then
-                                        .Parameters("@ExcemptPercent").Value = IIf(IsNumeric(Dr("V4").ToString), Dr("V4"), 0)
+                                        .Parameters("@ExcemptPercent").Value = IIf(IsNumeric(Dr("V4").ToString), Val(Dr("V4")), 0)
                                     End If
                                     If IsEffectiveDate Then
                                         .Parameters("@EffectiveDate").Value = IIf(Dr("V5").ToString.ToLower.Trim.Equals("null"), "", Trim(Dr("V5")))
@@ -1137,6 +1142,7 @@ Public Class clsDataUpdator
                             WorkedCount += 1
                             ' Floating-point division, rounded into the Integer: 2 of 3 rows gives
                             ' 66.67, reported as 67.
+                            UserState = New clsBgWSaveExcUserState
                             UserState.WorkPercent = (WorkedCount * 100) / RecordsCount
                             UserState.WorkInfo = UserState.WorkPercent & "% completed."
                             worker.ReportProgress(UserState.WorkPercent, UserState)
@@ -1144,6 +1150,7 @@ Public Class clsDataUpdator
                             ' Set Cancel to True
                             e.Result = Nothing
                             e.Cancel = True
+                            UserState = New clsBgWSaveExcUserState
                             UserState.WorkPercent = (WorkedCount * 100) / RecordsCount
                             UserState.WorkInfo = "Cancelling..." & UserState.WorkPercent & "% completed."
                             worker.ReportProgress(UserState.WorkPercent, UserState)

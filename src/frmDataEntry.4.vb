@@ -24,7 +24,7 @@ Partial Public Class frmDataEntry
                 Return False
             End If
 
-            Dim frm As New frmAddNewNotification
+            Using frm As New frmAddNewNotification
             With frm
                 Dim dortazaNot As New dortazaNotifications
                 ' Clone copies only the schema, so the dialog edits a detached copy and the bound
@@ -128,6 +128,7 @@ Partial Public Class frmDataEntry
                     End If
                 End If
             End With
+            End Using
             Return True
         Catch ex As Exception
             MessageBox.Show("EditSelAbtNotification " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -53,10 +53,9 @@ Partial Public Class frmDataEntry
         For Each row As DataRow In inputAsWholeDS.Tables(0).Rows
 
             Try
-                ' Brackets are swapped to a placeholder first so the "]" escape does not re-escape
-                ' the "[" escape. Then "%" and "*" are bracketed and quotes doubled for the quoted
-                ' filter literal. For example, a[b]'s becomes a[[]b[]]''s.
-                SqlString = String.Format("Service='{0}' And Notification='{1}'", row("Service").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"), row("Notification").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"))
+                ' Quotes are doubled for the quoted filter literal; an equality test takes no LIKE
+                ' escapes. For example, a[b]'s becomes a[b]''s.
+                SqlString = String.Format("Service='{0}' And Notification='{1}'", row("Service").Replace("'", "''"), row("Notification").Replace("'", "''"))
 
                 ' If no stored row has this Service and Notification pair, the imported row is
                 ' marked New.
@@ -78,7 +77,7 @@ Partial Public Class frmDataEntry
                 Else
                     ' The pair exists, so only a missing SerialNo under it marks the row as Upd. A
                     ' full match adds nothing.
-                    SqlString = String.Format("Service='{0}' And Notification='{1}' And SerialNo='{2}'", row("Service").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"), row("Notification").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"), row("SerialNo").Replace("[", Chr(5)).Replace("]", "[]]").Replace(Chr(5), "[[]").Replace("%", "[%]").Replace("*", "[*]").Replace("'", "''"))
+                    SqlString = String.Format("Service='{0}' And Notification='{1}' And SerialNo='{2}'", row("Service").Replace("'", "''"), row("Notification").Replace("'", "''"), row("SerialNo").Replace("'", "''"))
 
                     If DriverNotificationDs.Tables(0).Select(SqlString).Length = 0 Then
 

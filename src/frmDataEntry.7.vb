@@ -60,10 +60,9 @@ Partial Public Class frmDataEntry
             Dim serviceError As Boolean = False
             For Each notrow As DataRow In ds.Tables(0).Rows
                 Try
-                    ' The service name is placed inside quotes in a DataTable filter. A name
-                    ' containing a single quote makes the expression invalid, which the Catch
-                    ' reports before ending the import.
-                    If serviceDs.Tables(0).Select(String.Format("Service='{0}'", notrow("Service"))).Length = 0 Then
+                    ' The service name is placed inside quotes in a DataTable filter, so a single
+                    ' quote in it is doubled.
+                    If serviceDs.Tables(0).Select(String.Format("Service='{0}'", notrow("Service").ToString.Replace("'", "''"))).Length = 0 Then
                         If MessageBox.Show(String.Format("Service <{0}> is not exists in sdf Service table", notrow("Service")), "Error", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Information, MessageBoxDefaultButton.Button3) = System.Windows.Forms.DialogResult.Abort Then
                             Exit Sub
 
@@ -93,7 +92,7 @@ Partial Public Class frmDataEntry
             For Each dtrRow As DataRow In ds.Tables(0).Rows
                 Try
                     ' This is the same lookup as the check pass, repeated to get the service ID.
-                    Dim dtrSerRow() As DataRow = serviceDs.Tables(0).Select(String.Format("Service='{0}'", dtrRow("Service")))
+                    Dim dtrSerRow() As DataRow = serviceDs.Tables(0).Select(String.Format("Service='{0}'", dtrRow("Service").ToString.Replace("'", "''")))
                     If dtrSerRow.Length = 0 Then
                         MessageBox.Show(String.Format("Service <{0}> is not exists in sdf Service table", dtrRow("Service")), "Error", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Information, MessageBoxDefaultButton.Button3)
                         Exit Sub
@@ -380,9 +379,8 @@ searchItem:
     Private Function saveNEwExcemptions(ByVal Ds As DataSet, ByVal tblName As String) As Boolean
         Try
             Dim vParam As New clsDataUpdator.clsBgWSaveExcParam
-            ' "hh" is the 12-hour clock with no AM or PM, so 9 AM and 9 PM both give 09 in the log
-            ' name.
-            vParam.LogFileName = String.Format("D:\Excemptions {0}.txt", Now.ToString("dd MMM yyyy @ hh mm ss"))
+            ' "HH" is the 24-hour clock, so 9 AM and 9 PM give 09 and 21 in the log name.
+            vParam.LogFileName = String.Format("D:\Excemptions {0}.txt", Now.ToString("dd MMM yyyy @ HH mm ss"))
 
             vParam.ExcTable = Ds.Tables(tblName)
             vParam.DestCnStr = String.Format(ABATEMENT_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName)

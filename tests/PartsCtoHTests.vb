@@ -66,6 +66,10 @@ Partial Public Class PartsCtoHTests
         Assert.Equal(500.0, h.HDocumentTotal)
         doc.Period = enmHChallanPeriods.June
         Assert.True(CBool(CallMember(h, "Validate")))
+        ' Entry 2, April, "55" and entry 24, May, "5" are different rows, though their codes run together alike.
+        h.HDocumentList.Add(New clsHDocuments(enmHDocumentsPayEntry.D4_Service_Tax_paid_Rule_6_3, enmHChallanPeriods.April, 100) With {.ChallanNo = "55"})
+        h.HDocumentList.Add(New clsHDocuments(enmHDocumentsPayEntry.G9_Other_amounts_paid_Penalty, enmHChallanPeriods.May, 100) With {.ChallanNo = "5"})
+        Assert.True(CBool(CallMember(h, "Validate")))
     End Sub
 
     <Fact>

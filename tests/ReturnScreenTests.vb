@@ -126,9 +126,17 @@ Public Class ReturnScreenTests
                                      Find(Of TextBox)(frm, "ntbB1_1_1").Focus()
                                      frm.ValidateChildren()
                                  End Sub))
+            ' Typed as on a bill, an amount keeps its decimal point: 2000.40 is taken as 2000, not 200040.
+            Dim second = Find(Of TextBox)(frm, "ntbB1_1_1")
+            Assert.Empty(Closing(Sub()
+                                     second.Text = "Rs. 2,000.40"
+                                     box.Focus()
+                                     frm.ValidateChildren()
+                                 End Sub))
             Dim b1 = r.ServicePart(0).ProviderCalculator
             Assert.Equal(1000.0, b1.B1_1_First)
-            Assert.Equal(1000.0, b1.B1_1_Total)
+            Assert.Equal(2000.0, b1.B1_1_Second)
+            Assert.Equal(3000.0, b1.B1_1_Total)
         End Using
     End Sub
 
@@ -250,6 +258,11 @@ Public Class ReturnScreenTests
             tabs.Focus()
             Dim h = r.PartH.HChallanList.Single
             Assert.Equal({CObj(enmHChallanPeriods.Apr_Jun), 14000.0}, {CObj(h.Period), h.ChallanAmount})
+            ' Typed with a currency word, the amount keeps its decimals (not 150050, nor 0.15).
+            Press(g, MouseButtons.Left, box.X + 5, box.Y + 5)
+            g.EditingControl.Text = "Rs.1,500.50"
+            tabs.Focus()
+            Assert.Equal(1500.5, h.ChallanAmount)
         End Using
     End Sub
 

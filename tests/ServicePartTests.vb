@@ -74,6 +74,17 @@ Public Class ServicePartTests
         Dim adv As New clsAdvalorem(140, 2, 1, 1000)
         Assert.False(Validate(adv))
         Assert.Contains("Tax Rate 140 is not valid", adv.ErrorMessageString)
+        ' In April-September 2015-2016 an SBC rate is refused in B1 and B2, and a KKC rate gives one error.
+        Dim sp As New clsServicePart With {.FinancialYear = "2015-2016", .ServiceName = "Test service"}
+        sp.ReturnPeriod = enmST_Return_Period.April_September
+        sp.InitNew()
+        For Each part As Object In {sp.ProviderCalculator, sp.ReceiverCalculator}
+            part.AdvaloremList(0).SBCessRate = 0.5
+            part.AdvaloremList(0).KrishiKalyanRate = 0.5
+            Assert.False(Validate(part))
+            Assert.Single(CType(part.ErrorMessages, IEnumerable(Of clsValidateInfo)), Function(m) m.Message.StartsWith("Swachh Bharat Cess may not"))
+            Assert.Single(CType(part.ErrorMessages, IEnumerable(Of clsValidateInfo)), Function(m) m.Message.StartsWith("Krishi Kalyan Cess may not"))
+        Next
     End Sub
 
     <Fact>

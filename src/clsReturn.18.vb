@@ -169,7 +169,7 @@ Partial Public Class clsReturn
             End With
             xRETURN.DISTRIBUTOR = distr
 
-            xmlPath = String.Format("{0}\{1}_{2}.xml", clsGlobals.MySettings.XmlSettings.XmlOutputLocation, Me.PartA.STCNumber.Trim, DateTime.Now.ToString("Mdyyyyhmmsstt"))
+            xmlPath = String.Format("{0}\{1}_{2}.xml", clsGlobals.MySettings.XmlSettings.XmlOutputLocation, Me.PartA.STCNumber.Trim, DateTime.Now.ToString("MMddyyyyhhmmsstt"))
             Dim errDeserial As String = ""
             If Not xmlACES.Serialize(xmlPath, xmlACES, errDeserial) Then
                 Throw New Exception(errDeserial)
@@ -192,7 +192,7 @@ Partial Public Class clsReturn
         End Try
     End Function
 
-    ''' <summary>Fills the header in place; errors are shown and the caller goes on.</summary>
+    ''' <summary>Fills the header in place; errors are shown and rethrown, so no XML is written.</summary>
     Private Sub V3_fill_HEADERDATA(ByVal xHeaderdata As ST3V3.HEADERDATA)
         Try
             If PartA.ReturnType = "Original Return" Then
@@ -234,6 +234,7 @@ Partial Public Class clsReturn
             End Select
         Catch ex As Exception
             MessageBox.Show("V3.fill_HEADERDATA " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 

@@ -380,7 +380,8 @@ Public Class ReturnScreenTests
     End Sub
 
     ' A new return's service provided: amounts typed into B1 reach it and give its tax payable. (Its A10.1
-    ' answer is set on the service: Mono's drop-down pick is issue 18's; a pick of the service reads it.)
+    ' answer is set on the service, and a pick of the service reads it; Mono's drop-down pick is tried by
+    ' APickInADropDownListReachesTheService.)
     <Fact>
     Public Sub NewReturnsB1FiguresGiveTheServiceTaxPayable()
         Dim r As clsReturn = Nothing

@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Through clsReturn.PrepareGARChallan (clsReturn.15.vb).
+' Through clsReturn.PrepareGARChallan (clsReturn.ChallansAndSerialization.vb).
 Partial Public Class ChallanTests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' frmBrowser comes into the build with AcesLogEventArgs (frmST3Return.25.vb).
+' frmBrowser comes into the build with AcesLogEventArgs (frmST3Return.SyncDelegatesEnums.vb).
 Partial Public Class ChallanTests
 
     <Fact>

@@ -208,9 +208,9 @@ Public Class frmCustomLukUp
         Try
             Dim Filter As String = String.Empty
             ' Brackets, % and * are wrapped in brackets in a single pass, so the "[" added for "]"
-            ' is not escaped again. Example: "a[b]" becomes "a[[]b[]]". Bracketing %
-            ' and * makes them literal characters rather than wildcards, and doubling ' keeps the
-            ' text inside the quoted literal.
+            ' is not escaped again. Example: "a[b]" becomes "a[[]b[]]". Bracketing % and * makes
+            ' them literal characters rather than wildcards, and doubling ' keeps the text inside
+            ' the quoted literal.
             Filter = String.Format(" LIKE '%{0}%'", System.Text.RegularExpressions.Regex.Replace(Me.txtFilter.Text, "[\[\]%*]", "[$0]").Replace("'", "''"))
             Filter = m_SearchColumnName & Filter
             m_LukUpSource.SourceDataView.RowFilter = Filter
@@ -319,8 +319,8 @@ Public Class frmCustomLukUp
     Private sizing As Boolean
     ''' <summary>
     ''' The flag is set on a mouse press in the non-client area and cleared on release or when the
-    ''' move or size loop ends. While it is
-    ''' set, moving or sizing lowers the opacity. Otherwise the opacity goes back to full.
+    ''' move or size loop ends. While it is set, moving or sizing lowers the opacity. Otherwise the
+    ''' opacity goes back to full.
     ''' </summary>
     Protected Overrides Sub DefWndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_NCLBUTTONDOWN Then sizing = True Else _

@@ -233,10 +233,10 @@ Public NotInheritable Class clsAmountToWords
                 ' This rounds down to the tens word. For example, 47 gives forty, then seven after
                 ' DashString.
                 resultbuilder.Append(GetRootNumberWord(
-                    (CInt(number \ 10)) * 10))
+                    (number \ 10) * 10))
 
                 Dim lastDigit As Integer =
-                    CInt(number Mod 10)
+                    number Mod 10
 
                 ' if the original number was not divided 
                 ' evenly by 10

@@ -90,8 +90,7 @@ Public Class clsCheckUpdatesSLM
         If bgChkUpdate.IsBusy Then
             Return
         End If
-        Dim vFilteredParam As clsbgChkUpdateParam = vParam
-        bgChkUpdate.RunWorkerAsync(vFilteredParam)
+        bgChkUpdate.RunWorkerAsync(vParam)
     End Sub
 
     Public Sub InitializebgChkUpdate()

@@ -203,8 +203,7 @@ Public Class clsDataUpdator
         If BgWSaveAbt.IsBusy Then
             MessageBox.Show("Working,.. don't operate now.", "Busy", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
         Else
-            Dim BgParam As clsBgWSaveAbtParam = vParam
-            BgWSaveAbt.RunWorkerAsync(BgParam)
+            BgWSaveAbt.RunWorkerAsync(vParam)
         End If
 
     End Sub
@@ -750,8 +749,7 @@ Public Class clsDataUpdator
         If BgWSaveExc.IsBusy Then
             MessageBox.Show("Working,.. don't operate now.", "Busy", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
         Else
-            Dim BgParam As clsBgWSaveExcParam = vParam
-            BgWSaveExc.RunWorkerAsync(BgParam)
+            BgWSaveExc.RunWorkerAsync(vParam)
         End If
 
     End Sub

@@ -403,7 +403,7 @@ Public Class clsGlobals
     ''' <remarks></remarks>
     Public Shared Function RestoreDatabase(ByVal DbFileName As String, ByRef Msg As String) As Boolean
         Dim connection As String
-        Dim BackUpCnStr As New SqlCeConnection
+        Dim BackUpCn As New SqlCeConnection
         Dim BackupCmd As SqlCeCommand
 
         Dim da As SqlCeDataAdapter
@@ -418,17 +418,17 @@ Public Class clsGlobals
             If ValidateDbFileVER01(DbFileName) = True Then
                 connection = _createConnectionStringVER01(DbFileName)
                 HeaderType = 1
-                BackUpCnStr.ConnectionString = connection
+                BackUpCn.ConnectionString = connection
             ElseIf ValidateDbFileVER02(DbFileName) = True Then
                 connection = clsST3Data._createConnectionString(DbFileName)
-                BackUpCnStr.ConnectionString = connection
+                BackUpCn.ConnectionString = connection
                 HeaderType = 2
             Else
                 Throw New Exception("Invalid database file pw unknown.")
             End If
 
-            BackUpCnStr.Open()
-            BackupCmd = BackUpCnStr.CreateCommand
+            BackUpCn.Open()
+            BackupCmd = BackUpCn.CreateCommand
             ' Register works against the current database, not the backup; the codes it already
             ' holds become the exclusion list.
             Dim Register As New clsRegister(clsST3Data._createConnectionString(clsGlobals.SdfFileName))
@@ -450,7 +450,7 @@ Public Class clsGlobals
                     Dim commandText As String = String.Format("SELECT * FROM Tbl_Register WHERE Code NOT IN ({0})", BackUpParamString)
 
                     ''/// Start a local transaction
-                    CurrentTranscation = BackUpCnStr.BeginTransaction()
+                    CurrentTranscation = BackUpCn.BeginTransaction()
                     ''/// Assign transaction object for a pending local transaction
 
                     BackupCmd.Transaction = CurrentTranscation
@@ -479,7 +479,7 @@ Public Class clsGlobals
                     ' restored.
                     commandText = String.Format(TempCmd & " WHERE (NOT (Tbl_Register.Code IN ({0})))", BackUpParamString)
                     ''/// Start a local transaction
-                    CurrentTranscation = BackUpCnStr.BeginTransaction()
+                    CurrentTranscation = BackUpCn.BeginTransaction()
                     ''/// Assign transaction object for a pending local transaction
                     BackupCmd.Transaction = CurrentTranscation
 
@@ -518,11 +518,11 @@ Public Class clsGlobals
             ' The backup connection is closed on every path, including the early Return False in
             ' the inner block.
             Try
-                If BackUpCnStr IsNot Nothing Then
-                    If BackUpCnStr.State <> ConnectionState.Closed Then
-                        BackUpCnStr.Close()
+                If BackUpCn IsNot Nothing Then
+                    If BackUpCn.State <> ConnectionState.Closed Then
+                        BackUpCn.Close()
                     End If
-                    BackUpCnStr = Nothing
+                    BackUpCn = Nothing
                 End If
             Catch ex As Exception
                 'unhandled as called at finally

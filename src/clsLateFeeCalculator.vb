@@ -414,9 +414,9 @@ Partial Public Class clsLateFeeCalculator
             Dim mSecondStageLimitDate As DateTime '' Due Date + First Stage Days + Second Stage Days = Second Stage Limit Date
             Dim mSecondStageLimitLessDate As DateTime '' Limit -1 day = limit less date
 
-            mFirstStageLimitDate = Me.m_DueDate.AddDays(Me.m_firstStageDays + Me.m_SecondStageDays - 1)
+            mSecondStageLimitDate = Me.m_DueDate.AddDays(Me.m_firstStageDays + Me.m_SecondStageDays - 1)
 
-            mSecondStageLimitLessDate = New Date(mFirstStageLimitDate.Year, mFirstStageLimitDate.Month, mFirstStageLimitDate.Day, 23, 59, 59)
+            mSecondStageLimitLessDate = New Date(mSecondStageLimitDate.Year, mSecondStageLimitDate.Month, mSecondStageLimitDate.Day, 23, 59, 59)
 
             '' if return date is after due date
             ''' then,
@@ -444,7 +444,7 @@ Partial Public Class clsLateFeeCalculator
                 ' at 10:00 differs by 2 days 10:00:01. Two days are charged, so the defaults give
                 ' 2 × 100 + 1000 = 1200.
                 mDateDiff = Me.m_ReturnDate.Subtract(mSecondStageLimitLessDate)
-                mLateDays = CInt(mDateDiff.Days)
+                mLateDays = mDateDiff.Days
                 '' Number of Days Under Fixed Limit of Fine
 
                 If mLateDays < 0 Then

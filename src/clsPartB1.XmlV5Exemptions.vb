@@ -35,7 +35,7 @@ Partial Public Class clsPartB1
                     ' CDbl then ToString("F0") writes a whole number with no decimals, so 1234.56
                     ' goes out as "1235" and 1234.4 as "1234". A value CDbl cannot convert throws,
                     ' and control jumps to the Catch block.
-                    .Value = CDbl(Me.B1_7_First).ToString("F0")
+                    .Value = Me.B1_7_First.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -47,7 +47,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_7_Second).ToString("F0")
+                    .Value = Me.B1_7_Second.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -59,7 +59,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_7_Third).ToString("F0")
+                    .Value = Me.B1_7_Third.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -70,7 +70,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_7_Fourth).ToString("F0")
+                    .Value = Me.B1_7_Fourth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -81,7 +81,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_7_Fifth).ToString("F0")
+                    .Value = Me.B1_7_Fifth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -92,7 +92,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_7_Sixth).ToString("F0")
+                    .Value = Me.B1_7_Sixth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -107,7 +107,7 @@ Partial Public Class clsPartB1
 
                     ' The total is taken from the Total field as entered and is not summed from
                     ' the six rows above, so a mismatch between them goes out unchanged.
-                    .Value = CDbl(Me.B1_7_Total).ToString("F0")
+                    .Value = Me.B1_7_Total.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -122,7 +122,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_7_First).ToString("F0")
+                    .Value = Me.B1_7_First.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -137,7 +137,7 @@ Partial Public Class clsPartB1
                     ' In the two-period branch the Second field lands in the JulJan row, while in
                     ' the monthly branch it lands in MayNov, so the Second field means a different
                     ' period depending on m_ReturnUnitPeriod.
-                    .Value = CDbl(Me.B1_7_Second).ToString("F0")
+                    .Value = Me.B1_7_Second.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -147,7 +147,7 @@ Partial Public Class clsPartB1
                     .Description = V5.T_GENERAL_DATA_TWODescription.Total
                     .DescriptionSpecified = True
 
-                    .Value = CDbl(Me.B1_7_Total).ToString("F0")
+                    .Value = Me.B1_7_Total.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -196,7 +196,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_8_First).ToString("F0")
+                    .Value = Me.B1_8_First.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -208,7 +208,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_8_Second).ToString("F0")
+                    .Value = Me.B1_8_Second.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -220,7 +220,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_8_Third).ToString("F0")
+                    .Value = Me.B1_8_Third.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -231,7 +231,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_8_Fourth).ToString("F0")
+                    .Value = Me.B1_8_Fourth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -242,7 +242,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_8_Fifth).ToString("F0")
+                    .Value = Me.B1_8_Fifth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -253,7 +253,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_8_Sixth).ToString("F0")
+                    .Value = Me.B1_8_Sixth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -264,7 +264,7 @@ Partial Public Class clsPartB1
                     .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total
                     .DescriptionSpecified = True
 
-                    .Value = CDbl(Me.B1_8_Total).ToString("F0")
+                    .Value = Me.B1_8_Total.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -279,7 +279,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_8_First).ToString("F0")
+                    .Value = Me.B1_8_First.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -291,7 +291,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_8_Second).ToString("F0")
+                    .Value = Me.B1_8_Second.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -301,7 +301,7 @@ Partial Public Class clsPartB1
                     .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total
                     .DescriptionSpecified = True
 
-                    .Value = CDbl(Me.B1_8_Total).ToString("F0")
+                    .Value = Me.B1_8_Total.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -342,7 +342,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_9_First).ToString("F0")
+                    .Value = Me.B1_9_First.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -354,7 +354,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_9_Second).ToString("F0")
+                    .Value = Me.B1_9_Second.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -366,7 +366,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_9_Third).ToString("F0")
+                    .Value = Me.B1_9_Third.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -377,7 +377,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_9_Fourth).ToString("F0")
+                    .Value = Me.B1_9_Fourth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -388,7 +388,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_9_Fifth).ToString("F0")
+                    .Value = Me.B1_9_Fifth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -399,7 +399,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_9_Sixth).ToString("F0")
+                    .Value = Me.B1_9_Sixth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -410,7 +410,7 @@ Partial Public Class clsPartB1
                     .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total
                     .DescriptionSpecified = True
 
-                    .Value = CDbl(Me.B1_9_Total).ToString("F0")
+                    .Value = Me.B1_9_Total.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -425,7 +425,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_9_First).ToString("F0")
+                    .Value = Me.B1_9_First.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -436,7 +436,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_9_Second).ToString("F0")
+                    .Value = Me.B1_9_Second.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -446,7 +446,7 @@ Partial Public Class clsPartB1
                     .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total
                     .DescriptionSpecified = True
 
-                    .Value = CDbl(Me.B1_9_Total).ToString("F0")
+                    .Value = Me.B1_9_Total.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -487,7 +487,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_10_First).ToString("F0")
+                    .Value = Me.B1_10_First.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -499,7 +499,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_10_Second).ToString("F0")
+                    .Value = Me.B1_10_Second.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -511,7 +511,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_10_Third).ToString("F0")
+                    .Value = Me.B1_10_Third.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -522,7 +522,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_10_Fourth).ToString("F0")
+                    .Value = Me.B1_10_Fourth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -533,7 +533,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_10_Fifth).ToString("F0")
+                    .Value = Me.B1_10_Fifth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -544,7 +544,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_10_Sixth).ToString("F0")
+                    .Value = Me.B1_10_Sixth.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -555,7 +555,7 @@ Partial Public Class clsPartB1
                     .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total
                     .DescriptionSpecified = True
 
-                    .Value = CDbl(Me.B1_10_Total).ToString("F0")
+                    .Value = Me.B1_10_Total.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -570,7 +570,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_10_First).ToString("F0")
+                    .Value = Me.B1_10_First.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -581,7 +581,7 @@ Partial Public Class clsPartB1
 
                     .DescriptionSpecified = False
 
-                    .Value = CDbl(Me.B1_10_Second).ToString("F0")
+                    .Value = Me.B1_10_Second.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 
@@ -591,7 +591,7 @@ Partial Public Class clsPartB1
                     .Description = V5.T_GENERAL_DATA_PAYABLEDescription.Total
                     .DescriptionSpecified = True
 
-                    .Value = CDbl(Me.B1_10_Total).ToString("F0")
+                    .Value = Me.B1_10_Total.ToString("F0")
                 End With
                 lstItemsContainer.Add(objDataClass)
 

@@ -174,9 +174,7 @@ Partial Public Class clsPartB1
         Try
 
             Dim obji As V5.T_GENERAL_DATA_PAYABLE = Nothing
-            ' The period is read once here, so both branch tests and all rows use the same value.
-            Dim bx = m_ReturnUnitPeriod
-            If bx = enReturnUnitPeriod.Monthly Then
+            If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
                 obji = New V5.T_GENERAL_DATA_PAYABLE
                 With obji
                     .Duration = V5.T_GENERAL_DATA_PAYABLEDuration.AprOct '"APR-OCT"

@@ -61,37 +61,37 @@ Partial Public Class clsPartB1
                             .Duration = V6.T_GENERAL_DATA_ONEDuration.AprOct,
                             .DurationSpecified = True,
                             .DescriptionSpecified = False,
-                            .Value = CStr(relatedSpc.ColumnFirst.ToString("F0"))}
+                            .Value = relatedSpc.ColumnFirst.ToString("F0")}
                         value.Add(aprilString)
                         Dim mayString As New V6.T_GENERAL_DATA_ONE With {
                             .Duration = V6.T_GENERAL_DATA_ONEDuration.MayNov,
                             .DurationSpecified = True,
                             .DescriptionSpecified = False,
-                            .Value = CStr(relatedSpc.ColumnSecond.ToString("F0"))}
+                            .Value = relatedSpc.ColumnSecond.ToString("F0")}
                         value.Add(mayString)
                         Dim juneString As New V6.T_GENERAL_DATA_ONE With {
                             .Duration = V6.T_GENERAL_DATA_ONEDuration.JunDec,
                             .DurationSpecified = True,
                             .DescriptionSpecified = False,
-                            .Value = CStr(relatedSpc.ColumnThird.ToString("F0"))}
+                            .Value = relatedSpc.ColumnThird.ToString("F0")}
                         value.Add(juneString)
                         Dim julyString As New V6.T_GENERAL_DATA_ONE With {
                         .Duration = V6.T_GENERAL_DATA_ONEDuration.JulJan,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
-                            .Value = CStr(relatedSpc.ColumnFourth.ToString("F0"))}
+                            .Value = relatedSpc.ColumnFourth.ToString("F0")}
                         value.Add(julyString)
                         Dim augustString As New V6.T_GENERAL_DATA_ONE With {
                        .Duration = V6.T_GENERAL_DATA_ONEDuration.AugFeb,
                        .DurationSpecified = True,
                        .DescriptionSpecified = False,
-                            .Value = CStr(relatedSpc.ColumnFifth.ToString("F0"))}
+                            .Value = relatedSpc.ColumnFifth.ToString("F0")}
                         value.Add(augustString)
                         Dim septemberString As New V6.T_GENERAL_DATA_ONE With {
                       .Duration = V6.T_GENERAL_DATA_ONEDuration.SepMar,
                       .DurationSpecified = True,
                       .DescriptionSpecified = False,
-                            .Value = CStr(relatedSpc.ColumnSixth.ToString("F0"))}
+                            .Value = relatedSpc.ColumnSixth.ToString("F0")}
                         value.Add(septemberString)
                         ' The total row carries Description instead of Duration, and the Specified
                         ' flags say which one applies. Its value is ColumnTotal as stored, not a
@@ -101,14 +101,14 @@ Partial Public Class clsPartB1
                         .DurationSpecified = False,
                         .Description = V6.T_GENERAL_DATA_ONEDescription.Total,
                         .DescriptionSpecified = True,
-                            .Value = CStr(relatedSpc.ColumnTotal.ToString("F0"))}
+                            .Value = relatedSpc.ColumnTotal.ToString("F0")}
                         value.Add(totalString)
                     Else
                         Dim AprilToSeptemberString As New V6.T_GENERAL_DATA_ONE With {
                             .Duration = V6.T_GENERAL_DATA_ONEDuration.AprOct,
                             .DurationSpecified = True,
                             .DescriptionSpecified = False,
-                            .Value = CStr(relatedSpc.ColumnFirst.ToString("F0"))}
+                            .Value = relatedSpc.ColumnFirst.ToString("F0")}
                         value.Add(AprilToSeptemberString)
                         ' Non-monthly returns reuse the monthly duration tags: column one goes out
                         ' as AprOct and column two as JulJan, the same tag the fourth monthly
@@ -117,13 +117,13 @@ Partial Public Class clsPartB1
                             .Duration = V6.T_GENERAL_DATA_ONEDuration.JulJan,
                             .DurationSpecified = True,
                             .DescriptionSpecified = False,
-                            .Value = CStr(relatedSpc.ColumnSecond.ToString("F0"))}
+                            .Value = relatedSpc.ColumnSecond.ToString("F0")}
                         value.Add(octoberToMarchString)
                         Dim totalString As New V6.T_GENERAL_DATA_ONE With {
                         .DurationSpecified = False,
                         .Description = V6.T_GENERAL_DATA_ONEDescription.Total,
                         .DescriptionSpecified = True,
-                            .Value = CStr(relatedSpc.ColumnTotal.ToString("F0"))}
+                            .Value = relatedSpc.ColumnTotal.ToString("F0")}
                         value.Add(totalString)
                     End If
                     .VALUE = value.ToArray
@@ -147,62 +147,62 @@ Partial Public Class clsPartB1
                          .Duration = V6.T_GENERAL_DATA_ONEDuration.AprOct,
                          .DurationSpecified = True,
                          .DescriptionSpecified = False,
-                         .Value = CStr("0")}
+                         .Value = "0"}
                         value.Add(aprilString)
                         Dim mayString As New V6.T_GENERAL_DATA_ONE With {
                             .Duration = V6.T_GENERAL_DATA_ONEDuration.MayNov,
                             .DurationSpecified = True,
                             .DescriptionSpecified = False,
-                            .Value = CStr("0")}
+                            .Value = "0"}
                         value.Add(mayString)
                         Dim juneString As New V6.T_GENERAL_DATA_ONE With {
                             .Duration = V6.T_GENERAL_DATA_ONEDuration.JunDec,
                             .DurationSpecified = True,
                             .DescriptionSpecified = False,
-                            .Value = CStr("0")}
+                            .Value = "0"}
                         value.Add(juneString)
                         Dim julyString As New V6.T_GENERAL_DATA_ONE With {
                         .Duration = V6.T_GENERAL_DATA_ONEDuration.JulJan,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
-                            .Value = CStr("0")}
+                            .Value = "0"}
                         value.Add(julyString)
                         Dim augustString As New V6.T_GENERAL_DATA_ONE With {
                        .Duration = V6.T_GENERAL_DATA_ONEDuration.AugFeb,
                        .DurationSpecified = True,
                        .DescriptionSpecified = False,
-                            .Value = CStr("0")}
+                            .Value = "0"}
                         value.Add(augustString)
                         Dim septemberString As New V6.T_GENERAL_DATA_ONE With {
                       .Duration = V6.T_GENERAL_DATA_ONEDuration.SepMar,
                       .DurationSpecified = True,
                       .DescriptionSpecified = False,
-                            .Value = CStr("0")}
+                            .Value = "0"}
                         value.Add(septemberString)
                         Dim totalString As New V6.T_GENERAL_DATA_ONE With {
                         .DurationSpecified = False,
                         .Description = V6.T_GENERAL_DATA_ONEDescription.Total,
                         .DescriptionSpecified = True,
-                            .Value = CStr("0")}
+                            .Value = "0"}
                         value.Add(totalString)
                     Else
                         Dim AprilToSeptemberString As New V6.T_GENERAL_DATA_ONE With {
                         .Duration = V6.T_GENERAL_DATA_ONEDuration.AprOct,
                          .DurationSpecified = True,
                          .DescriptionSpecified = False,
-                        .Value = CStr("0")}
+                        .Value = "0"}
                         value.Add(AprilToSeptemberString)
                         Dim octoberToMarchString As New V6.T_GENERAL_DATA_ONE With {
                             .Duration = V6.T_GENERAL_DATA_ONEDuration.JulJan,
                             .DurationSpecified = True,
                             .DescriptionSpecified = False,
-                            .Value = CStr("0")}
+                            .Value = "0"}
                         value.Add(octoberToMarchString)
                         Dim totalString As New V6.T_GENERAL_DATA_ONE With {
                         .DurationSpecified = False,
                         .Description = V6.T_GENERAL_DATA_ONEDescription.Total,
                         .DescriptionSpecified = True,
-                            .Value = CStr("0")}
+                            .Value = "0"}
                         value.Add(totalString)
                     End If
                     .VALUE = value.ToArray
@@ -233,108 +233,108 @@ Partial Public Class clsPartB1
     ''' the specific-rate breakup.
     ''' </summary>
     Friend Function V6_getTaxPayables() As V6.T_GENERAL_DATA_THREE()
-        Dim SBCList As New List(Of V6.T_GENERAL_DATA_THREE)
+        Dim lstTaxPayable As New List(Of V6.T_GENERAL_DATA_THREE)
         Try
-            Dim AbatementDGRV As V6.T_GENERAL_DATA_THREE = Nothing
+            Dim ObjTaxPayable As V6.T_GENERAL_DATA_THREE = Nothing
             ' First through Sixth map in order to AprOct, MayNov, JunDec, JulJan, AugFeb and
             ' SepMar, followed by the total.
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .Duration = V6.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_17_First.ToString("F0"))
+                    .Value = B1_17_First.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .Duration = V6.T_GENERAL_DATA_THREEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_17_Second.ToString("F0"))
+                    .Value = B1_17_Second.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .Duration = V6.T_GENERAL_DATA_THREEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_17_Third.ToString("F0"))
+                    .Value = B1_17_Third.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .Duration = V6.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_17_Fourth.ToString("F0"))
+                    .Value = B1_17_Fourth.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .Duration = V6.T_GENERAL_DATA_THREEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_17_Fifth.ToString("F0"))
+                    .Value = B1_17_Fifth.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .Duration = V6.T_GENERAL_DATA_THREEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_17_Sixth.ToString("F0"))
+                    .Value = B1_17_Sixth.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .DurationSpecified = False
                     .Description = V6.T_GENERAL_DATA_THREEDescription.Total
                     .DescriptionSpecified = True
-                    .Value = CStr(B1_17_Total.ToString("F0"))
+                    .Value = B1_17_Total.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
             Else
                 ' The two half-year values use the same AprOct and JulJan tags as the
                 ' specific-rate breakup, so the sections line up period for period.
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .Duration = V6.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_17_First.ToString("F0"))
+                    .Value = B1_17_First.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .Duration = V6.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_17_Second.ToString("F0"))
+                    .Value = B1_17_Second.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_THREE
-                With AbatementDGRV
+                ObjTaxPayable = New V6.T_GENERAL_DATA_THREE
+                With ObjTaxPayable
                     .DurationSpecified = False
                     .Description = V6.T_GENERAL_DATA_THREEDescription.Total
                     .DescriptionSpecified = True
-                    .Value = CStr(B1_17_Total.ToString("F0"))
+                    .Value = B1_17_Total.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstTaxPayable.Add(ObjTaxPayable)
 
             End If
 
-            Return SBCList.ToArray
+            Return lstTaxPayable.ToArray
 
         Catch ex As Exception
             If Debugger.IsAttached Then
@@ -344,7 +344,7 @@ Partial Public Class clsPartB1
             End If
             ' Returns the rows added before the failure, so the array may be shorter than the
             ' layout. Nothing here fills in the missing periods.
-            Return SBCList.ToArray
+            Return lstTaxPayable.ToArray
         End Try
     End Function
 
@@ -353,103 +353,103 @@ Partial Public Class clsPartB1
     ''' Same layout and tags as the tax payable section, fed from the B1_18 fields instead of B1_17.
     ''' </summary>
     Friend Function V6_getRnDCessPayables() As V6.T_GENERAL_DATA_FIVE()
-        Dim SBCList As New List(Of V6.T_GENERAL_DATA_FIVE)
+        Dim lstRnDCessPayable As New List(Of V6.T_GENERAL_DATA_FIVE)
         Try
-            Dim AbatementDGRV As V6.T_GENERAL_DATA_FIVE = Nothing
+            Dim ObjRnDCessPayable As V6.T_GENERAL_DATA_FIVE = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .Duration = V6.T_GENERAL_DATA_FIVEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_18_First.ToString("F0"))
+                    .Value = B1_18_First.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .Duration = V6.T_GENERAL_DATA_FIVEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_18_Second.ToString("F0"))
+                    .Value = B1_18_Second.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .Duration = V6.T_GENERAL_DATA_FIVEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_18_Third.ToString("F0"))
+                    .Value = B1_18_Third.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .Duration = V6.T_GENERAL_DATA_FIVEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_18_Fourth.ToString("F0"))
+                    .Value = B1_18_Fourth.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .Duration = V6.T_GENERAL_DATA_FIVEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_18_Fifth.ToString("F0"))
+                    .Value = B1_18_Fifth.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .Duration = V6.T_GENERAL_DATA_FIVEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_18_Sixth.ToString("F0"))
+                    .Value = B1_18_Sixth.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .DurationSpecified = False
                     .Description = V6.T_GENERAL_DATA_FIVEDescription.Total
                     .DescriptionSpecified = True
-                    .Value = CStr(B1_18_Total.ToString("F0"))
+                    .Value = B1_18_Total.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
             Else
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .Duration = V6.T_GENERAL_DATA_FIVEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_18_First.ToString("F0"))
+                    .Value = B1_18_First.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .Duration = V6.T_GENERAL_DATA_FIVEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CStr(B1_18_Second.ToString("F0"))
+                    .Value = B1_18_Second.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
 
 
-                AbatementDGRV = New V6.T_GENERAL_DATA_FIVE
-                With AbatementDGRV
+                ObjRnDCessPayable = New V6.T_GENERAL_DATA_FIVE
+                With ObjRnDCessPayable
                     .DurationSpecified = False
                     .Description = V6.T_GENERAL_DATA_FIVEDescription.Total
                     .DescriptionSpecified = True
-                    .Value = CStr(B1_18_Total.ToString("F0"))
+                    .Value = B1_18_Total.ToString("F0")
                 End With
-                SBCList.Add(AbatementDGRV)
+                lstRnDCessPayable.Add(ObjRnDCessPayable)
             End If
 
-            Return SBCList.ToArray
+            Return lstRnDCessPayable.ToArray
 
         Catch ex As Exception
             If Debugger.IsAttached Then
@@ -458,7 +458,7 @@ Partial Public Class clsPartB1
                 MessageBox.Show("V6.getRnDCessPayables " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             ' As in the other builders, a failure yields only the rows built so far.
-            Return SBCList.ToArray
+            Return lstRnDCessPayable.ToArray
         End Try
     End Function
 

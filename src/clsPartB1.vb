@@ -325,7 +325,7 @@ Partial Public Class clsPartB1
     ''' </summary>
     Public Function V5_get_ServiceTaxPayable() As EvsaTia.V5.SERVICETAXPAYABLE
 
-        Dim xmlST = New EvsaTia.V5.SERVICETAXPAYABLE With _
+        Return New EvsaTia.V5.SERVICETAXPAYABLE With _
        {
            .GRAMTRECDMNY = New EvsaTia.V5.GRAMTRECDMNY With _
            {
@@ -359,8 +359,6 @@ Partial Public Class clsPartB1
            .SBCSPECCESSPAYABLES = V5_getSpcSBCessPayables(),
            .SBCTOTLCESSPAYABLES = V5_getTotalSBCessPayables()
        }
-
-        Return xmlST
     End Function
 #End Region
 

@@ -146,104 +146,104 @@ Partial Public Class clsPartE
 
         Dim lst As New List(Of V4.T_GENERAL_DATA_ONE)
         Dim retLst As V4.T_GENERAL_DATA_ONE()
-        Dim obj4C As V4.T_GENERAL_DATA_ONE = Nothing
+        Dim obj As V4.T_GENERAL_DATA_ONE = Nothing
         Try
 
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .Duration = V4.T_GENERAL_DATA_ONEDuration.AprOct,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E7_First.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .Duration = V4.T_GENERAL_DATA_ONEDuration.MayNov,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E7_Second.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .Duration = V4.T_GENERAL_DATA_ONEDuration.JunDec,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E7_Third.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .Duration = V4.T_GENERAL_DATA_ONEDuration.JulJan,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E7_Fourth.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .Duration = V4.T_GENERAL_DATA_ONEDuration.AugFeb,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E7_Fifth.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .Duration = V4.T_GENERAL_DATA_ONEDuration.SepMar,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E7_Sixth.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .DurationSpecified = False,
                         .Description = V4.T_GENERAL_DATA_ONEDescription.Total,
                         .DescriptionSpecified = True,
                         .Value = E7_Total.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
             Else
                 ' As in the other methods, E7_Second fills JulJan here, whereas the monthly branch
                 ' uses E7_Fourth for JulJan.
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .Duration = V4.T_GENERAL_DATA_ONEDuration.AprOct,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E7_First.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .Duration = V4.T_GENERAL_DATA_ONEDuration.JulJan,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E7_Second.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
                 ' The total comes from E7_Total unchanged and is not checked against the period
                 ' entries.
-                obj4C = New V4.T_GENERAL_DATA_ONE With {
+                obj = New V4.T_GENERAL_DATA_ONE With {
                         .DurationSpecified = False,
                         .Description = V4.T_GENERAL_DATA_ONEDescription.Total,
                         .DescriptionSpecified = True,
                         .Value = E7_Total.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
             End If
             retLst = lst.ToArray
         Catch ex As Exception
@@ -263,104 +263,104 @@ Partial Public Class clsPartE
 
         Dim lst As New List(Of V4.T_GENERAL_DATA_THREE)
         Dim retLst As V4.T_GENERAL_DATA_THREE()
-        Dim obj4C As V4.T_GENERAL_DATA_THREE = Nothing
+        Dim obj As V4.T_GENERAL_DATA_THREE = Nothing
         Try
 
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .Duration = V4.T_GENERAL_DATA_THREEDuration.AprOct,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E8_First.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .Duration = V4.T_GENERAL_DATA_THREEDuration.MayNov,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E8_Second.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .Duration = V4.T_GENERAL_DATA_THREEDuration.JunDec,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E8_Third.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .Duration = V4.T_GENERAL_DATA_THREEDuration.JulJan,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E8_Fourth.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .Duration = V4.T_GENERAL_DATA_THREEDuration.AugFeb,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E8_Fifth.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .Duration = V4.T_GENERAL_DATA_THREEDuration.SepMar,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E8_Sixth.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .DurationSpecified = False,
                         .Description = V4.T_GENERAL_DATA_THREEDescription.Total,
                         .DescriptionSpecified = True,
                         .Value = E8_Total.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
             Else
                 ' E8_Second fills JulJan in this branch, while the monthly branch uses E8_Fourth
                 ' for JulJan.
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .Duration = V4.T_GENERAL_DATA_THREEDuration.AprOct,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E8_First.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .Duration = V4.T_GENERAL_DATA_THREEDuration.JulJan,
                         .DurationSpecified = True,
                         .DescriptionSpecified = False,
                         .Value = E8_Second.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
 
                 ' The total is taken from E8_Total as it stands; the period entries are not added
                 ' up here.
-                obj4C = New V4.T_GENERAL_DATA_THREE With {
+                obj = New V4.T_GENERAL_DATA_THREE With {
                         .DurationSpecified = False,
                         .Description = V4.T_GENERAL_DATA_THREEDescription.Total,
                         .DescriptionSpecified = True,
                         .Value = E8_Total.ToString("F0")
                     }
 
-                lst.Add(obj4C)
+                lst.Add(obj)
             End If
             retLst = lst.ToArray
         Catch ex As Exception

@@ -2213,7 +2213,7 @@ Partial Public Class clsPartG
             Dim colNames() As String = {"First", "Second", "Third", "Fourth", "Fifth", "Sixth", "Total"}
             For row As Integer = 1 To 21
                 For col As Integer = 0 To 6
-                    If ReturnUnitPeriod <> enReturnUnitPeriod.Monthly AndAlso col >= 2 AndAlso col <= 5 Then Continue For
+                    If ReturnUnitPeriod <> enReturnUnitPeriod.Monthly AndAlso col >= enmRetCol.Third AndAlso col <= enmRetCol.Sixth Then Continue For
                     Dim value As Double = CDbl(CallByName(Me, String.Format("G{0}_{1}", row, colNames(col)), CallType.Get))
                     If value < 0 Then
                         vResults.Add(New clsValidateInfo(Me, String.Format("G{0} Row {1}", row, colNames(col)), "Column values cannot be less than zero.", ValidationResultType.Error))

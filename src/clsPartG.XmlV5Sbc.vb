@@ -36,7 +36,7 @@ Partial Public Class clsPartG
                     ' separators. For example, 1234.6 becomes "1235" and 1234.4 becomes "1234". If
                     ' the field can't be converted to Double, the CType throws and the method ends
                     ' in the Catch.
-                    .Value = CType(G12_First, Double).ToString("F0")
+                    .Value = G12_First.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -45,7 +45,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G12_Second, Double).ToString("F0")
+                    .Value = G12_Second.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -54,7 +54,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G12_Third, Double).ToString("F0")
+                    .Value = G12_Third.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -63,7 +63,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G12_Fourth, Double).ToString("F0")
+                    .Value = G12_Fourth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -72,7 +72,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G12_Fifth, Double).ToString("F0")
+                    .Value = G12_Fifth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -81,7 +81,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G12_Sixth, Double).ToString("F0")
+                    .Value = G12_Sixth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -94,7 +94,7 @@ Partial Public Class clsPartG
                     .DescriptionSpecified = True
                     ' The total is taken from G12_Total as it stands and is not summed from the
                     ' rows above. Nothing here keeps the two in agreement.
-                    .Value = CType(G12_Total, Double).ToString("F0")
+                    .Value = G12_Total.ToString("F0")
                 End With
                 objList.Add(obj)
             Else
@@ -107,7 +107,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G12_First, Double).ToString("F0")
+                    .Value = G12_First.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -116,7 +116,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G12_Second, Double).ToString("F0")
+                    .Value = G12_Second.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -125,7 +125,7 @@ Partial Public Class clsPartG
                     .DurationSpecified = False
                     .Description = V5.T_GENERAL_DATA_THREEDescription.Total
                     .DescriptionSpecified = True
-                    .Value = CType(G12_Total, Double).ToString("F0")
+                    .Value = G12_Total.ToString("F0")
                 End With
                 objList.Add(obj)
             End If
@@ -163,7 +163,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G13_First, Double).ToString("F0")
+                    .Value = G13_First.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -172,7 +172,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G13_Second, Double).ToString("F0")
+                    .Value = G13_Second.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -181,7 +181,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G13_Third, Double).ToString("F0")
+                    .Value = G13_Third.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -190,7 +190,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G13_Fourth, Double).ToString("F0")
+                    .Value = G13_Fourth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -199,7 +199,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G13_Fifth, Double).ToString("F0")
+                    .Value = G13_Fifth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -208,7 +208,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G13_Sixth, Double).ToString("F0")
+                    .Value = G13_Sixth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -220,7 +220,7 @@ Partial Public Class clsPartG
                     .DescriptionSpecified = True
                     ' As with the other groups, the total is G13_Total as given, not the sum of
                     ' the rows above.
-                    .Value = CType(G13_Total, Double).ToString("F0")
+                    .Value = G13_Total.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -234,7 +234,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G13_First, Double).ToString("F0")
+                    .Value = G13_First.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -243,7 +243,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G13_Second, Double).ToString("F0")
+                    .Value = G13_Second.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -253,7 +253,7 @@ Partial Public Class clsPartG
                     .DurationSpecified = False
                     .Description = V5.T_GENERAL_DATA_THREEDescription.Total
                     .DescriptionSpecified = True
-                    .Value = CType(G13_Total, Double).ToString("F0")
+                    .Value = G13_Total.ToString("F0")
                 End With
                 objList.Add(obj)
             End If
@@ -288,7 +288,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G14_First, Double).ToString("F0")
+                    .Value = G14_First.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -297,7 +297,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G14_Second, Double).ToString("F0")
+                    .Value = G14_Second.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -306,7 +306,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G14_Third, Double).ToString("F0")
+                    .Value = G14_Third.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -315,7 +315,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G14_Fourth, Double).ToString("F0")
+                    .Value = G14_Fourth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -324,7 +324,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G14_Fifth, Double).ToString("F0")
+                    .Value = G14_Fifth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -333,7 +333,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G14_Sixth, Double).ToString("F0")
+                    .Value = G14_Sixth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -344,7 +344,7 @@ Partial Public Class clsPartG
                     .Description = V5.T_GENERAL_DATA_THREEDescription.Total
                     .DescriptionSpecified = True
                     ' The total is G14_Total as given, not the sum of the rows above.
-                    .Value = CType(G14_Total, Double).ToString("F0")
+                    .Value = G14_Total.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -358,7 +358,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G14_First, Double).ToString("F0")
+                    .Value = G14_First.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -367,7 +367,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G14_Second, Double).ToString("F0")
+                    .Value = G14_Second.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -377,7 +377,7 @@ Partial Public Class clsPartG
                     .DurationSpecified = False
                     .Description = V5.T_GENERAL_DATA_THREEDescription.Total
                     .DescriptionSpecified = True
-                    .Value = CType(G14_Total, Double).ToString("F0")
+                    .Value = G14_Total.ToString("F0")
                 End With
                 objList.Add(obj)
             End If
@@ -412,7 +412,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G15_First, Double).ToString("F0")
+                    .Value = G15_First.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -421,7 +421,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G15_Second, Double).ToString("F0")
+                    .Value = G15_Second.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -430,7 +430,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G15_Third, Double).ToString("F0")
+                    .Value = G15_Third.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -439,7 +439,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G15_Fourth, Double).ToString("F0")
+                    .Value = G15_Fourth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -448,7 +448,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G15_Fifth, Double).ToString("F0")
+                    .Value = G15_Fifth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -457,7 +457,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G15_Sixth, Double).ToString("F0")
+                    .Value = G15_Sixth.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -468,7 +468,7 @@ Partial Public Class clsPartG
                     .Description = V5.T_GENERAL_DATA_THREEDescription.Total
                     .DescriptionSpecified = True
                     ' The total is G15_Total as given, not the sum of the rows above.
-                    .Value = CType(G15_Total, Double).ToString("F0")
+                    .Value = G15_Total.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -482,7 +482,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G15_First, Double).ToString("F0")
+                    .Value = G15_First.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -491,7 +491,7 @@ Partial Public Class clsPartG
                     .Duration = V5.T_GENERAL_DATA_THREEDuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
-                    .Value = CType(G15_Second, Double).ToString("F0")
+                    .Value = G15_Second.ToString("F0")
                 End With
                 objList.Add(obj)
 
@@ -501,7 +501,7 @@ Partial Public Class clsPartG
                     .DurationSpecified = False
                     .Description = V5.T_GENERAL_DATA_THREEDescription.Total
                     .DescriptionSpecified = True
-                    .Value = CType(G15_Total, Double).ToString("F0")
+                    .Value = G15_Total.ToString("F0")
                 End With
                 objList.Add(obj)
             End If

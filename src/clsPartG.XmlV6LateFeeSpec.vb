@@ -155,11 +155,9 @@ Partial Public Class clsPartG
         Dim arr As New List(Of V6.T_GENERAL_DATA_SPEC)
 
         Try
-            Dim s As V6.T_GENERAL_DATA_SPEC = Nothing
             ' If G11_Specification is Nothing, Trim throws, and the catch then returns an empty
             ' array.
-            s = New V6.T_GENERAL_DATA_SPEC() With {.Duration = V6.T_GENERAL_DATA_SPECDuration.AprOct, .DurationSpecified = True, .DescriptionSpecified = False, .Value = G11_Specification.Trim()}
-            arr.Add(s)
+            arr.Add(New V6.T_GENERAL_DATA_SPEC() With {.Duration = V6.T_GENERAL_DATA_SPECDuration.AprOct, .DurationSpecified = True, .DescriptionSpecified = False, .Value = G11_Specification.Trim()})
 
             Return arr.ToArray()
         Catch ex As Exception

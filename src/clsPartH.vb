@@ -597,8 +597,7 @@ Imports System.ComponentModel
             ' Return_Period does not rerun Validate, so the message stays until the next
             ' ReCalculate.
             If Me.Return_Period = enmST_Return_Period.Select Then
-                Dim periodMsg As String = "Critical Error: Return Period Specification not found. Open 'Return Properties' and select Return Period. Click Apply."
-                aErrList.Add(New clsValidateInfo(Me, "Part I 3.2 ", periodMsg, ValidationResultType.Error))
+                aErrList.Add(New clsValidateInfo(Me, "Part I 3.2 ", "Critical Error: Return Period Specification not found. Open 'Return Properties' and select Return Period. Click Apply.", ValidationResultType.Error))
             End If
             ' The message lists are cleared and refilled in place, so controls bound to these
             ' instances stay attached. This happens only after every check has run. If an

@@ -434,62 +434,62 @@ Partial Public Class clsPartI12
             ' Recalculates first so that totals are current before checking. The call does nothing
             ' if a recalculation is already running.
             Me.ReCalculate()
-            Dim Dummy_ItemNameText As String = ""
+            Dim strMessage As String = ""
             ' VB runs only the first Case that matches. UNKNOWN therefore gets the checks of the
             ' first branch, and the second branch runs only for SIX through NINE. Any other
             ' version adds no errors, so Validate returns True.
             Select Case SchemaVersion
                 Case enmSchemaVersions.UNKNOWN, enmSchemaVersions.THREE, enmSchemaVersions.FOUR, enmSchemaVersions.FIVE
                     If (Me.ExcemptedOrNonTaxableItem = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether providing any exempted service or non-taxable service."
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.1", Dummy_ItemNameText, ValidationResultType.Error))
+                        strMessage = "Please select a replay to whether providing any exempted service or non-taxable service."
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.1", strMessage, ValidationResultType.Error))
                     End If
                     If (Me.ExcemptedExcisableGoodsItem = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether manufacturing any exempted excisable goods."
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.2", Dummy_ItemNameText, ValidationResultType.Error))
+                        strMessage = "Please select a replay to whether manufacturing any exempted excisable goods."
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.2", strMessage, ValidationResultType.Error))
                     End If
                     ' The follow-up question is required only while its list is enabled. A
                     ' disabled list left at PleaseSelect produces no error.
                     If (Me.MaintainingSepAccListEnabled = True AndAlso Me.MaintainingSepAccItem = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether maintaining separate account for receipt or consumption of input service and input goods."
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.3", Dummy_ItemNameText, ValidationResultType.Error))
+                        strMessage = "Please select a replay to whether maintaining separate account for receipt or consumption of input service and input goods."
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.3", strMessage, ValidationResultType.Error))
                     End If
                     If (Me.PayingAmntEqualTo6PercListEnabled = True AndAlso Me.PayingAmntEqualTo6PercItem = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether paying an amount equal to 6% of the value of exempted goods and exempted services."
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.4.1", Dummy_ItemNameText, ValidationResultType.Error))
+                        strMessage = "Please select a replay to whether paying an amount equal to 6% of the value of exempted goods and exempted services."
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.4.1", strMessage, ValidationResultType.Error))
                     End If
                     If (Me.PayingAmntEqualToCenvatListEnabled = True AndAlso Me.PayingAmntEqualToCenvatItem = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether paying an amount equivalent to CENVAT Credit attributable to inputs and input services used in or in relation to manufacture of exempted goods or provision of exempted services."
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.4.2", Dummy_ItemNameText, ValidationResultType.Error))
+                        strMessage = "Please select a replay to whether paying an amount equivalent to CENVAT Credit attributable to inputs and input services used in or in relation to manufacture of exempted goods or provision of exempted services."
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.4.2", strMessage, ValidationResultType.Error))
                     End If
                     If (Me.CenvatMainainSepAccListEnabled = True AndAlso Me.CenvatMainainSepAccItem = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether maintaining separate account for receipt or consumption of input goods, " + _
+                        strMessage = "Please select a replay to whether maintaining separate account for receipt or consumption of input goods, " + _
                                              "taking CENVAT credit only on inputs (used in or in relation to the manufacture of dutiable final products excluding exempted goods and for the provision of output services excluding exempted services) and paying " + _
                                              "an amount equivalent to CENVAT Credit attributable to input services used in or in relation to manufacture of " + _
                                              "exempted goods or provision of exempted services."
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.4.3", Dummy_ItemNameText, ValidationResultType.Error))
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.4.3", strMessage, ValidationResultType.Error))
                     End If
 
 
                 Case enmSchemaVersions.UNKNOWN, enmSchemaVersions.SIX, enmSchemaVersions.SEVEN, enmSchemaVersions.EIGHT, enmSchemaVersions.NINE
                     If (Me.I1_1 = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether providing any exempted service or non-taxable service ('Y'/'N')"
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.1", Dummy_ItemNameText, ValidationResultType.Error))
+                        strMessage = "Please select a replay to whether providing any exempted service or non-taxable service ('Y'/'N')"
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.1", strMessage, ValidationResultType.Error))
                     End If
                     If (Me.I1_2 = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether manufacturing any exempted excisable goods ('Y'/'N')"
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.2", Dummy_ItemNameText, ValidationResultType.Error))
+                        strMessage = "Please select a replay to whether manufacturing any exempted excisable goods ('Y'/'N')"
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.2", strMessage, ValidationResultType.Error))
                     End If
                     If (Me.I1_3ListEnabled = True AndAlso Me.I1_3 = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether exclusively engaged either  in the provision of exempted " + _
+                        strMessage = "Please select a replay to whether exclusively engaged either  in the provision of exempted " + _
                                              "services or in the manufacture of exempted goods [refer to rule 6(2) of the CENVAT Credit Rules 2004] ('Y'/" + _
                                              " 'N')."
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.3", Dummy_ItemNameText, ValidationResultType.Error))
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.3", strMessage, ValidationResultType.Error))
                     End If
                     If (Me.I1_3_1ListEnabled = True AndAlso Me.I1_3_1 = PleaseSelect) Then
-                        Dummy_ItemNameText = "Please select a replay to whether paying an amount equal to 2% / 7% / 6% " + _
+                        strMessage = "Please select a replay to whether paying an amount equal to 2% / 7% / 6% " + _
                                              " the value of exempted services/goods under rule 6(3)(i) of CENVAT Credit Rules, 2004 ('Y'/ 'N')."
-                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.3.1", Dummy_ItemNameText, ValidationResultType.Error))
+                        lstErrIVAT121.Add(New clsValidateInfo(Me, "Part I 1.3.1", strMessage, ValidationResultType.Error))
                     End If
                     Me.UpdateI3_1_ListStateChange()
             End Select

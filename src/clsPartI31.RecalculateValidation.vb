@@ -14,8 +14,7 @@ Partial Public Class clsPartI31
     Public Sub ReCalculate()
         ' A nested call from Validate finds the flag already set and returns at once. An outside
         ' call to Validate therefore runs Validate twice: once directly and once from here.
-        Dim blnBusy = IsBusyInCalculating
-        If blnBusy = True Then
+        If IsBusyInCalculating = True Then
             Exit Sub
         End If
 
@@ -227,26 +226,22 @@ Partial Public Class clsPartI31
                 ' for the same column. For example, paid 5,000 against 3,000 + 1,000 utilized
                 ' gives an error showing a difference of 1,000.
                 Dim dblD2 = PaidSectionCenvatCreditServiceTaxTotal.FirstColumn
-                Dim dbl13_1_2_7 = I3_3_1_First + I3_3_8_First
+                Dim dblUtilized = I3_3_1_First + I3_3_8_First
 
-                If dblD2 > dbl13_1_2_7 Then
-                    Dim str As String = ""
+                If dblD2 > dblUtilized Then
                     ' {0} is the line break, and {1} to {4} are the paid amount, the utilized
                     ' amount, the quarter label and the difference. N0 rounds to whole rupees with
                     ' group separators in the current culture.
-                    str = String.Format("Total Service Tax amount shown " & _
+                    strMessage = String.Format("Total Service Tax amount shown " & _
                                    "as CENVAT credit in the Paid Section (D2 + G2) (Rs.{1}) " & _
                                    "should be equal to or less than the Total CENVAT credit shown " & _
                                     "as utilized for payment of Service Tax (Rs.{2}) in (I 3.1.3.1 + I 3.1.3.8) for Quarter" & _
                                     " {3}.{0}Rs.{4} Difference <(D2 + G2) - (I 3.1.3.1 + I 3.1.3.8)>", _
                                     Environment.NewLine, _
                                     dblD2.ToString("N0"), _
-                                     dbl13_1_2_7.ToString("N0"), _
+                                     dblUtilized.ToString("N0"), _
                                     "Apr-Jun/Oct-Dec", _
-                                    (dblD2 - dbl13_1_2_7).ToString("N0"))
-
-                    strMessage = str
-
+                                    (dblD2 - dblUtilized).ToString("N0"))
                     lst.Add(New clsValidateInfo(Me, "Part I 3.1.3.1 / I 3.1.3.8", strMessage, ValidationResultType.Error))
                 End If
 
@@ -254,23 +249,19 @@ Partial Public Class clsPartI31
                 ' Same check for the second column, labelled with the second quarter of each
                 ' half-year.
                 Dim dblD2_Second = PaidSectionCenvatCreditServiceTaxTotal.SecondColumn
-                Dim dbl13_1_2_7_Second = I3_3_1_Second + I3_3_8_Second
+                Dim dblUtilized_Second = I3_3_1_Second + I3_3_8_Second
 
-                If dblD2_Second > dbl13_1_2_7_Second Then
-                    Dim str As String = ""
-                    str = String.Format("Total Service Tax amount shown " & _
+                If dblD2_Second > dblUtilized_Second Then
+                    strMessage = String.Format("Total Service Tax amount shown " & _
                                    "as CENVAT credit in the Paid Section (D2 + G2) (Rs.{1}) " & _
                                    "should be equal to or less than the Total CENVAT credit shown " & _
                                     "as utilized for payment of Service Tax (Rs.{2}) in (I 3.1.3.1 + I 3.1.3.8) for Quarter" & _
                                     " {3}.{0}Rs.{4} Difference <(D2 + G2) - (I 3.1.3.1 + I 3.1.3.8)>", _
                                     Environment.NewLine, _
                                     dblD2_Second.ToString("N0"), _
-                                     dbl13_1_2_7_Second.ToString("N0"), _
+                                     dblUtilized_Second.ToString("N0"), _
                                     "Jul-Sep/Jan-Mar", _
-                                    (dblD2_Second - dbl13_1_2_7_Second).ToString("N0"))
-
-                    strMessage = str
-
+                                    (dblD2_Second - dblUtilized_Second).ToString("N0"))
                     lst.Add(New clsValidateInfo(Me, "Part I 3.1.3.1 / I 3.1.3.8", strMessage, ValidationResultType.Error))
                 End If
 
@@ -327,133 +318,109 @@ Partial Public Class clsPartI31
                 ' Same paid-versus-utilized check as the half-yearly branch, repeated for each of
                 ' the six monthly columns with its month label.
                 Dim dblD2_First = PaidSectionCenvatCreditServiceTaxTotal.FirstColumn
-                Dim dbl13_1_2_7_First = I3_3_1_First + I3_3_8_First
+                Dim dblUtilized_First = I3_3_1_First + I3_3_8_First
 
-                If dblD2_First > dbl13_1_2_7_First Then
-                    Dim str As String = ""
-                    str = String.Format("Total Service Tax amount shown " & _
+                If dblD2_First > dblUtilized_First Then
+                    strMessage = String.Format("Total Service Tax amount shown " & _
                                    "as CENVAT credit in the Paid Section (D2 + G2) (Rs.{1}) " & _
                                    "should be equal to or less than the Total CENVAT credit shown " & _
                                     "as utilized for payment of Service Tax (Rs.{2}) in (I 3.1.3.1 + I 3.1.3.8) for Month" & _
                                     " {3}.{0}Rs.{4} Difference <(D2 + G2) - (I 3.1.3.1 + I 3.1.3.8)>", _
                                     Environment.NewLine, _
                                     dblD2_First.ToString("N0"), _
-                                     dbl13_1_2_7_First.ToString("N0"), _
+                                     dblUtilized_First.ToString("N0"), _
                                     "Apr/Oct", _
-                                    (dblD2_First - dbl13_1_2_7_First).ToString("N0"))
-
-                    strMessage = str
-
+                                    (dblD2_First - dblUtilized_First).ToString("N0"))
                     lst.Add(New clsValidateInfo(Me, "Part I 3.1.3.1 / I 3.1.3.8", strMessage, ValidationResultType.Error))
                 End If
 
 
                 Dim dblD2_Second = PaidSectionCenvatCreditServiceTaxTotal.SecondColumn
-                Dim dbl13_1_2_7_Second = I3_3_1_Second + I3_3_8_Second
+                Dim dblUtilized_Second = I3_3_1_Second + I3_3_8_Second
 
-                If dblD2_Second > dbl13_1_2_7_Second Then
-                    Dim str As String = ""
-                    str = String.Format("Total Service Tax amount shown " & _
+                If dblD2_Second > dblUtilized_Second Then
+                    strMessage = String.Format("Total Service Tax amount shown " & _
                                    "as CENVAT credit in the Paid Section (D2 + G2) (Rs.{1}) " & _
                                    "should be equal to or less than the Total CENVAT credit shown " & _
                                     "as utilized for payment of Service Tax (Rs.{2}) in (I 3.1.3.1 + I 3.1.3.8) for Month" & _
                                     " {3}.{0}Rs.{4} Difference <(D2 + G2) - (I 3.1.3.1 + I 3.1.3.8)>", _
                                     Environment.NewLine, _
                                     dblD2_Second.ToString("N0"), _
-                                     dbl13_1_2_7_Second.ToString("N0"), _
+                                     dblUtilized_Second.ToString("N0"), _
                                     "May/Nov", _
-                                    (dblD2_Second - dbl13_1_2_7_Second).ToString("N0"))
-
-                    strMessage = str
-
+                                    (dblD2_Second - dblUtilized_Second).ToString("N0"))
                     lst.Add(New clsValidateInfo(Me, "Part I 3.1.3.1 / I 3.1.3.8", strMessage, ValidationResultType.Error))
                 End If
 
 
                 Dim dblD2_Third = PaidSectionCenvatCreditServiceTaxTotal.ThirdColumn
-                Dim dbl13_1_2_7_Third = I3_3_1_Third + I3_3_8_Third
+                Dim dblUtilized_Third = I3_3_1_Third + I3_3_8_Third
 
-                If dblD2_Third > dbl13_1_2_7_Third Then
-                    Dim str As String = ""
-                    str = String.Format("Total Service Tax amount shown " & _
+                If dblD2_Third > dblUtilized_Third Then
+                    strMessage = String.Format("Total Service Tax amount shown " & _
                                    "as CENVAT credit in the Paid Section (D2 + G2) (Rs.{1}) " & _
                                    "should be equal to or less than the Total CENVAT credit shown " & _
                                     "as utilized for payment of Service Tax (Rs.{2}) in (I 3.1.3.1 + I 3.1.3.8) for Month" & _
                                     " {3}.{0}Rs.{4} Difference <(D2 + G2) - (I 3.1.3.1 + I 3.1.3.8)>", _
                                     Environment.NewLine, _
                                     dblD2_Third.ToString("N0"), _
-                                     dbl13_1_2_7_Third.ToString("N0"), _
+                                     dblUtilized_Third.ToString("N0"), _
                                     "Jun/Dec", _
-                                    (dblD2_Third - dbl13_1_2_7_Third).ToString("N0"))
-
-                    strMessage = str
-
+                                    (dblD2_Third - dblUtilized_Third).ToString("N0"))
                     lst.Add(New clsValidateInfo(Me, "Part I 3.1.3.1 / I 3.1.3.8", strMessage, ValidationResultType.Error))
                 End If
 
 
                 Dim dblD2_Fourth = PaidSectionCenvatCreditServiceTaxTotal.FourthColumn
-                Dim dbl13_1_2_7_Fourth = I3_3_1_Fourth + I3_3_8_Fourth
+                Dim dblUtilized_Fourth = I3_3_1_Fourth + I3_3_8_Fourth
 
-                If dblD2_Fourth > dbl13_1_2_7_Fourth Then
-                    Dim str As String = ""
-                    str = String.Format("Total Service Tax amount shown " & _
+                If dblD2_Fourth > dblUtilized_Fourth Then
+                    strMessage = String.Format("Total Service Tax amount shown " & _
                                    "as CENVAT credit in the Paid Section (D2 + G2) (Rs.{1}) " & _
                                    "should be equal to or less than the Total CENVAT credit shown " & _
                                     "as utilized for payment of Service Tax (Rs.{2}) in (I 3.1.3.1 + I 3.1.3.8) for Month" & _
                                     " {3}.{0}Rs.{4} Difference <(D2 + G2) - (I 3.1.3.1 + I 3.1.3.8)>", _
                                     Environment.NewLine, _
                                     dblD2_Fourth.ToString("N0"), _
-                                     dbl13_1_2_7_Fourth.ToString("N0"), _
+                                     dblUtilized_Fourth.ToString("N0"), _
                                     "Jul/Jan", _
-                                    (dblD2_Fourth - dbl13_1_2_7_Fourth).ToString("N0"))
-
-                    strMessage = str
-
+                                    (dblD2_Fourth - dblUtilized_Fourth).ToString("N0"))
                     lst.Add(New clsValidateInfo(Me, "Part I 3.1.3.1 / I 3.1.3.8", strMessage, ValidationResultType.Error))
                 End If
 
 
                 Dim dblD2_Fifth = PaidSectionCenvatCreditServiceTaxTotal.FifthColumn
-                Dim dbl13_1_2_7_Fifth = I3_3_1_Fifth + I3_3_8_Fifth
+                Dim dblUtilized_Fifth = I3_3_1_Fifth + I3_3_8_Fifth
 
-                If dblD2_Fifth > dbl13_1_2_7_Fifth Then
-                    Dim str As String = ""
-                    str = String.Format("Total Service Tax amount shown " & _
+                If dblD2_Fifth > dblUtilized_Fifth Then
+                    strMessage = String.Format("Total Service Tax amount shown " & _
                                    "as CENVAT credit in the Paid Section (D2 + G2) (Rs.{1}) " & _
                                    "should be equal to or less than the Total CENVAT credit shown " & _
                                     "as utilized for payment of Service Tax (Rs.{2}) in (I 3.1.3.1 + I 3.1.3.8) for Month" & _
                                     " {3}.{0}Rs.{4} Difference <(D2 + G2) - (I 3.1.3.1 + I 3.1.3.8)>", _
                                     Environment.NewLine, _
                                     dblD2_Fifth.ToString("N0"), _
-                                     dbl13_1_2_7_Fifth.ToString("N0"), _
+                                     dblUtilized_Fifth.ToString("N0"), _
                                     "Aug/Feb", _
-                                    (dblD2_Fifth - dbl13_1_2_7_Fifth).ToString("N0"))
-
-                    strMessage = str
-
+                                    (dblD2_Fifth - dblUtilized_Fifth).ToString("N0"))
                     lst.Add(New clsValidateInfo(Me, "Part I 3.1.3.1 / I 3.1.3.8", strMessage, ValidationResultType.Error))
                 End If
 
 
                 Dim dblD2_Sixth = PaidSectionCenvatCreditServiceTaxTotal.SixthColumn
-                Dim dbl13_1_2_7_Sixth = I3_3_1_Sixth + I3_3_8_Sixth
+                Dim dblUtilized_Sixth = I3_3_1_Sixth + I3_3_8_Sixth
 
-                If dblD2_Sixth > dbl13_1_2_7_Sixth Then
-                    Dim str As String = ""
-                    str = String.Format("Total Service Tax amount shown " & _
+                If dblD2_Sixth > dblUtilized_Sixth Then
+                    strMessage = String.Format("Total Service Tax amount shown " & _
                                    "as CENVAT credit in the Paid Section (D2 + G2) (Rs.{1}) " & _
                                    "should be equal to or less than the Total CENVAT credit shown " & _
                                     "as utilized for payment of Service Tax (Rs.{2}) in (I 3.1.3.1 + I 3.1.3.8) for Month" & _
                                     " {3}.{0}Rs.{4} Difference <(D2 + G2) - (I 3.1.3.1 + I 3.1.3.8)>", _
                                     Environment.NewLine, _
                                     dblD2_Sixth.ToString("N0"), _
-                                     dbl13_1_2_7_Sixth.ToString("N0"), _
+                                     dblUtilized_Sixth.ToString("N0"), _
                                     "Sep/Mar", _
-                                    (dblD2_Sixth - dbl13_1_2_7_Sixth).ToString("N0"))
-
-                    strMessage = str
-
+                                    (dblD2_Sixth - dblUtilized_Sixth).ToString("N0"))
                     lst.Add(New clsValidateInfo(Me, "Part I 3.1.3.1 / I 3.1.3.8", strMessage, ValidationResultType.Error))
                 End If
 

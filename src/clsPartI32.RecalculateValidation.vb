@@ -198,24 +198,20 @@ Partial Public Class clsPartI32
                 Dim ValueB As Double = Me.PaidSectionCenvatCreditEduCessTotal.FirstColumn
                 Dim ValueT As Double = Me.UtilizedSectionCenvatCreditEduCessRow.FirstColumn + (Me.I3_3_1_First + Me.I3_3_4_First)
                 If ValueB > ValueT Then
-                    Dim vMsg As String = ""
                     Dim vMsg1 As String = "Total EDU Cess amount shown as paid by CENVAT credit in the Paid Section (E2 + G4) (Rs.{1}) should be equal to or less than the Total CENVAT credit shown as utilized " & _
                             "for payment of EDU Cess (Rs.{2}) in (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4) for Quarter {3}. Rs.{4} Difference <(E2 + G4) - (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4)>"
                     ' "N0" rounds to whole rupees with group separators. A shown difference can
                     ' read 0 when the real excess is under 0.5.
-                    vMsg = String.Format(vMsg1, Environment.NewLine, ValueB.ToString("N0"), ValueT.ToString("N0"), "Apr-Jun/Oct-Dec", (ValueB - ValueT).ToString("N0"))
-                    msg = vMsg
+                    msg = String.Format(vMsg1, Environment.NewLine, ValueB.ToString("N0"), ValueT.ToString("N0"), "Apr-Jun/Oct-Dec", (ValueB - ValueT).ToString("N0"))
                     result.Add(New clsValidateInfo(Me, "Part I 3.2.3.1/I 3.2.3.4/I 3.1.3.2", msg, ValidationResultType.Error))
                 End If
                 'Rule 4
                 Dim ValueBS As Double = Me.PaidSectionCenvatCreditEduCessTotal.SecondColumn
                 Dim ValueTS As Double = Me.UtilizedSectionCenvatCreditEduCessRow.SecondColumn + (Me.I3_3_1_Second + Me.I3_3_4_Second)
                 If ValueBS > ValueTS Then
-                    Dim vMsg As String = ""
                     Dim vMsg1 As String = "Total EDU Cess amount shown as paid by CENVAT credit in the Paid Section (E2 + G4) (Rs.{1}) should be equal to or less than the Total CENVAT credit shown as utilized for payment " & _
                             "of EDU Cess (Rs.{2}) in (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4) for Quarter {3}. Rs.{4} Difference <(E2 + G4) - (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4)>"
-                    vMsg = String.Format(vMsg1, Environment.NewLine, ValueBS.ToString("N0"), ValueTS.ToString("N0"), "Jul-Sep/Jan-Mar", (ValueBS - ValueTS).ToString("N0"))
-                    msg = vMsg
+                    msg = String.Format(vMsg1, Environment.NewLine, ValueBS.ToString("N0"), ValueTS.ToString("N0"), "Jul-Sep/Jan-Mar", (ValueBS - ValueTS).ToString("N0"))
                     result.Add(New clsValidateInfo(Me, "Part I 3.2.3.1/I 3.2.3.4/I 3.1.3.2", msg, ValidationResultType.Error))
                 End If
                 'I 3.4	Closing balance of Education Cess
@@ -249,66 +245,54 @@ Partial Public Class clsPartI32
                 Dim ValueB As Double = Me.PaidSectionCenvatCreditEduCessTotal.FirstColumn
                 Dim ValueT As Double = Me.UtilizedSectionCenvatCreditEduCessRow.FirstColumn + (Me.I3_3_1_First + Me.I3_3_4_First)
                 If ValueB > ValueT Then
-                    Dim vMsg As String = ""
                     Dim vMsg1 As String = "Total EDU Cess amount shown as paid by CENVAT credit in the Paid Section (E2 + G4) (Rs.{1}) should be equal to or less than the Total CENVAT credit shown as utilized " & _
                             "for payment of EDU Cess (Rs.{2}) in (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4) for Month {3}. Rs.{4} Difference <(E2 + G4) - (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4)>"
-                    vMsg = String.Format(vMsg1, Environment.NewLine, ValueB.ToString("N0"), ValueT.ToString("N0"), "Apr/Oct", (ValueB - ValueT).ToString("N0"))
-                    msg = vMsg
+                    msg = String.Format(vMsg1, Environment.NewLine, ValueB.ToString("N0"), ValueT.ToString("N0"), "Apr/Oct", (ValueB - ValueT).ToString("N0"))
                     result.Add(New clsValidateInfo(Me, "Part I 3.2.3.1/I 3.2.3.4/I 3.1.3.2", msg, ValidationResultType.Error))
                 End If
                 'Rule 4
                 Dim ValueBS As Double = Me.PaidSectionCenvatCreditEduCessTotal.SecondColumn
                 Dim ValueTS As Double = Me.UtilizedSectionCenvatCreditEduCessRow.SecondColumn + (Me.I3_3_1_Second + Me.I3_3_4_Second)
                 If ValueBS > ValueTS Then
-                    Dim vMsg As String = ""
                     Dim vMsg1 As String = "Total EDU Cess amount shown as paid by CENVAT credit in the Paid Section (E2 + G4) (Rs.{1}) should be equal to or less than the Total CENVAT credit shown as utilized " & _
                             "for payment of EDU Cess (Rs.{2}) in (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4) for Month {3}. Rs.{4} Difference <(E2 + G4) - (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4)>"
-                    vMsg = String.Format(vMsg1, Environment.NewLine, ValueBS.ToString("N0"), ValueTS.ToString("N0"), "May/Nov", (ValueBS - ValueTS).ToString("N0"))
-                    msg = vMsg
+                    msg = String.Format(vMsg1, Environment.NewLine, ValueBS.ToString("N0"), ValueTS.ToString("N0"), "May/Nov", (ValueBS - ValueTS).ToString("N0"))
                     result.Add(New clsValidateInfo(Me, "Part I 3.2.3.1/I 3.2.3.4/I 3.1.3.2", msg, ValidationResultType.Error))
                 End If
                 'Rule 5
                 Dim ValueBT As Double = Me.PaidSectionCenvatCreditEduCessTotal.ThirdColumn
                 Dim ValueTT As Double = Me.UtilizedSectionCenvatCreditEduCessRow.ThirdColumn + (Me.I3_3_1_Third + Me.I3_3_4_Third)
                 If ValueBT > ValueTT Then
-                    Dim vMsg As String = ""
                     Dim vMsg1 As String = "Total EDU Cess amount shown as paid by CENVAT credit in the Paid Section (E2 + G4) (Rs.{1}) should be equal to or less than the Total CENVAT credit shown as utilized " & _
                             "for payment of EDU Cess (Rs.{2}) in (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4) for Month {3}. Rs.{4} Difference <(E2 + G4) - (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4)>"
-                    vMsg = String.Format(vMsg1, Environment.NewLine, ValueBT.ToString("N0"), ValueTT.ToString("N0"), "Jun/Dec", (ValueBT - ValueTT).ToString("N0"))
-                    msg = vMsg
+                    msg = String.Format(vMsg1, Environment.NewLine, ValueBT.ToString("N0"), ValueTT.ToString("N0"), "Jun/Dec", (ValueBT - ValueTT).ToString("N0"))
                     result.Add(New clsValidateInfo(Me, "Part I 3.2.3.1/I 3.2.3.4/I 3.1.3.2", msg, ValidationResultType.Error))
                 End If
                 'Rule 6
                 Dim ValueBFo As Double = Me.PaidSectionCenvatCreditEduCessTotal.FourthColumn
                 Dim ValueTFo As Double = Me.UtilizedSectionCenvatCreditEduCessRow.FourthColumn + (Me.I3_3_1_Fourth + Me.I3_3_4_Fourth)
                 If ValueBFo > ValueTFo Then
-                    Dim vMsg As String = ""
                     Dim vMsg1 As String = "Total EDU Cess amount shown as paid by CENVAT credit in the Paid Section (E2 + G4) (Rs.{1}) should be equal to or less than the Total CENVAT credit shown as utilized " & _
                             "for payment of EDU Cess (Rs.{2}) in (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4) for Month {3}. Rs.{4} Difference <(E2 + G4) - (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4)>"
-                    vMsg = String.Format(vMsg1, Environment.NewLine, ValueBFo.ToString("N0"), ValueTFo.ToString("N0"), "Jul/Jan", (ValueBFo - ValueTFo).ToString("N0"))
-                    msg = vMsg
+                    msg = String.Format(vMsg1, Environment.NewLine, ValueBFo.ToString("N0"), ValueTFo.ToString("N0"), "Jul/Jan", (ValueBFo - ValueTFo).ToString("N0"))
                     result.Add(New clsValidateInfo(Me, "Part I 3.2.3.1/I 3.2.3.4/I 3.1.3.2", msg, ValidationResultType.Error))
                 End If
                 'Rule 7
                 Dim ValueBF As Double = Me.PaidSectionCenvatCreditEduCessTotal.FifthColumn
                 Dim ValueTF As Double = Me.UtilizedSectionCenvatCreditEduCessRow.FifthColumn + (Me.I3_3_1_Fifth + Me.I3_3_4_Fifth)
                 If ValueBF > ValueTF Then
-                    Dim vMsg As String = ""
                     Dim vMsg1 As String = "Total EDU Cess amount shown as paid by CENVAT credit in the Paid Section (E2 + G4) (Rs.{1}) should be equal to or less than the Total CENVAT credit shown as utilized " & _
                             "for payment of EDU Cess (Rs.{2}) in (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4) for Month {3}. Rs.{4} Difference <(E2 + G4) - (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4)>"
-                    vMsg = String.Format(vMsg1, Environment.NewLine, ValueBF.ToString("N0"), ValueTF.ToString("N0"), "Aug/Feb", (ValueBF - ValueTF).ToString("N0"))
-                    msg = vMsg
+                    msg = String.Format(vMsg1, Environment.NewLine, ValueBF.ToString("N0"), ValueTF.ToString("N0"), "Aug/Feb", (ValueBF - ValueTF).ToString("N0"))
                     result.Add(New clsValidateInfo(Me, "Part I 3.2.3.1/I 3.2.3.4/I 3.1.3.2", msg, ValidationResultType.Error))
                 End If
                 'Rule 8
                 Dim ValueBS1 As Double = Me.PaidSectionCenvatCreditEduCessTotal.SixthColumn
                 Dim ValueTS1 As Double = Me.UtilizedSectionCenvatCreditEduCessRow.SixthColumn + (Me.I3_3_1_Sixth + Me.I3_3_4_Sixth)
                 If ValueBS1 > ValueTS1 Then
-                    Dim vMsg As String = ""
                     Dim vMsg1 As String = "Total EDU Cess amount shown as paid by CENVAT credit in the Paid Section (E2 + G4) (Rs.{1}) should be equal to or less than the Total CENVAT credit shown as utilized " & _
                             "for payment of EDU Cess (Rs.{2}) in (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4) for Month {3}. Rs.{4} Difference <(E2 + G4) - (I 3.1.3.2 + I 3.2.3.1 + I 3.2.3.4)>"
-                    vMsg = String.Format(vMsg1, Environment.NewLine, ValueBS1.ToString("N0"), ValueTS1.ToString("N0"), "Sep/Mar", (ValueBS1 - ValueTS1).ToString("N0"))
-                    msg = vMsg
+                    msg = String.Format(vMsg1, Environment.NewLine, ValueBS1.ToString("N0"), ValueTS1.ToString("N0"), "Sep/Mar", (ValueBS1 - ValueTS1).ToString("N0"))
                     result.Add(New clsValidateInfo(Me, "Part I 3.2.3.1/I 3.2.3.4/I 3.1.3.2", msg, ValidationResultType.Error))
                 End If
 

@@ -11,7 +11,7 @@ Partial Public Class clsPartI32
     Private Function V4_getCapitalGoods() As V4.T_GENERAL_DATA_TWO()
         ' Entries are added in period order, and each field suffix from First to Sixth belongs to
         ' one Duration. When a block is edited, the suffix and the Duration must stay paired.
-        Dim ActivtyCodes As New List(Of V4.T_GENERAL_DATA_TWO)
+        Dim lst As New List(Of V4.T_GENERAL_DATA_TWO)
         Try
             Dim asubSchedule As V4.T_GENERAL_DATA_TWO = Nothing
 
@@ -34,7 +34,7 @@ Partial Public Class clsPartI32
                     ' example, 12345.4 becomes "12345", so any fraction is rounded away.
                     .Value = I3_2_2_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -45,7 +45,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_2_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -56,7 +56,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_2_Third.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -67,7 +67,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_2_Fourth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -78,7 +78,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_2_Fifth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -89,7 +89,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_2_Sixth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
             Else
                 ' Every m_ReturnUnitPeriod value other than Monthly lands here. Only the First and
                 ' Second figures are read, and Third to Sixth are ignored even when they hold
@@ -103,7 +103,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_2_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -117,13 +117,13 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_2_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
             End If
 
             ' ToArray builds a new array, so later changes to the list do not reach the array the
             ' caller holds.
-            Return ActivtyCodes.ToArray
+            Return lst.ToArray
         Catch ex As Exception
             ' Any exception ends the work here with a message box, and the method still returns.
             ' The array holds only the entries added before the failure, so it can have fewer than
@@ -131,7 +131,7 @@ Partial Public Class clsPartI32
             MessageBox.Show("getCapitalGoods " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
         ' Reached only after the catch, because the normal path returns inside the Try.
-        Return ActivtyCodes.ToArray
+        Return lst.ToArray
     End Function
 
     ''' <summary>
@@ -139,7 +139,7 @@ Partial Public Class clsPartI32
     ''' Monthly and two for anything else.
     ''' </summary>
     Private Function V4_getDirectInputServices() As V4.T_GENERAL_DATA_TWO()
-        Dim ActivtyCodes As New List(Of V4.T_GENERAL_DATA_TWO)
+        Dim lst As New List(Of V4.T_GENERAL_DATA_TWO)
         Try
             Dim asubSchedule As V4.T_GENERAL_DATA_TWO = Nothing
 
@@ -154,7 +154,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_3_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -165,7 +165,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_3_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -176,7 +176,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_3_Third.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -187,7 +187,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_3_Fourth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -198,7 +198,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_3_Fifth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -209,7 +209,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_3_Sixth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
             Else
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -220,7 +220,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_3_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -231,15 +231,15 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_3_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
             End If
 
-            Return ActivtyCodes.ToArray
+            Return lst.ToArray
         Catch ex As Exception
             MessageBox.Show("getDirectInputServices " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
-        Return ActivtyCodes.ToArray
+        Return lst.ToArray
     End Function
 
     ''' <summary>
@@ -247,7 +247,7 @@ Partial Public Class clsPartI32
     ''' Monthly and two for anything else.
     ''' </summary>
     Private Function V4_getInputServiceDistributor() As V4.T_GENERAL_DATA_TWO()
-        Dim ActivtyCodes As New List(Of V4.T_GENERAL_DATA_TWO)
+        Dim lst As New List(Of V4.T_GENERAL_DATA_TWO)
         Try
             Dim asubSchedule As V4.T_GENERAL_DATA_TWO = Nothing
 
@@ -262,7 +262,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_4_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -273,7 +273,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_4_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -284,7 +284,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_4_Third.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -295,7 +295,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_4_Fourth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -306,7 +306,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_4_Fifth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -317,7 +317,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_4_Sixth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
             Else
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -328,7 +328,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_4_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -339,15 +339,15 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_4_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
             End If
 
-            Return ActivtyCodes.ToArray
+            Return lst.ToArray
         Catch ex As Exception
             MessageBox.Show("getInputServiceDistributor " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
-        Return ActivtyCodes.ToArray
+        Return lst.ToArray
     End Function
 
     ''' <summary>
@@ -355,7 +355,7 @@ Partial Public Class clsPartI32
     ''' Monthly and two for anything else.
     ''' </summary>
     Private Function V4_getPaymentLtuInterUnitTransfer() As V4.T_GENERAL_DATA_TWO()
-        Dim ActivtyCodes As New List(Of V4.T_GENERAL_DATA_TWO)
+        Dim lst As New List(Of V4.T_GENERAL_DATA_TWO)
         Try
             Dim asubSchedule As V4.T_GENERAL_DATA_TWO = Nothing
 
@@ -370,7 +370,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_5_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -381,7 +381,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_5_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -392,7 +392,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_5_Third.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -403,7 +403,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_5_Fourth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -414,7 +414,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_5_Fifth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -425,7 +425,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_5_Sixth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
             Else
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -436,7 +436,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_5_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -447,15 +447,15 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_5_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
             End If
 
-            Return ActivtyCodes.ToArray
+            Return lst.ToArray
         Catch ex As Exception
             MessageBox.Show("getPaymentLtuInterUnitTransfer " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
-        Return ActivtyCodes.ToArray
+        Return lst.ToArray
     End Function
 
     ''' <summary>
@@ -463,7 +463,7 @@ Partial Public Class clsPartI32
     ''' the matching free-text description comes from V4_getTakenSpecifys.
     ''' </summary>
     Private Function V4_getOtherCreditTaken() As V4.T_GENERAL_DATA_TWO()
-        Dim ActivtyCodes As New List(Of V4.T_GENERAL_DATA_TWO)
+        Dim lst As New List(Of V4.T_GENERAL_DATA_TWO)
         Try
             Dim asubSchedule As V4.T_GENERAL_DATA_TWO = Nothing
 
@@ -478,7 +478,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_6_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -489,7 +489,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_6_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -500,7 +500,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_6_Third.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -511,7 +511,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_6_Fourth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -522,7 +522,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_6_Fifth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -533,7 +533,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_6_Sixth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
             Else
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -544,7 +544,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_6_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_TWO
                 With asubSchedule
@@ -555,15 +555,15 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_6_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
             End If
 
-            Return ActivtyCodes.ToArray
+            Return lst.ToArray
         Catch ex As Exception
             MessageBox.Show("getOtherCreditTaken " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
-        Return ActivtyCodes.ToArray
+        Return lst.ToArray
     End Function
 
     ''' <summary>
@@ -571,7 +571,7 @@ Partial Public Class clsPartI32
     ''' free-text description is given once, not once per period.
     ''' </summary>
     Private Function V4_getTakenSpecifys() As V4.T_GENERAL_DATA_SPEC()
-        Dim ActivtyCodes As New List(Of V4.T_GENERAL_DATA_SPEC)
+        Dim lst As New List(Of V4.T_GENERAL_DATA_SPEC)
         Try
             Dim asubSchedule As V4.T_GENERAL_DATA_SPEC = Nothing
 
@@ -589,13 +589,13 @@ Partial Public Class clsPartI32
                 ' Value.
                 .Value = OtherCreditTakenDetails.Trim
             End With
-            ActivtyCodes.Add(asubSchedule)
+            lst.Add(asubSchedule)
 
-            Return ActivtyCodes.ToArray
+            Return lst.ToArray
         Catch ex As Exception
             MessageBox.Show("getTakenSpecifys " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
-        Return ActivtyCodes.ToArray
+        Return lst.ToArray
     End Function
 
     ''' <summary>
@@ -604,7 +604,7 @@ Partial Public Class clsPartI32
     ''' T_GENERAL_DATA_FOUR here, and no Description flag is touched.
     ''' </summary>
     Private Function V4_getTotalCreditTaken() As V4.T_GENERAL_DATA_FOUR()
-        Dim ActivtyCodes As New List(Of V4.T_GENERAL_DATA_FOUR)
+        Dim lst As New List(Of V4.T_GENERAL_DATA_FOUR)
         Try
             Dim asubSchedule As V4.T_GENERAL_DATA_FOUR = Nothing
 
@@ -622,7 +622,7 @@ Partial Public Class clsPartI32
                     ' built from rounded parts and this rounded total can differ by a unit.
                     .Value = I3_2_7_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_FOUR
                 With asubSchedule
@@ -632,7 +632,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_7_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_FOUR
                 With asubSchedule
@@ -642,7 +642,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_7_Third.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_FOUR
                 With asubSchedule
@@ -652,7 +652,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_7_Fourth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_FOUR
                 With asubSchedule
@@ -662,7 +662,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_7_Fifth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_FOUR
                 With asubSchedule
@@ -672,7 +672,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_7_Sixth.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
             Else
                 asubSchedule = New V4.T_GENERAL_DATA_FOUR
                 With asubSchedule
@@ -682,7 +682,7 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_7_First.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
                 asubSchedule = New V4.T_GENERAL_DATA_FOUR
                 With asubSchedule
@@ -692,15 +692,15 @@ Partial Public Class clsPartI32
 
                     .Value = I3_2_7_Second.ToString("F0")
                 End With
-                ActivtyCodes.Add(asubSchedule)
+                lst.Add(asubSchedule)
 
             End If
 
-            Return ActivtyCodes.ToArray
+            Return lst.ToArray
         Catch ex As Exception
             MessageBox.Show("getTotalCreditTaken " & ex.Message, "eMsg", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
-        Return ActivtyCodes.ToArray
+        Return lst.ToArray
     End Function
 #End Region
 

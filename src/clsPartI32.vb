@@ -114,9 +114,9 @@ Partial Public Class clsPartI32
     ''' defaults, so callers never receive Nothing from here.
     ''' </summary>
     Public Function V5_getEduCessTakenAndUtilised() As V5.CENVATCREDUCESS
-        Dim xEduCessCenvatCreditRowFirst As New V5.CENVATCREDUCESS
+        Dim xCENVATCREDUCESS As New V5.CENVATCREDUCESS
         Try
-            With xEduCessCenvatCreditRowFirst
+            With xCENVATCREDUCESS
                 ' The getters shown catch their own exceptions and return partial data. A fault
                 ' inside one of them therefore reaches the user as that getter's own message box
                 ' rather than this one, and the build carries on.
@@ -125,7 +125,7 @@ Partial Public Class clsPartI32
                 .EDUCREDITUTILIZED = V5_getCenvatCreditUtilized()
                 .EDUCENVATCLOBALS = V5_getClosingBalance()
             End With
-            Return xEduCessCenvatCreditRowFirst
+            Return xCENVATCREDUCESS
         Catch ex As Exception
             ' With a debugger attached, the message includes the stack trace. The OK/Cancel result
             ' is not read, so either button just closes the box.
@@ -140,7 +140,7 @@ Partial Public Class clsPartI32
             Else
                 MessageBox.Show("V5.getEduCessTakenAndUtilised " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-            Return xEduCessCenvatCreditRowFirst
+            Return xCENVATCREDUCESS
         End Try
     End Function
 
@@ -305,81 +305,81 @@ Partial Public Class clsPartI32
     Private Function V5_getInputs() As V5.T_GENERAL_DATA_TWO()
         Dim xlist As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim xOpeningBalanceCenvatCreditRowAprOct As V5.T_GENERAL_DATA_TWO = Nothing
+            Dim xInputsRowAprOct As V5.T_GENERAL_DATA_TWO = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                xOpeningBalanceCenvatCreditRowAprOct = New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowAprOct
+                xInputsRowAprOct = New V5.T_GENERAL_DATA_TWO
+                With xInputsRowAprOct
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_First.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowAprOct)
+                xlist.Add(xInputsRowAprOct)
 
-                Dim xOpeningBalanceCenvatCreditRowMayNov As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowMayNov
+                Dim xInputsRowMayNov As New V5.T_GENERAL_DATA_TWO
+                With xInputsRowMayNov
                     .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Second.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowMayNov)
+                xlist.Add(xInputsRowMayNov)
 
-                Dim xOpeningBalanceCenvatCreditRowJunDec As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowJunDec
+                Dim xInputsRowJunDec As New V5.T_GENERAL_DATA_TWO
+                With xInputsRowJunDec
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Third.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowJunDec)
+                xlist.Add(xInputsRowJunDec)
 
-                Dim xOpeningBalanceCenvatCreditRowJulJan As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowJulJan
+                Dim xInputsRowJulJan As New V5.T_GENERAL_DATA_TWO
+                With xInputsRowJulJan
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Fourth.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowJulJan)
+                xlist.Add(xInputsRowJulJan)
 
-                Dim xOpeningBalanceCenvatCreditRowAugFeb As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowAugFeb
+                Dim xInputsRowAugFeb As New V5.T_GENERAL_DATA_TWO
+                With xInputsRowAugFeb
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Fifth.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowAugFeb)
+                xlist.Add(xInputsRowAugFeb)
 
-                Dim xOpeningBalanceCenvatCreditRowSepMar As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowSepMar
+                Dim xInputsRowSepMar As New V5.T_GENERAL_DATA_TWO
+                With xInputsRowSepMar
                     .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Sixth.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowSepMar)
+                xlist.Add(xInputsRowSepMar)
 
             Else
 
-                xOpeningBalanceCenvatCreditRowAprOct = New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowAprOct
+                xInputsRowAprOct = New V5.T_GENERAL_DATA_TWO
+                With xInputsRowAprOct
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_First.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowAprOct)
+                xlist.Add(xInputsRowAprOct)
 
-                Dim xOpeningBalanceCenvatCreditRowJulJan As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowJulJan
+                Dim xInputsRowJulJan As New V5.T_GENERAL_DATA_TWO
+                With xInputsRowJulJan
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Second.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowJulJan)
+                xlist.Add(xInputsRowJulJan)
 
             End If
 
@@ -412,81 +412,81 @@ Partial Public Class clsPartI32
     Private Function V5_getCapitalGoods() As V5.T_GENERAL_DATA_TWO()
         Dim xlist As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim xOpeningBalanceCenvatCreditRowAprOct As V5.T_GENERAL_DATA_TWO = Nothing
+            Dim xCapitalGoodsRowAprOct As V5.T_GENERAL_DATA_TWO = Nothing
 
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                xOpeningBalanceCenvatCreditRowAprOct = New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowAprOct
+                xCapitalGoodsRowAprOct = New V5.T_GENERAL_DATA_TWO
+                With xCapitalGoodsRowAprOct
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_First.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowAprOct)
+                xlist.Add(xCapitalGoodsRowAprOct)
 
-                Dim xOpeningBalanceCenvatCreditRowMayNov As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowMayNov
+                Dim xCapitalGoodsRowMayNov As New V5.T_GENERAL_DATA_TWO
+                With xCapitalGoodsRowMayNov
                     .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Second.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowMayNov)
+                xlist.Add(xCapitalGoodsRowMayNov)
 
-                Dim xOpeningBalanceCenvatCreditRowJunDec As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowJunDec
+                Dim xCapitalGoodsRowJunDec As New V5.T_GENERAL_DATA_TWO
+                With xCapitalGoodsRowJunDec
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Third.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowJunDec)
+                xlist.Add(xCapitalGoodsRowJunDec)
 
-                Dim xOpeningBalanceCenvatCreditRowJulJan As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowJulJan
+                Dim xCapitalGoodsRowJulJan As New V5.T_GENERAL_DATA_TWO
+                With xCapitalGoodsRowJulJan
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Fourth.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowJulJan)
+                xlist.Add(xCapitalGoodsRowJulJan)
 
-                Dim xOpeningBalanceCenvatCreditRowAugFeb As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowAugFeb
+                Dim xCapitalGoodsRowAugFeb As New V5.T_GENERAL_DATA_TWO
+                With xCapitalGoodsRowAugFeb
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Fifth.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowAugFeb)
+                xlist.Add(xCapitalGoodsRowAugFeb)
 
-                Dim xOpeningBalanceCenvatCreditRowSepMar As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowSepMar
+                Dim xCapitalGoodsRowSepMar As New V5.T_GENERAL_DATA_TWO
+                With xCapitalGoodsRowSepMar
                     .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Sixth.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowSepMar)
+                xlist.Add(xCapitalGoodsRowSepMar)
             Else
 
-                xOpeningBalanceCenvatCreditRowAprOct = New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowAprOct
+                xCapitalGoodsRowAprOct = New V5.T_GENERAL_DATA_TWO
+                With xCapitalGoodsRowAprOct
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_First.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowAprOct)
+                xlist.Add(xCapitalGoodsRowAprOct)
 
-                Dim xOpeningBalanceCenvatCreditRowJulJan As New V5.T_GENERAL_DATA_TWO
-                With xOpeningBalanceCenvatCreditRowJulJan
+                Dim xCapitalGoodsRowJulJan As New V5.T_GENERAL_DATA_TWO
+                With xCapitalGoodsRowJulJan
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Second.ToString("F0")
                 End With
-                xlist.Add(xOpeningBalanceCenvatCreditRowJulJan)
+                xlist.Add(xCapitalGoodsRowJulJan)
 
             End If
 

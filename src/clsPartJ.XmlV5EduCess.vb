@@ -18,11 +18,11 @@ Partial Public Class clsPartJ
             ' This variable is reused for every entry, but each entry gets its own New instance.
             ' Dropping a New would add the same object twice, and the later value would overwrite
             ' the earlier one.
-            Dim objT_GROSS_COMMISSION As V5.T_GENERAL_DATA_FOUR = Nothing
+            Dim objRow As V5.T_GENERAL_DATA_FOUR = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_FOUR
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_FOUR
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_FOURDuration.AprOct
                     ' Set with every Duration so the period is marked as present on the schema
                     ' object.
@@ -31,67 +31,67 @@ Partial Public Class clsPartJ
                     ' whole numbers, so 1520.4 is sent as "1520".
                     .Value = J15_First.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_FOUR
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_FOUR
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_FOURDuration.MayNov
                     .DurationSpecified = True
                     .Value = J15_Second.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_FOUR
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_FOUR
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_FOURDuration.JunDec
                     .DurationSpecified = True
                     .Value = J15_Third.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_FOUR
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_FOUR
+                With objRow
                     ' In monthly returns JulJan takes the fourth value. In the half-yearly branch
                     ' it takes the second value.
                     .Duration = V5.T_GENERAL_DATA_FOURDuration.JulJan
                     .DurationSpecified = True
                     .Value = J15_Fourth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_FOUR
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_FOUR
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_FOURDuration.AugFeb
                     .DurationSpecified = True
                     .Value = J15_Fifth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_FOUR
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_FOUR
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_FOURDuration.SepMar
                     .DurationSpecified = True
                     .Value = J15_Sixth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
             Else
                 ' Half-yearly has only two periods. First goes to AprOct and Second to JulJan, and
                 ' Third to Sixth are not read.
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_FOUR
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_FOUR
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_FOURDuration.AprOct
                     .DurationSpecified = True
                     .Value = J15_First.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_FOUR
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_FOUR
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_FOURDuration.JulJan
                     .DurationSpecified = True
                     .Value = J15_Second.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
             End If
             Return LOC.ToArray()
         Catch ex As Exception
@@ -157,10 +157,10 @@ Partial Public Class clsPartJ
     Private Function V5_getEduCessOpeningBalance() As V5.T_GENERAL_DATA_TWO()
         Dim LOC As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim objT_GROSS_COMMISSION As V5.T_GENERAL_DATA_TWO = Nothing
+            Dim objRow As V5.T_GENERAL_DATA_TWO = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     ' Description is marked absent on every entry, so only Duration and Value
@@ -168,71 +168,71 @@ Partial Public Class clsPartJ
                     .DescriptionSpecified = False
                     .Value = J21_First.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J21_Second.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J21_Third.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J21_Fourth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J21_Fifth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J21_Sixth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
             Else
                 ' Half-yearly: J21_First goes to AprOct and J21_Second to JulJan.
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J21_First.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J21_Second.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
             End If
             Return LOC.ToArray()
         Catch ex As Exception
@@ -258,80 +258,80 @@ Partial Public Class clsPartJ
     Private Function V5_getEduCessInputServices() As V5.T_GENERAL_DATA_TWO()
         Dim LOC As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim objT_GROSS_COMMISSION As V5.T_GENERAL_DATA_TWO = Nothing
+            Dim objRow As V5.T_GENERAL_DATA_TWO = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J22_First.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J22_Second.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J22_Third.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J22_Fourth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J22_Fifth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J22_Sixth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
             Else
                 ' Half-yearly: J22_First goes to AprOct and J22_Second to JulJan.
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J22_First.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J22_Second.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
             End If
             Return LOC.ToArray()
         Catch ex As Exception
@@ -357,80 +357,80 @@ Partial Public Class clsPartJ
     Private Function V5_getEduCessDistributedCredits() As V5.T_GENERAL_DATA_TWO()
         Dim LOC As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
-            Dim objT_GROSS_COMMISSION As V5.T_GENERAL_DATA_TWO = Nothing
+            Dim objRow As V5.T_GENERAL_DATA_TWO = Nothing
             If m_ReturnUnitPeriod = enReturnUnitPeriod.Monthly Then
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J23_First.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.MayNov
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J23_Second.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JunDec
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J23_Third.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J23_Fourth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AugFeb
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J23_Fifth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.SepMar
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J23_Sixth.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
             Else
                 ' Half-yearly: J23_First goes to AprOct and J23_Second to JulJan.
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.AprOct
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J23_First.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
 
-                objT_GROSS_COMMISSION = New V5.T_GENERAL_DATA_TWO
-                With objT_GROSS_COMMISSION
+                objRow = New V5.T_GENERAL_DATA_TWO
+                With objRow
                     .Duration = V5.T_GENERAL_DATA_TWODuration.JulJan
                     .DurationSpecified = True
                     .DescriptionSpecified = False
                     .Value = J23_Second.ToString("F0")
                 End With
-                LOC.Add(objT_GROSS_COMMISSION)
+                LOC.Add(objRow)
             End If
             Return LOC.ToArray()
         Catch ex As Exception

@@ -613,10 +613,10 @@ Partial Public Class clsPartI33
     ''' inside them does not stop the other parts from being filled.
     ''' </summary>
     Public Function V5_getSHECessTakenAndUtilised() As V5.CENVATCRSHEEDUCESS
-        Dim oSERVICETAXTAXDETAILS As New V5.CENVATCRSHEEDUCESS
+        Dim objCenvat As New V5.CENVATCRSHEEDUCESS
         Try
 
-            With oSERVICETAXTAXDETAILS
+            With objCenvat
 
                 .SHECOPENINGBALANCES = V5_getOpeningBalance()
 
@@ -627,7 +627,7 @@ Partial Public Class clsPartI33
                 .SHECCENVATCLOBALS = V5_getClosingBalance()
 
             End With
-            Return oSERVICETAXTAXDETAILS
+            Return objCenvat
         Catch ex As Exception
             ' With a debugger attached, the message includes the stack trace. The result of the
             ' OKCancel box is not read, so either button only closes it.
@@ -636,7 +636,7 @@ Partial Public Class clsPartI33
             Else
                 MessageBox.Show("V5.getSHECessTakenAndUtilised " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-            Return oSERVICETAXTAXDETAILS
+            Return objCenvat
         End Try
     End Function
 
@@ -646,7 +646,7 @@ Partial Public Class clsPartI33
     ''' Duration tag.
     ''' </summary>
     Private Function V5_getOpeningBalance() As V5.T_GENERAL_DATA_TWO()
-        Dim oSERVICETAXTAXDETAILSLst As New List(Of V5.T_GENERAL_DATA_TWO)
+        Dim objOpenBal As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
 
             Dim o As V5.T_GENERAL_DATA_TWO = Nothing
@@ -670,7 +670,7 @@ Partial Public Class clsPartI33
                     ' its sign.
                     .Value = Me.I3_1_First.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objOpenBal.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -679,7 +679,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_1_Second.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objOpenBal.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -688,7 +688,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_1_Third.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objOpenBal.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -697,7 +697,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_1_Fourth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objOpenBal.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -706,7 +706,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_1_Fifth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objOpenBal.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -715,7 +715,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_1_Sixth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objOpenBal.Add(o)
             Else
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -724,7 +724,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_1_First.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objOpenBal.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -735,10 +735,10 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_1_Second.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objOpenBal.Add(o)
             End If
             ' The array keeps insertion order: six elements for a monthly return, two otherwise.
-            Return oSERVICETAXTAXDETAILSLst.ToArray()
+            Return objOpenBal.ToArray()
         Catch ex As Exception
             If Debugger.IsAttached Then
                 MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", Environment.NewLine, "V5.getOpeningBalance ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
@@ -747,7 +747,7 @@ Partial Public Class clsPartI33
             End If
             ' After a failure, only the entries added before the exception are returned. The array
             ' can then be shorter than six or two, or empty.
-            Return oSERVICETAXTAXDETAILSLst.ToArray()
+            Return objOpenBal.ToArray()
         End Try
     End Function
 
@@ -758,10 +758,10 @@ Partial Public Class clsPartI33
     ''' clear the others.
     ''' </summary>
     Private Function V5_getCenvatCreditTaken() As V5.SHECCREDITTAKENON
-        Dim oSERVICETAXTAXDETAILS As New V5.SHECCREDITTAKENON
+        Dim objCredit As New V5.SHECCREDITTAKENON
         Try
 
-            With oSERVICETAXTAXDETAILS
+            With objCredit
 
                 .SHECINPUTS = V5_getInputs()
                 .SHECCAPITALGOODS = V5_getCapitalGoods()
@@ -776,14 +776,14 @@ Partial Public Class clsPartI33
                 .SHECTOTALS = V5_getTotalCreditTaken()
 
             End With
-            Return oSERVICETAXTAXDETAILS
+            Return objCredit
         Catch ex As Exception
             If Debugger.IsAttached Then
                 MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", Environment.NewLine, "V5.getCenvatCreditTaken ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
             Else
                 MessageBox.Show("V5.getCenvatCreditTaken " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-            Return oSERVICETAXTAXDETAILS
+            Return objCredit
         End Try
     End Function
 
@@ -792,7 +792,7 @@ Partial Public Class clsPartI33
     ''' month layout and the same Duration order as the opening balances.
     ''' </summary>
     Private Function V5_getInputs() As V5.T_GENERAL_DATA_TWO()
-        Dim oSERVICETAXTAXDETAILSLst As New List(Of V5.T_GENERAL_DATA_TWO)
+        Dim objInputs As New List(Of V5.T_GENERAL_DATA_TWO)
 
         Try
 
@@ -809,7 +809,7 @@ Partial Public Class clsPartI33
                     ' "5000".
                     .Value = Me.I3_2_1_First.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objInputs.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -818,7 +818,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Second.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objInputs.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -827,7 +827,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Third.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objInputs.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -836,7 +836,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Fourth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objInputs.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -845,7 +845,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Fifth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objInputs.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -854,7 +854,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Sixth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objInputs.Add(o)
             Else
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -863,7 +863,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_First.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objInputs.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -874,17 +874,17 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_1_Second.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objInputs.Add(o)
             End If
             ' The array keeps insertion order, six or two elements.
-            Return oSERVICETAXTAXDETAILSLst.ToArray()
+            Return objInputs.ToArray()
         Catch ex As Exception
             If Debugger.IsAttached Then
                 MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", Environment.NewLine, "V5.getInputs ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
             Else
                 MessageBox.Show("V5.getInputs " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-            Return oSERVICETAXTAXDETAILSLst.ToArray()
+            Return objInputs.ToArray()
         End Try
     End Function
 
@@ -894,7 +894,7 @@ Partial Public Class clsPartI33
     ''' same month.
     ''' </summary>
     Private Function V5_getCapitalGoods() As V5.T_GENERAL_DATA_TWO()
-        Dim oSERVICETAXTAXDETAILSLst As New List(Of V5.T_GENERAL_DATA_TWO)
+        Dim objCapitalGoods As New List(Of V5.T_GENERAL_DATA_TWO)
         Try
 
             Dim o As V5.T_GENERAL_DATA_TWO = Nothing
@@ -910,7 +910,7 @@ Partial Public Class clsPartI33
                     ' with no fraction part.
                     .Value = Me.I3_2_2_First.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objCapitalGoods.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -919,7 +919,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Second.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objCapitalGoods.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -928,7 +928,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Third.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objCapitalGoods.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -937,7 +937,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Fourth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objCapitalGoods.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -946,7 +946,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Fifth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objCapitalGoods.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -955,7 +955,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Sixth.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objCapitalGoods.Add(o)
             Else
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -964,7 +964,7 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_First.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objCapitalGoods.Add(o)
 
                 o = New V5.T_GENERAL_DATA_TWO
                 With o
@@ -975,16 +975,16 @@ Partial Public Class clsPartI33
                     .DescriptionSpecified = False
                     .Value = Me.I3_2_2_Second.ToString("F0")
                 End With
-                oSERVICETAXTAXDETAILSLst.Add(o)
+                objCapitalGoods.Add(o)
             End If
-            Return oSERVICETAXTAXDETAILSLst.ToArray()
+            Return objCapitalGoods.ToArray()
         Catch ex As Exception
             If Debugger.IsAttached Then
                 MessageBox.Show(String.Format("{1}: {0}Err: {2}{0}Stack: {3}", Environment.NewLine, "V5.getCapitalGoods ", ex.Message, ex.StackTrace), "Dortaza easy to e-file ST3", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
             Else
                 MessageBox.Show("V5.getCapitalGoods " & ex.Message, "Dortaza easy to e-file ST3", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-            Return oSERVICETAXTAXDETAILSLst.ToArray()
+            Return objCapitalGoods.ToArray()
         End Try
     End Function
 

@@ -335,8 +335,7 @@ Public Class PenaltyCalculatorControl
         Try
             Dim grd As DataGridView = TryCast(sender, DataGridView)
             If (grd IsNot Nothing) Then
-                Dim i As Integer = e.ColumnIndex '  Your column index for desired column
-                If (i = 0) Then
+                If (e.ColumnIndex = 0) Then
                     ' The format has three sections: positive, negative and zero. For example,
                     ' 1234567 shows as "1,234,567", -1500 as "-1,500" and 0 as an empty cell. A
                     ' fraction is rounded, so 1234.6 shows as "1,235".
@@ -355,18 +354,17 @@ Public Class PenaltyCalculatorControl
         Try
             Dim grd As DataGridView = TryCast(sender, DataGridView)
             If (grd IsNot Nothing) Then
-                Dim xx As String = e.Value
+                Dim strValue As String = e.Value
                 ' Empty input becomes 0. Non-numeric input keeps its first number, with its decimal
                 ' point and minus sign and without group commas, so "Rs. 1,500" becomes 1500 and "-5x"
                 ' becomes -5. Fix then truncates toward zero, so 99.9 becomes 99.
-                If String.IsNullOrEmpty(xx) Then
-                    xx = "0"
-                ElseIf Not IsNumeric(xx.Trim) Then
-                    xx = Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(xx, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", ""))
+                If String.IsNullOrEmpty(strValue) Then
+                    strValue = "0"
+                ElseIf Not IsNumeric(strValue.Trim) Then
+                    strValue = Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(strValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", ""))
                 End If
-                Dim i As Integer = e.ColumnIndex '  Your column index for desired column
-                If (i = 0) Then
-                    e.Value = Fix(Double.Parse(xx))
+                If (e.ColumnIndex = 0) Then
+                    e.Value = Fix(Double.Parse(strValue))
                     e.ParsingApplied = True
                 End If
             End If

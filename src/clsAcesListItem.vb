@@ -443,8 +443,6 @@ Public Class clsSpecificRateValueHolder
                               Optional ByVal C_5 As Boolean = True,
                               Optional ByVal C_6 As Boolean = True) As String
         Dim sb As New System.Text.StringBuilder
-        Dim C_Yield As Double = 0
-        Dim TxtUnits As String = "0"
         Try
             sb.AppendLine()
 

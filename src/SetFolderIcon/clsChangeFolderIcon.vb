@@ -40,9 +40,8 @@ Namespace SetFolderIcon
             If IO.Directory.Exists(FolderPath) Then
                 Return True
             End If
-            Dim diFolder As IO.DirectoryInfo
             Try
-                diFolder = IO.Directory.CreateDirectory(FolderPath)
+                IO.Directory.CreateDirectory(FolderPath)
             Catch ex As Exception
                 Return False
             End Try

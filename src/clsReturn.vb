@@ -263,7 +263,6 @@ Partial Public Class clsReturn
     'ARRAY OF DISTRIBUTOR	
     ' This should generate each class and parts from Part-A, B.....(PartI12, PartI31....PartK)
     Friend Function V5_Fill_AllClassesAndGenerateXml() As Boolean
-        'Step-03 :: Creating Engines 
         Dim xmlPath As String = String.Empty
         ' Any exception in the mapping or the write makes the method return False after a
         ' message. Callers get no exception from here.

@@ -30,9 +30,9 @@ Partial Public Class clsReturn
             returnxml.ToolVer = CDec(V6_ToolVer_Val)
             acesxml.RETURN = returnxml
 
-            Dim xyzHEADERDATA As New V6.HEADERDATA
-            V6_fill_HEADERDATA(xyzHEADERDATA)
-            returnxml.HEADERDATA = xyzHEADERDATA
+            Dim hdr As New V6.HEADERDATA
+            V6_fill_HEADERDATA(hdr)
+            returnxml.HEADERDATA = hdr
 
             '-------------------------------
             ' TAXABLESERVICES
@@ -42,11 +42,11 @@ Partial Public Class clsReturn
             ' parts the return carries an empty array.
             For Each sp As clsServicePart In Me.ServicePart
 
-                Dim abc As New V6.TAXABLESERVICE
-                With abc
+                Dim xobjTaxableService As New V6.TAXABLESERVICE
+                With xobjTaxableService
                     .ServiceProvided = sp.Code
-                    Dim xyz As New V6.PAYABLESERVICE()
-                    With xyz
+                    Dim _payS As New V6.PAYABLESERVICE()
+                    With _payS
                         .SUBCLAUSENUMBER = sp.SubClause
                         ' A lone "-" (after trimming) is written as an empty sub-clause. Any other
                         ' text is kept exactly as entered, untrimmed.
@@ -69,22 +69,22 @@ Partial Public Class clsReturn
                         .PROVISIONALLYASSESSED = sp.V6_getProvisionallyAssessed()
                         .PAORDERNOS = sp.V6_getProvisionalAssOrder()
 
-                        Dim xyzSERVICEPROVIDER As New V6.SERVICEPROVIDER
-                        With xyzSERVICEPROVIDER
+                        Dim xobjProvider As New V6.SERVICEPROVIDER
+                        With xobjProvider
                             .SERVICETAXPAYABLE = sp.ProviderCalculator.V6_get_ServiceTaxPayable
                         End With
-                        .SERVICEPROVIDER = xyzSERVICEPROVIDER
+                        .SERVICEPROVIDER = xobjProvider
 
-                        Dim xyzSERVICERECEPIENT As New V6.SERVICERECEPIENT
-                        With xyzSERVICERECEPIENT
+                        Dim xobjReceipt As New V6.SERVICERECEPIENT
+                        With xobjReceipt
                             .SERVICETAXPAYABLERECEPIENT = sp.ReceiverCalculator.V6_get_ServiceTaxReceivable
                         End With
-                        .SERVICERECEPIENT = xyzSERVICERECEPIENT
+                        .SERVICERECEPIENT = xobjReceipt
                     End With
-                    .PAYABLESERVICE = xyz
+                    .PAYABLESERVICE = _payS
 
                 End With
-                listTaxableServices.Add(abc)
+                listTaxableServices.Add(xobjTaxableService)
             Next
 
             returnxml.TAXABLESERVICES = listTaxableServices.ToArray

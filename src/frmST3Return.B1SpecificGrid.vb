@@ -34,30 +34,30 @@ Partial Public Class frmST3Return
                 End If
                 If (mGd.SelectedRows.Count = 0) Then e.Cancel = True : Exit Sub
 
-                ' 6 is DialogResult.Yes. No, Cancel and closing the box all clear the selection
+                ' No, Cancel and closing the box all clear the selection
                 ' and remove nothing. The count shown already excludes the new row. Button2 as
                 ' default means Enter answers No.
-                If (Not ((System.Windows.Forms.MessageBox.Show(String.Format("Are you sure to remove {0} selected row(s) ?", mGd.SelectedRows.Count), "Remove ?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)) = 6)) Then
+                If (Not ((System.Windows.Forms.MessageBox.Show(String.Format("Are you sure to remove {0} selected row(s) ?", mGd.SelectedRows.Count), "Remove ?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)) = Windows.Forms.DialogResult.Yes)) Then
                     mGd.ClearSelection()
                 Else
                     ' Collects the bound items first and removes them in a second loop, because
                     ' removing from the list while walking SelectedRows would change that
                     ' collection mid-loop.
-                    Dim mRemoveSesors As New List(Of clsAdvalorem)
+                    Dim mRemoveAdvalorems As New List(Of clsAdvalorem)
                     For Each CurrentRow As DataGridViewRow In mGd.SelectedRows
                         ' A bound item that is not a clsAdvalorem makes CType throw, which lands
                         ' in the Catch below with nothing removed.
-                        If (Not CurrentRow.IsNewRow) Then mRemoveSesors.Add(CType(CurrentRow.DataBoundItem, clsAdvalorem))
+                        If (Not CurrentRow.IsNewRow) Then mRemoveAdvalorems.Add(CType(CurrentRow.DataBoundItem, clsAdvalorem))
                     Next
 
                     ' An edit Mono can't commit would keep the current cell on a removed row.
                     If Not mGd.EndEdit() Then mGd.CancelEdit()
-                    For Each CurrentSensor As clsAdvalorem In mRemoveSesors
+                    For Each CurrentAdvalorem As clsAdvalorem In mRemoveAdvalorems
                         ' The Contains check skips items no longer in the list, so a stale
                         ' selection does not throw.
-                        If (B1AdvaloremListBindSrc.Contains(CurrentSensor)) Then B1AdvaloremListBindSrc.Remove(CurrentSensor)
+                        If (B1AdvaloremListBindSrc.Contains(CurrentAdvalorem)) Then B1AdvaloremListBindSrc.Remove(CurrentAdvalorem)
                     Next
-                    mRemoveSesors.Clear()
+                    mRemoveAdvalorems.Clear()
 
                 End If
 
@@ -119,8 +119,8 @@ Partial Public Class frmST3Return
                 If (ReturnBindSrc Is Nothing OrElse ProviderBindSrc Is Nothing OrElse B1SpecificListBindSrc Is Nothing OrElse B1SpecificListBindSrc.Current Is Nothing) Then Exit Sub
                 Dim MCurrent As clsSpecific = CType(B1SpecificListBindSrc.Current, clsSpecific)
                 If (Not MCurrent Is Nothing) Then
-                    ' 6 is DialogResult.Yes; only Yes removes the row.
-                    If (MessageBox.Show(String.Format("{0}{1}Are you sure to delete this row ?", MCurrent.ToString, Environment.NewLine), "Delete", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = 6) Then
+                    ' Only Yes removes the row.
+                    If (MessageBox.Show(String.Format("{0}{1}Are you sure to delete this row ?", MCurrent.ToString, Environment.NewLine), "Delete", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes) Then
                         B1SpecificListBindSrc.RemoveCurrent()
                     End If
                 End If
@@ -410,8 +410,8 @@ Partial Public Class frmST3Return
                 If (ReturnBindSrc Is Nothing OrElse ReceiverBindSrc Is Nothing OrElse B2SpecificListBindSrc Is Nothing OrElse B2SpecificListBindSrc.Current Is Nothing) Then Exit Sub
                 Dim MCurrent As clsSpecific = CType(B2SpecificListBindSrc.Current, clsSpecific)
                 If (Not MCurrent Is Nothing) Then
-                    ' 6 is DialogResult.Yes, and Button2 makes No the default.
-                    If (MessageBox.Show(String.Format("{0}{1}Are you sure to delete this row ?", MCurrent.ToString, Environment.NewLine), "Delete", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = 6) Then
+                    ' Button2 makes No the default.
+                    If (MessageBox.Show(String.Format("{0}{1}Are you sure to delete this row ?", MCurrent.ToString, Environment.NewLine), "Delete", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes) Then
                         B2SpecificListBindSrc.RemoveCurrent()
                     End If
                 End If

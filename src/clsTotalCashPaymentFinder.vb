@@ -26,7 +26,7 @@ Public Class clsTotalCashPaymentFinder
         PartF = _PartF
         PartG = _PartG
         PartH = _PartH
-        If PartG IsNot Nothing Then AddHandler DirectCast(PartG, INotifyPropertyChanged).PropertyChanged, AddressOf PartG_PropertyChanged
+        If PartG IsNot Nothing Then AddHandler PartG.PropertyChanged, AddressOf PartG_PropertyChanged
     End Sub
 
     ''' <summary>

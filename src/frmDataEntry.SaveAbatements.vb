@@ -37,8 +37,7 @@ Partial Public Class frmDataEntry
         ' already been told True. Which button is pressed makes no difference.
         If BgWSaveAbt.IsBusy Then _
             MessageBox.Show("Working,.. don't operate now.", "Busy", MessageBoxButtons.OKCancel, MessageBoxIcon.Information) : Return
-        Dim objclsBgWSaveAbtParam As clsDataUpdator.clsBgWSaveAbtParam = vParam
-        BgWSaveAbt.RunWorkerAsync(objclsBgWSaveAbtParam)
+        BgWSaveAbt.RunWorkerAsync(vParam)
     End Sub
 
     Private Sub InitializeBgWSaveAbt()

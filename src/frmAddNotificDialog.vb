@@ -125,8 +125,7 @@ Public Class frmAddNotificDialog
 
     Private Sub fillData()
         Try
-            Dim ds As DataSet = m_DataSetSource
-            NotifyBindingSource.DataSource = ds
+            NotifyBindingSource.DataSource = m_DataSetSource
             NotifyBindingSource.DataMember = "List1"
             SerialBindingSource.DataSource = NotifyBindingSource
             ' The serial source is bound through the NotifyBindingSource and the "L1L2" relation,

@@ -91,13 +91,11 @@ Public Class clsST3Data
     End Sub
 
     Friend Shared Function _createConnectionString(ByVal SdfFullFileName As String) As String
-        Dim _ConnectionString As String = ""
         Try
             ' Trim throws on a Nothing path, which ends in the catch and returns an empty string.
             ' Every file this class opens or creates uses this encryption setting and password, so
             ' a file made with another password will not open.
-            _ConnectionString = "Data Source=" & SdfFullFileName.Trim & ";Encrypt Database=True;Password=YOUR_DATABASE_PASSWORD;File Mode=Read Write;Persist Security Info=False;"
-            Return _ConnectionString
+            Return "Data Source=" & SdfFullFileName.Trim & ";Encrypt Database=True;Password=YOUR_DATABASE_PASSWORD;File Mode=Read Write;Persist Security Info=False;"
         Catch ex As Exception
             MessageBox.Show("01020246P : " & ex.Message)
             Return ""

@@ -6,7 +6,6 @@ Partial Public Class frmST3Return
     ''' </summary>
     Private Function AddHBinding() As Boolean
         Try
-            Dim RlbH As Binding = Nothing
             ' If this throws, the document grid is never bound.
             dgvHChallan.DataSource = HChallanListBindSrc
 

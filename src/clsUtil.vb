@@ -25,7 +25,6 @@ Public Class clsUtil
 
     Public Shared Function GetXmlTreeStructure(ByRef inXmlNode As XmlNode, ByVal Indent As Integer) As String
         Dim result As New System.Text.StringBuilder
-        Dim tmp = ""
 
         If inXmlNode.NodeType = XmlNodeType.Element Then
             ' Each level indents six spaces: Indent 2 gives 12 spaces.

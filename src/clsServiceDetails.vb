@@ -72,7 +72,6 @@ Public Class clsServiceDetails
 
     Public Function Report() As String
         Dim strBuilder As New System.Text.StringBuilder
-        Dim wid As Integer = ColumnWidth * 7 + 14
         Try
             Dim dblSTPTotal As Double = 0D
             Dim dblEduCessTotal As Double = 0D

@@ -217,7 +217,7 @@ Public Class InterestCalculatorControl
                 ElseIf Not IsNumeric(strValue.Trim) Then
                     ' Text that is not numeric keeps its first number, with its point and minus
                     ' sign and without group commas. "Rs 1200" becomes 1200 and "-12.5x" -12.5.
-                    strValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(strValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
+                    strValue = CStr(clsGlobals.FirstNumberIn(strValue))
                 End If
 
                 Select Case e.ColumnIndex

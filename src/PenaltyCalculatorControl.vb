@@ -361,7 +361,7 @@ Public Class PenaltyCalculatorControl
                 If String.IsNullOrEmpty(strValue) Then
                     strValue = "0"
                 ElseIf Not IsNumeric(strValue.Trim) Then
-                    strValue = Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(strValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", ""))
+                    strValue = clsGlobals.FirstNumberIn(strValue)
                 End If
                 If (e.ColumnIndex = 0) Then
                     e.Value = Fix(Double.Parse(strValue))

@@ -90,6 +90,14 @@ Public Class clsGlobals
     ''' Each part is padded to two digits, e.g. 17, 3 and 15 give "17.03.15". PadLeft never
     ''' truncates, so 100 would stay three digits. Returns "" if formatting fails.
     ''' </summary>
+    ''' <summary>
+    ''' The first number in typed text, with its minus sign and decimals and without group
+    ''' commas: "Rs. 2,000.40" gives 2000.4, "-5x" gives -5, and text without digits gives 0.
+    ''' </summary>
+    Friend Shared Function FirstNumberIn(ByVal Text As String) As Double
+        Return Val(System.Text.RegularExpressions.Regex.Match(Text, "-?[0-9][0-9,]*(\.[0-9]+)?").Value.Replace(",", ""))
+    End Function
+
     Public Shared Function GetVersionString() As String
 
         Dim VersionString As String = ""

@@ -52,7 +52,7 @@ Partial Public Class frmAbtCalculator
                     ' The first number in the text is kept, with its minus sign and decimal point
                     ' and without group commas, so "-12.5x" becomes -12.5, "Rs. 1,500/-" becomes
                     ' 1500 and "abc" becomes 0.
-                    iStrValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(iStrValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
+                    iStrValue = CStr(clsGlobals.FirstNumberIn(iStrValue))
                 End If
 
                 Select Case e.ColumnIndex
@@ -111,7 +111,7 @@ Partial Public Class frmAbtCalculator
                 If String.IsNullOrEmpty(iStrValue) = True Then
                     iStrValue = "0"
                 ElseIf IsNumeric(iStrValue.Trim) = False Then
-                    iStrValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(iStrValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
+                    iStrValue = CStr(clsGlobals.FirstNumberIn(iStrValue))
                 End If
 
                 Select Case e.ColumnIndex
@@ -223,7 +223,7 @@ Partial Public Class frmAbtCalculator
                 iStrValue = "0"
 
             ElseIf IsNumeric(iStrValue.Trim) = False Then
-                iStrValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(iStrValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
+                iStrValue = CStr(clsGlobals.FirstNumberIn(iStrValue))
                 ' Marks input that had to be cleaned, so a reminder tooltip is shown once the
                 ' value is stored.
                 bValid = False

@@ -456,7 +456,7 @@ Partial Public Class frmST3Return
                     ' unchanged and the Parse calls below read it with thousands allowed. Text
                     ' that IsNumeric rejects keeps its first number, sign and decimals included.
                     If Not IsNumeric(tmpStr.Trim) Then
-                        tmpStr = Val(Regex.Replace(Regex.Match(tmpStr, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")) 'first number in the likes of 12.3asdf12: 12.3
+                        tmpStr = clsGlobals.FirstNumberIn(tmpStr) 'first number in the likes of 12.3asdf12: 12.3
                     End If
                 End If
                 ' Column indices follow the order the columns are added in the grid setup, and 0

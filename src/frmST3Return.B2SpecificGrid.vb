@@ -434,7 +434,7 @@ Partial Public Class frmST3Return
                     ' Text that isn't numeric keeps its first number, with its decimal point and
                     ' minus sign and without group commas. For example, "1.5 kg" becomes 1.5, "-3x"
                     ' becomes -3, and "abc" becomes 0.
-                    strValue = Val(Regex.Replace(Regex.Match(strValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", ""))
+                    strValue = clsGlobals.FirstNumberIn(strValue)
                 End If
 
                 Select Case e.ColumnIndex

@@ -384,7 +384,7 @@ Partial Public Class frmST3Return
                                 ' Takes the first number in the text, keeping its minus sign and
                                 ' decimal part and dropping group commas. So "Rs 1500" becomes 1500
                                 ' and "12.50x" becomes 12.5. If no digits remain, Val("") yields 0.
-                                colText = CStr(Val(Regex.Replace(Regex.Match(colText, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
+                                colText = CStr(clsGlobals.FirstNumberIn(colText))
                             End If
                         End If
                         ' Reached only with text that IsNumeric accepted or with digits only.

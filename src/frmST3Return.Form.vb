@@ -435,7 +435,7 @@ Partial Public Class frmST3Return
             If String.IsNullOrEmpty(iStrValue) = True Then
                 iStrValue = "0"
             ElseIf IsNumeric(iStrValue.Trim) = False Then
-                iStrValue = CStr(Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(iStrValue, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
+                iStrValue = CStr(clsGlobals.FirstNumberIn(iStrValue))
                 bValid = False
             End If
 

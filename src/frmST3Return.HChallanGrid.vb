@@ -287,7 +287,7 @@ Partial Public Class frmST3Return
                             ' Text that is not numeric gives its first number, with its minus sign
                             ' and decimals and without group commas. For example, "Rs.2,500.50"
                             ' becomes 2500.5.
-                            If Not IsNumeric(value.Trim) Then value = Val(Regex.Replace(Regex.Match(value, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", ""))
+                            If Not IsNumeric(value.Trim) Then value = clsGlobals.FirstNumberIn(value)
                         End If
                         e.Value = Double.Parse(value) 'C2Amount and C4Amount should atleast have value zero
                         e.ParsingApplied = True

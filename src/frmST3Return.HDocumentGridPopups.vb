@@ -217,7 +217,7 @@ Partial Public Class frmST3Return
                             ' decimals and without group commas. For example, "Rs. 1,500" becomes
                             ' "1500", "-45x" becomes "-45", and "1.5kg" becomes "1.5". If no digits
                             ' remain, Val("") gives 0, so "abc" is stored as 0.
-                            Value = CStr(Val(System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Match(Value, "-?[0-9][0-9,]*(\.[0-9]+)?").Value, ",", "")))
+                            Value = CStr(clsGlobals.FirstNumberIn(Value))
                         End If
                         ' Double.Parse uses the current culture. A value that IsNumeric accepts
                         ' but Double.Parse rejects ends in the catch below.

@@ -21,15 +21,19 @@ Partial Public Class frmMain
             cmd.Parameters.AddWithValue("@FY", FY)
             cmd.Parameters.AddWithValue("@SiteId", SiteId)
             dr = cmd.ExecuteReader
-            If dr.HasRows Then
-                While dr.Read
-                    Select Case dr(0)
+            ' The helpers below run their own readers on cmd and set dr, so the schedule rows are
+            ' read into a table first, which also closes this reader.
+            Dim Schedules As New DataTable
+            Schedules.Load(dr)
+            If Schedules.Rows.Count > 0 Then
+                For Each Schedule As DataRow In Schedules.Rows
+                    Select Case Schedule(0)
                         Case "EDUCENVATCLOBALS"
-                            V6IEDUCENVATCLOBALS(dr(1))
+                            V6IEDUCENVATCLOBALS(Schedule(1))
                         Case "CENVATCRS"
-                            V6ICENVATCRS(dr(1))
+                            V6ICENVATCRS(Schedule(1))
                     End Select
-                End While
+                Next
             End If
             dr.Close()
             ' Counts both schedules as done whether or not a matching row came back.

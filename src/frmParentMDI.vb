@@ -527,6 +527,7 @@ Public Class frmParentMDI
                         RemoveHandler frm.FormClosed, AddressOf frmST3Return_FormClosed_EventHandler
 
                         RemoveFromFilesOpenedList(tbp)
+                        TabbedForms.Remove(tbp.Handle)
                     End If
 
                 End If
@@ -819,6 +820,7 @@ Public Class frmParentMDI
             If tbpage IsNot Nothing AndAlso TabbedForms.ContainsKey(tbpage.Handle) Then
                 ClosableTabControl1.CloseTab(tbpage)
                 RemoveFromFilesOpenedList(tbpage)
+                TabbedForms.Remove(tbpage.Handle)
 
                 RemoveHandler frm.ShowGARForm, AddressOf st3frm_ShowGARForm_EventHandler
                 RemoveHandler frm.FormClosed, AddressOf frmST3Return_FormClosed_EventHandler

@@ -79,6 +79,7 @@ Partial Public Class MainWindowTests
                 End While
                 Assert.True(tabs.TabCount = 0, "message boxes: " & String.Join(" | ", boxes.Captions))
                 Assert.False(mdi.ExistInFilesOpenedList(made.ReturnFileName))
+                Assert.Empty(Member(Of Dictionary(Of IntPtr, frmST3Return))(mdi, "TabbedForms"))
                 ' As the command line's first argument is opened.
                 Run(mdi, "OpenProjectFileWithoutProjectDialogForm", made.ReturnFileName, "", False)
                 Assert.True(mdi.ExistInFilesOpenedList(made.ReturnFileName))
@@ -107,6 +108,7 @@ Partial Public Class MainWindowTests
                 Assert.Equal(1, parts.SelectedIndex)
                 Member(Of ToolStripMenuItem)(mdi, "CtrlWToolStripMenuItem").PerformClick()
                 Assert.Equal(0, tabs.TabCount)
+                Assert.Empty(Member(Of Dictionary(Of IntPtr, frmST3Return))(mdi, "TabbedForms"))
             End Sub)
     End Sub
 

@@ -642,6 +642,7 @@ Public Class clsDataUpdator
                             worker.ReportProgress(UserState.WorkPercent, UserState)
                             transaction.Rollback()
                             AbtWorkResult = "Updating Abatements failed: Operation cancelled !"
+                            Exit Sub
                         End If
                     Catch ex As Exception
                         transaction.Rollback()
@@ -1154,6 +1155,7 @@ Public Class clsDataUpdator
                             worker.ReportProgress(UserState.WorkPercent, UserState)
                             transaction.Rollback()
                             ExcWorkResult = "Updating Excemptions failed: Operation cancelled !"
+                            Exit Sub
                         End If
                     Catch ex As Exception
                         transaction.Rollback()

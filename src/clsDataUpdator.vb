@@ -704,11 +704,10 @@ Public Class clsDataUpdator
             Else
                 BgWSaveAbtProgressInfo = "Done!"
                 BgWSaveAbtProgreePercent = 0
-                ' Finished is raised by whichever worker completes successfully while the other is
-                ' idle. A cancelled or failed run never raises it, so if that run is the last to
-                ' end, Finished is not raised at all.
-                If Not BgWSaveExc.IsBusy Then RaiseEvent Finished(Me, New EventArgs)
             End If
+            ' Finished is raised by whichever worker completes while the other is idle, whether it
+            ' succeeded, failed or was cancelled, so it is raised once both runs have ended.
+            If Not BgWSaveExc.IsBusy Then RaiseEvent Finished(Me, New EventArgs)
             BgWSaveAbtResult = e.Result
         Catch ex As Exception
             If System.Diagnostics.Debugger.IsAttached Then
@@ -1210,12 +1209,11 @@ Public Class clsDataUpdator
             Else
                 BgWSaveExcProgressInfo = "Done!"
 
-                ' Raised only from a successful completion, and only when the abatement worker is
-                ' no longer busy. The two completion handlers together raise Finished at most once
-                ' per pair of runs.
-                If Not BgWSaveAbt.IsBusy Then RaiseEvent Finished(Me, New EventArgs)
                 BgWSaveExcProgreePercent = 0
             End If
+            ' Raised whatever the outcome, but only when the abatement worker is no longer busy.
+            ' The two completion handlers together raise Finished once per pair of runs.
+            If Not BgWSaveAbt.IsBusy Then RaiseEvent Finished(Me, New EventArgs)
             BgWSaveExcResult = e.Result
         Catch ex As Exception
             If System.Diagnostics.Debugger.IsAttached Then

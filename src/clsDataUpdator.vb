@@ -102,6 +102,9 @@ Public Class clsDataUpdator
             xrec.Validate(SchemaXsd.CreateReader(), XDud.CreateReader())
             ' Only errors block the import. Warnings are shown only together with errors.
             If xrec.GetErrors.Trim.Length = 0 Then
+                ' Each run reads into an empty copy of the schema's tables, so rows of an earlier
+                ' file are not saved again and a table a worker still holds is left as it is.
+                UdateDataSet = UdateDataSet.Clone()
                 UdateDataSet.ReadXml(SrcFile)
                 ' Started is raised before either worker begins, so listeners are in place before
                 ' the first progress report.

@@ -113,8 +113,9 @@ Partial Public Class ClientsAndSettingsTests
     <Fact>
     Public Sub UpdateDataInsertsANewNotificationAndASerialWithANewEffectiveDate()
         Dim dir = NewFolder(True), xml = Path.Combine(dir, "u.sxm"), done = False
-        ' A new abatement notification; exemption serial 9 of 25/2012-ST again, from a later date.
+        ' A new abatement notification; abatement serial 10 of 26/2012-ST and exemption serial 9 of 25/2012-ST again, from a later date.
         File.WriteAllText(xml, "<SLD><A><V1>Tour Operator Services</V1><V2>08/2016-ST</V2><V3>3</V3><V4>60</V4><V5>2016-04-01</V5></A>" &
+                               "<A><V1>Tour Operator Services</V1><V2>26/2012-ST</V2><V3>10</V3><V4>75</V4><V5>2016-04-01</V5></A>" &
                                "<E><V1>Commercial Training or Coaching Services</V1><V2>25/2012-ST</V2><V3>9</V3><V4>100</V4><V5>2016-04-01</V5></E></SLD>")
         Dim upd As New clsDataUpdator
         AddHandler upd.Finished, Sub() done = True
@@ -126,7 +127,25 @@ Partial Public Class ClientsAndSettingsTests
         End While
         Dim r As New clsRegister(ConnStr(dir))
         Assert.Equal(1L, r.getRowCount("SELECT COUNT(*) FROM Tbl_Abt_Notification_SlNo s JOIN Tbl_Abt_Notification n ON s.Abt_NotificationID = n.ID WHERE Notification = '08/2016-ST'"))
+        Assert.Equal(2L, r.getRowCount("SELECT COUNT(*) FROM Tbl_Abt_Notification_SlNo WHERE SerialNo = '10' AND AbatePercent = 75"))
         Assert.Equal(2L, r.getRowCount("SELECT COUNT(*) FROM Tbl_Exc_Notification_SlNo WHERE SerialNo = '9' AND Exc_NotificationID = 1"))
+        ' The same updater again: a file stopped at once ends cancelled and writes nothing; a later file saves only its own rows.
+        Dim again = Sub(text As String, stopIt As Boolean)
+                        File.WriteAllText(xml, text) : done = False
+                        upd.GetType().GetMethod("UpdateData", NP).Invoke(upd, {xml})
+                        If stopIt Then upd.GetType().GetMethod("CancelUpdate", NP).Invoke(upd, Nothing)
+                        stopAt = Now.AddSeconds(30)
+                        While Not done AndAlso Now < stopAt : Application.DoEvents() : End While
+                        Assert.True(done)
+                    End Sub
+        Dim row = Function(t As String, n As String, sl As Integer) String.Format("<{0}><V1>Tour Operator Services</V1><V2>{1}</V2><V3>{2}</V3><V4>10</V4><V5>null</V5></{0}>", t, n, sl)
+        again("<SLD>" & row("A", "09/2016-ST", 1) & row("A", "09/2016-ST", 2) & row("E", "27/2016-ST", 1) & row("E", "27/2016-ST", 2) & "</SLD>", True)
+        For Each f In {"AbtWorkResult", "ExcWorkResult"}
+            Assert.EndsWith("Operation cancelled !", CStr(GetType(clsDataUpdator).GetField(f, NP).GetValue(upd)))
+        Next
+        again("<SLD>" & row("E", "28/2016-ST", 1) & "</SLD>", False)
+        Assert.Equal(0L, r.getRowCount("SELECT COUNT(*) FROM Tbl_Abt_Notification WHERE Notification = '09/2016-ST'"))
+        Assert.Equal(1L, r.getRowCount("SELECT COUNT(*) FROM Tbl_Exc_Notification WHERE Notification IN ('27/2016-ST', '28/2016-ST')"))
         Directory.Delete(dir, True)
     End Sub
 

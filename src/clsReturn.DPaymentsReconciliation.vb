@@ -33,7 +33,7 @@ Partial Public Class clsReturn
             Dim H2 As clsHDocuments
 
 
-            ' D3 pairs head "35" with First and "36" with Second. Heads "37", "138", "39" and "06"
+            ' D3 pairs head "35" with First and "36" with Second. Heads "37", "38", "39" and "06"
             ' go with Third to Sixth.
             totH2amt = 0
             ' Heads are matched as whole strings, so "06" and "6" are different heads, and the
@@ -103,7 +103,7 @@ Partial Public Class clsReturn
             End If
 
             ' Third to Sixth are reconciled only when ReturnUnitPeriod is not HalfYearly. A
-            ' half-yearly return checks First and Second alone, so challans under "37", "138",
+            ' half-yearly return checks First and Second alone, so challans under "37", "38",
             ' "39" or "06" are then compared with nothing. Every later section repeats this gate.
             If ReturnUnitPeriod <> enReturnUnitPeriod.HalfYearly Then
                 flist = (From c In PartH.HDocumentList Where c.ScheduleHead = "37" _
@@ -122,7 +122,7 @@ Partial Public Class clsReturn
                     elist.Add(New clsValidateInfo(PartH, "H2", msg, ValidationResultType.Error))
                 End If
 
-                flist = (From c In PartH.HDocumentList Where c.ScheduleHead = "138" _
+                flist = (From c In PartH.HDocumentList Where c.ScheduleHead = "38" _
                         Select c).ToList
                 totH2amt = 0
                 For Each H2 In flist

@@ -21,11 +21,13 @@ Partial Public Class clsReturn
 
                 'PartF.F3
                 totvalue = 0
-                ' Documents are selected by section code only; the filter does not include the
-                ' period. Each period's amount for a head is therefore compared against the total
-                ' of all documents of that head. For example, with F3 documents of 5000 and 2500,
-                ' F3_First and F3_Second are each compared against 7500.
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) Select p).ToList
+                ' Documents are selected by section code and period: as in PartGDocValidate, a
+                ' document counts for period n when its Year_n holds the year of
+                ' PartG.DeclarationDate. Each period's amount is compared against the total of that
+                ' period's documents only. For example, with an F3 document of 5000 for the First
+                ' period and one of 2500 for the Second, F3_First is compared against 5000 and
+                ' F3_Second against 2500.
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) AndAlso p.Year_1 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 ' The total is reset before every block so that one block's sum never carries into
                 ' the next check.
                 totvalue = 0
@@ -57,9 +59,9 @@ Partial Public Class clsReturn
                     elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                 End If
 
-                ' This repeats the query and sum from the first period with the same filter, so
-                ' the second period is checked against the same total as the first.
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) Select p).ToList
+                ' This repeats the query and sum from the first period, filtered on Year_2, so
+                ' the second period is checked against its own documents' total.
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) AndAlso p.Year_2 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 totvalue = 0
                 For Each item As clsHDocuments In fdocumentList
                     totvalue = totvalue + item.ChallanAmount
@@ -78,7 +80,7 @@ Partial Public Class clsReturn
                 ' other ReturnUnitPeriod value also checks Third through Sixth. Amounts left in
                 ' the later periods of a half-yearly return are never looked at.
                 If Me.ReturnUnitPeriod <> enReturnUnitPeriod.HalfYearly Then
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) AndAlso p.Year_3 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -86,7 +88,7 @@ Partial Public Class clsReturn
                     sError = ""
                     ' The same rules as the first period apply. The missing-document message needs
                     ' an amount of at least 1, and otherwise an exact comparison is made against
-                    ' the whole F3 document total.
+                    ' the total of the F3 documents for this period.
                     If (fdocumentList Is Nothing OrElse fdocumentList.Count = 0) AndAlso PartF.F3_Third >= 1 Then
                         sError = String.Format("Please enter Challan/SourceDocumentNumber for F3 in (H2) as you have entered the amount Rs.{0} in PartF.F3 Third. ", PartF.F3_Third.ToString("F0"))
                     ElseIf (totvalue <> PartF.F3_Third) Then
@@ -96,7 +98,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) AndAlso p.Year_4 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -111,7 +113,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) AndAlso p.Year_5 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -126,7 +128,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F3) AndAlso p.Year_6 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -143,9 +145,9 @@ Partial Public Class clsReturn
                 End If
 
                 'PartF.F4
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) Select p).ToList
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) AndAlso p.Year_1 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 ' This block starts the F4 head and follows the F3 pattern. The total is the sum
-                ' of every document whose section code is F4, whatever its period.
+                ' of every document whose section code is F4 and whose period is this one.
                 totvalue = 0
                 For Each item As clsHDocuments In fdocumentList
                     totvalue = totvalue + item.ChallanAmount
@@ -162,7 +164,7 @@ Partial Public Class clsReturn
                     elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                 End If
 
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) Select p).ToList
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) AndAlso p.Year_2 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 totvalue = 0
                 For Each item As clsHDocuments In fdocumentList
                     totvalue = totvalue + item.ChallanAmount
@@ -180,7 +182,7 @@ Partial Public Class clsReturn
                 ' As with F3, periods Third to Sixth of F4 are checked only when the return is not
                 ' half-yearly.
                 If Me.ReturnUnitPeriod <> enReturnUnitPeriod.HalfYearly Then
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) AndAlso p.Year_3 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -195,7 +197,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) AndAlso p.Year_4 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -210,7 +212,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) AndAlso p.Year_5 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -225,7 +227,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F4) AndAlso p.Year_6 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -242,7 +244,7 @@ Partial Public Class clsReturn
                 End If
 
                 'PartF.F5
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) Select p).ToList
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) AndAlso p.Year_1 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 ' This block starts the F5 head and uses the same rules. Documents filed under
                 ' another section code never count toward the F5 total, even when the amounts
                 ' agree.
@@ -260,7 +262,7 @@ Partial Public Class clsReturn
                     elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                 End If
 
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) Select p).ToList
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) AndAlso p.Year_2 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 totvalue = 0
                 For Each item As clsHDocuments In fdocumentList
                     totvalue = totvalue + item.ChallanAmount
@@ -277,7 +279,7 @@ Partial Public Class clsReturn
 
                 ' Periods Third to Sixth of F5 are skipped for half-yearly returns.
                 If Me.ReturnUnitPeriod <> enReturnUnitPeriod.HalfYearly Then
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) AndAlso p.Year_3 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -292,7 +294,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) AndAlso p.Year_4 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -307,7 +309,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) AndAlso p.Year_5 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -322,7 +324,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F5) AndAlso p.Year_6 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -339,9 +341,9 @@ Partial Public Class clsReturn
                 End If
 
                 'PartF.F6
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) Select p).ToList
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) AndAlso p.Year_1 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 ' This block starts the F6 head. Each period's amount is compared against the sum
-                ' of all F6 documents.
+                ' of the F6 documents for that period.
                 totvalue = 0
                 For Each item As clsHDocuments In fdocumentList
                     totvalue = totvalue + item.ChallanAmount
@@ -356,7 +358,7 @@ Partial Public Class clsReturn
                     elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                 End If
 
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) Select p).ToList
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) AndAlso p.Year_2 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 totvalue = 0
                 For Each item As clsHDocuments In fdocumentList
                     totvalue = totvalue + item.ChallanAmount
@@ -373,7 +375,7 @@ Partial Public Class clsReturn
 
                 ' Periods Third to Sixth of F6 are skipped for half-yearly returns.
                 If Me.ReturnUnitPeriod <> enReturnUnitPeriod.HalfYearly Then
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) AndAlso p.Year_3 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -388,7 +390,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) AndAlso p.Year_4 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -403,7 +405,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) AndAlso p.Year_5 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -418,7 +420,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F6) AndAlso p.Year_6 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -435,7 +437,7 @@ Partial Public Class clsReturn
                 End If
 
                 'PartF.F7
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) Select p).ToList
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) AndAlso p.Year_1 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 ' This block starts the F7 head, the last one checked. Heads other than F3 to F7
                 ' are not compared with H2 documents in this method.
                 totvalue = 0
@@ -452,7 +454,7 @@ Partial Public Class clsReturn
                     elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                 End If
 
-                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) Select p).ToList
+                fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) AndAlso p.Year_2 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                 totvalue = 0
                 For Each item As clsHDocuments In fdocumentList
                     totvalue = totvalue + item.ChallanAmount
@@ -469,7 +471,7 @@ Partial Public Class clsReturn
 
                 ' Periods Third to Sixth of F7 are skipped for half-yearly returns.
                 If Me.ReturnUnitPeriod <> enReturnUnitPeriod.HalfYearly Then
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) AndAlso p.Year_3 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -484,7 +486,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) AndAlso p.Year_4 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -499,7 +501,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) AndAlso p.Year_5 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount
@@ -514,7 +516,7 @@ Partial Public Class clsReturn
                         elist.Add(New clsValidateInfo(PartH, "H2", sError, ValidationResultType.Error))
                     End If
 
-                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) Select p).ToList
+                    fdocumentList = (From p In PartH.HDocumentList Where p.SectionType = GetHDocumentSectionCode(enHDocumentSection.F7) AndAlso p.Year_6 = Globalization.DateTimeFormatInfo.CurrentInfo.Calendar.GetYear(PartG.DeclarationDate) Select p).ToList
                     totvalue = 0
                     For Each item As clsHDocuments In fdocumentList
                         totvalue = totvalue + item.ChallanAmount

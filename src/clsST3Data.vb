@@ -258,9 +258,14 @@ Public Class clsST3Data
                             .FillSchema(data, SchemaType.Source, "Tbl_Register")
                             .Fill(data, "Tbl_Register")
                             ' Update writes only rows whose RowState is not Unchanged after the
-                            ' merge, so the row states in DataDataSet decide what reaches the
-                            ' file.
+                            ' merge. Rows the merge appends (those the file does not hold yet) keep
+                            ' their state from DataDataSet, so the Unchanged ones among them are
+                            ' marked Added to be inserted.
+                            Dim held As Integer = data.Tables("Tbl_Register").Rows.Count
                             data.Tables("Tbl_Register").Merge(DataDataSet.Tables("Tbl_Register"))
+                            For i As Integer = held To data.Tables("Tbl_Register").Rows.Count - 1
+                                If data.Tables("Tbl_Register").Rows(i).RowState = DataRowState.Unchanged Then data.Tables("Tbl_Register").Rows(i).SetAdded()
+                            Next
                             ' The adapter has only a SelectCommand. The builder derives the
                             ' insert, update and delete commands from it and the primary key, and
                             ' it must stay alive until Update has run.
@@ -280,7 +285,11 @@ Public Class clsST3Data
                             .SelectCommand = MyLocalCommand
                             .FillSchema(data, SchemaType.Source, "Tbl_Address")
                             .Fill(data, "Tbl_Address")
+                            Dim held As Integer = data.Tables("Tbl_Address").Rows.Count
                             data.Tables("Tbl_Address").Merge(DataDataSet.Tables("Tbl_Address"))
+                            For i As Integer = held To data.Tables("Tbl_Address").Rows.Count - 1
+                                If data.Tables("Tbl_Address").Rows(i).RowState = DataRowState.Unchanged Then data.Tables("Tbl_Address").Rows(i).SetAdded()
+                            Next
                             Using mySelectCommand As New SqlServerCe.SqlCeCommandBuilder(dataAdapter)
                                 .Update(data, "Tbl_Address")
                             End Using

@@ -78,6 +78,13 @@ Public Class DatabaseTests
             Dim bak As New clsRegister(ConnStr(Directory.GetFiles(dir, "*.sdf").Single()))
             Assert.Equal({"SA6857TK", "XY1234AB"}, bak.getCustomerCodeArray())
             Assert.Equal("A1", bak.SearchDataSet.Tables("Tbl_Address").Select("RegisterID = " & id).Single()("AddressLine1"))
+
+            ' Rows already accepted (Unchanged) are written to the new file too.
+            reg.SearchDataSet.AcceptChanges()
+            Assert.True(clsGlobals.BackUpClientDataToFile(reg.SearchDataSet, Path.Combine(dir, "Accepted.sdf"), msg))
+            Dim bak2 As New clsRegister(ConnStr(Directory.GetFiles(dir, "Accepted*.sdf").Single()))
+            Assert.Equal({"SA6857TK", "XY1234AB"}, bak2.getCustomerCodeArray())
+            Assert.Equal("A1", bak2.SearchDataSet.Tables("Tbl_Address").Select("RegisterID = " & id).Single()("AddressLine1"))
         Finally
             IO.File.Delete(file)
             Directory.Delete(dir, True)

@@ -58,9 +58,10 @@ Partial Public Class clsServicePart
             If Not _A10_6 = value Then
                 _A10_6 = value
                 RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs("A10_6"))
-                Dim S As String = _A10_6
+                Dim S As String = If(_A10_6, "")
                 ' Drops the bracketed comment that UpdateA10_6List appends, so "50 [x]" becomes
-                ' "50" and the receiver calculator gets 50. Any text that is not numeric gives 0.
+                ' "50" and the receiver calculator gets 50. Any text that is not numeric, or
+                ' Nothing, gives 0.
                 If S.Contains("[") Then
                     S = S.Substring(0, S.IndexOf("[")).Trim
                 End If

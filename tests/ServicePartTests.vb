@@ -67,6 +67,10 @@ Public Class ServicePartTests
         End With
         sp.UpdatePayablesValues()
         Assert.Equal(5400.0, sp.ServiceTaxPayableTotal)
+
+        ' Clearing A10.6 clears the percent.
+        sp.A10_6 = Nothing
+        Assert.Equal(0.0, sp.ReceiverCalculator.ProviderReverseChargePercentage)
     End Sub
 
     <Fact>

@@ -255,7 +255,7 @@ Partial Public Class frmDataEntry
         Next
         e.Result = AbssTbl
         ' If this write throws, RunWorkerCompleted gets an error instead of the result.
-        AbssTbl.WriteXml("D:\Absent.xml")
+        AbssTbl.WriteXml(clsGlobals.DatabaseFolder + "\Absent.xml")
     End Sub
 
     Private Sub BgWComparer_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)

@@ -121,7 +121,7 @@ Partial Public Class frmDataEntry
             e.Result = Nothing
         Else
             e.Result = NewChangesTable
-            NewChangesTable.WriteXml("D:\NewExcChanges.xml")
+            NewChangesTable.WriteXml(clsGlobals.DatabaseFolder + "\NewExcChanges.xml")
 
 
         End If

@@ -34,7 +34,11 @@ Partial Public Class frmDataEntry
                     " Tbl_Exc_Notification_SlNo ON Tbl_Exc_Notification.ID = Tbl_Exc_Notification_SlNo.Exc_NotificationID " & _
                     " ORDER BY Tbl_Service.Service "
 
-        Dim DriverNotificationDs As DataSet = ExemtioNotificationnDatabase.Fill(SqlString, "Tbl_Exc_Notification")
+        Dim DriverNotificationDs As DataSet
+        ' The comparer worker reads through the same connection at the same time; they take turns.
+        SyncLock ExemtioNotificationnDatabase
+            DriverNotificationDs = ExemtioNotificationnDatabase.Fill(SqlString, "Tbl_Exc_Notification")
+        End SyncLock
 
         If DriverNotificationDs.Tables.Count = 0 Then
             MessageBox.Show("Error: Invalid sdf no exc notification table", "Error")

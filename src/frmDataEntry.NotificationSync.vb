@@ -203,7 +203,11 @@ Partial Public Class frmDataEntry
                                 " Tbl_Exc_Notification ON Tbl_Service.ID = Tbl_Exc_Notification.Service_ID INNER JOIN " & _
                                 " Tbl_Exc_Notification_SlNo ON Tbl_Exc_Notification.ID = Tbl_Exc_Notification_SlNo.Exc_NotificationID " & _
                                 " ORDER BY Tbl_Service.Service "
-        Dim SdfXmlDataset1 As DataSet = ExemtioNotificationnDatabase.Fill(SQLAbt, "Tbl_Exc_Notification")
+        Dim SdfXmlDataset1 As DataSet
+        ' The changes worker reads through the same connection at the same time; they take turns.
+        SyncLock ExemtioNotificationnDatabase
+            SdfXmlDataset1 = ExemtioNotificationnDatabase.Fill(SQLAbt, "Tbl_Exc_Notification")
+        End SyncLock
         If SdfXmlDataset1.Tables.Count = 0 Then
             MessageBox.Show("Error: Invalid sdf no exc notification table", "Error")
             e.Cancel = True

@@ -34,10 +34,11 @@ Partial Public Class frmDataEntry
                     " Tbl_Exc_Notification_SlNo ON Tbl_Exc_Notification.ID = Tbl_Exc_Notification_SlNo.Exc_NotificationID " & _
                     " ORDER BY Tbl_Service.Service "
 
-        Dim DriverNotificationDs As DataSet
+        Dim DriverNotificationDs, ServiceDs As DataSet
         ' The comparer worker reads through the same connection at the same time; they take turns.
         SyncLock ExemtioNotificationnDatabase
             DriverNotificationDs = ExemtioNotificationnDatabase.Fill(SqlString, "Tbl_Exc_Notification")
+            ServiceDs = ExemtioNotificationnDatabase.Fill("SELECT Tbl_Service.* FROM Tbl_Service", "Tbl_Service")
         End SyncLock
 
         If DriverNotificationDs.Tables.Count = 0 Then
@@ -73,7 +74,7 @@ Partial Public Class frmDataEntry
                         .Item("Notification") = row("Notification")
                         .Item("SerialNo") = row("SerialNo")
                         .Item("Info") = "New"
-                        .Item("Service_ID") = DriverNotificationDs.Tables(0)(0).Item("Service_ID")
+                        .Item("Service_ID") = ServiceDs.Tables(0).Select(String.Format("Service='{0}'", row("Service").Replace("'", "''")))(0).Item("ID")
                         .Item("Exc_NotificationID") = 0
                     End With
 

@@ -106,6 +106,8 @@ Partial Public Class frmDataEntry
                     ' read Result.
                     e.Result = Nothing
                     e.Cancel = True
+                    Cancel = True
+                    Exit For
                 Else
                     SumRowCount = SumRowCount + 1
                     ' Percent is rows done times 100 over the total. Three of eight gives 37.5,

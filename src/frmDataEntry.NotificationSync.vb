@@ -240,6 +240,7 @@ Partial Public Class frmDataEntry
                 If HelpBGW.CancellationPending Then
                     e.Result = Nothing
                     e.Cancel = True
+                    Exit Sub
                 Else
                     Try
                         CurCount = CurCount + 1

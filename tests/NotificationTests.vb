@@ -273,6 +273,33 @@ Public Class NotificationTests
                      End Sub)
     End Sub
 
+    ' Sync on a machine without a D drive ended both comparisons as errors, their results lost; the two, reading through
+    ' one connection at once, now and then failed; a new pair took the service ID of the first stored exemption; a
+    ' cancelled comparison ran on through every row and kept its result.
+    <Fact>
+    Public Sub SyncListsTheNewChangedAndAbsentExemptions()
+        WithDatabase(Sub(dir)
+                         Dim xml = Path.Combine(dir, "x.xml"), r = "<Excemption><Service>{0}</Service><Notification>25/2012-ST</Notification><SerialNo>{1}</SerialNo></Excemption>"
+                         File.WriteAllText(xml, "<Root>" & String.Format(r, "Advertising Agency Service", 1) & String.Format(r, "Goods Transport Agency Services", 21) & String.Format(r, "Goods Transport Agency Services", 23) & "</Root>")
+                         Using a As New Answerer, frm As New frmDataEntry
+                             DirectCast(M(frm, "ComboBoxNotType"), ComboBox).Text = "EXCEMPTION"
+                             DirectCast(M(frm, "TextBoxXMLFile"), TextBox).Text = xml
+                             Click(frm, "ButtonSyncNot_Click")
+                             Wait(Function() Not DirectCast(M(frm, "ExcBgw"), System.ComponentModel.BackgroundWorker).IsBusy AndAlso Not DirectCast(M(frm, "BgWComparer"), System.ComponentModel.BackgroundWorker).IsBusy)
+                             Assert.Equal({"1 New 1", "6 Upd 23"}, DirectCast(frm.ExcBgwResult, DataTable).Rows.Cast(Of DataRow).Select(Function(x) x("Service_ID") & " " & x("Info") & " " & x("SerialNo")))
+                             Assert.Equal(5, DirectCast(M(frm, "BgWComparerResult"), DataTable).Rows.Count)
+                             Dim ds As New DataSet
+                             ds.ReadXml(xml)
+                             For Each job In {"ExcBgw_DoWork", "BgWComparer_DoWork"}
+                                 Dim w As New System.ComponentModel.BackgroundWorker With {.WorkerSupportsCancellation = True}, args As New System.ComponentModel.DoWorkEventArgs(If(job = "ExcBgw_DoWork", CObj(ds), ds.Tables(0)))
+                                 w.CancelAsync()
+                                 frm.GetType().GetMethod(job, Any).Invoke(frm, {w, args})
+                                 Assert.True(args.Cancel AndAlso args.Result Is Nothing, job)
+                             Next
+                         End Using
+                     End Sub)
+    End Sub
+
     <Fact>
     Public Sub KeyGeneratorButtonOpensKeyMaket()
         Using frm As New frmDataEntry

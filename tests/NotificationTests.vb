@@ -300,6 +300,27 @@ Public Class NotificationTests
                      End Sub)
     End Sub
 
+    ' Replace Table Data numbered the imported rows from 1, IDs the stored rows held, and threw; abatements went into
+    ' the exemption tables.
+    <Fact>
+    Public Sub ReplaceTableDataAddsTheImportedRowsToTheTablesOfTheirType()
+        WithDatabase(Sub(dir)
+                         Using a As New Answerer, frm As New frmDataEntry
+                             For Each type In {"EXCEMPTION", "ABATEMENT"}
+                                 Dim xml = Path.Combine(dir, type & ".xml"), r = "<{0}><Service>Advertising Agency Service</Service><Notification>97/2097-ST</Notification><SerialNo>{1}</SerialNo></{0}>", tag = If(type = "ABATEMENT", "Abatement", "Excemption")
+                                 File.WriteAllText(xml, "<Root>" & String.Format(r, tag, type.Substring(0, 1)) & String.Format(r, tag, "B") & "</Root>")
+                                 DirectCast(M(frm, "ComboBoxNotType"), ComboBox).Text = type
+                                 DirectCast(M(frm, "TextBoxXMLFile"), TextBox).Text = xml
+                                 Click(frm, "ButtonReplace_Click")
+                             Next
+                         End Using
+                         Dim data As New clsST3Data
+                         Assert.Equal({"B=0", "E=0"}, Serials(data.ExcemptionDataset, 1, "97/2097-ST"))
+                         Assert.Equal({"21=100", "22=100"}, Serials(data.ExcemptionDataset, 6, "25/2012-ST"))
+                         Assert.Equal({"A=0", "B=0"}, Serials(data.AbatementDataset, 1, "97/2097-ST"))
+                     End Sub)
+    End Sub
+
     <Fact>
     Public Sub KeyGeneratorButtonOpensKeyMaket()
         Using frm As New frmDataEntry

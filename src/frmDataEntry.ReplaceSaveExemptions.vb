@@ -383,7 +383,7 @@ searchItem:
         Try
             Dim vParam As New clsDataUpdator.clsBgWSaveExcParam
             ' "HH" is the 24-hour clock, so 9 AM and 9 PM give 09 and 21 in the log name.
-            vParam.LogFileName = String.Format("D:\Excemptions {0}.txt", Now.ToString("dd MMM yyyy @ HH mm ss"))
+            vParam.LogFileName = String.Format("{1}\Excemptions {0}.txt", Now.ToString("dd MMM yyyy @ HH mm ss"), DatabaseFolder)
 
             vParam.ExcTable = Ds.Tables(tblName)
             vParam.DestCnStr = String.Format(ABATEMENT_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName)

@@ -13,7 +13,7 @@ Partial Public Class frmDataEntry
     Private Function saveNEwAbatements(ByVal Ds As DataSet, ByVal tblName As String) As Boolean
         Try
             Dim vBgWSaveAbtParam As New clsDataUpdator.clsBgWSaveAbtParam
-            vBgWSaveAbtParam.LogFileName = String.Format("D:\Abatements {0}.txt", Now.ToString("dd MMM yyyy @ HH mm ss"))
+            vBgWSaveAbtParam.LogFileName = String.Format("{1}\Abatements {0}.txt", Now.ToString("dd MMM yyyy @ HH mm ss"), DatabaseFolder)
             vBgWSaveAbtParam.AbtTable = Ds.Tables(tblName)
             ' The {0} in the connection string becomes the database file's full path.
             vBgWSaveAbtParam.DestCnStr = String.Format(EXCEMPTION_CONNECTION_STRING, DatabaseFolder + "\" + SdfFileName)

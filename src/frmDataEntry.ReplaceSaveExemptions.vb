@@ -370,7 +370,12 @@ searchItem:
             Dim funtyDs As New DataSet
             ' Open Dialog Box, If user Pressed OK Then Save
             If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                funtyDs.ReadXml(.FileName)
+                Try
+                    funtyDs.ReadXml(.FileName)
+                Catch ex As Exception
+                    MessageBox.Show("Invalid xml file, " & ex.Message)
+                    Exit Sub
+                End Try
                 ' "R" is the table name the export buttons write, so a file exported there loads
                 ' under that name.
                 saveNEwAbatements(funtyDs, "R")

@@ -76,6 +76,10 @@ Public Class NotificationTests
                 ElseIf f.GetType().Name = "MessageBoxForm" Then
                     Messages.Add(CStr(M(f, "msgbox_text")))
                     f.DialogResult = DialogResult.Yes
+                ElseIf f.GetType().Name = "DialogForm" AndAlso TypeOf M(f, "owner") Is FileDialog Then
+                    Dim d = M(f, "owner"), c = Function(name As String) DirectCast(GetType(FileDialog).GetField(name, Any).GetValue(d), Control)
+                    c("fileNameComboBox").Text = Folder  ' the file's path typed, then Open
+                    DirectCast(c("openSaveButton"), Button).PerformClick()
                 ElseIf f.GetType().Name = "DialogForm" Then
                     DirectCast(M(f, "owner"), FolderBrowserDialog).SelectedPath = Folder
                     f.DialogResult = DialogResult.OK
@@ -250,6 +254,10 @@ Public Class NotificationTests
                              ds.Tables("R").Rows.Add("Advertising Agency Service", "97/2097-ST", "4")
                              frm.GetType().GetMethod("saveNEwAbatements", Any).Invoke(frm, {ds, "R"})  ' what From XML does with the file
                              Wait(Function() a.Messages.Contains("Work Finished !"))
+                             a.Folder = Path.Combine(dir, "not.xml")  ' a file that is no XML is refused, not thrown
+                             File.WriteAllText(a.Folder, "R")
+                             Click(frm, "btnFromXml_Click")
+                             Assert.StartsWith("Invalid xml file, ", a.Messages.Last())
                          End Using
                          Dim data = New clsST3Data().AbatementDataset
                          Assert.Equal({"4=0"}, Serials(data, 1, "97/2097-ST"))
